@@ -1,0 +1,64 @@
+Partial Class GardeLor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tSum As System.Windows.Forms.TextBox
+    Friend WithEvents ZasVamazFiltr As System.Windows.Forms.Button
+    Friend WithEvents ZPrijmeni As System.Windows.Forms.TextBox
+    Friend WithEvents ZRC As System.Windows.Forms.TextBox
+    Friend WithEvents ZPredmet As System.Windows.Forms.TextBox
+    Friend WithEvents ZSmluva As System.Windows.Forms.TextBox
+    Friend WithEvents ZastavarnaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Zastavarna1DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Zastavarna1TableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.ZastavarnaTableAdapter
+    Friend WithEvents ZastavarnaTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.ZastavarnaTableAdapter
+    Friend WithEvents Zastavarna1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Zastavarna1TableAdapter1 As GardeLor._MyDatabase_1DataSetTableAdapters.Zastavarna1TableAdapter
+    Friend WithEvents NastaveniBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents NastaveniTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.NastaveniTableAdapter
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents PageSetupDialog4 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents PrintDocument4 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog4 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents InfoFyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InfoFyTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.InfoFyTableAdapter
+    Friend WithEvents SkupinyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SkupinyTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.SkupinyTableAdapter
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents tlVraceniVaP As System.Windows.Forms.Button
+    Friend WithEvents tlReklamovatVaP As System.Windows.Forms.Button
+    Friend WithEvents tlNahledVaP As System.Windows.Forms.Button
+    Friend WithEvents tlProdejVaP As System.Windows.Forms.Button
+    Friend WithEvents tlNovaVaP As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents VaPFiltrovat As System.Windows.Forms.Button
+    Friend WithEvents VaPTisk As System.Windows.Forms.Button
+    Friend WithEvents VDatumOd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VDatumDo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VObdobi As System.Windows.Forms.ComboBox
+    Friend WithEvents VUctoval As System.Windows.Forms.ComboBox
+    Friend WithEvents VStav As System.Windows.Forms.ComboBox
+    Friend WithEvents VVIP As System.Windows.Forms.ComboBox
+    Friend WithEvents VSkupina As System.Windows.Forms.ComboBox
+    Friend WithEvents VtSum2 As System.Windows.Forms.TextBox
+    Friend WithEvents VtSum As System.Windows.Forms.TextBox
+
+End Class

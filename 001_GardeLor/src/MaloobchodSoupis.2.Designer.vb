@@ -1,0 +1,69 @@
+Partial Class MaloobchodSoupis
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ZasFiltrovat As System.Windows.Forms.Button
+    Friend WithEvents ZasTisk As System.Windows.Forms.Button
+    Friend WithEvents ZDatumOd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ZDatumDo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ZUctoval As System.Windows.Forms.ComboBox
+    Friend WithEvents ZStav As System.Windows.Forms.ComboBox
+    Friend WithEvents ZSkupina As System.Windows.Forms.ComboBox
+    Friend WithEvents T4 As System.Windows.Forms.TextBox
+    Friend WithEvents T3 As System.Windows.Forms.TextBox
+    Friend WithEvents ZasVamazFiltr As System.Windows.Forms.Button
+    Friend WithEvents ZPrijmeni As System.Windows.Forms.TextBox
+    Friend WithEvents ZRC As System.Windows.Forms.TextBox
+    Friend WithEvents ZPredmet As System.Windows.Forms.TextBox
+    Friend WithEvents ZSmluva As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents _MyDatabase_1DataSet As GardeLor._MyDatabase_1DataSet
+    Friend WithEvents MaloobchodNahledBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MaloobchodNahledTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.MaloobchodNahledTableAdapter
+    Friend WithEvents TableAdapterManager As GardeLor._MyDatabase_1DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents InfoFyTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.InfoFyTableAdapter
+    Friend WithEvents MaloobchodSkupinyTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.MaloobchodSkupinyTableAdapter
+    Friend WithEvents NastaveniTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.NastaveniTableAdapter
+    Friend WithEvents OpravneniTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.OpravneniTableAdapter
+    Friend WithEvents OpravneniBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents NastaveniBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InfoFyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MaloobchodSkupinyBindingSource As System.Windows.Forms.BindingSource
+
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents T2 As System.Windows.Forms.TextBox
+    Friend WithEvents T1 As System.Windows.Forms.TextBox
+    Friend WithEvents MaloobchodNahledSumTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.MaloobchodNahledSumTableAdapter
+    Friend WithEvents MaloobchodNahledSumBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MaloobchodZrusitBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MaloobchodZrusitTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.MaloobchodZrusitTableAdapter
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents resultLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents PrintVaP1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PreviewVaP1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PageDialogVaP1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents MenuStrip2 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MUpravy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MPoznamka As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MZrusit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MSeznamy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MSkupiny As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MDodavatel As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class Zastavarna
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txDatumZruseni As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txDatumPrevedeni As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txDatumVyplaceni As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txDatumZastavy As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabZlato As System.Windows.Forms.TabPage
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents txKcZaGram As System.Windows.Forms.TextBox
+    Friend WithEvents txGramu As System.Windows.Forms.TextBox
+    Friend WithEvents DetailZlato As System.Windows.Forms.CheckedListBox
+    Friend WithEvents RyzostZlato As System.Windows.Forms.ListBox
+    Friend WithEvents VecZlato As System.Windows.Forms.ListBox
+    Friend WithEvents TabMobil As System.Windows.Forms.TabPage
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents DetailMobil As System.Windows.Forms.CheckedListBox
+    Friend WithEvents txCisloMobil As System.Windows.Forms.TextBox
+    Friend WithEvents txPinMobil As System.Windows.Forms.TextBox
+    Friend WithEvents txKreditMobil As System.Windows.Forms.TextBox
+    Friend WithEvents TabPrislusenstvi As System.Windows.Forms.TabPage
+    Friend WithEvents CheckedListBox5 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents LbSkupina As System.Windows.Forms.ComboBox
+    Friend WithEvents LbPredmet As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txVyrobniCislo As System.Windows.Forms.TextBox
+    Friend WithEvents txPrislusenstvi As System.Windows.Forms.TextBox
+    Friend WithEvents txPoznamka As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents txDoporucenyProdej As System.Windows.Forms.TextBox
+    Friend WithEvents txPoplatek As System.Windows.Forms.TextBox
+    Friend WithEvents txPujceno As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents CelkemVraceno As System.Windows.Forms.TextBox
+    Friend WithEvents CelkemPujceno As System.Windows.Forms.TextBox
+End Class

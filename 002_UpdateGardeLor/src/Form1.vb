@@ -1,0 +1,57 @@
+Imports System.IO
+Imports System.Net
+Public Class Form1
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Label2.Visible = False
+        Label3.Visible = False
+    End Sub
+    Private Function GetFileVersionInfo(ByVal filename As String) As Version
+        Dim Result As String
+        Result = FileVersionInfo.GetVersionInfo(filename).FileVersion
+        Return Version.Parse(Result)
+    End Function
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Label2.Visible = True
+        Button1.Visible = False
+        Timer1.Start()
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Try
+            Dim version As String = "http://updates.example/5/verze.txt"
+            Dim wclient As WebClient = New WebClient
+            Dim stream2 As StreamReader = New StreamReader(wclient.OpenRead(version))
+            Dim s_ As String = stream2.ReadToEnd
+            Dim s As String = ""
+            s = GetFileVersionInfo("GardeLor.exe").ToString
+            If s <> s_ Then
+                Dim SouborMain As String = "GardeLor.exe"
+                If System.IO.File.Exists(SouborMain & ".rem") Then
+                    System.IO.File.Delete(SouborMain & ".rem")
+                End If
+                If System.IO.File.Exists(SouborMain) Then
+                    My.Computer.FileSystem.RenameFile(SouborMain, SouborMain & ".rem")
+                End If
+                Dim WebClient2 As New System.Net.WebClient
+                If Not System.IO.File.Exists(SouborMain) Then
+                    WebClient2.DownloadFile("http://updates.example/5/GardeLor.exe", SouborMain)
+                End If
+                If System.IO.File.Exists(SouborMain & ".rem") Then
+                    System.IO.File.Delete(SouborMain & ".rem")
+                End If
+                Label2.Visible = False
+                Label3.Visible = True
+            Else
+                Label2.Visible = False
+                Label3.Visible = True
+            End If
+            Me.Close()
+            System.Diagnostics.Process.Start(My.Computer.FileSystem.CurrentDirectory & "\GardeLor.exe")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Timer1.Stop()
+    End Sub
+End Class
