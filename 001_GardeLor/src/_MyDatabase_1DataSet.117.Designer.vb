@@ -11,6 +11,13 @@ Partial Public Class _MyDatabase_1DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableMaloobchodNovySum = CType(Me.Table,MaloobchodNovySumDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetProdejMalSPDH10Null()
             Me(Me.tableMaloobchodNovySum.ProdejMalSPDH10Column) = Global.System.Convert.DBNull
         End Sub

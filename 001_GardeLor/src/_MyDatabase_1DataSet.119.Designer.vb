@@ -8,6 +8,13 @@ Partial Public Class _MyDatabase_1DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableZastavarnaKovy = CType(Me.Table,ZastavarnaKovyDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetProdejZastavarna3Null()
             Me(Me.tableZastavarnaKovy.ProdejZastavarna3Column) = Global.System.Convert.DBNull
         End Sub

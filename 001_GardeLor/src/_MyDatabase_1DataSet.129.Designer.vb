@@ -9,6 +9,13 @@ Partial Public Class _MyDatabase_1DataSet
 
         Private tableMaloobchodSkladem1 As MaloobchodSkladem1DataTable
 
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableMaloobchodSkladem1 = CType(Me.Table,MaloobchodSkladem1DataTable)
+        End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
         Public Sub SetProdejMalDPHcXNull()

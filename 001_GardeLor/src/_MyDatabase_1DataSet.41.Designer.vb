@@ -7,6 +7,321 @@ Partial Public Class _MyDatabase_1DataSet
     Partial Public Class MaloobchodNahledDataTable
         Inherits Global.System.Data.TypedTableBase(Of MaloobchodNahledRow)
         
+        Private _columnID_Mal As Global.System.Data.DataColumn
+        
+        Private columnDatumNakupuMal As Global.System.Data.DataColumn
+        
+        Private columnDatumProdejeMal As Global.System.Data.DataColumn
+        
+        Private columnDatumZruseniMal As Global.System.Data.DataColumn
+        
+        Private columnPredmetMal As Global.System.Data.DataColumn
+        
+        Private columnPoznamkaMal As Global.System.Data.DataColumn
+        
+        Private columnPoznamka2Mal As Global.System.Data.DataColumn
+        
+        Private columnStavMal As Global.System.Data.DataColumn
+        
+        Private columnFaCisloMal As Global.System.Data.DataColumn
+        
+        Private columnUctovalMal As Global.System.Data.DataColumn
+        
+        Private columnDokladMal As Global.System.Data.DataColumn
+        
+        Private columnNakupMalBezDPH As Global.System.Data.DataColumn
+        
+        Private columnNakupMalDPH As Global.System.Data.DataColumn
+        
+        Private columnNakupMalSDPH As Global.System.Data.DataColumn
+        
+        Private columnNakupMalBezDPHc As Global.System.Data.DataColumn
+        
+        Private columnNakupMalDPHc As Global.System.Data.DataColumn
+        
+        Private columnNakupMalSDPHc As Global.System.Data.DataColumn
+        
+        Private columnKusuMal As Global.System.Data.DataColumn
+        
+        Private columnProdejMalBezDPH As Global.System.Data.DataColumn
+        
+        Private columnProdejMalDPH As Global.System.Data.DataColumn
+        
+        Private columnProdejMalSPDH As Global.System.Data.DataColumn
+        
+        Private columnProdejMalBezDPHc As Global.System.Data.DataColumn
+        
+        Private columnProdejMalDPHc As Global.System.Data.DataColumn
+        
+        Private columnProdejMalSDPHc As Global.System.Data.DataColumn
+        
+        Private columnNazev As Global.System.Data.DataColumn
+        
+        Private columnNazevDod As Global.System.Data.DataColumn
+        
+        Private columnKodDodavateleMal As Global.System.Data.DataColumn
+        
+        Private columnEanMal As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "MaloobchodNahled"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _ID_MalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnID_Mal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DatumNakupuMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDatumNakupuMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DatumProdejeMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDatumProdejeMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DatumZruseniMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDatumZruseniMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PredmetMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPredmetMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PoznamkaMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPoznamkaMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Poznamka2MalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPoznamka2Mal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StavMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStavMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FaCisloMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFaCisloMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UctovalMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUctovalMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DokladMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDokladMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NakupMalBezDPHColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNakupMalBezDPH
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NakupMalDPHColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNakupMalDPH
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NakupMalSDPHColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNakupMalSDPH
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NakupMalBezDPHcColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNakupMalBezDPHc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NakupMalDPHcColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNakupMalDPHc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NakupMalSDPHcColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNakupMalSDPHc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KusuMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKusuMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProdejMalBezDPHColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdejMalBezDPH
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProdejMalDPHColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdejMalDPH
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProdejMalSPDHColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdejMalSPDH
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProdejMalBezDPHcColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdejMalBezDPHc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProdejMalDPHcColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdejMalDPHc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProdejMalSDPHcColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdejMalSDPHc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NazevColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNazev
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NazevDodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNazevDod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KodDodavateleMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKodDodavateleMal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EanMalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEanMal
+            End Get
+        End Property
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event MaloobchodNahledRowChanging As MaloobchodNahledRowChangeEventHandler
         

@@ -16,6 +16,65 @@ Partial Public Class _MyDatabase_1DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Opravneni"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OpravneniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOpravneni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property JmenoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJmeno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HesloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHeslo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property AktivaceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnAktivace
@@ -572,6 +631,394 @@ Partial Public Class _MyDatabase_1DataSet
                 Return Me.columnVZlatoVykupNastaveni
             End Get
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property VStribroVykupNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVStribroVykupNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property VZlatoProdejNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVZlatoProdejNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property VZlatoZlomkyProdejNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVZlatoZlomkyProdejNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property VStribroProdejNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVStribroProdejNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KSmlouvaNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKSmlouvaNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KDokladNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKDokladNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KProvizeNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKProvizeNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KMinPoplatekNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKMinPoplatekNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KPrevodDoVaPNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKPrevodDoVaPNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KSkladneNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKSkladneNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KSkladeVPrNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKSkladeVPrNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KReklamaceNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKReklamaceNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KOstatniNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKOstatniNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KOstatni2NastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKOstatni2Nastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MSmlouvaNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSmlouvaNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MDokladNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMDokladNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MOstatniNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMOstatniNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MOstatni2NastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMOstatni2Nastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OVydajovyNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOVydajovyNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OPrijmovyNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOPrijmovyNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ONaPokladneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnONaPokladne
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OZtrataSmlNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOZtrataSmlNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ODPHMensiNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnODPHMensiNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ODPHVetsiNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnODPHVetsiNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OCestaZalozyNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOCestaZalozyNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OCestaZalohy2NastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOCestaZalohy2Nastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OOstatniNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOOstatniNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OOstatni2NastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOOstatni2Nastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OPrevodDoVaPNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOPrevodDoVaPNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OOstatni3NastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOOstatni3Nastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OOPVydalNastaveniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOOPVydalNastaveni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OReklamacniLhutaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOReklamacniLhuta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MProvizeProdejColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMProvizeProdej
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OInternet1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOInternet1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OInternet2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOInternet2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OVIPColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOVIP
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OVIPMinCastkaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOVIPMinCastka
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NastaveniRowChanging As NastaveniRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NastaveniRowChanged As NastaveniRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NastaveniRowDeleting As NastaveniRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NastaveniRowDeleted As NastaveniRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As NastaveniDataTable = CType(MyBase.Clone,NastaveniDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New NastaveniDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me._columnID_Nastaveni = MyBase.Columns("ID-Nastaveni")
+            Me.columnZSmlouvaNastaveni = MyBase.Columns("ZSmlouvaNastaveni")
+            Me.columnZDokladNastaveni = MyBase.Columns("ZDokladNastaveni")
+            Me.columnZPoplatekNastaveni = MyBase.Columns("ZPoplatekNastaveni")
+            Me.columnZPoplatekPrNastaveni = MyBase.Columns("ZPoplatekPrNastaveni")
+            Me.columnZPoplatekDenNastaveni = MyBase.Columns("ZPoplatekDenNastaveni")
+            Me.columnZZlatoNastaveni = MyBase.Columns("ZZlatoNastaveni")
+            Me.columnZZlatoZlokyNastaveni = MyBase.Columns("ZZlatoZlokyNastaveni")
+            Me.columnZStribroNastaveni = MyBase.Columns("ZStribroNastaveni")
+            Me.columnZStribroZlomkyNastaveni = MyBase.Columns("ZStribroZlomkyNastaveni")
+            Me.columnZPropadnutiNastaveni = MyBase.Columns("ZPropadnutiNastaveni")
+            Me.columnZPrevodDoVaPNastaveni = MyBase.Columns("ZPrevodDoVaPNastaveni")
+            Me.columnZUrokZUrokuNastaveni = MyBase.Columns("ZUrokZUrokuNastaveni")
+            Me.columnZVIPNastaveni = MyBase.Columns("ZVIPNastaveni")
+            Me.columnZOstatniNastaveni = MyBase.Columns("ZOstatniNastaveni")
+            Me.columnZOstatni2Nastaveni = MyBase.Columns("ZOstatni2Nastaveni")
+            Me.columnZZlatoMaxNastaveni = MyBase.Columns("ZZlatoMaxNastaveni")
+            Me.columnVSmlouvaNastaveni = MyBase.Columns("VSmlouvaNastaveni")
+            Me.columnVDokladNastaveni = MyBase.Columns("VDokladNastaveni")
+            Me.columnVZlatoVykupNastaveni = MyBase.Columns("VZlatoVykupNastaveni")
+            Me.columnVStribroVykupNastaveni = MyBase.Columns("VStribroVykupNastaveni")
+            Me.columnVZlatoProdejNastaveni = MyBase.Columns("VZlatoProdejNastaveni")
+            Me.columnVZlatoZlomkyProdejNastaveni = MyBase.Columns("VZlatoZlomkyProdejNastaveni")
+            Me.columnVStribroProdejNastaveni = MyBase.Columns("VStribroProdejNastaveni")
+            Me.columnKSmlouvaNastaveni = MyBase.Columns("KSmlouvaNastaveni")
+            Me.columnKDokladNastaveni = MyBase.Columns("KDokladNastaveni")
+            Me.columnKProvizeNastaveni = MyBase.Columns("KProvizeNastaveni")
+            Me.columnKMinPoplatekNastaveni = MyBase.Columns("KMinPoplatekNastaveni")
+            Me.columnKPrevodDoVaPNastaveni = MyBase.Columns("KPrevodDoVaPNastaveni")
+            Me.columnKSkladneNastaveni = MyBase.Columns("KSkladneNastaveni")
+            Me.columnKSkladeVPrNastaveni = MyBase.Columns("KSkladeVPrNastaveni")
+            Me.columnKReklamaceNastaveni = MyBase.Columns("KReklamaceNastaveni")
+            Me.columnKOstatniNastaveni = MyBase.Columns("KOstatniNastaveni")
+            Me.columnKOstatni2Nastaveni = MyBase.Columns("KOstatni2Nastaveni")
+            Me.columnMSmlouvaNastaveni = MyBase.Columns("MSmlouvaNastaveni")
+            Me.columnMDokladNastaveni = MyBase.Columns("MDokladNastaveni")
+            Me.columnMOstatniNastaveni = MyBase.Columns("MOstatniNastaveni")
+            Me.columnMOstatni2Nastaveni = MyBase.Columns("MOstatni2Nastaveni")
+            Me.columnOVydajovyNastaveni = MyBase.Columns("OVydajovyNastaveni")
+            Me.columnOPrijmovyNastaveni = MyBase.Columns("OPrijmovyNastaveni")
+            Me.columnONaPokladne = MyBase.Columns("ONaPokladne")
+            Me.columnOZtrataSmlNastaveni = MyBase.Columns("OZtrataSmlNastaveni")
+            Me.columnODPHMensiNastaveni = MyBase.Columns("ODPHMensiNastaveni")
+            Me.columnODPHVetsiNastaveni = MyBase.Columns("ODPHVetsiNastaveni")
+            Me.columnOCestaZalozyNastaveni = MyBase.Columns("OCestaZalozyNastaveni")
+            Me.columnOCestaZalohy2Nastaveni = MyBase.Columns("OCestaZalohy2Nastaveni")
+            Me.columnOOstatniNastaveni = MyBase.Columns("OOstatniNastaveni")
+            Me.columnOOstatni2Nastaveni = MyBase.Columns("OOstatni2Nastaveni")
+            Me.columnOPrevodDoVaPNastaveni = MyBase.Columns("OPrevodDoVaPNastaveni")
+            Me.columnOOstatni3Nastaveni = MyBase.Columns("OOstatni3Nastaveni")
+            Me.columnOOPVydalNastaveni = MyBase.Columns("OOPVydalNastaveni")
+            Me.columnOReklamacniLhuta = MyBase.Columns("OReklamacniLhuta")
+            Me.columnMProvizeProdej = MyBase.Columns("MProvizeProdej")
+            Me.columnOInternet1 = MyBase.Columns("OInternet1")
+            Me.columnOInternet2 = MyBase.Columns("OInternet2")
+            Me.columnOVIP = MyBase.Columns("OVIP")
+            Me.columnOVIPMinCastka = MyBase.Columns("OVIPMinCastka")
+            Me.columnOVIPSkupina = MyBase.Columns("OVIPSkupina")
+            Me.columnOVIPPocetSmluv = MyBase.Columns("OVIPPocetSmluv")
+            Me.columnODatumPoslednihoO = MyBase.Columns("ODatumPoslednihoO")
+            Me.columndleZakona = MyBase.Columns("dleZakona")
+        End Sub
         
     End Class
     

@@ -419,6 +419,101 @@ Partial Public Class _MyDatabase_1DataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event SluzbyKosikRowDeleting As SluzbyKosikRowChangeEventHandler
         
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event SluzbyKosikRowDeleted As SluzbyKosikRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As SluzbyKosikDataTable = CType(MyBase.Clone,SluzbyKosikDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New SluzbyKosikDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me._columnID_SluzbyKosik = MyBase.Columns("ID-SluzbyKosik")
+            Me.columnNazev = MyBase.Columns("Nazev")
+            Me.columnPopis = MyBase.Columns("Popis")
+            Me.columnKusu = MyBase.Columns("Kusu")
+            Me.columnCenaZaks = MyBase.Columns("CenaZaks")
+            Me.columnCenaCelkem = MyBase.Columns("CenaCelkem")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me._columnID_SluzbyKosik = New Global.System.Data.DataColumn("ID-SluzbyKosik", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnID_SluzbyKosik.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnID_SluzbyKosik")
+            Me._columnID_SluzbyKosik.ExtendedProperties.Add("Generator_UserColumnName", "ID-SluzbyKosik")
+            MyBase.Columns.Add(Me._columnID_SluzbyKosik)
+            Me.columnNazev = New Global.System.Data.DataColumn("Nazev", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNazev)
+            Me.columnPopis = New Global.System.Data.DataColumn("Popis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPopis)
+            Me.columnKusu = New Global.System.Data.DataColumn("Kusu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKusu)
+            Me.columnCenaZaks = New Global.System.Data.DataColumn("CenaZaks", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCenaZaks)
+            Me.columnCenaCelkem = New Global.System.Data.DataColumn("CenaCelkem", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCenaCelkem)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._columnID_SluzbyKosik}, true))
+            Me._columnID_SluzbyKosik.AutoIncrement = true
+            Me._columnID_SluzbyKosik.AutoIncrementSeed = 1
+            Me._columnID_SluzbyKosik.AllowDBNull = false
+            Me._columnID_SluzbyKosik.ReadOnly = true
+            Me._columnID_SluzbyKosik.Unique = true
+            Me.columnNazev.MaxLength = 100
+            Me.columnPopis.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New SluzbyKosikRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(SluzbyKosikRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent SluzbyKosikRowChanged(Me, New SluzbyKosikRowChangeEvent(CType(e.Row,SluzbyKosikRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent SluzbyKosikRowChanging(Me, New SluzbyKosikRowChangeEvent(CType(e.Row,SluzbyKosikRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent SluzbyKosikRowDeleted(Me, New SluzbyKosikRowChangeEvent(CType(e.Row,SluzbyKosikRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent SluzbyKosikRowDeleting(Me, New SluzbyKosikRowChangeEvent(CType(e.Row,SluzbyKosikRow), e.Action))
+        End Sub
+        
     End Class
     
 End Class

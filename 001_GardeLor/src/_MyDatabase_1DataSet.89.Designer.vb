@@ -512,7 +512,7 @@ Partial Public Class _MyDatabase_1DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddMaloobchodProdejRow(ByVal row As MaloobchodProdejRow)
+        Public Overloads Sub AddMaloobchodProdejRow(ByVal row As MaloobchodProdejRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -1,0 +1,58 @@
+' The updater (UpdateGardeLor Form1: Aktualizovat, Timer1) against the update server stand-in.
+Imports System.IO
+Imports System.Net
+
+Public Class UpdaterTests
+    Private ReadOnly Bin As String = AppDomain.CurrentDomain.BaseDirectory
+    Private ReadOnly Slozka As String = Path.Combine(Path.GetTempPath(), "gardelor-upd-" & Guid.NewGuid().ToString("N"))
+    ' Started without arguments UpdateServer.exe exits at once: it stands in for the GardeLor.exe the updater restarts.
+    Private ReadOnly Kratky As String = Path.Combine(Bin, "UpdateServer.exe")
+
+    Private Sub Aktualizuj(verze As String, mistni As String, naServeru As String)
+        Dim server = Path.Combine(Slozka, "server")
+        Directory.CreateDirectory(server)
+        File.WriteAllText(Path.Combine(server, "verze.txt"), verze)
+        File.Copy(naServeru, Path.Combine(server, "GardeLor.exe"))
+        File.Copy(mistni, Path.Combine(Slozka, "GardeLor.exe"))
+        Dim volny As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        volny.Start()
+        Dim port = CType(volny.LocalEndpoint, IPEndPoint).Port
+        volny.Stop()
+        UpdateServer.Server.Pozadavky.Clear()
+        Dim sluzba = UpdateServer.Server.Spustit(server, port)
+        Dim proxy = WebRequest.DefaultWebProxy, adresar = Environment.CurrentDirectory
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
+        Environment.CurrentDirectory = Slozka
+        Zpravy.Clear()
+        ZavirejDialogy()
+        Try
+            Dim f As New UpdateGardeLor.Form1
+            f.Show()
+            Klik(f, "Button1_Click")
+            Dim konec = Date.Now.AddSeconds(30)
+            While Not f.IsDisposed AndAlso Date.Now < konec
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            End While
+        Finally
+            Environment.CurrentDirectory = adresar
+            WebRequest.DefaultWebProxy = proxy
+            sluzba.Stop()
+        End Try
+        Assert.Empty(Zpravy)
+    End Sub
+
+    <Fact>
+    Public Sub NovaVerzeNahradiGardeLor()
+        Aktualizuj("1.0.0.1", Path.Combine(Bin, "GardeLor.exe"), Kratky)
+        Assert.Equal(File.ReadAllBytes(Kratky), File.ReadAllBytes(Path.Combine(Slozka, "GardeLor.exe")))
+        Assert.False(File.Exists(Path.Combine(Slozka, "GardeLor.exe.rem")))
+    End Sub
+
+    <Fact>
+    Public Sub StejnaVerzeSeNestahuje()
+        Aktualizuj(FileVersionInfo.GetVersionInfo(Kratky).FileVersion, Kratky, Path.Combine(Bin, "GardeLor.exe"))
+        Assert.Equal({"/5/verze.txt"}, UpdateServer.Server.Pozadavky)
+        Assert.Equal(File.ReadAllBytes(Kratky), File.ReadAllBytes(Path.Combine(Slozka, "GardeLor.exe")))
+    End Sub
+End Class
