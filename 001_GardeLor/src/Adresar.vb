@@ -57,7 +57,7 @@ Public Class Adresar
     ''' Runs on every close, including the one forced by a failed save in Ulozit.
     ''' </summary>
     Private Sub Adresar_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        GardeLor.Enabled = True
+        HlavniOkno.Enabled = True
     End Sub
 
     Private Sub Adresar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -226,4 +226,42 @@ Partial Public Class AktualizaceDatabaze
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Loads every table; each part's checkbox is ticked and the bar moves once it is loaded.
+    ''' </summary>
+    Private Sub AktualizaceDatabaze_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Show()
+        Me.Refresh()
+        ProgressBar1.Maximum = 9 * ProgressBar1.Step
+        NahrejNastaveni() : NahrejInfoFy() : NahrejOpravneni() : NahrejSkupiny() : NahrejDnuZastavy() : NahrejHodnoceni()
+        Nahrano(CheckBox1)
+        NahrejAdresar()
+        Nahrano(CheckBox2)
+        NahrejDochazka()
+        Nahrano(CheckBox3)
+        NahrejKomise()
+        Nahrano(CheckBox4)
+        NahrejMaloobchod() : NahrejMaloobchodDodavatele() : NahrejMaloobchodSkupiny()
+        Nahrano(CheckBox5)
+        NahrejPokladnaImport() : NahrejPokladnaPoznamky()
+        Nahrano(CheckBox6)
+        NahrejSluzby() : NahrejSluzbySoupis()
+        Nahrano(CheckBox7)
+        NahrejVaP()
+        Nahrano(CheckBox8)
+        NahrejZastavarna()
+        Nahrano(CheckBox9)
+    End Sub
+
+    Private Sub Nahrano(ByVal box As CheckBox)
+        box.Checked = True
+        ProgressBar1.PerformStep()
+        Me.Refresh()
+    End Sub
+
+    Private Sub AktualizaceDatabaze_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        _saveCanceled = True
+        HlavniOkno.Enabled = True
+    End Sub
+
 End Class

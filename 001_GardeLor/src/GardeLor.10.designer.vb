@@ -1,4 +1,4 @@
-Partial Class GardeLor
+Partial Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents tl2000S As System.Windows.Forms.Button

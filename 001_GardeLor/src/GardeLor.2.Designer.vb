@@ -1,4 +1,4 @@
-Partial Class GardeLor
+Partial Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     'POZNÁMKA: následující procedura je vyžadována Návrhářem formuláře

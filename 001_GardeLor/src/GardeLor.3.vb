@@ -5,7 +5,7 @@ Imports Ionic.Zip
 Imports System.Drawing.Printing
 Imports System.Net.Mail
 Imports System.Security.Cryptography
-Partial Public Class GardeLor
+Partial Public Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Class GardeLor
+Partial Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
 
@@ -12,7 +12,7 @@ Partial Class GardeLor
         Dim DataGridViewCellStyle68 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle64 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle65 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(GardeLor))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(HlavniOkno))
         Me.tlProdatSluzbu.Location = New System.Drawing.Point(288, 146)
         Me.tlProdatSluzbu.Name = "tlProdatSluzbu"
         Me.tlProdatSluzbu.Size = New System.Drawing.Size(60, 26)

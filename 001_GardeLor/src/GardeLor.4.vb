@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Imports System.IO.Compression
 Imports Ionic.Zip
 
-Partial Public Class GardeLor
+Partial Public Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     Public Sub KopiePropadlychZastav()
@@ -110,6 +110,8 @@ Partial Public Class GardeLor
             ' Commits any pending edit before AddNew, which makes the added row Current.
             VaP2BindingSource.EndEdit()
             VaP2BindingSource.AddNew()
+            ' Mono leaves Position on the old row after a second AddNew; the new row is the last.
+            VaP2BindingSource.MoveLast()
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -1,4 +1,4 @@
-Partial Class GardeLor
+Partial Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu

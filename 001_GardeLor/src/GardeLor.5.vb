@@ -1,4 +1,4 @@
-Partial Public Class GardeLor
+Partial Public Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     Public FiltrDatumOdZas$, FiltrDatumDoZas$, StavFiltruZas$, FiltrCelkemZas$, FiltrCelkemZas2$
@@ -49,8 +49,7 @@ Partial Public Class GardeLor
         ' The end of the range is Now, time included, so records from earlier today fall inside
         ' it.
         DatumZastavarna2 = Now
-        ' Setting the pickers raises their ValueChanged events, which start Timer3. So changing
-        ' the period refilters the list once the timer ticks.
+        ' The pickers show the period; ZObdobi_SelectedIndexChanged reloads the list itself.
         ZDatumOd.Value = DatumZastavarna1
         ZDatumDo.Value = DatumZastavarna2
 
@@ -83,7 +82,7 @@ Partial Public Class GardeLor
         ' Timer3 fires the filter once and then stops. Start on a running timer does not restart
         ' its interval, so several quick date or text changes before the tick end up as a single
         ' PotrditFiltrZastavarny run.
-        Timer3.Start()
+        If ZDatumOd.Focused Then Timer3.Start()
     End Sub
     Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         PotrditFiltrZastavarny()
@@ -93,7 +92,7 @@ Partial Public Class GardeLor
     Private Sub ZDatumDo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ZDatumDo.LostFocus
     End Sub
     Private Sub ZDatumDo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ZDatumDo.ValueChanged
-        Timer3.Start()
+        If ZDatumDo.Focused Then Timer3.Start()
     End Sub
     Private Sub ZSmluva_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ZSmluva.KeyPress
     End Sub

@@ -1,4 +1,4 @@
-Partial Class GardeLor
+Partial Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents PrintKomise1 As System.Drawing.Printing.PrintDocument

@@ -6,7 +6,7 @@ Imports System.Data.SqlServerCe
 Imports Ionic.Zip
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class GardeLor
+Partial Public Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     'Required by the Windows Form Designer
@@ -128,18 +128,11 @@ Partial Public Class GardeLor
     Dim denPropadnuti As Date
 
     'Zastavárna Filtr
-    Public FiltrDatumDoZas As String
-    Public StavFiltruZas As String
     ''' <summary>
     ''' The Zastavárna totals and FiltrPoplatekZas are String, but the matching VaP and Komise
     ''' fields are Double. Moving a value between the tabs therefore needs a conversion, and the
     ''' text keeps whatever format it was written in.
     ''' </summary>
-    Public FiltrCelkemZas As String
-    Public FiltrCelkemZas2 As String
-    Public FiltrPoplatekZas2 As Double
-    Public mesic As Integer
-    Public den As Integer
     Public Datum As Date
     'Výkup a Prodej Filtr
     Public FiltrDatumOdVaP As String

@@ -1,4 +1,4 @@
-Partial Public Class GardeLor
+Partial Public Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -5,7 +5,7 @@ Partial Public Class Import
     Private Sub Import_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' GardeLor is re-enabled on every close of this form, including the close forced by a
         ' failed save in Ulozit.
-        GardeLor.Enabled = True
+        HlavniOkno.Enabled = True
     End Sub
 
 
@@ -66,6 +66,7 @@ Partial Public Class Import
 
             cisloRadku = cisloRadku + 1
             Adresar1BindingSource.AddNew()
+            Adresar1BindingSource.MoveLast()
             ZapisRadekAdr()
             If KonecAdr = "ano" Then
                 ' The flag is reset so the next click starts a fresh run.
@@ -114,6 +115,7 @@ Partial Public Class Import
                     Adresar1BindingSource.Current("ID-Adresar") = DataGridView1.Item(1, cisloRadku).Value
                 End If
             Catch ex As Exception
+                Adresar1BindingSource.CancelEdit()
                 KonecAdr = "ano"
                 Return
             End Try

@@ -96,6 +96,7 @@ Partial Public Class Import
             ' AddNew must come first because it makes the new record Current, and ZapisRadekZas
             ' writes into Current.
             ZastavarnaImportBindingSource.AddNew()
+            ZastavarnaImportBindingSource.MoveLast()
             ZapisRadekZas()
             ' ZapisRadekZas sets this when the ID cannot be written. The import then stops and the
             ' flag is reset for the next run.

@@ -23,6 +23,7 @@ Partial Public Class Import
         If Radek = "False" Then
 
             VaPImportBindingSource.AddNew()
+            VaPImportBindingSource.MoveLast()
             Try
                 ' The counter goes up before the assignment. If the assignment throws, KonecAdr
                 ' becomes "ano" and the method returns at once, which is the caller's signal to

@@ -507,6 +507,7 @@ Partial Public Class Import
             cisloRadku = cisloRadku + 1
             ' A new record is added first, because the row writer fills BindingSource.Current.
             KomiseImportBindingSource.AddNew()
+            KomiseImportBindingSource.MoveLast()
 
             ZapisRadekKomise()
             If KonecAdr = "ano" Then

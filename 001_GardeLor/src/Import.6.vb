@@ -205,6 +205,7 @@ Partial Public Class Import
         For iii = 0 To DataGridView7.RowCount
             cisloRadku = cisloRadku + 1
             MaloobchodImportBindingSource.AddNew()
+            MaloobchodImportBindingSource.MoveLast()
             ZapisRadekMaloobchod()
             If KonecAdr = "ano" Then
                 ' KonecAdr is set back to "ne" before leaving, so the next import starts clean.

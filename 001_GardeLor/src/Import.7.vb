@@ -202,6 +202,7 @@ Partial Public Class Import
             ' AddNew must come before the writer, because the writer fills whatever row is
             ' Current.
             PokladnaImportBindingSource.AddNew()
+            PokladnaImportBindingSource.MoveLast()
             ZapisRadekPokladna()
             If KonecAdr = "ano" Then
                 ' The flag is reset before leaving so the next import starts with it cleared.
@@ -371,6 +372,7 @@ Partial Public Class Import
         For i = 0 To DataGridView11.RowCount
             cisloRadku = cisloRadku + 1
             DochazkaImportBindingSource.AddNew()
+            DochazkaImportBindingSource.MoveLast()
 
             ZapisRadekDochazku()
             If KonecAdr = "ano" Then

@@ -348,6 +348,7 @@ Partial Class Import
         Me.ZastavarnaImportDataGridView.AutoGenerateColumns = False
         Me.ZastavarnaImportDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ZastavarnaImportDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28})
+        Me.ZastavarnaImportDataGridView.AllowUserToAddRows = False
         Me.ZastavarnaImportDataGridView.DataSource = Me.ZastavarnaImportBindingSource
         Me.ZastavarnaImportDataGridView.Dock = System.Windows.Forms.DockStyle.Top
         Me.ZastavarnaImportDataGridView.Location = New System.Drawing.Point(3, 69)
@@ -635,6 +636,7 @@ Partial Class Import
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDAdresarDataGridViewTextBoxColumn, Me.KodAdresarDataGridViewTextBoxColumn, Me.DatumAdresarDataGridViewTextBoxColumn, Me.JmenoAdresarDataGridViewTextBoxColumn, Me.PrijmeniAdresarDataGridViewTextBoxColumn, Me.RCAdresarDataGridViewTextBoxColumn, Me.OPAdresarDataGridViewTextBoxColumn, Me.UliceAdresarDataGridViewTextBoxColumn, Me.MestoAdresarDataGridViewTextBoxColumn, Me.PSCAdresarDataGridViewTextBoxColumn, Me.PoznamkaAdresarDataGridViewTextBoxColumn, Me.Poznamka2AdresarDataGridViewTextBoxColumn, Me.PocetSmluvAdresarDataGridViewTextBoxColumn, Me.VIPAdresarDataGridViewTextBoxColumn, Me.OPVydalAdresarDataGridViewTextBoxColumn})
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.DataSource = Me.Adresar1BindingSource
         Me.DataGridView2.Dock = System.Windows.Forms.DockStyle.Top
         Me.DataGridView2.Location = New System.Drawing.Point(3, 67)
@@ -833,6 +835,7 @@ Partial Class Import
         Me.DataGridView4.AutoGenerateColumns = False
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDVaPDataGridViewTextBoxColumn, Me.SmlouvaVaPDataGridViewTextBoxColumn, Me.DokladVaPDataGridViewTextBoxColumn, Me.DatumVykupuVaPDataGridViewTextBoxColumn, Me.DatumProdejeVaPDataGridViewTextBoxColumn, Me.SmlouvaPrevodVaPDataGridViewTextBoxColumn, Me.DatumZruseniVaPDataGridViewTextBoxColumn, Me.KodSkupinyVaPDataGridViewTextBoxColumn, Me.KodAdresareVaPDataGridViewTextBoxColumn, Me.PredmetVaPDataGridViewTextBoxColumn, Me.PoznamkaVaPDataGridViewTextBoxColumn, Me.Poznamka2VaPDataGridViewTextBoxColumn, Me.PrislusenstviVaPDataGridViewTextBoxColumn, Me.SerioveCisloVaPDataGridViewTextBoxColumn, Me.StavVaPDataGridViewTextBoxColumn, Me.NakupVaPDataGridViewTextBoxColumn, Me.RabatVaPDataGridViewTextBoxColumn, Me.ProdejVaPDataGridViewTextBoxColumn, Me.DoporucenyVaPDataGridViewTextBoxColumn, Me.GramuVaPDataGridViewTextBoxColumn, Me.KcZaGramVaPDataGridViewTextBoxColumn, Me.RyzostVaPDataGridViewTextBoxColumn, Me.OstatniVaPDataGridViewTextBoxColumn, Me.VIPVaPDataGridViewTextBoxColumn, Me.UctovalVaPDataGridViewTextBoxColumn, Me.PocetKovuVaPDataGridViewTextBoxColumn, Me.DatumPrevoduVaPDataGridViewTextBoxColumn, Me.DatumReklamaceVaPDataGridViewTextBoxColumn})
+        Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.DataSource = Me.VaPImportBindingSource
         Me.DataGridView4.Dock = System.Windows.Forms.DockStyle.Top
         Me.DataGridView4.Location = New System.Drawing.Point(0, 66)
@@ -1096,6 +1099,7 @@ Partial Class Import
         Me.DataGridView6.AutoGenerateColumns = False
         Me.DataGridView6.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView6.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDKomiseDataGridViewTextBoxColumn, Me.SmlouvaKomiseDataGridViewTextBoxColumn, Me.DokladKomiseDataGridViewTextBoxColumn, Me.DatumKomiseDataGridViewTextBoxColumn, Me.DatumProdejeKomiseDataGridViewTextBoxColumn, Me.DatumVyplaceniKomiseDataGridViewTextBoxColumn, Me.DadumZruseniKomiseDataGridViewTextBoxColumn, Me.DatumReklamaceKomiseDataGridViewTextBoxColumn, Me.DatumPrevoduKomiseDataGridViewTextBoxColumn, Me.KodSkupinyKomiseDataGridViewTextBoxColumn, Me.KodAdresareKomiseDataGridViewTextBoxColumn, Me.PredmetKomiseDataGridViewTextBoxColumn, Me.PoznamkaKomiseDataGridViewTextBoxColumn, Me.Poznamka2KomiseDataGridViewTextBoxColumn, Me.PrislusenstviKomiseDataGridViewTextBoxColumn, Me.SerioveCisloKomiseDataGridViewTextBoxColumn, Me.StavKomiseDataGridViewTextBoxColumn, Me.NakupKomiseDataGridViewTextBoxColumn, Me.RabatKomiseDataGridViewTextBoxColumn, Me.ProdejKomiseDataGridViewTextBoxColumn, Me.DoporucenyKomiseDataGridViewTextBoxColumn, Me.GramuKomiseDataGridViewTextBoxColumn, Me.KcZaGramKomiseDataGridViewTextBoxColumn, Me.RyzostKomiseDataGridViewTextBoxColumn, Me.OstatniKomiseDataGridViewTextBoxColumn, Me.PocetKovuKomiseDataGridViewTextBoxColumn, Me.UctovalKomiseDataGridViewTextBoxColumn, Me.DnuKomiseDataGridViewTextBoxColumn, Me.VIPKomiseDataGridViewTextBoxColumn})
+        Me.DataGridView6.AllowUserToAddRows = False
         Me.DataGridView6.DataSource = Me.KomiseImportBindingSource
         Me.DataGridView6.Dock = System.Windows.Forms.DockStyle.Top
         Me.DataGridView6.Location = New System.Drawing.Point(0, 66)
@@ -1365,6 +1369,7 @@ Partial Class Import
         Me.DataGridView8.AutoGenerateColumns = False
         Me.DataGridView8.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView8.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDMalDataGridViewTextBoxColumn, Me.DatumNakupuMalDataGridViewTextBoxColumn, Me.DatumProdejeMalDataGridViewTextBoxColumn, Me.DatumZruseniMalDataGridViewTextBoxColumn, Me.PredmetMalDataGridViewTextBoxColumn, Me.PoznamkaMalDataGridViewTextBoxColumn, Me.Poznamka2MalDataGridViewTextBoxColumn, Me.StavMalDataGridViewTextBoxColumn, Me.KodSkupinyMalDataGridViewTextBoxColumn, Me.KodDodavateleMalDataGridViewTextBoxColumn, Me.FaCisloMalDataGridViewTextBoxColumn, Me.UctovalMalDataGridViewTextBoxColumn, Me.DokladMalDataGridViewTextBoxColumn, Me.NakupMalBezDPHDataGridViewTextBoxColumn, Me.NakupMalDPHDataGridViewTextBoxColumn, Me.NakupMalSDPHDataGridViewTextBoxColumn, Me.NakupMalBezDPHcDataGridViewTextBoxColumn, Me.NakupMalDPHcDataGridViewTextBoxColumn, Me.NakupMalSDPHcDataGridViewTextBoxColumn, Me.KusuMalDataGridViewTextBoxColumn, Me.ProdejMalBezDPHDataGridViewTextBoxColumn, Me.ProdejMalDPHDataGridViewTextBoxColumn, Me.ProdejMalSPDHDataGridViewTextBoxColumn, Me.ProdejMalBezDPHcDataGridViewTextBoxColumn, Me.ProdejMalDPHcDataGridViewTextBoxColumn, Me.ProdejMalSDPHcDataGridViewTextBoxColumn, Me.DokladMalNakupDataGridViewTextBoxColumn})
+        Me.DataGridView8.AllowUserToAddRows = False
         Me.DataGridView8.DataSource = Me.MaloobchodImportBindingSource
         Me.DataGridView8.Dock = System.Windows.Forms.DockStyle.Top
         Me.DataGridView8.Location = New System.Drawing.Point(0, 66)
@@ -1622,6 +1627,7 @@ Partial Class Import
         Me.DataGridView10.AutoGenerateColumns = False
         Me.DataGridView10.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView10.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDPokladnyDataGridViewTextBoxColumn, Me.TypPlatbyPokladnaDataGridViewTextBoxColumn, Me.CisloDokladuPokladnaDataGridViewTextBoxColumn, Me.CisloSmluvPokladnaDataGridViewTextBoxColumn, Me.DatumZaplaceniPokladnaDataGridViewTextBoxColumn, Me.CastkaPokladnaDataGridViewTextBoxColumn, Me.NaPokladnePokladnaDataGridViewTextBoxColumn, Me.PoznamkaPokladnaDataGridViewTextBoxColumn, Me.UctovalPokladnaDataGridViewTextBoxColumn, Me.StavPokladnaDataGridViewTextBoxColumn})
+        Me.DataGridView10.AllowUserToAddRows = False
         Me.DataGridView10.DataSource = Me.PokladnaImportBindingSource
         Me.DataGridView10.Dock = System.Windows.Forms.DockStyle.Top
         Me.DataGridView10.Location = New System.Drawing.Point(0, 66)
@@ -1777,6 +1783,7 @@ Partial Class Import
         Me.DataGridView12.AutoGenerateColumns = False
         Me.DataGridView12.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView12.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDochazkyDataGridViewTextBoxColumn, Me.JmenoDataGridViewTextBoxColumn, Me.ZacatekDataGridViewTextBoxColumn, Me.KonecDataGridViewTextBoxColumn, Me.HodinDataGridViewTextBoxColumn, Me.MinutyDataGridViewTextBoxColumn})
+        Me.DataGridView12.AllowUserToAddRows = False
         Me.DataGridView12.DataSource = Me.DochazkaImportBindingSource
         Me.DataGridView12.Dock = System.Windows.Forms.DockStyle.Top
         Me.DataGridView12.Location = New System.Drawing.Point(0, 66)

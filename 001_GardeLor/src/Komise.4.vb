@@ -32,7 +32,7 @@ End Sub
 
 Public Sub UlozitVseVD()
 
-    UlozitNastavaveni()
+    UlozitNastaveni()
     UlozitPokladnu()
 
 End Sub

@@ -70,7 +70,7 @@ Partial Public Class Komise
         NastaveniBindingSource.Current("KSmlouvaNastaveni") = SmlouvaCisloKomiseDetail
         NastaveniBindingSource.Current("KDokladNastaveni") = DokladCisloKomiseDetail
         NastaveniBindingSource.EndEdit()
-        UlozitNastavaveni()
+        UlozitNastaveni()
         UlozitAdresar()
     End Sub
 

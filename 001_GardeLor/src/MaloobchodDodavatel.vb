@@ -17,6 +17,7 @@ Public Class MaloobchodDodavatel
     Public Sub KontrolaOpravneni()
         Me.OpravneniTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
         Me.OpravneniTableAdapter.Fill(Me._MyDatabase_1DataSet.Opravneni)
+        Me.OpravneniBindingSource.Position = Me.OpravneniBindingSource.Find("Jmeno", Uctuje)
 
         ' A null permission leaves Opravneni at the value it already had.
         If Me.OpravneniBindingSource.Current("Opravneni") Is System.DBNull.Value Then

@@ -73,6 +73,7 @@ Public Class MaloobchodKarta
     Sub KontrolaOpravneni()
         OpravneniTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=DB_PASSWORD_PLACEHOLDER")
         OpravneniTableAdapter.Fill(_MyDatabase_1DataSet.Opravneni)
+        OpravneniBindingSource.Position = OpravneniBindingSource.Find("Jmeno", Uctuje)
         ' A null permission leaves Opravneni at its previous value.
         If OpravneniBindingSource.Current("Opravneni") IsNot DBNull.Value Then
             Opravneni = OpravneniBindingSource.Current("Opravneni")

@@ -85,7 +85,6 @@ Partial Public Class MaloobchodNaskladnit
     ''' </summary>
     Dim Dod As Integer
     Dim Dod2 As Integer
-    Dim IDDOdavateleFiltr As Integer
     Dim CisloFakturyDod As String
     Dim CisloFakturyDodJe As String
     ''' <summary>

@@ -104,7 +104,7 @@ Partial Public Class MaloobchodNovy
         tKs.ReadOnly = False
         tP1.ReadOnly = False
     End Sub
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles tlUlozMal.Click
         UlozitMal()
     End Sub
     ''' <summary>
@@ -231,9 +231,9 @@ Partial Public Class MaloobchodNovy
         ' Commits the fields written above into the new row, so a later save sees them.
         MaloobchodNovyBindingSource.EndEdit()
     End Sub
-    Private Sub MaloobchodNovyBindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub MaloobchodNovyBindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles MaloobchodNovyBindingSource.CurrentChanged
     End Sub
-    Private Sub MaloobchodNovyBindingSource_PositionChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub MaloobchodNovyBindingSource_PositionChanged(sender As System.Object, e As System.EventArgs) Handles MaloobchodNovyBindingSource.PositionChanged
         NacistDetailDodavatele()
         NacistDetailSkupiny()
     End Sub

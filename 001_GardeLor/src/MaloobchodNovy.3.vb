@@ -198,7 +198,7 @@ Partial Public Class MaloobchodNovy
     ''' Without a Handles clause this runs only once it is attached with AddHandler. The same holds
     ''' for the tp1 and tP3 handlers below.
     ''' </summary>
-    Private Sub tp1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tp1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles tP1.KeyPress
         If NactiNahledMaloobchodu = "ano" Then
         Else
             If tP1.Focused = True Then
@@ -229,7 +229,7 @@ Partial Public Class MaloobchodNovy
         End If
 
     End Sub
-    Private Sub tp1_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub tp1_TextChanged(sender As System.Object, e As System.EventArgs) Handles tP1.TextChanged
         If NactiNahledMaloobchodu = "ano" Then
             If Opravneni = "Admin" Then
                 If tP1.Focused = True Then
@@ -244,7 +244,7 @@ Partial Public Class MaloobchodNovy
     End Sub
 
 
-    Private Sub tP3_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tP3_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles tP3.KeyPress
         If NactiNahledMaloobchodu = "ano" Then
         Else
             If tP3.Focused = True Then
@@ -279,7 +279,7 @@ Partial Public Class MaloobchodNovy
     ''' <summary>
     ''' Same focus and preview rule as tKs_TextChanged.
     ''' </summary>
-    Private Sub tP3_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub tP3_TextChanged(sender As System.Object, e As System.EventArgs) Handles tP3.TextChanged
         If NactiNahledMaloobchodu = "ano" Then
             If Opravneni = "Admin" Then
                 If tP3.Focused = True Then
@@ -597,11 +597,11 @@ Partial Public Class MaloobchodNovy
 
     End Sub
 
-    Private Sub MaloobchodPredmet2BindingSource_CurrentChanged(sender As Object, e As EventArgs)
+    Private Sub MaloobchodPredmet2BindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles MaloobchodPredmet2BindingSource.CurrentChanged
 
     End Sub
 
-    Private Sub MaloobchodPredmet2BindingSource_PositionChanged(sender As Object, e As EventArgs)
+    Private Sub MaloobchodPredmet2BindingSource_PositionChanged(sender As Object, e As EventArgs) Handles MaloobchodPredmet2BindingSource.PositionChanged
         If MaloobchodPredmet2BindingSource.Count > 0 Then
             If IsNumeric(MaloobchodPredmet2BindingSource.Current("ProdejMalSPDH")) Then
                 ' A new item loads its stored gross sale price into tP3. With markup on, the full

@@ -2,7 +2,7 @@ Imports JADU
 Partial Public Class MaloobchodNovy
     Inherits System.Windows.Forms.Form
 
-    Private Sub ChRabat_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ChRabat_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ChRabat.CheckedChanged
         ' While this flag is "ano", the handler does nothing.
         If NactiNahledMaloobchodu = "ano" Then
             Exit Sub
@@ -23,7 +23,7 @@ Partial Public Class MaloobchodNovy
         End If
     End Sub
 
-    Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles DateTimePicker1.ValueChanged
         txDatumZastavy.Text = FormatDateTime(DateTimePicker1.Value, vbShortDate)
     End Sub
 
@@ -298,7 +298,7 @@ Partial Public Class MaloobchodNovy
     End Sub
 
     Sub UlozitVse()
-        UlozitNastavaveni()
+        UlozitNastaveni()
         UlozitPokladnu()
 
     End Sub

@@ -155,7 +155,7 @@ Partial Public Class MaloobchodSoupis
         NakupDoFiltr = FormatDateTime(ZDatumDo.Value, DateFormat.ShortDate)
         ' The end bound is DatumZastavarna2 plus 23 hours. A midnight value becomes 23:00 of the
         ' same day, so records from later that hour fall outside the range.
-        NakupDoFiltr = DatumZastavarna2.AddHours(23)
+        NakupDoFiltr = NakupDoFiltr.AddHours(23)
     End Sub
 
     Public Sub vyplnitFiltrDatumZastavy2()
@@ -293,6 +293,7 @@ Partial Public Class MaloobchodSoupis
         ' Runs only when ProvestZruseni is "ano". The order matters: load the row, write the note,
         ' save, then reload the listing so it shows the new state.
         If ProvestZruseni = "ano" Then
+            ProvestZruseni = "ne"
             NahrejZrusitMal()
             ZapsatTextZruseni()
             UlozitZboziMalobchodu()
@@ -408,8 +409,8 @@ Partial Public Class MaloobchodSoupis
         ' GardeLor is re-enabled and released from TopMost.
         ZavritMaloobchdSoupis = "ano"
         ProvestZruseni = "ne"
-        My.Forms.GardeLor.TopMost = False
-        My.Forms.GardeLor.Enabled = True
+        My.Forms.HlavniOkno.TopMost = False
+        My.Forms.HlavniOkno.Enabled = True
 
     End Sub
     Private Sub MaloobchodSoupis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

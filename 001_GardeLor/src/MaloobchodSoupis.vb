@@ -92,6 +92,8 @@ Partial Public Class MaloobchodSoupis
     Dim SkupinaFiltr, DodavatelFiltr As String
     Dim FiltrDatumOdVaP, FiltrDatumDoVaP As Date
     Dim StavFiltruVaP As String
+    Dim TextVaP, CastkaVaP1, CastkaVaP2, Ident1VaP, Platnost2 As String
+    Dim Skupina, NakupBezDPHc, NakupSDPH, ProdejSDPH As String
     ''' <summary>
     ''' One As clause gives all five fields the type Double, and each starts at 0. Being Public,
     ''' they can be read or overwritten from outside the form at any time, so a value is only

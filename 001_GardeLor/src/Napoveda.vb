@@ -66,8 +66,8 @@ Public Class Napoveda
     ''' Runs however the window closes, so GardeLor ends up enabled and no longer topmost.
     ''' </summary>
     Private Sub Napoveda_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        GardeLor.TopMost = False
-        GardeLor.Enabled = True
+        HlavniOkno.TopMost = False
+        HlavniOkno.Enabled = True
     End Sub
 
     ''' <summary>

@@ -527,4 +527,299 @@ Partial Public Class Nastaveni
         End If
     End Sub
 
+    Public Sub FiltrMesiceZ1()
+        NahrejZasZastaveno()
+        If ZastvarnaVysledkyBindingSource.Count > 0 Then
+            If ZastvarnaVysledkyBindingSource.Current("ZastavenoZaZastavarna1") Is DBNull.Value Then
+                VysledkyZZastaveno = 0
+            Else
+                VysledkyZZastaveno = ZastvarnaVysledkyBindingSource.Current("ZastavenoZaZastavarna1")
+                VysledkyZZastavenoC = VysledkyZZastavenoC + VysledkyZZastaveno
+            End If
+        Else
+            VysledkyZZastaveno = 0
+        End If
+    End Sub
+
+    Public Sub FiltrMesiceZ2()
+        NahrejVracenoZastaveno()
+        If ZastvarnaVysledky1BindingSource.Count > 0 Then
+            If ZastvarnaVysledky1BindingSource.Current("VracenoZastavarna3") Is DBNull.Value Then
+                VysledkyZVraceno = 0
+            Else
+                VysledkyZVraceno = ZastvarnaVysledky1BindingSource.Current("VracenoZastavarna3")
+                VysledkyZVracenoC = VysledkyZVracenoC + VysledkyZVraceno
+            End If
+        Else
+            VysledkyZVraceno = 0
+        End If
+    End Sub
+
+    Public Sub NahrejZasZastaveno()
+        Try
+            ZastvarnaVysledkyTableAdapter.Connection = New SqlCeConnection( _
+            "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            Me.ZastvarnaVysledkyTableAdapter.Fill(Me._MyDatabase_1DataSet.ZastvarnaVysledky, DochOD, DochDo, VysledkyStavZastavy)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub NahrejVracenoZastaveno()
+        Try
+            ZastvarnaVysledky1TableAdapter.Connection = New SqlCeConnection( _
+            "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            Me.ZastvarnaVysledky1TableAdapter.Fill(Me._MyDatabase_1DataSet.ZastvarnaVysledky1, VysledkyStavZastavy, DochOD, DochDo)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub NactiZrusenoZastaveno()
+        Try
+            ZastavrnaVysledkyZrusenoTableAdapter.Connection = New SqlCeConnection( _
+            "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            Me.ZastavrnaVysledkyZrusenoTableAdapter.Fill(Me._MyDatabase_1DataSet.ZastavrnaVysledkyZruseno, VysledkyStavZastavy, DochOD, DochDo)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub NactiPrevedenoZastaveno()
+        Try
+            ZastavarnaVysledkyPrevedenoTableAdapter.Connection = New SqlCeConnection( _
+            "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            Me.ZastavarnaVysledkyPrevedenoTableAdapter.Fill(Me._MyDatabase_1DataSet.ZastavarnaVysledkyPrevedeno, VysledkyStavZastavy, DochOD, DochDo)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub NactiProdlouzenoZastaveno()
+        Try
+            VysledkyPokladnaUrokyTableAdapter.Connection = New SqlCeConnection( _
+            "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            Me.VysledkyPokladnaUrokyTableAdapter.Fill(Me._MyDatabase_1DataSet.VysledkyPokladnaUroky, "Zastavárna", "Poplatek za prodlouženou smlouvu.", DochOD, DochDo)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' One SUM column of the loaded result row; no row or DBNull gives 0.
+    ''' </summary>
+    Private Function Soucet(ByVal bs As BindingSource, ByVal sloupec As String) As Double
+        If bs.Count = 0 Then Return 0
+        If bs.Current(sloupec) Is DBNull.Value Then Return 0
+        Return bs.Current(sloupec)
+    End Function
+
+    ''' <summary>
+    ''' VAT share of a VAT-inclusive amount at the rate of the settings, e.g. 21 gives 21/121.
+    ''' </summary>
+    Private Function KoeficientDPH() As Double
+        If NastaveniBindingSource.Current("ODPHVetsiNastaveni") Is DBNull.Value Then Return 0
+        Dim dph As Double = NastaveniBindingSource.Current("ODPHVetsiNastaveni")
+        Return dph / (dph + 100)
+    End Function
+
+    Public Sub DatumFiltrVaP()
+        Drok = NumericUpDown3.Value
+        DochOD = "1.1." & Drok
+        DochDo = "31.12." & Drok
+        DochDo = DochDo.AddHours(23).AddMinutes(59)
+        odVaP.Value = DochOD
+        doVaP.Value = DochDo
+    End Sub
+
+    Public Sub DatumFiltrKom()
+        Drok = NumericUpDown5.Value
+        DochOD = "1.1." & Drok
+        DochDo = "31.12." & Drok
+        DochDo = DochDo.AddHours(23).AddMinutes(59)
+        odKom.Value = DochOD
+        doKom.Value = DochDo
+    End Sub
+
+    Public Sub DatumFiltrMal()
+        Drok = NumericUpDown6.Value
+        DochOD = "1.1." & Drok
+        DochDo = "31.12." & Drok
+        DochDo = DochDo.AddHours(23).AddMinutes(59)
+        odMal.Value = DochOD
+        doMal.Value = DochDo
+    End Sub
+
+    Public Sub CelkemVaP()
+        VysledkyStavVaP = "%"
+        NahrejVaPNakup()
+        prVykoupeno = Soucet(VaPVysledkyBindingSource, "NakupVaP1")
+        VysledkyStavVaP = "Prodáno%"
+        NahrejVaPNakup2()
+        prProdejNakup = Soucet(VaPVysledky1BindingSource, "NakupVaP1")
+        prProdejProdej = Soucet(VaPVysledky1BindingSource, "ProdejVaP2")
+        VysledkyStavVaP = "Zrušeno%"
+        NahrejVaPNakupZruseno()
+        prZrusenoVaP = Soucet(VaPVysledkyZrusenoBindingSource, "NakupVaP1")
+        ' Used goods are taxed on the margin: the VAT is the rate's share of the margin.
+        prProdejMarze = prProdejProdej - prProdejNakup
+        prMarzeDPH = Math.Round(prProdejMarze * KoeficientDPH(), 2)
+        prMarzeBezDPH = prProdejMarze - prMarzeDPH
+        prZiskSDPH = prMarzeBezDPH
+        prZiskSDPHn = prProdejMarze
+        txVykoupeno.Text = FormatCurrency(prVykoupeno, 0)
+        txProdano.Text = FormatCurrency(prProdejProdej, 0)
+        txZrusenoVaP.Text = FormatCurrency(prZrusenoVaP, 0)
+        txMarzeSDPHVaP.Text = FormatCurrency(prProdejMarze, 0)
+        txMarzeDPHVaP.Text = FormatCurrency(prMarzeDPH, 0)
+        txMarzeBezDPHVaP.Text = FormatCurrency(prMarzeBezDPH, 0)
+        txZiskSDPHVaP.Text = FormatCurrency(prZiskSDPH, 0)
+        txZiskSDPHnVaP.Text = FormatCurrency(prZiskSDPHn, 0)
+    End Sub
+
+    Public Sub NahrejKomise()
+        Try
+            KomiseVysledkyTableAdapter.Connection = New SqlCeConnection( _
+            "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            KomiseVysledky1TableAdapter.Connection = KomiseVysledkyTableAdapter.Connection
+            KomiseVysledky21TableAdapter.Connection = KomiseVysledkyTableAdapter.Connection
+            Me.KomiseVysledkyTableAdapter.Fill(Me._MyDatabase_1DataSet.KomiseVysledky, VysledkyStavKomise, DochOD, DochDo)
+            Me.KomiseVysledky1TableAdapter.Fill(Me._MyDatabase_1DataSet.KomiseVysledky1, "Prodáno%", DochOD, DochDo)
+            Me.KomiseVysledky21TableAdapter.Fill(Me._MyDatabase_1DataSet.KomiseVysledky21, "Zrušeno%", DochOD, DochDo)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub celkemKomise()
+        VysledkyStavKomise = "%"
+        NahrejKomise()
+        prNakupKom = Soucet(KomiseVysledkyBindingSource, "NakupKomise1")
+        prNakupProdejKom = Soucet(KomiseVysledky1BindingSource, "NakupKomise1")
+        prProdejKom = Soucet(KomiseVysledky1BindingSource, "ProdejKomise2")
+        prZrusKom = Soucet(KomiseVysledky21BindingSource, "NakupKomise1")
+        prProdejMarzeK = prProdejKom - prNakupProdejKom
+        prMarzeDPHK = Math.Round(prProdejMarzeK * KoeficientDPH(), 2)
+        prMarzeBezDPHK = prProdejMarzeK - prMarzeDPHK
+        prZiskSDPHK = prMarzeBezDPHK
+        prZiskSDPHnK = prProdejMarzeK
+        txVykoupenoK.Text = FormatCurrency(prNakupKom, 0)
+        txProdanoK.Text = FormatCurrency(prProdejKom, 0)
+        txZrusenoK.Text = FormatCurrency(prZrusKom, 0)
+        txMarzeSDPHK.Text = FormatCurrency(prProdejMarzeK, 0)
+        txMarzeDPHK.Text = FormatCurrency(prMarzeDPHK, 0)
+        txMarzeBezDPHK.Text = FormatCurrency(prMarzeBezDPHK, 0)
+        txZiskSDPHK.Text = FormatCurrency(prZiskSDPHK, 0)
+        txZiskSDPHnK.Text = FormatCurrency(prZiskSDPHnK, 0)
+    End Sub
+
+    Public Sub NahrejMaloobchod()
+        Try
+            MaloobchodVysledkyTableAdapter.Connection = New SqlCeConnection( _
+            "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            MaloobchodVysledky1TableAdapter.Connection = MaloobchodVysledkyTableAdapter.Connection
+            MaloobchodVysledky11TableAdapter.Connection = MaloobchodVysledkyTableAdapter.Connection
+            Me.MaloobchodVysledkyTableAdapter.Fill(Me._MyDatabase_1DataSet.MaloobchodVysledky, DochOD, DochDo, VysledkyStavMal)
+            Me.MaloobchodVysledky1TableAdapter.Fill(Me._MyDatabase_1DataSet.MaloobchodVysledky1, "Prodáno%", DochOD, DochDo)
+            Me.MaloobchodVysledky11TableAdapter.Fill(Me._MyDatabase_1DataSet.MaloobchodVysledky11, "Zrušeno%", DochOD, DochDo)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub celkemMal()
+        VysledkyStavMal = "%"
+        NahrejMaloobchod()
+        prNakupMal = Soucet(MaloobchodVysledkyBindingSource, "NakupMalSDPHc2")
+        prProdejNakupMal = Soucet(MaloobchodVysledky1BindingSource, "NakupMalSDPHc2")
+        prProdejProdejMal = Soucet(MaloobchodVysledky1BindingSource, "ProdejMalSDPHc4")
+        prZrusMal = Soucet(MaloobchodVysledky11BindingSource, "NakupMalSDPHc2")
+        ' New goods: output VAT of the sales less the input VAT of their purchase.
+        prProdejCelkemMal = prProdejProdejMal - prProdejNakupMal
+        prMarzeDPHM = Soucet(MaloobchodVysledky1BindingSource, "ProdejMalDPHc5") - Soucet(MaloobchodVysledky1BindingSource, "NakupMalDPHc6")
+        prMarzeBezDPHM = prProdejCelkemMal - prMarzeDPHM
+        prZiskSDPHM = prMarzeBezDPHM
+        prZiskSDPHnM = prProdejCelkemMal
+        txVykoupenoM.Text = FormatCurrency(prNakupMal, 0)
+        txProdanoM.Text = FormatCurrency(prProdejProdejMal, 0)
+        txZrusenoM.Text = FormatCurrency(prZrusMal, 0)
+        txMarzeSDPHM.Text = FormatCurrency(prProdejCelkemMal, 0)
+        txMarzeDPHM.Text = FormatCurrency(prMarzeDPHM, 0)
+        txMarzeBezDPHM.Text = FormatCurrency(prMarzeBezDPHM, 0)
+        txZiskSDPHM.Text = FormatCurrency(prZiskSDPHM, 0)
+        txZiskSDPHnM.Text = FormatCurrency(prZiskSDPHnM, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Bar height for one month in the steps of PanelHeight: 2 plus whole steps, at most 111.
+    ''' </summary>
+    Private Sub PanelHeightHodnota(ByVal hodnota As Double)
+        PanelNeutral.Height = 1
+        If hodnota = 0 Or prNavyseniGrafu <= 0 Then Exit Sub
+        PanelNeutral.Height = Math.Min(111, 2 + Int(hodnota / prNavyseniGrafu))
+    End Sub
+
+    Public Sub loadMesiceKom()
+        NacteniPromenneGrafu()
+        Drok = NumericUpDown5.Value
+        VysledkyStavKomise = "Prodáno%"
+        Dim mesic As Integer = 0
+        For Each p As Panel In New Panel() {Panel46, Panel47, Panel48, Panel49, Panel63, Panel64, Panel65, Panel66, Panel67, Panel68, Panel69, Panel70}
+            mesic += 1
+            DochOD = "1." & mesic & "." & Drok
+            DochDo = DochOD.AddMonths(1).AddMinutes(-1)
+            NahrejKomise()
+            VysledkyKNakup = Soucet(KomiseVysledky1BindingSource, "NakupKomise1")
+            VysledkyKProdej = Soucet(KomiseVysledky1BindingSource, "ProdejKomise2")
+            PanelNeutral = p
+            PanelHeightHodnota(VysledkyKNakup)
+        Next
+    End Sub
+
+    Public Sub loadMesiceMal()
+        NacteniPromenneGrafu()
+        Drok = NumericUpDown6.Value
+        VysledkyStavMal = "Prodáno%"
+        Dim mesic As Integer = 0
+        For Each p As Panel In New Panel() {Panel77, Panel78, Panel79, Panel80, Panel81, Panel82, Panel83, Panel84, Panel85, Panel86, Panel87, Panel88}
+            mesic += 1
+            DochOD = "1." & mesic & "." & Drok
+            DochDo = DochOD.AddMonths(1).AddMinutes(-1)
+            NahrejMaloobchod()
+            VysledkyMNakup = Soucet(MaloobchodVysledky1BindingSource, "NakupMalSDPHc2")
+            VysledkyMProdej = Soucet(MaloobchodVysledky1BindingSource, "ProdejMalSDPHc4")
+            PanelNeutral = p
+            PanelHeightHodnota(VysledkyMNakup)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Celkem tab: the four results over DochOD..DochDo, for VAT payers and non-payers.
+    ''' </summary>
+    Public Sub NctiCel()
+        celkemZastavarna()
+        CelkemVaP()
+        celkemKomise()
+        celkemMal()
+        CelkemHrubyZ = HrubyZisk + prZiskSDPH + prZiskSDPHK + prZiskSDPHM
+        CelkemHrubyZ2 = HrubyZisk + prZiskSDPHn + prZiskSDPHnK + prZiskSDPHnM
+        CelkemDPH = prMarzeDPH + prMarzeDPHK + prMarzeDPHM
+        txCZ.Text = FormatCurrency(HrubyZisk, 0)
+        txCZdph.Text = FormatCurrency(prRadekDPH, 0)
+        txCV.Text = FormatCurrency(prZiskSDPH, 0)
+        txCVdph.Text = FormatCurrency(prMarzeDPH, 0)
+        txCK.Text = FormatCurrency(prZiskSDPHK, 0)
+        txCKdph.Text = FormatCurrency(prMarzeDPHK, 0)
+        txCM.Text = FormatCurrency(prZiskSDPHM, 0)
+        txCMdph.Text = FormatCurrency(prMarzeDPHM, 0)
+        txC.Text = FormatCurrency(CelkemHrubyZ, 0)
+        txCdph.Text = FormatCurrency(CelkemDPH, 0)
+        txCZn.Text = FormatCurrency(HrubyZisk, 0)
+        txCZdphn.Text = FormatCurrency(prRadekDPH, 0)
+        txCVn.Text = FormatCurrency(prZiskSDPHn, 0)
+        txCKn.Text = FormatCurrency(prZiskSDPHnK, 0)
+        txCMn.Text = FormatCurrency(prZiskSDPHnM, 0)
+        txCn.Text = FormatCurrency(CelkemHrubyZ2, 0)
+    End Sub
+
 End Class

@@ -19,7 +19,7 @@ Partial Public Class Nastaveni
         End If
         If TabControl1.SelectedIndex = 6 Then
             Dim Smlouva As String = ""
-            SpojeniCon(conStr1)
+            conStr1 = SpojeniCon(conStr1)
             connection = New SqlCeConnection(conStr1)
 
             connection.Open()
@@ -408,5 +408,389 @@ Partial Public Class Nastaveni
         ' margin 100, that puts it at 990.
         G.DrawString("Page " & pageNo, tableFont, Brushes.Black, xpos, ypos - 20)
     End Sub
+
+    Private Sub Nastaveni_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        conStr1 = SpojeniCon(conStr1)
+        NumericUpDown2.Value = Today.Year
+        Try
+            NastaveniTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.NastaveniTableAdapter.Fill(Me._MyDatabase_1DataSet.Nastaveni)
+            InfoFyTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.InfoFyTableAdapter.Fill(Me._MyDatabase_1DataSet.InfoFy)
+            HodnoceniTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.HodnoceniTableAdapter.Fill(Me._MyDatabase_1DataSet.Hodnoceni)
+            DnuZastavyTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.DnuZastavyTableAdapter.Fill(Me._MyDatabase_1DataSet.DnuZastavy)
+            SkupinyTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.SkupinyTableAdapter.Fill(Me._MyDatabase_1DataSet.Skupiny)
+            DochazkaTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.DochazkaTableAdapter.Fill(Me._MyDatabase_1DataSet.Dochazka)
+            NahrejOpravneni()
+            NactiEET()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        NacteniPromenneGrafu()
+        DoKovyJe = DoZ.Value
+    End Sub
+
+    ''' <summary>
+    ''' Saves the bound settings, the company, the grids and the EET values when the window closes.
+    ''' </summary>
+    Private Sub Nastaveni_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Me.Validate()
+        conStr1 = SpojeniCon(conStr1)
+        spojeni.UlozitNastaveni()
+        Try
+            InfoFyBindingSource.EndEdit()
+            InfoFyTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.InfoFyTableAdapter.Update(Me._MyDatabase_1DataSet.InfoFy)
+            HodnoceniBindingSource.EndEdit()
+            HodnoceniTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.HodnoceniTableAdapter.Update(Me._MyDatabase_1DataSet.Hodnoceni)
+            DnuZastavyBindingSource.EndEdit()
+            DnuZastavyTableAdapter.Connection = New SqlCeConnection(conStr1)
+            Me.DnuZastavyTableAdapter.Update(Me._MyDatabase_1DataSet.DnuZastavy)
+            UlozitEET()
+        Catch ex As Exception
+            MessageBox.Show("Chyba uložení nastavení.")
+        End Try
+    End Sub
+
+    Public Sub NahrejOpravneni()
+        OpravneniTableAdapter.Connection = New SqlCeConnection(SpojeniCon(conStr1))
+        Me.OpravneniTableAdapter.Fill(Me._MyDatabase_1DataSet.Opravneni)
+    End Sub
+
+    ''' <summary>
+    ''' The EET columns are not in the Nastaveni DataTable, so they are read and written by SQL.
+    ''' </summary>
+    Public Sub NactiEET()
+        connection = New SqlCeConnection(SpojeniCon(conStr1))
+        connection.Open()
+        command = New SqlCeCommand("SELECT cestaCrt, hesloCrt, oznaceniPr, eet, platciDph FROM Nastaveni", connection)
+        read = command.ExecuteReader()
+        While read.Read
+            tCestaEet.Text = read("cestaCrt").ToString
+            tHesloCrt.Text = read("hesloCrt").ToString
+            tEetCisloPr.Text = read("oznaceniPr").ToString
+            eet = Val(read("eet").ToString)
+            platci_dph = Val(read("platciDph").ToString)
+        End While
+        read.Close()
+        connection.Close()
+        eet_ano.Checked = (eet = 1)
+        eet_ne.Checked = (eet <> 1)
+        dph_ano.Checked = (platci_dph = 1)
+        dph_ne.Checked = (platci_dph <> 1)
+    End Sub
+
+    Public Sub UlozitEET()
+        connection = New SqlCeConnection(SpojeniCon(conStr1))
+        connection.Open()
+        command = New SqlCeCommand("UPDATE Nastaveni SET cestaCrt=@cesta, hesloCrt=@heslo, oznaceniPr=@oznaceni, eet=@eet, platciDph=@dph WHERE [ID-Nastaveni]=1", connection)
+        command.Parameters.AddWithValue("@cesta", tCestaEet.Text)
+        command.Parameters.AddWithValue("@heslo", tHesloCrt.Text)
+        command.Parameters.AddWithValue("@oznaceni", tEetCisloPr.Text)
+        command.Parameters.AddWithValue("@eet", CStr(eet))
+        command.Parameters.AddWithValue("@dph", CStr(platci_dph))
+        command.ExecuteNonQuery()
+        connection.Close()
+    End Sub
+
+    Public Sub KontrolaProdlouzeni()
+        ' The pawn extension reads AutoProdluzovani; only "NE" shows the interest from extensions.
+        AutoProdluzovani = NastaveniBindingSource.Current("ZOstatniNastaveni").ToString
+        txUrokSPrSmluv.Visible = (AutoProdluzovani = "NE")
+        lUrP.Visible = (AutoProdluzovani = "NE")
+    End Sub
+
+#Region "Uživatelé"
+
+    Public Sub enableOpravneniTrue()
+        tPass2.ReadOnly = False
+        tPass3.ReadOnly = False
+        tlUlozitOpravneni.Visible = True
+        tlZrusitOpravneni.Visible = True
+        OpravneniDataGridView.Enabled = False
+        tPass2.Focus()
+    End Sub
+
+    Public Sub enableOpravneniFalse()
+        tPass2.ReadOnly = True
+        tPass3.ReadOnly = True
+        tlUlozitOpravneni.Visible = False
+        tlZrusitOpravneni.Visible = False
+        OpravneniDataGridView.Enabled = True
+        NovyZaznamAno = ""
+    End Sub
+
+    Private Sub NovyUzivatel(ByVal prava As String)
+        OpravneniBindingSource.AddNew()
+        OpravneniBindingSource.Current("Opravneni") = prava
+        OpravneniBindingSource.Current("Aktivace") = Today
+        enableOpravneniTrue()
+        NovyZaznamAno = "ano"
+    End Sub
+
+    Private Sub tlU1_Click(sender As Object, e As EventArgs) Handles tlU1.Click
+        NovyUzivatel("Admin")
+    End Sub
+
+    Private Sub tlU2_Click(sender As Object, e As EventArgs) Handles tlU2.Click
+        NovyUzivatel("Uživatel")
+    End Sub
+
+    Private Sub tlUlozitOpravneni_Click(sender As Object, e As EventArgs) Handles tlUlozitOpravneni.Click
+        If tPass2.Text.Trim = "" Or tPass3.Text.Trim = "" Then
+            MessageBox.Show("Zadejte jméno a heslo.", "Upozornění")
+            Exit Sub
+        End If
+        Try
+            OpravneniBindingSource.EndEdit()
+            OpravneniTableAdapter.Connection = New SqlCeConnection(SpojeniCon(conStr1))
+            Me.OpravneniTableAdapter.Update(Me._MyDatabase_1DataSet.Opravneni)
+            NahrejOpravneni()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        enableOpravneniFalse()
+    End Sub
+
+    ''' <summary>
+    ''' A new row is dropped; for an existing one the user is asked whether to delete it, else the
+    ''' edit is undone.
+    ''' </summary>
+    Private Sub tlZrusitOpravneni_Click(sender As Object, e As EventArgs) Handles tlZrusitOpravneni.Click
+        If NovyZaznamAno <> "ano" AndAlso MessageBox.Show("Smazat uživatele " & tPass2.Text & "?", "Upozornění", MessageBoxButtons.YesNo) = DialogResult.Yes Then
+            OpravneniBindingSource.RemoveCurrent()
+            Try
+                OpravneniTableAdapter.Connection = New SqlCeConnection(SpojeniCon(conStr1))
+                Me.OpravneniTableAdapter.Update(Me._MyDatabase_1DataSet.Opravneni)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+        Else
+            OpravneniBindingSource.CancelEdit()
+        End If
+        enableOpravneniFalse()
+    End Sub
+
+    Private Sub tPass2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tPass2.KeyPress
+        If e.KeyChar = ChrW(Keys.Return) Then
+            tPass3.Focus()
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub tPass3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tPass3.KeyPress
+        If e.KeyChar = ChrW(Keys.Return) Then
+            tlUlozitOpravneni.Focus()
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub tPass2_TextChanged(sender As Object, e As EventArgs) Handles tPass2.TextChanged, tPass3.TextChanged
+        ' Saving needs both the name and the password.
+        tlUlozitOpravneni.Enabled = (tPass2.Text.Trim <> "" And tPass3.Text.Trim <> "")
+    End Sub
+
+#End Region
+
+#Region "Skupiny"
+
+    Private Sub Novy_Click(sender As Object, e As EventArgs) Handles Novy.Click
+        Dim ID As Integer = 0
+        For Each radek As DataRow In Me._MyDatabase_1DataSet.Skupiny.Rows
+            If radek.RowState <> DataRowState.Deleted AndAlso radek("ID-Skupin") > ID Then ID = radek("ID-Skupin")
+        Next
+        SkupinyBindingSource.AddNew()
+        SkupinyBindingSource.Current("ID-Skupin") = ID + 1
+        NovyZaznamAno = "ano"
+        A3.ReadOnly = False
+        Z3.Visible = True
+        Zrusit.Visible = True
+        Novy.Enabled = False
+        AdresarDataGridView.Enabled = False
+        A3.Focus()
+    End Sub
+
+    Private Sub Z3_Click(sender As Object, e As EventArgs) Handles Z3.Click
+        If A3.Text.Trim = "" Then
+            MessageBox.Show("Nezadali jste název skupiny.", "Upozornění")
+            Exit Sub
+        End If
+        Try
+            SkupinyBindingSource.EndEdit()
+            SkupinyTableAdapter.Connection = New SqlCeConnection(SpojeniCon(conStr1))
+            Me.SkupinyTableAdapter.Update(Me._MyDatabase_1DataSet.Skupiny)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        SkupinyKonecUprav()
+    End Sub
+
+    Private Sub Zrusit_Click(sender As Object, e As EventArgs) Handles Zrusit.Click
+        SkupinyBindingSource.CancelEdit()
+        SkupinyKonecUprav()
+    End Sub
+
+    Private Sub SkupinyKonecUprav()
+        A3.ReadOnly = True
+        Z3.Visible = False
+        Zrusit.Visible = False
+        Novy.Enabled = True
+        AdresarDataGridView.Enabled = True
+        NovyZaznamAno = ""
+    End Sub
+
+    Private Sub A3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles A3.KeyPress
+        If e.KeyChar = ChrW(Keys.Return) Then
+            Z3.Focus()
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub A3_TextChanged(sender As Object, e As EventArgs) Handles A3.TextChanged
+        Z3.Enabled = (A3.Text.Trim <> "")
+    End Sub
+
+#End Region
+
+#Region "Docházka"
+
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        NahrejDochazku()
+    End Sub
+
+    Private Sub NumericUpDown2_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown2.ValueChanged
+        NahrejDochazku()
+    End Sub
+
+    ''' <summary>
+    ''' The person's attendance in the year of NumericUpDown2 and the hours of each month.
+    ''' </summary>
+    Public Sub NahrejDochazku()
+        If ComboBox1.Text = "" Or NumericUpDown2.Value < 1 Then Exit Sub
+        DochJmeno = ComboBox1.Text
+        Drok = NumericUpDown2.Value
+        DochOD = "1.1." & Drok
+        DochDo = DochOD.AddYears(1).AddSeconds(-1)
+        Try
+            Dochazka2TableAdapter.Connection = New SqlCeConnection(SpojeniCon(conStr1))
+            Me.Dochazka2TableAdapter.Fill(Me._MyDatabase_1DataSet.Dochazka2, DochOD, DochDo, DochJmeno)
+            Dochazka1TableAdapter.Connection = New SqlCeConnection(SpojeniCon(conStr1))
+            DochHodinCelkem = 0
+            Dim mesic As Integer = 0
+            For Each t As TextBox In New TextBox() {mesicL, mesicU, mesicB, mesicD, mesicK, mesicC, mesicC1, mesicS, mesicZ, mesicR, mesicL1, mesicP}
+                mesic += 1
+                odZacatkuRoku = "1." & mesic & "." & Drok
+                Me.Dochazka1TableAdapter.Fill(Me._MyDatabase_1DataSet.Dochazka1, odZacatkuRoku, odZacatkuRoku.AddMonths(1).AddSeconds(-1), DochJmeno)
+                DochHodin = Soucet(Dochazka1BindingSource, "Hodin1")
+                DochHodinCelkem += DochHodin
+                t.Text = Math.Round(DochHodin, 2)
+            Next
+            TextBox71.Text = Math.Round(DochHodinCelkem, 2)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Drahé kovy"
+
+    ''' <summary>
+    ''' Grams and amounts of the four metal groups in Zastavárna, VaP and Komise for the filter
+    ''' (stav, účtoval, od, do), and their totals.
+    ''' </summary>
+    Public Sub NahratKovyVse()
+        Dim con As New SqlCeConnection(SpojeniCon(conStr1))
+        Dim skupiny() As String = {"Zlato", "Zlato zlomky", "Stříbro", "Stříbro zlomky"}
+        Try
+            ZastavarnaKovyTableAdapter.Connection = con
+            ZastavarnaKovy1TableAdapter.Connection = con
+            ZastavarnaKovy2TableAdapter.Connection = con
+            ZastavarnaKovy3TableAdapter.Connection = con
+            VaPKovyTableAdapter.Connection = con
+            VaPKovy1TableAdapter.Connection = con
+            VaPKovy2TableAdapter.Connection = con
+            VaPKovy3TableAdapter.Connection = con
+            KomiseKovyTableAdapter.Connection = con
+            KomiseKovy1TableAdapter.Connection = con
+            KomiseKovy2TableAdapter.Connection = con
+            KomiseKovy3TableAdapter.Connection = con
+            Me.ZastavarnaKovyTableAdapter.Fill(Me._MyDatabase_1DataSet.ZastavarnaKovy, UctovalKovyJe, StavKovyJe, OdKovyJe, DoKovyJe, skupiny(0))
+            Me.ZastavarnaKovy1TableAdapter.Fill(Me._MyDatabase_1DataSet.ZastavarnaKovy1, UctovalKovyJe, StavKovyJe, OdKovyJe, DoKovyJe, skupiny(1))
+            Me.ZastavarnaKovy2TableAdapter.Fill(Me._MyDatabase_1DataSet.ZastavarnaKovy2, UctovalKovyJe, StavKovyJe, OdKovyJe, DoKovyJe, skupiny(2))
+            Me.ZastavarnaKovy3TableAdapter.Fill(Me._MyDatabase_1DataSet.ZastavarnaKovy3, UctovalKovyJe, StavKovyJe, OdKovyJe, DoKovyJe, skupiny(3))
+            Me.VaPKovyTableAdapter.Fill(Me._MyDatabase_1DataSet.VaPKovy, OdKovyJe, DoKovyJe, StavKovyJe, UctovalKovyJe, skupiny(0))
+            Me.VaPKovy1TableAdapter.Fill(Me._MyDatabase_1DataSet.VaPKovy1, OdKovyJe, DoKovyJe, StavKovyJe, UctovalKovyJe, skupiny(1))
+            Me.VaPKovy2TableAdapter.Fill(Me._MyDatabase_1DataSet.VaPKovy2, OdKovyJe, DoKovyJe, StavKovyJe, UctovalKovyJe, skupiny(2))
+            Me.VaPKovy3TableAdapter.Fill(Me._MyDatabase_1DataSet.VaPKovy3, OdKovyJe, DoKovyJe, StavKovyJe, UctovalKovyJe, skupiny(3))
+            Me.KomiseKovyTableAdapter.Fill(Me._MyDatabase_1DataSet.KomiseKovy, OdKovyJe, DoKovyJe, StavKovyJe, UctovalKovyJe, skupiny(0))
+            Me.KomiseKovy1TableAdapter.Fill(Me._MyDatabase_1DataSet.KomiseKovy1, OdKovyJe, DoKovyJe, StavKovyJe, UctovalKovyJe, skupiny(1))
+            Me.KomiseKovy2TableAdapter.Fill(Me._MyDatabase_1DataSet.KomiseKovy2, OdKovyJe, DoKovyJe, StavKovyJe, UctovalKovyJe, skupiny(2))
+            Me.KomiseKovy3TableAdapter.Fill(Me._MyDatabase_1DataSet.KomiseKovy3, OdKovyJe, DoKovyJe, StavKovyJe, UctovalKovyJe, skupiny(3))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        CelkemKovu(ZastavarnaKovyBindingSource, VaPKovyBindingSource, KomiseKovyBindingSource, ZlatoCelkemG, ZlatoCelkemZ, ZlatoCelkemP, tZ1, tZ2, tZ3)
+        CelkemKovu(ZastavarnaKovy1BindingSource, VaPKovy1BindingSource, KomiseKovy1BindingSource, ZlatoZCelkemG, ZlatoZCelkemZ, ZlatoZCelkemP, tZZ1, tZZ2, tZZ3)
+        CelkemKovu(ZastavarnaKovy2BindingSource, VaPKovy2BindingSource, KomiseKovy2BindingSource, StribroCelkemG, StribroCelkemZ, StribroCelkemP, tS1, tS2, tS3)
+        CelkemKovu(ZastavarnaKovy3BindingSource, VaPKovy3BindingSource, KomiseKovy3BindingSource, StribroZCelkemG, StribroZCelkemZ, StribroZCelkemP, tSS1, tSS2, tSS3)
+    End Sub
+
+    Private Sub CelkemKovu(ByVal zas As BindingSource, ByVal vap As BindingSource, ByVal kom As BindingSource, ByRef g As Double, ByRef z As Double, ByRef p As Double, ByVal tg As TextBox, ByVal tz As TextBox, ByVal tp As TextBox)
+        g = Soucet(zas, "GramuZastavarna1") + Soucet(vap, "GramuVaP1") + Soucet(kom, "GramuKomise1")
+        z = Soucet(zas, "ZastavenoZaZastavarna2") + Soucet(vap, "NakupVaP2") + Soucet(kom, "NakupKomise2")
+        p = Soucet(zas, "ProdejZastavarna3") + Soucet(vap, "ProdejVaP3") + Soucet(kom, "ProdejKomise3")
+        tg.Text = g
+        tz.Text = FormatCurrency(z, 0)
+        tp.Text = FormatCurrency(p, 0)
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        UctovalZ.Text = ""
+        UctovalKovyJe = "%"
+        NahratKovyVse()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        StavZlata.Text = ""
+        StavKovyJe = "%"
+        NahratKovyVse()
+    End Sub
+
+    Private Sub StavZlata_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StavZlata.SelectedIndexChanged
+        If StavZlata.Focused Then
+            StavKovyJe = StavZlata.Text
+            NahratKovyVse()
+        End If
+    End Sub
+
+    Private Sub UctovalZ_SelectedIndexChanged(sender As Object, e As EventArgs) Handles UctovalZ.SelectedIndexChanged
+        ' UctovalZ shares OpravneniBindingSource, so only a choice made in it filters.
+        If UctovalZ.Focused Then
+            UctovalKovyJe = UctovalZ.Text
+            NahratKovyVse()
+        End If
+    End Sub
+
+    Private Sub OdZ_ValueChanged(sender As Object, e As EventArgs) Handles OdZ.ValueChanged
+        If OdZ.Focused Then
+            OdKovyJe = OdZ.Value
+            NahratKovyVse()
+        End If
+    End Sub
+
+    Private Sub DoZ_ValueChanged(sender As Object, e As EventArgs) Handles DoZ.ValueChanged
+        If DoZ.Focused Then
+            DoKovyJe = DoZ.Value
+            NahratKovyVse()
+        End If
+    End Sub
+
+#End Region
 
 End Class

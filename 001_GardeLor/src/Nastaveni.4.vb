@@ -1,3 +1,5 @@
+Imports System.Data.SqlServerCe
+
 Partial Public Class Nastaveni
     Inherits System.Windows.Forms.Form
 
@@ -526,6 +528,237 @@ Partial Public Class Nastaveni
         ProgressBar3.Value = 0
     End Sub
 
+
+#End Region
+
+#Region "Výsledky - filtry"
+
+    ''' <summary>
+    ''' 1 to 12 for a month name of the filter boxes, 0 for "Vše" or any other text.
+    ''' </summary>
+    Private Function CisloMesice(ByVal nazev As String) As Integer
+        Return Array.IndexOf(New String() {"Leden", "Únor", "Březen", "Duben", "Květen", "Červen", "Červenec", "Srpen", "Září", "Říjen", "Listopad", "Prosinec"}, nazev) + 1
+    End Function
+
+    ''' <summary>
+    ''' DochOD..DochDo for month mesicfiltru of year Drok, ending at 23:59 of its last day.
+    ''' </summary>
+    Private Sub RozsahMesice()
+        DochOD = "1." & mesicfiltru & "." & Drok
+        DochDo = DochOD.AddMonths(1).AddMinutes(-1)
+    End Sub
+
+    Private Sub ComboBox5_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox5.SelectedIndexChanged
+        If ComboBox5.Focused = True Then
+            mesicfiltru = CisloMesice(ComboBox5.Text)
+            If mesicfiltru = 0 Then
+                DatumFiltrKom()
+            Else
+                Drok = NumericUpDown5.Value
+                RozsahMesice()
+                odKom.Value = DochOD
+                doKom.Value = DochDo
+            End If
+            celkemKomise()
+        End If
+    End Sub
+
+    Private Sub ComboBox6_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
+        If ComboBox6.Focused = True Then
+            mesicfiltru = CisloMesice(ComboBox6.Text)
+            If mesicfiltru = 0 Then
+                DatumFiltrMal()
+            Else
+                Drok = NumericUpDown6.Value
+                RozsahMesice()
+                odMal.Value = DochOD
+                doMal.Value = DochDo
+            End If
+            celkemMal()
+        End If
+    End Sub
+
+    Private Sub ComboBox7_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged
+        If ComboBox7.Focused = True Then
+            mesicfiltru = CisloMesice(ComboBox7.Text)
+            If mesicfiltru = 0 Then
+                dnuNaZacatekRokuC()
+            Else
+                Drok = NumericUpDown9.Value
+                RozsahMesice()
+                DateTimePicker7.Value = DochOD
+                DateTimePicker8.Value = DochDo
+            End If
+            NctiCel()
+        End If
+    End Sub
+
+    Private Sub NumericUpDown3_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NumericUpDown3.ValueChanged
+        ComboBox4.Text = ""
+        NacteniPromenneGrafu()
+        loadMesiceVaP()
+        DatumFiltrVaP()
+        CelkemVaP()
+    End Sub
+
+    Private Sub NumericUpDown5_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NumericUpDown5.ValueChanged
+        ComboBox5.Text = ""
+        loadMesiceKom()
+        DatumFiltrKom()
+        celkemKomise()
+    End Sub
+
+    Private Sub NumericUpDown6_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NumericUpDown6.ValueChanged
+        ComboBox6.Text = ""
+        loadMesiceMal()
+        DatumFiltrMal()
+        celkemMal()
+    End Sub
+
+    Private Sub odVaP_ValueChanged(sender As System.Object, e As System.EventArgs) Handles odVaP.ValueChanged, doVaP.ValueChanged
+        If odVaP.Focused Or doVaP.Focused Then
+            ComboBox4.Text = ""
+            DochOD = odVaP.Value
+            DochDo = doVaP.Value
+            CelkemVaP()
+        End If
+    End Sub
+
+    Private Sub odKom_ValueChanged(sender As System.Object, e As System.EventArgs) Handles odKom.ValueChanged, doKom.ValueChanged
+        If odKom.Focused Or doKom.Focused Then
+            ComboBox5.Text = ""
+            DochOD = odKom.Value
+            DochDo = doKom.Value
+            celkemKomise()
+        End If
+    End Sub
+
+    Private Sub odMal_ValueChanged(sender As System.Object, e As System.EventArgs) Handles odMal.ValueChanged, doMal.ValueChanged
+        If odMal.Focused Or doMal.Focused Then
+            ComboBox6.Text = ""
+            DochOD = odMal.Value
+            DochDo = doMal.Value
+            celkemMal()
+        End If
+    End Sub
+
+#End Region
+
+#Region "Smlouvy"
+
+    Private Sub TabControl3_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles TabControl3.SelectedIndexChanged
+        Select Case TabControl3.SelectedIndex
+            Case 0
+                TextBox23.Text = NactiSmlouvu("smlouvaZ")
+            Case 2
+                TextBox16.Text = NactiSmlouvu("smlouvaV")
+            Case 3
+                TextBox20.Text = NactiSmlouvu("smlouvaK")
+            Case 4
+                TextBox493.Text = NactiSmlouvu("VaPdoklad")
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Text of a contract column; as the contract prints do, the last Nastaveni row wins.
+    ''' </summary>
+    Public Function NactiSmlouvu(ByVal sloupec As String) As String
+        Dim Smlouva As String = ""
+        connection = New SqlCeConnection(SpojeniCon(conStr1))
+        connection.Open()
+        command = New SqlCeCommand("SELECT " & sloupec & " FROM Nastaveni", connection)
+        read = command.ExecuteReader()
+        While read.Read
+            Smlouva = read(sloupec).ToString
+        End While
+        read.Close()
+        connection.Close()
+        Return Smlouva
+    End Function
+
+    Public Sub UlozitSmlouvu(ByVal sloupec As String, ByVal text As String)
+        Try
+            connection = New SqlCeConnection(SpojeniCon(conStr1))
+            connection.Open()
+            command = New SqlCeCommand("UPDATE Nastaveni SET " & sloupec & "=@text WHERE [ID-Nastaveni]=1", connection)
+            command.Parameters.AddWithValue("@text", text)
+            command.ExecuteNonQuery()
+            connection.Close()
+            MessageBox.Show("Uloženo.")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub tlZas1_Click(sender As Object, e As System.EventArgs) Handles tlZas1.Click
+        UlozitSmlouvu("smlouvaZ", TextBox23.Text)
+    End Sub
+
+    Private Sub tlVaP_Click(sender As Object, e As System.EventArgs) Handles tlVaP.Click
+        UlozitSmlouvu("smlouvaV", TextBox16.Text)
+    End Sub
+
+    Private Sub tlKom_Click(sender As Object, e As System.EventArgs) Handles tlKom.Click
+        UlozitSmlouvu("smlouvaK", TextBox20.Text)
+    End Sub
+
+    Private Sub tlDoVaP_Click(sender As Object, e As System.EventArgs) Handles tlDoVaP.Click
+        UlozitSmlouvu("VaPdoklad", TextBox493.Text)
+    End Sub
+
+    Private Sub tlZobrVraceno_Click(sender As System.Object, e As System.EventArgs) Handles tlZobrVraceno.Click
+        If tZobrVraceno.Text = "ANO" Then
+            tZobrVraceno.Text = "NE"
+        Else
+            tZobrVraceno.Text = "ANO"
+        End If
+    End Sub
+
+#End Region
+
+#Region "Logo, EET, DPH"
+
+    Private Sub Button5_Click(sender As Object, e As System.EventArgs) Handles Button5.Click
+        OpenFileDialog1.Filter = "Obrázky|*.bmp;*.jpg;*.jpeg;*.png;*.gif|Všechny soubory|*.*"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            tCestaLoga.Text = OpenFileDialog1.FileName
+        End If
+    End Sub
+
+    Private Sub tlVybratCrt_Click(sender As Object, e As System.EventArgs) Handles tlVybratCrt.Click
+        OpenFileDialog1.Filter = "Certifikát|*.p12;*.pfx;*.crt|Všechny soubory|*.*"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            tCestaEet.Text = OpenFileDialog1.FileName
+        End If
+    End Sub
+
+    Private Sub eet_ano_CheckedChanged(sender As Object, e As System.EventArgs) Handles eet_ano.CheckedChanged
+        If eet_ano.Checked Then
+            eet_ne.Checked = False
+            eet = 1
+        End If
+    End Sub
+
+    Private Sub eet_ne_CheckedChanged(sender As Object, e As System.EventArgs) Handles eet_ne.CheckedChanged
+        If eet_ne.Checked Then
+            eet_ano.Checked = False
+            eet = 2
+        End If
+    End Sub
+
+    Private Sub dph_ano_CheckedChanged(sender As Object, e As System.EventArgs) Handles dph_ano.CheckedChanged
+        If dph_ano.Checked Then
+            dph_ne.Checked = False
+            platci_dph = 1
+        End If
+    End Sub
+
+    Private Sub dph_ne_CheckedChanged(sender As Object, e As System.EventArgs) Handles dph_ne.CheckedChanged
+        If dph_ne.Checked Then
+            dph_ano.Checked = False
+            platci_dph = 2
+        End If
+    End Sub
 
 #End Region
 

@@ -54,6 +54,7 @@ Partial Class Pokladna
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.NovýToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TiskDokladuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FreeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PokladnaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.PokladnaTableAdapter = New GardeLor._MyDatabase_1DataSetTableAdapters.PokladnaTableAdapter()
         Me.TableAdapterManager = New GardeLor._MyDatabase_1DataSetTableAdapters.TableAdapterManager()
@@ -382,7 +383,7 @@ Partial Class Pokladna
         'MenuStrip1
         '
         Me.MenuStrip1.AutoSize = False
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NovýToolStripMenuItem, Me.TiskDokladuToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NovýToolStripMenuItem, Me.TiskDokladuToolStripMenuItem, Me.FreeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(792, 30)
@@ -402,6 +403,11 @@ Partial Class Pokladna
         Me.TiskDokladuToolStripMenuItem.Name = "TiskDokladuToolStripMenuItem"
         Me.TiskDokladuToolStripMenuItem.Size = New System.Drawing.Size(77, 30)
         Me.TiskDokladuToolStripMenuItem.Text = "Tisk dokladu"
+        '
+        'FreeToolStripMenuItem
+        '
+        Me.FreeToolStripMenuItem.Name = "FreeToolStripMenuItem"
+        Me.FreeToolStripMenuItem.Text = "Free"
         '
         'PokladnaBindingSource
         '
@@ -702,6 +708,7 @@ Partial Class Pokladna
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents NovýToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TiskDokladuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FreeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _MyDatabase_1DataSet As GardeLor._MyDatabase_1DataSet
     Friend WithEvents PokladnaBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents PokladnaTableAdapter As GardeLor._MyDatabase_1DataSetTableAdapters.PokladnaTableAdapter

@@ -33,7 +33,7 @@ Public Class Pokladna
         ' FormClosing that another form is taking over.
         EnableGardeLor = "ano"
         Me.Close()
-        GardeLor.TopMost = True
+        HlavniOkno.TopMost = True
         Dim Pokladna As New PokladnaNova
         Pokladna.Show()
         Pokladna.Enabled = True
@@ -51,8 +51,8 @@ Public Class Pokladna
             EnableGardeLor = "ne"
         Else
             EnablePokladna = "ano"
-            GardeLor.Enabled = True
-            GardeLor.TopMost = False
+            HlavniOkno.Enabled = True
+            HlavniOkno.TopMost = False
         End If
     End Sub
 
@@ -78,6 +78,7 @@ Public Class Pokladna
             eet_class.KontrolaNeodeslanych()
             IDPokladny = eet_class.id_pokladny
             NahrejPokladnu(IDPokladny)
+            PokladnaBindingSource.Position = PokladnaBindingSource.Find("ID-Pokladny", IDPokladny)
             NahrejNastaveni()
             Nahravani.pracuji.Value = 90
             Nahravani.Close()
@@ -128,6 +129,8 @@ Public Class Pokladna
             eet_class.EetCisloProdejny = EetCisloProdejny
             eet_class.CisloPoklZ = CisloPoklZ
             eet_class.rezim = rezimUcto
+            eet_class.eet = eet
+            eet_class.platciDph = platciDph
         End While
     End Sub
 
@@ -1322,7 +1325,7 @@ Public Class Pokladna
 
 #End Region
 
-    Private Sub FreeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FreeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FreeToolStripMenuItem.Click
         Dim F As New Free
         F.Show()
         F.Enabled = True

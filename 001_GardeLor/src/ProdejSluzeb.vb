@@ -56,8 +56,8 @@ Public Class ProdejSluzeb
 
     Private Sub ProdejSluzeb_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ZavritSluzby = "ano"
-        GardeLor.TopMost = False
-        GardeLor.Enabled = True
+        HlavniOkno.TopMost = False
+        HlavniOkno.Enabled = True
     End Sub
 
 

@@ -11,6 +11,8 @@ Public Class TiskPD
     Shared pravaStrana As Integer
 
     Sub TiskPd()
+        ' The record promenne.IdPokladny is printed with its own number, amount and purpose.
+        NactiPromennePokladny()
         TiskPokladnyPD()
     End Sub
     '-------------------------------------------TISK PRIMO----------------------
@@ -114,7 +116,7 @@ Public Class TiskPD
         drFormatFarLeft.Alignment = StringAlignment.Far
         drFormatRightFar.Alignment = StringAlignment.Near
         '-------------------- FONT -----------------------
-        UcelPlatby = PoznamkaPokladny
+        UcelPlatby = promenne.PoznamkaPokladny
         '---------------------Informace o firme -----------------
         Firma()
         y = 30
@@ -128,8 +130,8 @@ Public Class TiskPD
             ' Only "Vklad" gives an income receipt numbered by PPD. Any other state prints an
             ' expense receipt numbered by VPD.
             If StavPokladny = "Vklad" Then
-                e.Graphics.DrawString("Příjmový pokladní doklad číslo :  " & PPD, font, Brushes.Black, x1, y, drFormatLeft)
-            Else : e.Graphics.DrawString("Výdajový pokladní doklad číslo :  " & VPD, font, Brushes.Black, x1, y, drFormatLeft)
+                e.Graphics.DrawString("Příjmový pokladní doklad číslo :  " & promenne.CisloDokladuPokladna, font, Brushes.Black, x1, y, drFormatLeft)
+            Else : e.Graphics.DrawString("Výdajový pokladní doklad číslo :  " & promenne.CisloDokladuPokladna, font, Brushes.Black, x1, y, drFormatLeft)
             End If
             y = y + 19
             With PrintPD.DefaultPageSettings
@@ -162,49 +164,49 @@ Public Class TiskPD
                 End If
             End If
             '------------------- informace o firme---------------------------------------
-            If Module1.FyDic = "Nothing" Or promenne.FyDic = "" Then
+            If promenne.FyDic = "Nothing" Or promenne.FyDic = "" Then
             Else
                 slovy_bas = ", DIČ: " & promenne.FyDic
             End If
             ' The IČP suffix appears only in the branch (PROVOZOVNA) layout.
-            If Module1.FyICP = "Nothing" Or promenne.FyICP = "" Then
+            If promenne.FyICP = "Nothing" Or promenne.FyICP = "" Then
             Else
                 slovy_bas2 = ", IČP: " & promenne.FyICP
             End If
             ' Without a branch the block starts 26 lower and ends with a 45 gap. With a branch it
             ' starts at the current y and ends with 19.
-            If (FyPobocka = "" Or FyPobocka = "Nothing") Then
+            If (promenne.FyPobocka = "" Or promenne.FyPobocka = "Nothing") Then
                 y = y + 26
                 e.Graphics.DrawString("FIRMA: ", fontTucny, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyNazev, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyNazev, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("Sídlo firmy: " & FyUlice, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("Sídlo firmy: " & promenne.FyUlice, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyPsc & " " & FyMesto, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("IČO: " & FyIco & slovy_bas, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("IČO: " & promenne.FyIco & slovy_bas, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("Spisová značka:" & FySpisovaZnacka, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("Spisová značka:" & promenne.FySpisovaZnacka, font9, Brushes.Black, pravaStrana, y)
                 y = y + 45
             Else
                 e.Graphics.DrawString("PROVOZOVNA:", fontTucny, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyPobocka & ", " & FyUliceP, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPobocka & ", " & promenne.FyUliceP, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyPSCP & " " & FyMestoP & slovy_bas2, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPSCP & " " & promenne.FyMestoP & slovy_bas2, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 e.Graphics.DrawString("FIRMA: ", fontTucny, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyNazev, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyNazev, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("Sídlo firmy: " & FyUlice, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("Sídlo firmy: " & promenne.FyUlice, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyPsc & " " & FyMesto, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("IČO: " & FyIco & slovy_bas, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("IČO: " & promenne.FyIco & slovy_bas, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("Spisová značka:" & FySpisovaZnacka, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("Spisová značka:" & promenne.FySpisovaZnacka, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
             End If
             If eet = 1 Then
@@ -239,7 +241,7 @@ Public Class TiskPD
             slovy = ""
             ' cisloCastky is set and slovy cleared before castkaSlovy on every copy. The printed
             ' words are slovy followed by koruny.
-            cisloCastky = PohybNaPokladne
+            cisloCastky = promenne.PohybNaPokladne
             castkaSlovy()
             e.Graphics.DrawString("Částka slovy", font9, Brushes.Black, x1, y)
             e.Graphics.DrawString(": " & slovy & koruny, font9, Brushes.Black, x2 - 5, y, drFormatLeft)
@@ -357,9 +359,9 @@ Public Class TiskPD
                 y = 626
             End If
             If StavPokladny = "Vklad" Then
-                e.Graphics.DrawString("Příjmový pokladní doklad číslo :  " & PPD, fontTucny, Brushes.Black, x1, y, drFormatLeft)
+                e.Graphics.DrawString("Příjmový pokladní doklad číslo :  " & promenne.CisloDokladuPokladna, fontTucny, Brushes.Black, x1, y, drFormatLeft)
             Else
-                e.Graphics.DrawString("Výdajový pokladní doklad číslo :  " & VPD, fontTucny, Brushes.Black, x1, y, drFormatLeft)
+                e.Graphics.DrawString("Výdajový pokladní doklad číslo :  " & promenne.CisloDokladuPokladna, fontTucny, Brushes.Black, x1, y, drFormatLeft)
             End If
 
             y = y + 19
@@ -415,7 +417,7 @@ Public Class TiskPD
             y = y + 5
             e.Graphics.DrawString("CELKEM:", fontTucny, Brushes.Black, x1, y)
             ' This must be set before castkaSlovy, which is called below.
-            cisloCastky = PohybNaPokladne
+            cisloCastky = promenne.PohybNaPokladne
             e.Graphics.DrawString(FormatCurrency(CDbl(cisloCastky)), fontText, Brushes.Black, x1 + 340, y, drFormatRight)
             y = y + 19
             With PrintPDSeSeznamem.DefaultPageSettings
@@ -460,45 +462,45 @@ Public Class TiskPD
                 y = 650
             End If
 
-            If Module1.FyDic = "Nothing" Or promenne.FyDic = "" Then
+            If promenne.FyDic = "Nothing" Or promenne.FyDic = "" Then
             Else
                 slovy_bas = ", DIČ: " & promenne.FyDic
             End If
-            If Module1.FyICP = "Nothing" Or promenne.FyICP = "" Then
+            If promenne.FyICP = "Nothing" Or promenne.FyICP = "" Then
             Else
                 slovy_bas2 = ", IČP: " & promenne.FyICP
             End If
-            If (FyPobocka = "" Or FyPobocka = "Nothing") Then
+            If (promenne.FyPobocka = "" Or promenne.FyPobocka = "Nothing") Then
                 e.Graphics.DrawString("FIRMA: ", fontTucny, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyNazev, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyNazev, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("Sídlo firmy: " & FyUlice, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("Sídlo firmy: " & promenne.FyUlice, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyPsc & " " & FyMesto, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("IČO: " & FyIco & slovy_bas, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("IČO: " & promenne.FyIco & slovy_bas, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("Spisová značka:" & FySpisovaZnacka, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("Spisová značka:" & promenne.FySpisovaZnacka, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
             Else
                 e.Graphics.DrawString("PROVOZOVNA:", fontTucny, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyPobocka & ", " & FyUliceP, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPobocka & ", " & promenne.FyUliceP, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyPSCP & " " & FyMestoP & slovy_bas2, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPSCP & " " & promenne.FyMestoP & slovy_bas2, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 e.Graphics.DrawString("FIRMA: ", fontTucny, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(FyNazev, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyNazev, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("Sídlo firmy: " & FyUlice, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("Sídlo firmy: " & promenne.FyUlice, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 ' In the branch layout IČO shares the address line. In the other layout it has its
                 ' own line.
-                e.Graphics.DrawString(FyPsc & " " & FyMesto & ", IČO: " & FyIco & slovy_bas, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto & ", IČO: " & promenne.FyIco & slovy_bas, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("Spisová značka:" & FySpisovaZnacka, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("Spisová značka:" & promenne.FySpisovaZnacka, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
             End If
             '----------------------------------------- e e t -----------------------------

@@ -5,7 +5,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class VaP
     Inherits System.Windows.Forms.Form
 
-    Private Sub tlProdetBezNakupu_Click(sender As Object, e As EventArgs)
+    Private Sub tlProdetBezNakupu_Click(sender As Object, e As EventArgs) Handles tlProdetBezNakupu.Click
         eet_class.KontrolaNeodeslanych()
 
         PridaniPolozky = "ne"
@@ -107,7 +107,7 @@ Partial Public Class VaP
             PravdaAneSkupina = "ne"
             ' This scans every group without stopping at a match. It leaves the group source
             ' positioned past its last row.
-            For d = 1 To SkupinyBindingSource.Count
+            For d As Integer = 1 To SkupinyBindingSource.Count
                 NastaveniSkupiny = SkupinyBindingSource.Current("Skupiny")
 
                 If txSkupina.Text = NastaveniSkupiny Then

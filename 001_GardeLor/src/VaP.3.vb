@@ -103,7 +103,7 @@ Partial Public Class VaP
 
     Public Sub UlozitVseVD()
         ' Settings are saved before the register rows.
-        UlozitNastavaveni()
+        UlozitNastaveni()
         UlozitPokladnu()
     End Sub
 

@@ -74,50 +74,50 @@ Partial Public Class VaP
 
 #Region "Adresa v záhlaví vpravo"
 
-    Private Sub A4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A4.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             A5.Focus()
         End If
     End Sub
 
-    Private Sub A4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A4.TextChanged
 
     End Sub
 
 
-    Private Sub A5_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A5_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A5.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             A6.Focus()
         End If
     End Sub
 
-    Private Sub A5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A5.TextChanged
 
     End Sub
 
 
 
-    Private Sub A6_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A6_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A6.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             A7.Focus()
         End If
     End Sub
 
-    Private Sub A6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A6.TextChanged
 
     End Sub
 
 
-    Private Sub A7_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A7_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A7.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             A71.Focus()
         End If
     End Sub
 
-    Private Sub A7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A7.TextChanged
 
     End Sub
-    Private Sub A71_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A71_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A71.KeyPress
         If A71.ReadOnly = False Then
             Dim znak As Char
             If e.KeyChar = ChrW(Keys.Return) Then
@@ -147,54 +147,54 @@ Partial Public Class VaP
         End If
     End Sub
 
-    Private Sub A71_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A71_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A71.TextChanged
 
     End Sub
 
-    Private Sub A72_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A72_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A72.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             A8.Focus()
         End If
     End Sub
 
-    Private Sub A72_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A72_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A72.TextChanged
 
     End Sub
 
 
-    Private Sub A8_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A8_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A8.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             A9.Focus()
         End If
     End Sub
 
-    Private Sub A8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A8.TextChanged
 
     End Sub
 
 
-    Private Sub A9_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A9_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A9.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             A10.Focus()
         End If
     End Sub
 
-    Private Sub A9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A9.TextChanged
 
     End Sub
 
-    Private Sub A10_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A10_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A10.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             A12.Focus()
         End If
     End Sub
 
-    Private Sub A10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A10.TextChanged
 
     End Sub
 
 
-    Private Sub A12_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub A12_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles A12.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then
             ' The item list opens while the focus moves to txPredmet, so the choices are already
             ' shown when typing starts.
@@ -204,7 +204,7 @@ Partial Public Class VaP
         End If
     End Sub
 
-    Private Sub A12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A12.TextChanged
 
     End Sub
 

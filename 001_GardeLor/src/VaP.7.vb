@@ -274,12 +274,17 @@ Partial Class VaP
     End Sub
 
     Sub UlozitVse()
-        UlozitNastavaveni()
+        UlozitNastaveni()
         UlozitAdresar()
         UlozitPokladnu()
     End Sub
 
-    Private Sub TiskSmlouvy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TiskSmlouvy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlTiskSmlouvy.Click
+        Dim vysledek As DialogResult = MessageBox.Show("Přejete si vytisknout smlouvu?", "Dotaz", MessageBoxButtons.OKCancel)
+        If vysledek = DialogResult.OK Then
+            NahrejInfoFy()
+            SubTiskSklad02()
+        End If
     End Sub
 
 End Class

@@ -388,7 +388,7 @@ Partial Public Class Vraceni
     Public Sub UlozitVse()
         UlozitSmlouvuZastavarny()
         UlozitPokladnu()
-        UlozitNastavaveni()
+        spojeni.UlozitNastaveni()
     End Sub
 
     Public Sub PokladnaZauctovaniZtraty() ' je hotovo - menime nastaveni, doplnuje za pochybuz, rovnou ukládá

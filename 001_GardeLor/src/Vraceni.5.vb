@@ -279,9 +279,9 @@ Partial Public Class Vraceni
     End Sub
 
     Public Sub PokladnaZauctovani2()
-        NacisNastaveniPokladny2()
-        ZapsatPromenePokladna2()
-        ZapsatPromenneNastaveni2()
+        NacisNastaveniPokladny()
+        ZapsatPromenePokladna()
+        ZapsatPromenneNastaveni()
     End Sub
 
 End Class

@@ -60,7 +60,7 @@ Partial Public Class Vraceni2
             NacteniPromenneVIPJeC()
             ' The VIP rate applies only when both the settings and the contact say "ANO".
             If PocitatVIP2 = "ANO" Then
-                If AdresarVIPJeProcent = "ANO" Then
+                If AdresarVIPJeProcent = "ano" Then
                     NactgeniVIPProcentC()
                 Else
                     NactgeniObycProcentC()
@@ -83,7 +83,7 @@ Partial Public Class Vraceni2
             DnuNastaveni = DnuZastavyBindingSource.Current("Dnu")
             If DnuNastaveni >= DnuDoSplatnosti Then
                 UctovanoDnuDo = DnuZastavyBindingSource.Current("Dnu")
-                ProvedNacteniProcent()
+                ProvedNacteniProcentC()
                 ProcentaDo = Module1.ProcentDnuZastavy
                 DnuZastavyBindingSource.Position = 0
             Else
@@ -94,7 +94,7 @@ Partial Public Class Vraceni2
     Sub VzpocetDnuPoSplatnostiC()
         DnuZastavyBindingSource.MoveFirst()
         DnuNastaveni = DnuZastavyBindingSource.Current("Dnu")
-        ProvedNacteniProcent()
+        ProvedNacteniProcentC()
         Procenta = Module1.ProcentDnuZastavy
         UctovanoDnuPo = DnuNastaveni
         ProcentaPo = Procenta
@@ -119,7 +119,7 @@ Partial Public Class Vraceni2
             DnuNastaveni = DnuZastavyBindingSource.Current("Dnu")
             If DnuNastaveni >= RozdilDnu Then
                 UctovanoDnuDo = DnuZastavyBindingSource.Current("Dnu")
-                ProvedNacteniProcent()
+                ProvedNacteniProcentC()
                 ProcentaDo = Module1.ProcentDnuZastavy
                 DnuZastavyBindingSource.Position = 0
             Else
@@ -128,7 +128,7 @@ Partial Public Class Vraceni2
                 Dim UmisteniProcent As Integer = DnuZastavyBindingSource.Position + 1
                 Dim KolikProcent As Integer = DnuZastavyBindingSource.Count
                 If UmisteniProcent = KolikProcent Then
-                    ProvedNacteniProcent()
+                    ProvedNacteniProcentC()
                     ' This loop ends only if PrvniDnu is positive, and NactgeniObycProcent1C sets
                     ' it only when Dnu is above zero.
                     Do

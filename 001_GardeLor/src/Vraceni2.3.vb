@@ -12,14 +12,14 @@ Partial Public Class Vraceni2
     ''' </summary>
     Sub VzpocetDnuSplatnosti()
 
-        NactgeniObycProcent1()
+        NactgeniObycProcent1C()
 
         DnuZastavyBindingSource.MoveFirst()
         For i = 1 To DnuZastavyBindingSource.Count
             DnuNastaveni = DnuZastavyBindingSource.Current("Dnu")
             If DnuNastaveni >= RozdilDnu Then
                 UctovanoDnuDo = DnuZastavyBindingSource.Current("Dnu")
-                ProvedNacteniProcent()
+                ProvedNacteniProcentC()
                 ProcentaDo = ProcentDnuZastavy
                 DnuZastavyBindingSource.Position = 0
             Else
@@ -32,7 +32,7 @@ Partial Public Class Vraceni2
                 ' days, with 10 percent added in total. PrvniDnu must be positive or this loop
                 ' never ends.
                 If radek = radky Then
-                    ProvedNacteniProcent()
+                    ProvedNacteniProcentC()
                     Do Until DnuNastaveni >= RozdilDnu
                         DnuNastaveni = DnuNastaveni + PrvniDnu
                         UctovanoDnuDo = DnuNastaveni
@@ -139,17 +139,17 @@ Partial Public Class Vraceni2
         NahratSmlouvu()
         NahrejSoucet()
         NacistPromenneZastavy()
-        ProdlouzeniZmenaData1()
+        ProdlouzeniZmenaData1a()
         ZmmenaCH()
 
         If ChProdlouzeni.Checked = True Then
             GbProdlouzeni2.Visible = True
-            ProdlouzeniZmenaData2()
+            ProdlouzeniZmenaData2a()
             DnuZastavyBindingSource.MoveFirst()
 
         Else
             GbProdlouzeni2.Visible = False
-            ProdlouzeniZmenaData1()
+            ProdlouzeniZmenaData1a()
 
         End If
 
@@ -173,7 +173,7 @@ Partial Public Class Vraceni2
 
     Sub NactiProcentProdlouzeni()
 
-        ProvedNacteniProcent()
+        ProvedNacteniProcentC()
         PordlouzitProcent = ProcentDnuZastavy
 
     End Sub

@@ -61,7 +61,7 @@ Partial Public Class Vraceni2
     Public Sub UlozitVse()
         UlozitSmlouvuZastavarny()
         UlozitPokladnu()
-        UlozitNastavaveni()
+        spojeni.UlozitNastaveni()
     End Sub
 
     ''' <summary>
@@ -147,7 +147,7 @@ Partial Public Class Vraceni2
 
     Public Sub UlozitVseZtraty()
         UlozitPokladnu()
-        UlozitNastavaveni()
+        spojeni.UlozitNastaveni()
     End Sub
 
 
@@ -320,7 +320,7 @@ Partial Public Class Vraceni2
         NahratSmlouvu()
         For i As Integer = 1 To ZastavarnaKopieBindingSource.Count
             NacistPromenneKopie()
-            ZapisPromenneKopie3()
+            ZapisPromenneKopie2()
             ZastavarnaKopieBindingSource.MoveNext()
             Zastavarna2BindingSource.MoveNext()
         Next

@@ -201,7 +201,7 @@ Partial Public Class Vraceni2
         ' Counts the days from the start date (pawn or last extension) to the extension date.
         RozdilDnu = (DateDiff(DateInterval.Day, KopieDatumZastavy2, DatumProdlouzeniJe))
 
-        VypocetDnu()
+        VypocetDnuC()
 
         ' The sum reads UctovanoDnuDo and UctovanoDnuPo only after VypocetDnu has run on the
         ' differences above.
@@ -240,7 +240,7 @@ Partial Public Class Vraceni2
         tRozdil.Text = RozdilVeDnech
         RozdilDnu = (DateDiff(DateInterval.Day, KopieDatumZastavy2, prDatumZaplaceni))
 
-        VypocetDnu()
+        VypocetDnuC()
 
         UctovanoDnu = UctovanoDnuDo + UctovanoDnuPo
         tUctovano.Text = UctovanoDnu
@@ -256,8 +256,8 @@ Partial Public Class Vraceni2
         ' and the contract is past due. Otherwise it is charged as a single span.
         If NastaveniUzU = "ANO" Then
             If RozdilVeDnech > 0 Then
-                VzpocetDnuDoSplatnosti()
-                VzpocetDnuPoSplatnosti()
+                VzpocetDnuDoSplatnostiC()
+                VzpocetDnuPoSplatnostiC()
             Else
                 VzpocetDnuSplatnosti()
             End If

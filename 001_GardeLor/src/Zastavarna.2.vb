@@ -3,7 +3,6 @@ Imports System.Data.SqlServerCe
 Partial Public Class Zastavarna
     Inherits System.Windows.Forms.Form
 
-    Private Property ZmenaPoziceZastavarny As String
 
     ''' <summary>
     ''' The argument is never read. The function always returns the fixed string and also stores it

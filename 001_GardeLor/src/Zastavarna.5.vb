@@ -183,7 +183,7 @@ Partial Public Class Zastavarna
     ''' AktivniCelkem is not reset here.
     ''' </summary>
     Public Sub SumNull()
-        a = CDbl(0)
+        a1 = CDbl(0)
         u = CDbl(0)
         p = CDbl(0)
         ub = CDbl(0)
@@ -294,22 +294,22 @@ Partial Public Class Zastavarna
                 If suma > MinCastkaVIP Then
                     ' Fewer contracts than the configured count removes VIP status.
                     If PocetSmluvVIP2 < PocetSmluvVIP Then
-                        AdresarBindingSource.Current("VIPAdresar") = "NE"
+                        AdresarBindingSource.Current("VIPAdresar") = "ne"
                     Else
                         ' PoziceJeVIP is the worst position still allowed. A worse rating removes
                         ' VIP status.
                         If PoziceJeVIP < PoziceJeVIP2 Then
-                            AdresarBindingSource.Current("VIPAdresar") = "NE"
+                            AdresarBindingSource.Current("VIPAdresar") = "ne"
                         Else
                             ' Status is granted only from "NE". Any other stored value is left as
                             ' it is.
-                            If StavVIP = "NE" Then
-                                AdresarBindingSource.Current("VIPAdresar") = "ANO"
+                            If StavVIP = "ne" Then
+                                AdresarBindingSource.Current("VIPAdresar") = "ano"
                             End If
                         End If
                     End If
                 Else
-                    AdresarBindingSource.Current("VIPAdresar") = "NE"
+                    AdresarBindingSource.Current("VIPAdresar") = "ne"
                 End If
 
                 ' Commits the change to the customer row. Errors in this block are swallowed.
@@ -466,7 +466,7 @@ Partial Public Class Zastavarna
 
             '--- stav propadle
             AktivniCelkem = CDbl(0)
-            stav = "Propadlé"
+            stav = "Aktivní propadlé"
             Call NahrajZastavaruSoucet()
 
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count

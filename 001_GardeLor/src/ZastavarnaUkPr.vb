@@ -19,8 +19,8 @@ Public Class ZastavarnaUkPr
     ''' Re-enables the main window and clears its TopMost flag however this form closes.
     ''' </summary>
     Private Sub ZastavarnaUkPr_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        GardeLor.TopMost = False
-        GardeLor.Enabled = True
+        HlavniOkno.TopMost = False
+        HlavniOkno.Enabled = True
     End Sub
     Private Sub ZastavarnaUkPr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         NahrejDny()
@@ -30,7 +30,7 @@ Public Class ZastavarnaUkPr
         End If
         ChPPD.CheckState = CheckState.Checked
         ' The contract number comes from the row selected in the main window.
-        ZCisloSmlouvy = GardeLor.ZastavarnaBindingSource.Current("SmlouvaZastavarna")
+        ZCisloSmlouvy = HlavniOkno.ZastavarnaBindingSource.Current("SmlouvaZastavarna")
         tCisloSmlouvy.Text = ZCisloSmlouvy
         ' "ne" makes the minimum fee check use the freshly computed fee.
         ZDokoncit = "ne"
@@ -248,6 +248,30 @@ Public Class ZastavarnaUkPr
                 ZCelkemPoplatk = MinimalniPoplatekZastavy / ZPocetPolozek
                 ZCelkemVyplaceni = ZCastkaZastaveni + ZCelkemPoplatk
             End If
+        End If
+    End Sub
+    Private Sub AktivovatProdlouzeni()
+        If cDnyProdlouzeni.SelectedValue Is Nothing Then ZDnuProdlouzeni = ZDnu Else ZDnuProdlouzeni = cDnyProdlouzeni.SelectedValue
+        ' A paid extension starts today; an unpaid one keeps its start and moves the due date on.
+        If chPoplatekZaplacen.CheckState = CheckState.Checked Then
+            ZDatumProdlouzeni = ZDatumDnesni
+            ZDatumSplatnostProdlouzeni = ZDatumDnesni.AddDays(ZDnuProdlouzeni)
+        Else
+            ZDatumSplatnostProdlouzeni = ZDatumVyplaceni.AddDays(ZDnuProdlouzeni)
+        End If
+        ZDatumZastaveniProdlouzeni = ZDatumDnesni
+        ZPocetProdlouzeni += 1
+        MinimalniPoplatekProdlouzeni()
+        If AutoProdluzovani = "ANO" Then tSmlouvaProdlouzeni.Text = nCisloZastavniSmlouvy Else tSmlouvaProdlouzeni.Text = ZCisloSmlouvy
+        tPocetProdlouzeni.Text = ZPocetProdlouzeni
+        tDnuProdlouzeni.Text = ZDnuProdlouzeni
+        tVystaveniProdlouzeni.Text = ZDatumProdlouzeni
+        tSplatnostProdlouzeni.Text = ZDatumSplatnostProdlouzeni
+        tZastavenoProdl.Text = FormatCurrency(ZCastkaZastaveni, , TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        tPoplatekProdl.Text = FormatCurrency(Math.Round(ZCelkemPoplatk), , TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        tVratiProdl.Text = FormatCurrency(Math.Round(ZCastkaZastaveni + ZCelkemPoplatk), , TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        If ChProdlouzeni.CheckState = CheckState.Checked Then
+            If chPoplatekZaplacen.CheckState = CheckState.Checked Then tZaplatit.Text = tPoplatekProdl.Text Else tZaplatit.Text = FormatCurrency(0)
         End If
     End Sub
     Private Sub ZtrataSmlouvy()
@@ -472,7 +496,7 @@ Public Class ZastavarnaUkPr
             Nastaveni.NastaveniBindingSource.Current("OPrijmovyNastaveni") = PPD
             Pokladna.PokladnaBindingSource.Current("CisloDokladuPokladna") = PPD
             Pokladna.PokladnaBindingSource.Current("CastkaPokladna") = Math.Round(PohybNaPokladne)
-            Pokladna.PokladnaBindingSource.Current("ID-Pokladny") = IdPokladny
+            Pokladna.PokladnaBindingSource.Current("ID-Pokladny") = promenne.IdPokladny
             Pokladna.PokladnaBindingSource.Current("NaPokladnePokladna") = Math.Round(NaPokladne)
             Pokladna.PokladnaBindingSource.Current("TypPlatbyPokladna") = "Zastavárna"
             Pokladna.PokladnaBindingSource.Current("CisloSmluvPokladna") = ZCisloSmlouvy

@@ -92,8 +92,8 @@ Public Class ZmenaZakaznika
         ProdejVaP = "ne"
         ReklamaceVaP = "ne"
 
-        GardeLor.TopMost = False
-        GardeLor.Enabled = True
+        HlavniOkno.TopMost = False
+        HlavniOkno.Enabled = True
     End Sub
 
     Private Sub ZmenaZakaznika_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -66,7 +66,7 @@ Public Class generovani
         Dim dateString As String = dnuString
         Dim dateValue As Date = Date.ParseExact(dateString, "dd.MM.yyyy", Nothing)
 
-        dnu31 = DateDiff(DateInterval.Day, Now, dateValue)
+        dnu31 = DateDiff(DateInterval.Day, Today, dateValue)
 
 
         tCisloPokl.Text = cisloPokladny

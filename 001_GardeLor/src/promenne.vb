@@ -145,6 +145,8 @@ Public Class promenne
             eet_class.EetCisloProdejny = CisloProvozovnyEET
             eet_class.CisloPoklZ = CisloPoklZarizeni
             eet_class.rezim = RezimUctovani
+            eet_class.eet = Val(EET)
+            eet_class.platciDph = Val(PlatciDPH)
         End While
     End Sub
 

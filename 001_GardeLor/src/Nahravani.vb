@@ -1,0 +1,3 @@
+Public Class Nahravani
+
+End Class

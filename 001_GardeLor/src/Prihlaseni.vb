@@ -1,0 +1,3 @@
+Public Class Prihlaseni
+
+End Class

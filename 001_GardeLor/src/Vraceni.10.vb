@@ -1,0 +1,251 @@
+Imports System.Data.SqlServerCe
+
+Partial Public Class Vraceni
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Vraceni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The contract comes from the row selected in the main window, as in ZastavarnaUkPr.
+        If HlavniOkno.ZastavarnaBindingSource.Count > 0 Then
+            SmlouvaZastavarnaForm = HlavniOkno.ZastavarnaBindingSource.Current("SmlouvaZastavarna")
+            RCZastavarnaForm = HlavniOkno.ZastavarnaBindingSource.Current("RCAdresar")
+        End If
+        NahrejNastaveni()
+        NacteniNastaveni()
+        NahratSmlouvu()
+        NahrejSoucet()
+        NahrejDny()
+        NahratInfoFy()
+        NahrejAdresar()
+        NacistPromenneZastavy()
+        RozdilDnu = DateDiff(DateInterval.Day, KopieDatumZastavy2, Today)
+        RozdilVeDnech = DateDiff(DateInterval.Day, KopieDatumVyplaceni2, Today)
+        VzpocetDnuSplatnosti()
+        UctovanoDnu = UctovanoDnuDo
+        tCisloSmlouvy.Text = KopieCisla2
+        tProdlouzeni.Text = KopieProdlouzeni2
+        tVystaveni.Text = FormatDateTime(KopieDatumZastavy2, DateFormat.ShortDate)
+        tSplatnost.Text = FormatDateTime(KopieDatumVyplaceni2, DateFormat.ShortDate)
+        tZaplaceno.Text = Today
+        tRozdil.Text = RozdilVeDnech
+        tUctovano.Text = UctovanoDnu
+        ProvedPrepocetSmlouvy()
+        ZapisCelkemNaSmlouve()
+        ChUkonceni.CheckState = CheckState.Checked
+        ProvestPrepocetZaplaceni()
+    End Sub
+
+    Private Sub Vraceni_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        HlavniOkno.TopMost = False
+        HlavniOkno.Enabled = True
+    End Sub
+
+    Private Sub tlNovaZastava_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlNovaZastava.Click
+        Me.Close()
+    End Sub
+
+    Public Sub ProvedPrepocetSmlouvy()
+        If ZastavarnaSoucetBindingSource.Count = 0 OrElse ZastavarnaSoucetBindingSource.Current("ZastavenoZaZastavarna1") Is DBNull.Value Then
+            CelkemZastaveno = 0
+        Else
+            CelkemZastaveno = ZastavarnaSoucetBindingSource.Current("ZastavenoZaZastavarna1")
+        End If
+        If UctovanoDnuPo > 0 Then
+            CelkemPolplatek = Math.Round(CelkemZastaveno * ((ProcentaDo + ProcentaPo) / 100))
+        Else
+            CelkemPolplatek = Math.Round(CelkemZastaveno * (ProcentaDo / 100))
+        End If
+        If NastaveniMinimalniPoplatek > CelkemPolplatek Then
+            CelkemPolplatek = NastaveniMinimalniPoplatek
+        End If
+        CelkemVratit = CelkemZastaveno + CelkemPolplatek
+    End Sub
+
+    Public Sub ZapisCelkemNaSmlouve()
+        tCenaZastavni.Text = FormatCurrency(CelkemZastaveno)
+        tCenaPoplatek.Text = FormatCurrency(CelkemPolplatek)
+        tCenaCelkem.Text = FormatCurrency(CelkemVratit)
+    End Sub
+
+    Sub SubTiskSklad03()
+        ' PrintDocument2 (the cash voucher) twin of SubTiskSklad02.
+        PrintDocument2.DefaultPageSettings = Nothing
+        PageSetupDialog2.PageSettings = PrintDocument2.DefaultPageSettings
+        PageSetupDialog2.AllowOrientation = False
+        If PageSetupDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PrintDocument2.DefaultPageSettings = PageSetupDialog2.PageSettings
+            tableFont = New Font("Arial", 9)
+            TitleFont = New Font("Arial", 9, FontStyle.Bold)
+            TitleFont01 = New Font("Arial", 8)
+            TitleFont02 = New Font("Arial", 10)
+            TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
+            x1 = PrintDocument2.DefaultPageSettings.Margins.Right + 20
+            x2 = x1 + 100
+            x3 = x2 + 50
+            x4 = x3 + 40
+            x5 = x4 + 60
+            x6 = x5 + 60
+            x7 = x6 + 60
+            x8 = x7 + 85
+            x9 = x8 + 85
+            x10 = x9 + 80
+            x11 = x10 + 90
+            pageNo = 0
+            PrintDocument2.Print()
+        End If
+    End Sub
+
+    Public Sub PokladnaZauctovaniMinus()
+        ' Payout of the new contract: a negative "Výběr" record under the next expense voucher number.
+        If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value Then
+            MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
+            Me.Close()
+            Exit Sub
+        End If
+        CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
+        If NastaveniBindingSource.Current("OVydajovyNastaveni") Is DBNull.Value Then CisloPDPokladna = 0 Else CisloPDPokladna = NastaveniBindingSource.Current("OVydajovyNastaveni")
+        NahrejIDPokladny()
+        If IDPokladny1BindingSource.Current("IDPokladny1") Is DBNull.Value Then
+            IDPokladny = 0
+        Else
+            IDPokladny = IDPokladny1BindingSource.Current("IDPokladny1")
+        End If
+        IDPokladny = IDPokladny + 1
+        CisloPDPokladna = CisloPDPokladna + 1
+        PohybNaPokladne = PohybNaPokladne * -1
+        CastkaNaPokladne = CastkaNaPokladne + PohybNaPokladne
+        StavPokladna = "Výběr"
+        PoznamkaPokladna = "Smlouva o zápujčce č.:" & SmlouvaCisloZasDetail
+        NovyZaznamPokl()
+        PokladnaBindingSource.Current("ID-Pokladny") = IDPokladny
+        PokladnaBindingSource.Current("CastkaPokladna") = Math.Round(PohybNaPokladne)
+        PokladnaBindingSource.Current("NaPokladnePokladna") = Math.Round(CastkaNaPokladne)
+        PokladnaBindingSource.Current("TypPlatbyPokladna") = "Zastavárna"
+        PokladnaBindingSource.Current("CisloDokladuPokladna") = CisloPDPokladna
+        PokladnaBindingSource.Current("CisloSmluvPokladna") = SmlouvaCisloZasDetail
+        PokladnaBindingSource.Current("DatumZaplaceniPokladna") = Now
+        PokladnaBindingSource.Current("PoznamkaPokladna") = PoznamkaPokladna
+        If NastaveniBindingSource.Current("OOstatniNastaveni") Is DBNull.Value Then MessageBox.Show("Znova se přihlašte do programu.") Else Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
+        PokladnaBindingSource.Current("UctovalPokladna") = Uctuje
+        PokladnaBindingSource.Current("StavPokladna") = StavPokladna
+        PokladnaBindingSource.EndEdit()
+        NastaveniBindingSource.Current("ONaPokladne") = Math.Round(CastkaNaPokladne)
+        NastaveniBindingSource.Current("OVydajovyNastaveni") = CisloPDPokladna
+        NastaveniBindingSource.EndEdit()
+    End Sub
+
+    Public Sub UlozitSmlouvuZastavarny()
+        If Validate() Then
+            Try
+                Zastavarna2TableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=DB_PASSWORD_PLACEHOLDER")
+                Zastavarna2BindingSource.EndEdit()
+                Zastavarna2TableAdapter.Update(Me._MyDatabase_1DataSet.Zastavarna2)
+            Catch ex As Exception
+                MessageBox.Show("Data budou resetována nevhodný zápis pro uložení.")
+                Me.Close()
+            End Try
+        End If
+    End Sub
+
+    Public Sub NovyZaznam()
+        Zastavarna2BindingSource.EndEdit()
+        Zastavarna2BindingSource.AddNew()
+    End Sub
+
+    Public Sub NovyZaznamPokl()
+        PokladnaBindingSource.EndEdit()
+        PokladnaBindingSource.AddNew()
+    End Sub
+
+    Public Sub UlozitPokladnu()
+        Try
+            PokladnaTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=DB_PASSWORD_PLACEHOLDER")
+            PokladnaBindingSource.EndEdit()
+            PokladnaTableAdapter.Update(Me._MyDatabase_1DataSet.Pokladna)
+        Catch ex As Exception
+            MessageBox.Show("Chyba uložení pokladny.")
+        End Try
+    End Sub
+
+    Public Sub NahratVaP()
+        Try
+            VaP3TableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=DB_PASSWORD_PLACEHOLDER")
+            VaP3TableAdapter.Fill(Me._MyDatabase_1DataSet.VaP3, SmlouvaVaPForm)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub UlozitSmlouvuVaP()
+        Try
+            VaP3TableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=DB_PASSWORD_PLACEHOLDER")
+            VaP3BindingSource.EndEdit()
+            VaP3TableAdapter.Update(Me._MyDatabase_1DataSet.VaP3)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Function UdajFy(ByVal sloupec As String) As String
+        If InfoFyBindingSource.Current(sloupec) Is DBNull.Value Then Return "Nothing"
+        Return InfoFyBindingSource.Current(sloupec)
+    End Function
+
+    Public Sub HlavickaFirmny()
+        FyNazev = UdajFy("Nazev") : FyUlice = UdajFy("Ulice") : FyMesto = UdajFy("Mesto") : FyPsc = UdajFy("PSC")
+        FyIco = UdajFy("ICO") : FyDic = UdajFy("DIC") : FyEmail = UdajFy("Email") : FyTelefon = UdajFy("Telefon")
+        FyWeb = UdajFy("Web") : FyBanka = UdajFy("Banka") : FyUcet = UdajFy("Ucet") : FyKodBanky = UdajFy("KodBanky")
+        FySpisovaZnacka = UdajFy("SpisovaZnacka") : FyPobocka = UdajFy("Pobocka") : FyUliceP = UdajFy("UliceP")
+        FyMestoP = UdajFy("MestoP") : FyPSCP = UdajFy("PSCP") : FyICP = UdajFy("ICP") : FySidlo = UdajFy("Sidlo")
+    End Sub
+
+    Public Sub ZakaznikAdresar()
+        ' Form-local: the customer comes from this form's AdresarBindingSource.
+        If AdresarBindingSource.Count = 0 Then Exit Sub
+        Jm = AdresarBindingSource.Current("PrijmeniAdresar").ToString & " " & AdresarBindingSource.Current("JmenoAdresar").ToString
+        cOP = AdresarBindingSource.Current("OPAdresar").ToString
+        OPV = AdresarBindingSource.Current("OPVydalAdresar").ToString
+        adr = AdresarBindingSource.Current("UliceAdresar").ToString
+        adr2 = AdresarBindingSource.Current("MestoAdresar").ToString & ", " & AdresarBindingSource.Current("PSCAdresar").ToString
+    End Sub
+
+    Sub NacteniPromenneVIPJe()
+        AdresarVIPJeProcent = AdresarBindingSource.Current("VIPAdresar")
+        PocitatVIP2 = NastaveniBindingSource.Current("OVIP")
+    End Sub
+
+    Sub NactgeniProcent(ByVal sloupec As String)
+        If DnuZastavyBindingSource.Current(sloupec) Is DBNull.Value OrElse DnuZastavyBindingSource.Current(sloupec) <= 0 Then
+            MessageBox.Show("Nemáte v nastavení zadané procenta za půjčku", "Upozornění")
+            Me.Close()
+        Else
+            ProcentDnuZastavy = DnuZastavyBindingSource.Current(sloupec)
+        End If
+    End Sub
+
+    Sub NactgeniObycProcent1()
+        If DnuZastavyBindingSource.Current("Procent") Is DBNull.Value OrElse DnuZastavyBindingSource.Current("Procent") <= 0 Then
+            MessageBox.Show("Nemáte v nastavení zadané procenta za půjčku", "Upozornění")
+            Me.Close()
+        Else
+            PrvniProcenta = DnuZastavyBindingSource.Current("Procent")
+        End If
+        If DnuZastavyBindingSource.Current("Dnu") Is DBNull.Value OrElse DnuZastavyBindingSource.Current("Dnu") <= 0 Then
+            MessageBox.Show("Nemáte v nastavení zadané dny půjčky.", "Upozornění")
+            Me.Close()
+        Else
+            PrvniDnu = DnuZastavyBindingSource.Current("Dnu")
+        End If
+    End Sub
+
+    Sub ProvedNacteniProcent()
+        Try
+            NacteniPromenneVIPJe()
+            If PocitatVIP2 = "ANO" And AdresarVIPJeProcent = "ano" Then
+                NactgeniProcent("ProcentVIP")
+            Else
+                NactgeniProcent("Procent")
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+End Class

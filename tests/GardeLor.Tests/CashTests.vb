@@ -1,0 +1,178 @@
+' Cash book and EET: a manual deposit with its printed voucher, sales sent through eet_class to the
+' EET stand-in (stubs/EetServer), resending of unsent sales, and EET switched off.
+Imports System.Configuration
+Imports System.Data.SqlServerCe
+Imports System.Drawing.Printing
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports GardeLor
+
+Public Class CashTests
+    Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    <Fact>
+    Public Sub RucniVkladSeUloziAVytiskne()
+        NovaDatabaze()
+        TestovaciTiskarna()
+        Dim pokl = Vychozi("Pokladna")
+        Dim voucher As New PreviewPrintController
+        Prvek(pokl, "PrintDocument1").PrintController = voucher
+
+        Dim nova As New PokladnaNova
+        nova.Show()
+        Prvek(nova, "tCastka").Text = "500"
+        Prvek(nova, "cbPoznamka").Text = "Vklad do pokladny"
+        Klik(nova, "btUlozit_Click")
+        Console.WriteLine("DBG " & String.Join(" | ", Zpravy) & " PD=" & pokl.PDCislo & " visible=" & pokl.Visible)
+
+        Assert.Equal({"Ostatní", "60000001", "500", "Vklad do pokladny", "Vklad", "10500"},
+                     Dotaz("SELECT TypPlatbyPokladna, CisloDokladuPokladna, CastkaPokladna, PoznamkaPokladna, StavPokladna, NaPokladnePokladna FROM Pokladna"))
+        Assert.Equal({"60000001", "10500"}, Dotaz("SELECT OPrijmovyNastaveni, ONaPokladne FROM Nastaveni"))
+        ' Pokladna reopened and printed the voucher of the new entry.
+        Assert.Single(voucher.GetPreviewPageInfo())
+        Assert.Equal("60000001", pokl.PDCislo)
+        Assert.Equal(500.0, pokl.CastakSPokladny)
+
+        ' "Tisk dokladu" prints the same record through TiskPD.
+        Dim tisk As New PreviewPrintController
+        Prvek(Vychozi("TiskPD"), "PrintPD").PrintController = tisk
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(pokl, "TiskDokladuToolStripMenuItem_Click")
+        Assert.Single(tisk.GetPreviewPageInfo())
+        Assert.Equal("60000001", promenne.CisloDokladuPokladna)
+        Assert.Equal(500.0, promenne.PohybNaPokladne)
+    End Sub
+
+    <Fact>
+    Public Sub ProdejOdeslanNaEetSFikBkpPkp()
+        Dim port = PripravEet("1")
+        Dim server = EetServer.Server.Spustit(port)
+        Try
+            eet_class.MainEET("VaP")
+        Finally
+            server.Stop()
+        End Try
+        Dim r = Dotaz("SELECT fik, bkp, pkp, StavEET FROM Pokladna WHERE [ID-Pokladny]=1")
+        Assert.Equal(EetServer.Server.Pozadavky.Last(), r(0))
+        Assert.Equal(eet_class.fik, r(0))
+        Assert.Matches("^[0-9A-F]{8}(-[0-9A-F]{8}){4}$", r(1))
+        Assert.Equal(344, r(2).Length)
+        Assert.Equal("1", r(3))
+    End Sub
+
+    <Fact>
+    Public Sub BezOdpovediZustaneNeodeslanaAPokladnaEETJiOdesle()
+        Dim port = PripravEet("1")
+        eet_class.MainEET("VaP")
+        Dim r = Dotaz("SELECT fik, StavEET, pkp FROM Pokladna WHERE [ID-Pokladny]=1")
+        Assert.Equal({"", "0"}, r.Take(2).ToArray())
+        Assert.Equal(344, r(2).Length)
+
+        Dim server = EetServer.Server.Spustit(port)
+        Try
+            Dim okno As New PokladnaEET
+            okno.Show()
+            Klik(okno, "odeslatNaEet_Click")
+        Finally
+            server.Stop()
+        End Try
+        r = Dotaz("SELECT fik, StavEET, pkp FROM Pokladna WHERE [ID-Pokladny]=1")
+        Assert.Equal(EetServer.Server.Pozadavky.Last(), r(0))
+        Assert.Equal("1", r(1))
+        Assert.Equal(1, eet_class.id_pokladny)
+    End Sub
+
+    <Fact>
+    Public Sub EetVypnutoNicNeodesila()
+        Dim port = PripravEet("0")
+        Prikaz("INSERT INTO Pokladna ([ID-Pokladny], CisloDokladuPokladna, DatumZaplaceniPokladna, CastkaPokladna, StavEET) VALUES (2, '8', @d, 100, 0)", Now)
+        Dim pred = EetServer.Server.Pozadavky.Count
+        Dim server = EetServer.Server.Spustit(port)
+        Try
+            eet_class.MainEET("VaP")
+            eet_class.KontrolaNeodeslanych()
+        Finally
+            server.Stop()
+        End Try
+        Assert.Equal(pred, EetServer.Server.Pozadavky.Count)
+        Assert.Equal({"", ""}, Dotaz("SELECT fik, pkp FROM Pokladna WHERE [ID-Pokladny]=1"))
+    End Sub
+
+    ''' <summary>Fresh database with a test certificate, EET set to eet, the EET address on a free loopback port, and a VaP refund row 1 as VaP leaves it for MainEET.</summary>
+    Private Function PripravEet(eet As String) As Integer
+        Dim slozka = NovaDatabaze()
+        Dim p12 = Path.Combine(slozka, "test.p12")
+        Spust("openssl", "req -x509 -newkey rsa:2048 -nodes -keyout k.pem -out c.pem -days 2 -subj /CN=CZ0000000000", slozka)
+        Spust("openssl", "pkcs12 -export -in c.pem -inkey k.pem -out test.p12 -passout pass:eet -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1", slozka)
+        Prikaz("UPDATE Nastaveni SET eet=@e, cestaCrt=@c, hesloCrt='eet'", eet, p12)
+        Prikaz("INSERT INTO Pokladna ([ID-Pokladny], TypPlatbyPokladna, CisloDokladuPokladna, DatumZaplaceniPokladna, CastkaPokladna, StavPokladna) VALUES (1, 'VaP', '7', @d, -500, 'Výběr')", Now)
+        eet_class.celkova_castka = -500
+        eet_class.PDPH1 = -500
+        eet_class.CisloPoklD = 7
+        eet_class.id_pokladny = 1
+        eet_class.prvni_zaslani = 1
+
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        ' Mono builds AppSettings anew from the loaded configuration on every read; the setting goes there.
+        Dim pocet = ConfigurationManager.AppSettings.Count
+        Dim system = GetType(ConfigurationManager).GetField("configSystem", Skryte).GetValue(Nothing)
+        Dim nastaveni = CType(system.GetType().GetProperty("Configuration", Skryte).GetValue(system), Configuration).AppSettings.Settings
+        nastaveni.Remove("EetUrl")
+        nastaveni.Add("EetUrl", "http://127.0.0.1:" & port & "/eet/services/EETServiceSOAP/v3")
+        Return port
+    End Function
+
+    ''' <summary>Mono prints only to an installed CUPS printer; this registers one so the print paths run.</summary>
+    Private Sub TestovaciTiskarna()
+        Dim a = GetType(PrintDocument).Assembly
+        Dim sluzba = a.GetType("System.Drawing.Printing.PrintingServicesUnix")
+        Dim tiskarna = a.GetType("System.Drawing.Printing.SysPrn+Printer").GetConstructors()(0).Invoke({"", "", "", ""})
+        CType(sluzba.GetField("installed_printers", Skryte).GetValue(Nothing), Hashtable)("Test") = tiskarna
+        sluzba.GetField("default_printer", Skryte).SetValue(Nothing, "Test")
+    End Sub
+
+    Private Function Vychozi(jmeno As String) As Object
+        Dim forms = GetType(Pokladna).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)
+        Return forms.GetType().GetProperty(jmeno, Skryte).GetValue(forms)
+    End Function
+
+    Private Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
+    End Function
+
+    Private Sub Spust(program As String, argumenty As String, slozka As String)
+        Dim p = Process.Start(New ProcessStartInfo(program, argumenty) With {.WorkingDirectory = slozka, .UseShellExecute = False, .RedirectStandardError = True})
+        p.StandardError.ReadToEnd()
+        p.WaitForExit()
+    End Sub
+
+    Private Function Pripojeni() As SqlCeConnection
+        Dim con As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+        con.Open()
+        Return con
+    End Function
+
+    Private Sub Prikaz(sql As String, ParamArray hodnoty() As Object)
+        Using con = Pripojeni()
+            Dim cmd As New SqlCeCommand(sql, con)
+            Dim jmena = Text.RegularExpressions.Regex.Matches(sql, "@\w+")
+            For i = 0 To hodnoty.Length - 1
+                cmd.Parameters.AddWithValue(jmena(i).Value, hodnoty(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>The first row of the query as text ("" for NULL).</summary>
+    Private Function Dotaz(sql As String) As String()
+        Using con = Pripojeni(), r = New SqlCeCommand(sql, con).ExecuteReader()
+            Assert.True(r.Read())
+            Return Enumerable.Range(0, r.FieldCount).Select(Function(i) If(r.IsDBNull(i), "", Convert.ToString(r(i), Globalization.CultureInfo.InvariantCulture))).ToArray()
+        End Using
+    End Function
+End Class

@@ -1,0 +1,122 @@
+Imports System.IO
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports GardeLor
+
+Public Class MainFormTests
+
+    Private Shared Function Sql(prikaz As String) As Object
+        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+            spojeni.Open()
+            Using c As New SqlCeCommand(prikaz, spojeni)
+                Return c.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A Friend control or component of the window.</summary>
+    Private Shared Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(o)
+    End Function
+
+    Private Shared Function Den(dnu As Integer) As String
+        Return Today.AddDays(dnu).ToString("yyyy-MM-dd HH:mm:ss")
+    End Function
+
+    Private Shared Sub Zastava(smlouva As String, splatnostPredDny As Integer)
+        Sql("INSERT INTO Zastavarna (SmlouvaZastavarna, StavZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, KodAdresareZastavarna, KodSkupinyZastavarna, PredmetZastavarna, ZastavenoZaZastavarna, ProdejZastavarna, UctovalZastavrna, VIPZastavarna) " &
+            "VALUES ('" & smlouva & "', 'Aktivní', '" & Den(-splatnostPredDny - 30) & "', '" & Den(-splatnostPredDny) & "', 1, 1, 'Prsten " & smlouva & "', 1000, 1500, 'admin', 'Ne')")
+    End Sub
+
+    Private Shared Function Otevri() As HlavniOkno
+        Dim okno As New HlavniOkno
+        okno.Show()
+        Return okno
+    End Function
+
+    <Fact>
+    Public Sub StartOtevreZamceneOknoAZastavarnu()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
+        Zastava("101", -10)
+        Dim okno = Otevri()
+        Assert.True(okno.Visible)
+        Assert.False(CBool(Prvek(okno, "TabForm").Enabled))
+        Assert.Equal("Aktivní", CStr(Prvek(okno, "ZStav").Text))
+        Assert.Equal(1, CInt(Prvek(okno, "ZastavarnaBindingSource").Count))
+        Assert.Equal(FormatDateTime(Now, DateFormat.ShortDate), CStr(Prvek(okno, "ToolStripDatum").Text))
+        okno.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrihlaseniOdmitneSpatneHesloAZapiseDochazku()
+        NovaDatabaze()
+        Dim okno = Otevri()
+        ' The dialog answered with empty fields is refused three times; the window stays locked.
+        Assert.Equal(3, Zpravy.Where(Function(z) z = "Špatné jméno nebo heslo.").Count)
+        Assert.False(okno.Prihlasit("admin", "spatne"))
+        Assert.False(CBool(Prvek(okno, "Menu1").Enabled))
+        Assert.True(okno.Prihlasit("admin", "admin"))
+        Assert.True(CBool(Prvek(okno, "TabForm").Enabled And Prvek(okno, "MenuNastaveni").Enabled))
+        Assert.Equal("admin", CStr(Prvek(okno, "ToolStripJmeno").Text))
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Dochazka WHERE Jmeno = 'admin' AND Konec IS NULL")))
+        okno.Close()
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Dochazka WHERE Jmeno = 'admin' AND Konec IS NOT NULL")))
+    End Sub
+
+    <Fact>
+    Public Sub PropadAPrevodDoVaP()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
+        Zastava("201", 5)
+        Zastava("202", 40)
+        Zastava("203", 90)
+        Zastava("204", 100)
+        Dim okno = Otevri()
+        Assert.Equal("Aktivní", Sql("SELECT StavZastavarna FROM Zastavarna WHERE SmlouvaZastavarna = '201'"))
+        Assert.Equal("Aktivní propadlé", Sql("SELECT StavZastavarna FROM Zastavarna WHERE SmlouvaZastavarna = '202'"))
+        Assert.Equal("Převedené do VaP", Sql("SELECT StavZastavarna FROM Zastavarna WHERE SmlouvaZastavarna = '203'"))
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM VaP")))
+        Assert.Equal("Skladem ze zastavárny", Sql("SELECT StavVaP FROM VaP WHERE SmlouvaPrevodVaP = '203' AND SmlouvaVaP = '20000001'"))
+        Assert.Equal(20000002L, CLng(Sql("SELECT VSmlouvaNastaveni FROM Nastaveni")))
+        okno.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FiltrZastavarnyPodleSmlouvy()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
+        Zastava("301", -10)
+        Zastava("302", -10)
+        Dim okno = Otevri()
+        Assert.Equal(2, CInt(Prvek(okno, "ZastavarnaBindingSource").Count))
+        Prvek(okno, "ZSmluva").Text = "302"
+        Klik(okno, "ZasFiltrovat_Click")
+        Assert.Equal(1, CInt(Prvek(okno, "ZastavarnaBindingSource").Count))
+        Assert.Equal("302", CStr(Prvek(okno, "ZastavarnaBindingSource").Current("SmlouvaZastavarna")))
+        Assert.Equal(FormatCurrency(1000), CStr(Prvek(okno, "tSum").Text))
+        okno.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ZalohaZapiseZipDoObouSlozek()
+        Dim slozka = NovaDatabaze()
+        Dim z1 = Path.Combine(slozka, "zaloha1"), z2 = Path.Combine(slozka, "zaloha2")
+        Sql("UPDATE Nastaveni SET OCestaZalozyNastaveni = '" & z1 & "', OCestaZalohy2Nastaveni = '" & z2 & "'")
+        Dim okno = Otevri()
+        Klik(okno, "MZaloha_Click")
+        Dim konec = Now.AddSeconds(20)
+        Do While Not Zpravy.Any(Function(z) z.StartsWith("Záloha")) And Now < konec
+            Application.DoEvents()
+        Loop
+        For Each cil In {z1, z2}
+            Dim zip = Directory.GetFiles(cil, "*.zip").Single()
+            Using soubor = Ionic.Zip.ZipFile.Read(zip)
+                Assert.True(soubor.ContainsEntry("Data.sdf"))
+            End Using
+        Next
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM PrehratDatabazi")))
+        okno.Close()
+    End Sub
+
+End Class

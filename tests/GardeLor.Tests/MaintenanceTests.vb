@@ -1,0 +1,106 @@
+' Maintenance: the trial key generator, the reset of the database (Vymaz), the help window and the
+' Excel import's grid-to-table path, each opened from the main window's menu.
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports GardeLor
+
+Public Class MaintenanceTests
+    Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    Private Shared Function Vychozi(jmeno As String) As Object
+        Dim forms = GetType(HlavniOkno).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)
+        Return forms.GetType().GetProperty(jmeno, Skryte).GetValue(forms)
+    End Function
+
+    Private Shared Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
+    End Function
+
+    Private Shared Function Sql(prikaz As String) As Object
+        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+            spojeni.Open()
+            Using c As New SqlCeCommand(prikaz, spojeni)
+                Return c.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub GeneratorUkazeDnyAKlicSCislemPokladnyADatem()
+        NovaDatabaze()
+        Dim gen As Form = Vychozi("generovani")
+        ' The menu opens it modally; the user enters the days and clicks the button before it closes.
+        AddHandler gen.Shown, Sub()
+                                  Prvek(gen, "dnu").Text = "30"
+                                  Klik(gen, "Button1_Click")
+                              End Sub
+        Klik(Vychozi("HlavniOkno"), "MenuItem19_Click")
+
+        Assert.Equal("30", CStr(Prvek(gen, "tDnu").Text))
+        Assert.Equal("1", CStr(Prvek(gen, "tCisloPokl").Text))
+        Dim klic = CStr(Prvek(gen, "tLic").Text)
+        Assert.DoesNotContain("::", klic)
+        Assert.Equal(":1::/" & Today.AddDays(30).ToString("dd.MM.yyyy") & "//", New Simple3Des("YOUR_LICENCE_KEY").DecryptData(klic))
+    End Sub
+
+    <Fact>
+    Public Sub VymazVyprazdniTabulkyAVratiUkazkovouFirmu()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar) VALUES (1, 'Jan')")
+        Sql("INSERT INTO Zastavarna (SmlouvaZastavarna) VALUES ('101')")
+        Sql("UPDATE InfoFy SET Nazev = 'Jiná firma' WHERE [ID-Fy] = 2")
+        Sql("UPDATE Nastaveni SET ZSmlouvaNastaveni = 10000055, ONaPokladne = 999")
+
+        Klik(Vychozi("HlavniOkno"), "MenuItem21_Click")
+
+        Assert.Contains("hotovo", Zpravy)
+        For Each tabulka In {"Adresar", "Zastavarna", "Opravneni"}
+            Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM " & tabulka)))
+        Next
+        Assert.Equal("bralelix.example", Sql("SELECT Nazev FROM InfoFy WHERE [ID-Fy] = 2"))
+        Assert.Equal(10000000L, CLng(Sql("SELECT ZSmlouvaNastaveni FROM Nastaveni")))
+        Assert.Equal(10000L, CLng(Sql("SELECT ONaPokladne FROM Nastaveni")))
+    End Sub
+
+    <Fact>
+    Public Sub NapovedaUkazeTextVybranehoTematu()
+        NovaDatabaze()
+        Dim okno As Form = Vychozi("HlavniOkno")
+        Klik(okno, "MenuItem4_Click")
+        Dim napoveda As Form = Vychozi("Napoveda")
+        Assert.True(napoveda.Visible)
+        Assert.False(okno.Enabled)
+        Dim strom As TreeView = Prvek(napoveda, "TreeView1")
+        strom.SelectedNode = strom.Nodes.Find("VIP", True)(0)
+        Assert.StartsWith("VIP program:", CStr(Prvek(napoveda, "TextBox1").Text))
+        strom.SelectedNode = strom.Nodes.Find("Pokladna", True)(0)
+        Assert.Equal("", CStr(Prvek(napoveda, "TextBox1").Text))
+        napoveda.Close()
+        Assert.True(okno.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ImportZapiseRadkyZTabulkyDoAdresare()
+        NovaDatabaze()
+        Dim okno As Form = Vychozi("HlavniOkno")
+        Klik(okno, "MenuItem1_Click")
+        Dim import As Form = Vychozi("Import")
+        ' Jet OLE DB is not there under Mono: reading a workbook throws before the grid is filled.
+        import.GetType().GetField("PrmPathExcelFile", Skryte).SetValue(import, "/tmp/neni.xls")
+        Assert.ThrowsAny(Of Exception)(Sub() Volej(import, "nactiexcel2"))
+
+        Dim list As New DataTable
+        For i = 0 To 14
+            list.Columns.Add("F" & i)
+        Next
+        list.Rows.Add("x", "7", "2020-05-01", "Jan", "Novák", "800101/1234", "OP1", "Hlavní 1", "Brno", "602 00", "", "", "0", "Ne", "MÚ Brno")
+        Prvek(import, "DataGridView1").DataSource = list
+        Klik(import, "Button2_Click")
+        Klik(import, "Button3_Click")
+
+        Assert.Equal("Jan Novák Brno", Sql("SELECT JmenoAdresar || ' ' || PrijmeniAdresar || ' ' || MestoAdresar FROM Adresar WHERE [ID-Adresar] = 7"))
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Adresar")))
+        import.Close()
+        Assert.True(okno.Enabled)
+    End Sub
+End Class

@@ -1,0 +1,161 @@
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports GardeLor
+
+Public Class PawnTests
+
+    Private Shared Function Sql(prikaz As String) As Object
+        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+            spojeni.Open()
+            Using c As New SqlCeCommand(prikaz, spojeni)
+                Return c.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    Private Shared Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
+    End Function
+
+    ''' <summary>Sets a global of Module1 (a Friend module), as the main window's buttons do.</summary>
+    Private Shared Sub Nastav(jmeno As String, hodnota As Object)
+        GetType(Zastavarna).Assembly.GetType("GardeLor.Module1").GetField(jmeno).SetValue(Nothing, hodnota)
+    End Sub
+
+    ''' <summary>The default instance (My.Forms) the main window opens.</summary>
+    Private Shared Function Vychozi(jmeno As String) As Object
+        Dim forms = GetType(Zastavarna).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)
+        Return forms.GetType().GetProperty(jmeno, Skryte).GetValue(forms)
+    End Function
+
+    ''' <summary>Types into a box and leaves it (the binding writes on validation).</summary>
+    Private Shared Sub Napis(f As Object, jmeno As String, text As String)
+        Dim box As Control = Prvek(f, jmeno)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    Private Shared Sub Enter(f As Object, jmeno As String)
+        Volej(f, jmeno & "_KeyPress", Prvek(f, jmeno), New KeyPressEventArgs(ChrW(13)))
+    End Sub
+
+    Private Shared Sub Polozka(f As Zastavarna, predmet As String, skupina As String, pujceno As String, dny As String)
+        Napis(f, "txPredmet", predmet)
+        CType(Prvek(f, "txSkupina"), TextBox).Text = skupina
+        Napis(f, "txPujceno", pujceno)
+        Napis(f, "txDny", dny)
+        Volej(f, "VypocetPoplatku")
+    End Sub
+
+    Private Shared Function NovaZastavarna() As Zastavarna
+        Nastav("NovaZastava", "ano")
+        Nastav("NahledZastavy", "ne")
+        Nastav("KopieZastavy", "ne")
+        Dim f As New Zastavarna
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>A contract of 1000 Kč pledged 10 days ago for 14 days, selected in the main window.</summary>
+    Private Shared Sub SmlouvaVHlavnimOkne()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar, VIPAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234', 'ne')")
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, PredmetZastavarna, KodSkupinyZastavarna, KodAdresareZastavarna, StavZastavarna, ProdlouzeniZastavarna, ZastavenoZaZastavarna, PoplatekZastavarna, VracenoZastavarna, DnuZastavarna, VIPZastavarna, UctovalZastavrna, GramuZastavarna, KcZaGramZastavarna, ProdejZastavarna, PocetKovuZastavarna) VALUES (1, '10000001', '" &
+            Today.AddDays(-10).ToString("yyyy-MM-dd") & "', '" & Today.AddDays(4).ToString("yyyy-MM-dd") & "', 'Prsten', 2, 1, 'Aktivní', 0, 1000, 100, 1100, 14, 'ne', 'admin', 0, 0, 0, 0)")
+        Dim h As Object = Vychozi("HlavniOkno")
+        Dim ta As Object = Prvek(h, "ZastavarnaTableAdapter")
+        ta.GetType().GetProperty("Connection", Skryte).SetValue(ta, New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf"))
+        Volej(ta, "Fill", CType(Prvek(h, "_MyDatabase_1DataSet"), _MyDatabase_1DataSet).Zastavarna, "%", "%", "%", Today.AddYears(-1), Today.AddDays(1), "%", "%", "%", "%", "%")
+    End Sub
+
+    <Fact>
+    Public Sub NovaSmlouvaSeDvemaPolozkamaAVyplatouVPokladne()
+        NovaDatabaze()
+        Dim f = NovaZastavarna()
+        Napis(f, "A3", "850505/4321")
+        Enter(f, "A3")
+        Dim udaje = {"A4", "Dvořák", "A5", "Petr", "A6", "OP123456", "A7", "MÚ Brno", "A71", "1.1.2030", "A72", "Brno", "A8", "Hlavní 1", "A9", "Brno", "A10", "602 00"}
+        For i = 0 To udaje.Length - 1 Step 2
+            Napis(f, udaje(i), udaje(i + 1))
+        Next
+        Polozka(f, "Vrtačka", "Nářadí", "1000", "14")
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(f, "tlUlozit_Click")
+        Polozka(f, "Kytara", "Ostatní", "500", "7")
+        ZavirejDialogy(DialogResult.No)
+        Klik(f, "tlUlozit_Click")
+
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Zastavarna WHERE SmlouvaZastavarna = '10000001' AND StavZastavarna = 'Aktivní' AND KodAdresareZastavarna = 1")))
+        ' 14 days: 10 % of 1000; 7 days: 5 % of 500 = 25, raised to the minimum fee of 100.
+        Assert.Equal(1100D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Vrtačka' AND KodSkupinyZastavarna = 8")))
+        Assert.Equal(600D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Kytara' AND KodSkupinyZastavarna = 9")))
+        Assert.Equal(-1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND CisloDokladuPokladna = '50000001' AND CisloSmluvPokladna = '10000001'")))
+        Assert.Equal(8500D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        Assert.Equal("10000001", Sql("SELECT ZSmlouvaNastaveni FROM Nastaveni").ToString)
+        Assert.Equal("1", Sql("SELECT PocetSmluvAdresar FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák'").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub PrazdneRodneCisloOdmitnuto()
+        NovaDatabaze()
+        Dim f = NovaZastavarna()
+        Enter(f, "A3")
+        Assert.Contains("Není rodné číslo", Zpravy)
+        Assert.Equal(0, CType(Prvek(f, "AdresarBindingSource"), BindingSource).Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SmlouvaUkoncenaSPoplatkem()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Dim f As ZastavarnaUkPr = Vychozi("ZastavarnaUkPr")
+        f.Show()
+        Assert.Equal("1 100,00 Kč", CType(Prvek(f, "tZaplatit"), TextBox).Text.Replace(ChrW(160), " "))
+        Klik(f, "tlVraceniZastay_Click")
+        Console.WriteLine(String.Join(" | ", Zpravy))
+        Assert.Equal("Ukončené", Sql("SELECT StavZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1"))
+        Assert.Equal(1100D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
+        Assert.Equal(1100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub SmlouvaProdlouzena()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Dim f As ZastavarnaUkPr = Vychozi("ZastavarnaUkPr")
+        f.Show()
+        CType(Prvek(f, "ChUkonceni"), CheckBox).Checked = False
+        CType(Prvek(f, "ChProdlouzeni"), CheckBox).Checked = True
+        CType(Prvek(f, "chPoplatekZaplacen"), CheckBox).Checked = True
+        CType(Prvek(f, "cDnyProdlouzeni"), ComboBox).SelectedValue = 30
+        Klik(f, "tlVraceniZastay_Click")
+        Assert.Equal("Aktivní prodloužené", Sql("SELECT StavZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1"))
+        Assert.Equal("1", Sql("SELECT ProdlouzeniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
+        Assert.Equal("30", Sql("SELECT DnuZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
+        Assert.Equal(Today.AddDays(30), CDate(Sql("SELECT DatumVyplaceniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
+        Assert.Equal(100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub SmlouvaZrusena()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Nastav("NovaZastava", "ne")
+        Nastav("NahledZastavy", "ano")
+        Nastav("SmlouvaZastavarnaForm", "10000001")
+        Dim f As New Zastavarna
+        f.Show()
+        Klik(f, "tlZrusitSml_Click")
+        Dim z = Application.OpenForms.OfType(Of Zruseni)().Single()
+        CType(Prvek(z, "LbDuvod"), ComboBox).Text = "Na přání zákazníka"
+        Klik(z, "Button1_Click")
+        Volej(f, "Zastavarna_Activated", f, EventArgs.Empty)
+        Assert.Equal("Zrušeno", Sql("SELECT StavZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1"))
+        Assert.StartsWith("Důvod zrušení: Na přání zákazníka", Sql("SELECT Poznamka2Zastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
+        f.Close()
+    End Sub
+End Class

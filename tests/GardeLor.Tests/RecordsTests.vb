@@ -1,0 +1,143 @@
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports GardeLor
+
+Public Class RecordsTests
+
+    Private Shared Function Sql(prikaz As String) As Object
+        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+            spojeni.Open()
+            Using c As New SqlCeCommand(prikaz, spojeni)
+                Return c.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A control or component of the form by its field name (designer fields are Friend).</summary>
+    Private Shared Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+    End Function
+
+    ''' <summary>Types into a bound box and leaves it, as the user does (the binding writes on validation).</summary>
+    Private Shared Sub Napis(f As Object, jmeno As String, text As String)
+        Dim box As Control = Prvek(f, jmeno)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    Private Shared Sub VyplnZakaznika(f As Adresar, rc As String)
+        Klik(f, "NovýZáznamToolStripMenuItem_Click")
+        If rc <> "" Then Napis(f, "A3", rc)
+        Napis(f, "A4", "Dvořák")
+        Napis(f, "A5", "Petr")
+        Napis(f, "A6", "OP123456")
+        Napis(f, "A7", "MÚ Brno")
+        Napis(f, "A8", "Hlavní 1")
+        Napis(f, "A9", "Brno")
+        Napis(f, "A10", "602 00")
+        Klik(f, "Z3_Click")
+    End Sub
+
+    <Fact>
+    Public Sub ZakaznikPridanANalezenFiltrem()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
+        Dim f As New Adresar
+        f.Show()
+        VyplnZakaznika(f, "850505/4321")
+        Assert.Equal(2L, CLng(Sql("SELECT [ID-Adresar] FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák' AND PSCAdresar = '602 00'")))
+        Prvek(f, "Param2ToolStripTextBox").Text = "Dvo"
+        Klik(f, "FillToolStripButton_Click_1")
+        Dim adresar As BindingSource = Prvek(f, "AdresarBindingSource")
+        Assert.Equal(1, adresar.Count)
+        Assert.Equal("850505/4321", adresar.Current("RCAdresar"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ZakaznikBezRodnehoCislaOdmitnut()
+        NovaDatabaze()
+        Dim f As New Adresar
+        f.Show()
+        VyplnZakaznika(f, "")
+        Assert.Contains("Nezadali jste potřební údaje.", Zpravy)
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Adresar")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VaPSmlouvaPrevedenaNaJinehoZakaznika()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (2, 'Eva', 'Malá', '905512/0001')")
+        For Each doklad In {"1", "2"}
+            Sql("INSERT INTO VaP (SmlouvaVaP, DokladVaP, KodAdresareVaP, PredmetVaP, StavVaP) VALUES ('20000007', '" & doklad & "', 1, 'Hodinky', 'Skladem')")
+        Next
+        Dim f As New ZmenaZakaznika
+        f.Show()
+        Prvek(f, "tCisloSNZ").Text = "20000007"
+        Prvek(f, "tRcN").Text = "905512/0001"
+        Klik(f, "tlZmenit_Click")
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM VaP WHERE KodAdresareVaP = 2")))
+        Assert.False(f.Visible)
+    End Sub
+
+    Private Shared Function OknoPrihlasene() As HlavniOkno
+        Dim okno As New HlavniOkno
+        okno.Show()
+        okno.Prihlasit("admin", "admin")
+        Dim zalozky As TabControl = Prvek(okno, "TabForm")
+        zalozky.SelectedTab = Prvek(okno, "TabSluzby1")
+        Return okno
+    End Function
+
+    <Fact>
+    Public Sub ProdejSluzebSPokladnimDokladem()
+        NovaDatabaze()
+        Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (1, 'Oprava', 'Výměna baterie', 150)")
+        Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (2, 'Oprava', 'Čištění', 50)")
+        Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (3, 'Gravírování', 'Písmeno', 20)")
+        Dim okno = OknoPrihlasene()
+        Dim sluzba As ComboBox = Prvek(okno, "ComboBox2")
+        sluzba.SelectedIndex = sluzba.FindStringExact("Oprava")
+        Dim produkty As DataGridView = Prvek(okno, "DataGridView6")
+        Assert.Equal(2, produkty.Rows.Count)
+        For Each radek As DataGridViewRow In produkty.Rows
+            produkty.CurrentCell = radek.Cells(0)
+            Klik(okno, "tlPridatDoKoseS_Click")
+        Next
+        Assert.Equal(2, CType(Prvek(okno, "DataGridView5"), DataGridView).Rows.Count)
+        Volej(okno, "tl50S_Click", Prvek(okno, "tl500S"), EventArgs.Empty)
+        Assert.Equal(FormatCurrency(300), Prvek(okno, "tVratiSluzby").Text)
+
+        Klik(okno, "tlProdatSluzbu_Click")
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Sluzby WHERE DokladSluzby = '60000001' AND Nazev = 'Oprava'")))
+        Assert.Equal(150D, CDec(Sql("SELECT [Cena celkem] FROM Sluzby WHERE Produkt = 'Výměna baterie'")))
+        Assert.Equal(200D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE CisloDokladuPokladna = '60000001' AND StavPokladna = 'Vklad' AND UctovalPokladna = 'admin'")))
+        Assert.Equal(10200D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        Assert.Equal(60000001L, CLng(Sql("SELECT OPrijmovyNastaveni FROM Nastaveni")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM SluzbyKosik")))
+        okno.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SoupisProdejeZaObdobi()
+        NovaDatabaze()
+        Dim vcera = Today.AddDays(-1).ToString("yyyy-MM-dd HH:mm:ss"), loni = Today.AddYears(-2).ToString("yyyy-MM-dd HH:mm:ss")
+        Sql("INSERT INTO Sluzby ([ID-Sluzby], Nazev, Produkt, [Datum prodeje], Kusu, [Cena za ks], [Cena celkem], DokladSluzby) VALUES (1, 'Oprava', 'Výměna baterie', '" & vcera & "', 1, 150, 150, '60000001')")
+        Sql("INSERT INTO Sluzby ([ID-Sluzby], Nazev, Produkt, [Datum prodeje], Kusu, [Cena za ks], [Cena celkem], DokladSluzby) VALUES (2, 'Oprava', 'Čištění', '" & vcera & "', 1, 50, 50, '60000001')")
+        Sql("INSERT INTO Sluzby ([ID-Sluzby], Nazev, Produkt, [Datum prodeje], Kusu, [Cena za ks], [Cena celkem], DokladSluzby) VALUES (3, 'Oprava', 'Čištění', '" & loni & "', 1, 50, 50, '50000001')")
+        Dim okno = OknoPrihlasene()
+        Klik(okno, "Button11_Click")
+        Assert.False(okno.Enabled)
+        Dim soupis = Application.OpenForms.OfType(Of ProdejSluzeb)().Single()
+        Application.DoEvents()
+        Assert.Equal(2, CType(Prvek(soupis, "SluzbyBindingSource"), BindingSource).Count)
+        Assert.Equal(200D, CDec(CType(Prvek(soupis, "Sluzby2BindingSource"), BindingSource).Current("c3")))
+        soupis.Close()
+        okno.Close()
+    End Sub
+
+End Class

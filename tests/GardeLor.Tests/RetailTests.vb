@@ -1,0 +1,150 @@
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports GardeLor
+
+Public Class RetailTests
+
+    Private Shared Function Sql(prikaz As String) As Object
+        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+            spojeni.Open()
+            Using c As New SqlCeCommand(prikaz, spojeni)
+                Return c.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+    End Function
+
+    ''' <summary>Types into a box and leaves it (bound boxes write on leaving, LostFocus recalculates).</summary>
+    Private Shared Sub Napis(f As Object, jmeno As String, text As String)
+        Dim box As Control = Prvek(f, jmeno)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+        Dim m = f.GetType().GetMethod(jmeno & "_LostFocus", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If m IsNot Nothing Then m.Invoke(f, {box, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A stock row bought for 100 + 21 % VAT a piece, sold for prodej a piece (VAT 21 % in it).</summary>
+    Private Shared Sub Skladem(id As Integer, predmet As String, kusu As Integer, prodej As Integer)
+        Sql("INSERT INTO Maloobchod ([ID-Mal], DatumNakupuMal, PredmetMal, StavMal, KodSkupinyMal, KodDodavateleMal, FaCisloMal, UctovalMal, DokladMal, EanMal, KusuMal, " &
+            "NakupMalBezDPH, NakupMalDPH, NakupMalSDPH, NakupMalBezDPHc, NakupMalDPHc, NakupMalSDPHc, ProdejMalBezDPH, ProdejMalDPH, ProdejMalSPDH, ProdejMalBezDPHc, ProdejMalDPHc, ProdejMalSDPHc) " &
+            "VALUES (" & id & ", '" & Today.ToString("yyyy-MM-dd HH:mm:ss") & "', '" & predmet & "', 'Skladem', 2, 1, 'FA-1', 'admin', '', '859" & id & "', " & kusu & ", " &
+            "100, 21, 121, " & 100 * kusu & ", " & 21 * kusu & ", " & 121 * kusu & ", " & prodej * 100 \ 121 & ", " & prodej * 21 \ 121 & ", " & prodej & ", 0, 0, " & prodej * kusu & ")")
+    End Sub
+
+    Private Shared Sub ZavritOkna()
+        For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
+            o.Close()
+        Next
+    End Sub
+
+    Private Shared Function OknoPrihlasene() As HlavniOkno
+        Dim okno As New HlavniOkno
+        okno.Show()
+        okno.Prihlasit("admin", "admin")
+        CType(Prvek(okno, "TabForm"), TabControl).SelectedTab = Prvek(okno, "TabNMal")
+        Return okno
+    End Function
+
+    ''' <summary>Main window → Sklad → Příjem zboží, supplier and invoice picked.</summary>
+    Private Shared Function Prijem(okno As HlavniOkno) As MaloobchodNaskladnit
+        Klik(okno, "tlNahledMal_Click")
+        Klik(Application.OpenForms.OfType(Of MaloobchodSoupis).Single(), "tlPrecenit_Click")
+        Dim f = Application.OpenForms.OfType(Of MaloobchodNaskladnit).Single()
+        CType(Prvek(f, "CDodavatel"), ComboBox).SelectedIndex = 0
+        Prvek(f, "tFaktura").Text = "FA-77"
+        Return f
+    End Function
+
+    Private Shared Sub Polozka(f As MaloobchodNaskladnit, predmet As String, kusu As String, nakup As String, prodej As String)
+        Prvek(f, "tPredmet").Text = predmet
+        CType(Prvek(f, "CSkupina"), ComboBox).SelectedIndex = 1
+        Napis(f, "tKs", kusu)
+        Napis(f, "tP3", prodej)
+        Napis(f, "tN1", nakup)
+    End Sub
+
+    <Fact>
+    Public Sub PrijemDvouPolozekSVydajemZPokladny()
+        NovaDatabaze()
+        Dim okno = OknoPrihlasene()
+        Dim f = Prijem(okno)
+        Polozka(f, "Prsten", "1", "100", "242")
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(f, "tlNaskladnit_Click")
+        Polozka(f, "Řetízek", "2", "50", "121")
+        ZavirejDialogy(DialogResult.No)
+        Klik(f, "tlNaskladnit_Click")
+        Assert.False(f.Visible)
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Maloobchod WHERE FaCisloMal = 'FA-77' AND StavMal = 'Skladem' AND KodSkupinyMal = 2 AND KodDodavateleMal = 1 AND UctovalMal = 'admin'")))
+        Assert.Equal(121D, CDec(Sql("SELECT NakupMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek' AND KusuMal = 2")))
+        Assert.Equal(242D, CDec(Sql("SELECT ProdejMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek'")))
+        Assert.Equal(-242D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'Maloobchod' AND CisloDokladuPokladna = '50000001'")))
+        Assert.Equal(9758D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        Assert.Equal(50000001L, CLng(Sql("SELECT OVydajovyNastaveni FROM Nastaveni")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
+    Public Sub PolozkaBezNakupniCenyOdmitnuta()
+        NovaDatabaze()
+        Dim okno = OknoPrihlasene()
+        Dim f = Prijem(okno)
+        Prvek(f, "tPredmet").Text = "Prsten"
+        Napis(f, "tKs", "1")
+        Napis(f, "tP3", "242")
+        ZavirejDialogy(DialogResult.No)
+        Klik(f, "tlNaskladnit_Click")
+        Assert.Contains("Nemáte vyplněnou nákupní cenu.", Zpravy)
+        Assert.True(f.Visible)
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Maloobchod")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
+    Public Sub ProdejZKosikuSVracenimAPrijmem()
+        NovaDatabaze()
+        Skladem(1, "Prsten", 3, 242)
+        Skladem(2, "Řetízek", 1, 121)
+        Dim okno = OknoPrihlasene()
+        Prvek(okno, "tNazevMal").Text = "Prs"
+        Dim sklad As BindingSource = Prvek(okno, "MaloobchodBindingSource")
+        Assert.Equal(1, sklad.Count)
+        Prvek(okno, "tKs").Text = "2"
+        Klik(okno, "tlOkMal_Click")
+        Assert.Equal(FormatCurrency(484), FormatCurrency(CDbl(Prvek(okno, "tZaplatitMal").Text)))
+        Volej(okno, "tl50_Click", Prvek(okno, "tl500"), EventArgs.Empty)
+        Assert.Equal(FormatCurrency(16), Prvek(okno, "tVratit").Text)
+        Klik(okno, "ProdatMal_Click")
+        Assert.Equal(1L, CLng(Sql("SELECT KusuMal FROM Maloobchod WHERE [ID-Mal] = 1 AND StavMal = 'Skladem'")))
+        Assert.Equal(2L, CLng(Sql("SELECT KusuMal FROM Maloobchod WHERE [ID-Mal] = 3 AND StavMal = 'Prodáno' AND DokladMal = '2' AND DatumProdejeMal IS NOT NULL")))
+        Assert.Equal(484D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND TypPlatbyPokladna = 'Maloobchod' AND CisloDokladuPokladna = '60000001'")))
+        Assert.Equal(10484D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM MaloobchodKosik")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
+    Public Sub ZruseniZboziVeSkladu()
+        NovaDatabaze()
+        Skladem(1, "Prsten", 1, 242)
+        Dim okno = OknoPrihlasene()
+        Klik(okno, "tlNahledMal_Click")
+        Dim soupis = Application.OpenForms.OfType(Of MaloobchodSoupis).Single()
+        Assert.Equal(1, CType(Prvek(soupis, "MaloobchodNahledBindingSource"), BindingSource).Count)
+        Klik(soupis, "MZrusit_Click")
+        Dim z = Application.OpenForms.OfType(Of Zruseni).Single()
+        Prvek(z, "LbDuvod").Text = "Poškozeno"
+        Klik(z, "Button1_Click")
+        Klik(soupis, "MaloobchodSoupis_Activated")
+        Klik(soupis, "MaloobchodSoupis_Activated")
+        Assert.Equal("Důvod zrušení: Poškozeno,", CStr(Sql("SELECT Poznamka2Mal FROM Maloobchod WHERE StavMal = 'Zrušeno' AND DatumZruseniMal IS NOT NULL")))
+        ZavritOkna()
+    End Sub
+
+End Class

@@ -1,0 +1,132 @@
+' Settings window (Nastaveni): settings saved and read back by promenne, users that can log in,
+' groups, the Zastavárna statistics and the contract texts.
+Imports System.Data.SqlServerCe
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports GardeLor
+
+Public Class SettingsTests
+    Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    Private Shared Function Sql(prikaz As String) As Object
+        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+            spojeni.Open()
+            Using c As New SqlCeCommand(prikaz, spojeni)
+                Return c.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
+    End Function
+
+    ''' <summary>Types into a box and leaves it (a bound box writes its value on leaving).</summary>
+    Private Shared Sub Napis(f As Object, jmeno As String, text As String)
+        Dim box As Control = Prvek(f, jmeno)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>The default instance, as Admin > Nastavení and promenne use it; shown, so Load runs.</summary>
+    Private Shared Function Otevri() As Nastaveni
+        Dim forms = GetType(Nastaveni).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)
+        Dim f As Nastaveni = forms.GetType().GetProperty("Nastaveni", Skryte).GetValue(forms)
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub NastaveniUlozenaPromenneJeNactou()
+        NovaDatabaze()
+        Dim f = Otevri()
+        Assert.Equal("21", CStr(Prvek(f, "DPH01").Text))
+        Assert.True(CBool(Prvek(f, "eet_ano").Checked))
+        Napis(f, "DPH01", "15")
+        Dim bb As Binding = CType(Prvek(f, "DPH01"), Control).DataBindings(0)
+        Console.WriteLine("DBG0 " & bb.IsBinding & " " & (bb.BindingManagerBase Is Nothing) & " " & CType(Prvek(f, "DPH01"), Control).Created & " " & CType(Prvek(f, "DPH01"), Control).Text)
+        Prvek(f, "tEetCisloPr").Text = "22"
+        Prvek(f, "eet_ne").Checked = True
+        Assert.False(CBool(Prvek(f, "eet_ano").Checked))
+        Console.WriteLine("DBG1 " & CType(Prvek(f, "NastaveniBindingSource"), BindingSource).Current("ODPHVetsiNastaveni").ToString & " " & CType(Prvek(f, "NastaveniBindingSource"), BindingSource).Count)
+        f.Close()
+        Console.WriteLine("DBG2 " & String.Join("|", Zpravy) & " " & Sql("SELECT ODPHVetsiNastaveni FROM Nastaveni").ToString)
+        promenne.NactiPromenneNastaveni()
+        Assert.Equal(15, promenne.DPHvProcentech)
+        Assert.Equal("22", promenne.CisloProvozovnyEET)
+        Assert.Equal("2", promenne.EET)
+    End Sub
+
+    <Fact>
+    Public Sub NovyUzivatelSePrihlasi()
+        NovaDatabaze()
+        Dim f = Otevri()
+        Klik(f, "tlU2_Click")
+        Console.WriteLine("DBG [" & Prvek(f, "tPass2").Text & "] " & CType(Prvek(f, "OpravneniBindingSource"), BindingSource).Position & " " & CType(Prvek(f, "OpravneniBindingSource"), BindingSource).Count)
+        Klik(f, "tlUlozitOpravneni_Click")
+        Assert.Contains("Zadejte jméno a heslo.", Zpravy)
+        Napis(f, "tPass2", "jana")
+        Napis(f, "tPass3", "tajne")
+        Klik(f, "tlUlozitOpravneni_Click")
+        Assert.True(CBool(Prvek(f, "tPass2").ReadOnly))
+        f.Close()
+        Dim okno As New HlavniOkno
+        Volej(okno, "NahrejNastaveni")
+        Assert.False(okno.Prihlasit("jana", "jine"))
+        Assert.True(okno.Prihlasit("jana", "tajne"))
+        Assert.False(CBool(Prvek(okno, "MenuNastaveni").Enabled))
+        Assert.Equal("Uživatel", Sql("SELECT Opravneni FROM Opravneni WHERE Jmeno = 'jana'"))
+        okno.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NovaSkupina()
+        NovaDatabaze()
+        Dim f = Otevri()
+        Klik(f, "Novy_Click")
+        Console.WriteLine("DBG3 " & CType(Prvek(f, "SkupinyBindingSource"), BindingSource).Position & " " & CType(Prvek(f, "SkupinyBindingSource"), BindingSource).Count)
+        Napis(f, "A3", "Hodinky")
+        Klik(f, "Z3_Click")
+        Assert.Equal(14L, CLng(Sql("SELECT [ID-Skupin] FROM Skupiny WHERE Skupiny = 'Hodinky'")))
+        Assert.True(CBool(Prvek(f, "A3").ReadOnly))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ZastavarnaVysledkyPoMesicich()
+        NovaDatabaze()
+        Sql("UPDATE Nastaveni SET KOstatni2Nastaveni = '4000'")
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], StavZastavarna, DatumZastavyZastavarna, ZastavenoZaZastavarna) VALUES (1, 'Aktivní', '2023-01-10 10:00:00', 10000)")
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], StavZastavarna, DatumZastavyZastavarna, DatumZruseniZastavarna, ZastavenoZaZastavarna) VALUES (2, 'Zrušeno', '2023-02-01 10:00:00', '2023-02-02 10:00:00', 2000)")
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], StavZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, ZastavenoZaZastavarna, VracenoZastavarna) VALUES (3, 'Ukončené', '2023-03-05 10:00:00', '2023-04-02 10:00:00', 5000, 6000)")
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], StavZastavarna, DatumZastavyZastavarna, ZastavenoZaZastavarna) VALUES (4, 'Aktivní', '2022-12-31 10:00:00', 7000)")
+        Sql("INSERT INTO Pokladna ([ID-Pokladny], TypPlatbyPokladna, PoznamkaPokladna, DatumZaplaceniPokladna, CastkaPokladna) VALUES (1, 'Zastavárna', 'Poplatek za prodlouženou smlouvu.', '2023-05-01 10:00:00', 300)")
+        Dim f = Otevri()
+        Prvek(f, "NumericUpDown1").Value = 2023
+        Assert.Equal(FormatCurrency(17000, 0), CStr(Prvek(f, "txPujceno").Text))
+        Assert.Equal(FormatCurrency(6000, 0), CStr(Prvek(f, "txVraceno").Text))
+        Assert.Equal(FormatCurrency(1000, 0), CStr(Prvek(f, "txRadekDPH").Text))
+        Assert.Equal(FormatCurrency(2000, 0), CStr(Prvek(f, "txZruseneZ").Text))
+        Assert.Equal(FormatCurrency(300, 0), CStr(Prvek(f, "txUrokSPrSmluv").Text))
+        ' Bars: January 10000 and February 2000 pawned, April 6000 returned, in steps of 4000.
+        Assert.Equal({4, 2, 1}, {CInt(Prvek(f, "Panel9").Height), CInt(Prvek(f, "Panel10").Height), CInt(Prvek(f, "Panel22").Height)})
+        Assert.Equal({1, 3}, {CInt(Prvek(f, "Panel3b").Height), CInt(Prvek(f, "Panel4b").Height)})
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TextSmlouvyUlozenAVytisten()
+        NovaDatabaze()
+        Dim f = Otevri()
+        Prvek(f, "TabControl1").SelectedIndex = 6
+        Assert.StartsWith("Zástavce prohlašuje", CStr(Prvek(f, "TextBox23").Text))
+        Prvek(f, "TextBox23").Text = "Nové podmínky zástavy."
+        Klik(f, "tlZas1_Click")
+        Assert.Contains("Uloženo.", Zpravy)
+        f.Close()
+        Assert.Equal("Nové podmínky zástavy.", Sql("SELECT smlouvaZ FROM Nastaveni"))
+    End Sub
+
+End Class

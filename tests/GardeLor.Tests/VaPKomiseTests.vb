@@ -1,0 +1,162 @@
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports GardeLor
+
+Public Class VaPKomiseTests
+
+    Private Shared Function Sql(prikaz As String) As Object
+        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+            spojeni.Open()
+            Using c As New SqlCeCommand(prikaz, spojeni)
+                Return c.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(o)
+    End Function
+
+    ''' <summary>Sets a global of Module1 (a Friend module), as the main window's buttons do.</summary>
+    Private Shared Sub Nastav(jmeno As String, hodnota As Object)
+        GetType(VaP).Assembly.GetType("GardeLor.Module1").GetField(jmeno).SetValue(Nothing, hodnota)
+    End Sub
+
+    Private Shared Function Hodnota(jmeno As String) As Object
+        Return GetType(VaP).Assembly.GetType("GardeLor.Module1").GetField(jmeno).GetValue(Nothing)
+    End Function
+
+    ''' <summary>Types into boxes of the form; leaving a box writes it to its row.</summary>
+    Private Shared Sub Pis(f As Object, ParamArray hodnoty() As String)
+        For i = 0 To hodnoty.Length - 1 Step 2
+            Dim box As TextBox = Prvek(f, hodnoty(i))
+            box.Text = hodnoty(i + 1)
+            For Each b As Binding In box.DataBindings
+                b.WriteValue()
+            Next
+        Next
+    End Sub
+
+    Private Shared Sub Zakaznik(f As Object)
+        Pis(f, "A3", "800101/1234")
+        Volej(f, "A3_LostFocus", f, EventArgs.Empty)
+        Pis(f, "A4", "Novák", "A5", "Jan", "A6", "123456", "A7", "MÚ Brno", "A71", "1.1.2030", "A72", "Brno", "A8", "Dlouhá 1", "A9", "Brno", "A10", "60200")
+    End Sub
+
+    Private Shared Sub Polozka(f As Object, predmet As String, skupina As String, vykup As String, prodej As String)
+        Pis(f, "txPredmet", predmet, "txSkupina", skupina, "txVykup", vykup, "txVratit", prodej)
+        Volej(f, "VypocetZastavy")
+    End Sub
+
+    ''' <summary>A fresh database without EET; dialogs are cancelled, so nothing goes to a printer.</summary>
+    Private Shared Sub BezEET()
+        NovaDatabaze()
+        Sql("UPDATE Nastaveni SET eet = '0'")
+        ZavirejDialogy(DialogResult.Cancel)
+    End Sub
+
+    Private Shared Sub VaPRadek(stav As String, prodej As Integer)
+        Sql("INSERT INTO VaP ([ID-VaP], SmlouvaVaP, DokladVaP, StavVaP, PredmetVaP, KodSkupinyVaP, KodAdresareVaP, NakupVaP, RabatVaP, ProdejVaP, DoporucenyVaP) " &
+            "VALUES (1, '20000001', '1', '" & stav & "', 'Telefon', 1, 0, 1000, 500, " & prodej & ", " & prodej & ")")
+        Nastav("SmlouvaVaPForm", "20000001")
+        Nastav("DokladVaPForm", "1")
+        Nastav("RCVaPForm", "%")
+    End Sub
+
+    <Fact>
+    Public Sub NakupDvouPolozekSeZapisemDoPokladny()
+        BezEET()
+        Nastav("NovaVaP", "ano")
+        Dim f As New VaP
+        f.Show()
+        Zakaznik(f)
+        Polozka(f, "Telefon", "Mobilní telefony", "1000", "1500")
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(f, "tlUlozit_Click")
+        Polozka(f, "Vrtačka", "Nářadí", "800", "1200")
+        ZavirejDialogy(DialogResult.No)
+        Klik(f, "tlUlozit_Click")
+        Assert.False(f.Visible)
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM VaP WHERE SmlouvaVaP = '20000001' AND StavVaP = 'Skladem' AND KodAdresareVaP = 1")))
+        Assert.Equal(8L, CLng(Sql("SELECT KodSkupinyVaP FROM VaP WHERE PredmetVaP = 'Vrtačka'")))
+        Assert.Equal("Novák", Sql("SELECT PrijmeniAdresar FROM Adresar WHERE RCAdresar = '800101/1234'"))
+        Assert.Equal(-1800D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'VaP' AND CisloDokladuPokladna = '50000001'")))
+        Assert.Equal(8200D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        Assert.Equal(20000001L, CLng(Sql("SELECT VSmlouvaNastaveni FROM Nastaveni")))
+    End Sub
+
+    <Fact>
+    Public Sub ProdejZeSkladuZapiseVkladDoPokladny()
+        BezEET()
+        VaPRadek("Skladem", 1500)
+        Nastav("ProdejVaP", "ano")
+        Dim f As New VaP
+        f.Show()
+        Klik(f, "tlProdat_Click")
+        Assert.Equal("Prodáno", Sql("SELECT StavVaP FROM VaP"))
+        Assert.Equal(1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloDokladuPokladna = '60000001'")))
+        Assert.Equal(11500D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        Assert.Equal("ne", Hodnota("ProdejVaP"))
+    End Sub
+
+    <Fact>
+    Public Sub ProdejBezCenyOdmitnut()
+        BezEET()
+        VaPRadek("Skladem", 0)
+        Nastav("ProdejVaP", "ano")
+        Dim f As New VaP
+        f.Show()
+        Klik(f, "tlProdat_Click")
+        Assert.Contains("Nezadali jste prodejní cenu.", Zpravy)
+        Assert.Equal("Skladem", Sql("SELECT StavVaP FROM VaP"))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReklamaceVratiCastku()
+        BezEET()
+        VaPRadek("Prodáno", 1500)
+        Nastav("ReklamaceVaP", "ano")
+        Dim f As New VaP
+        f.Show()
+        Klik(f, "tlReklamace_Click")
+        Assert.Equal("V reklamační lhůtě", Sql("SELECT StavVaP FROM VaP"))
+        Assert.Equal(-1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND CisloDokladuPokladna = '50000001'")))
+        Assert.Equal(8500D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+    End Sub
+
+    <Fact>
+    Public Sub KomisePrijemProdejAVyplaceni()
+        BezEET()
+        Nastav("NovaKomise", "ano")
+        Dim f As New Komise
+        f.Show()
+        Zakaznik(f)
+        Polozka(f, "Kolo", "Sportovní potřeby", "1000", "0")
+        Assert.Equal("1200", CStr(Prvek(f, "txVratit").Text))
+        ZavirejDialogy(DialogResult.No)
+        Klik(f, "tlUlozit_Click")
+        Assert.Equal("Skladem", Sql("SELECT StavKomise FROM Komise WHERE SmlouvaKomise = '30000001' AND ProdejKomise = 1200 AND KodAdresareKomise = 1"))
+        Assert.Equal(30000001L, CLng(Sql("SELECT KSmlouvaNastaveni FROM Nastaveni")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
+
+        ZavirejDialogy(DialogResult.Cancel)
+        Nastav("SmlouvaKomiseForm", "30000001") : Nastav("DokladKomiseForm", "%") : Nastav("RCKomiseForm", "%")
+        Nastav("ProdejKomise", "ano")
+        f = New Komise
+        f.Show()
+        Klik(f, "tlProdat_Click")
+        Assert.Equal("Prodáno", Sql("SELECT StavKomise FROM Komise"))
+        Assert.Equal(1200D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND TypPlatbyPokladna = 'Komise'")))
+
+        Nastav("VyplaceniKomise", "ano")
+        f = New Komise
+        f.Show()
+        Klik(f, "tlVyplatit_Click")
+        Assert.Equal(-1000D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'Komise'")))
+        Assert.False(Sql("SELECT DatumVyplaceniKomise FROM Komise") Is DBNull.Value)
+        Assert.Equal(10200D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+    End Sub
+
+End Class
