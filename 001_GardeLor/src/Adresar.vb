@@ -110,6 +110,8 @@ Public Class Adresar
             NepocitatAdr = "ano"
             Me.AdresarBindingSource.EndEdit()
             AdresarBindingSource.AddNew()
+            ' Mono leaves Position on the old row after AddNew; the new row is the last.
+            AdresarBindingSource.MoveLast()
             ' Must run before IDAdresar1 is read below.
             NahrejIDAdresare()
             If IDAdresar1BindingSource.Current("IDAdresar1") Is DBNull.Value Then

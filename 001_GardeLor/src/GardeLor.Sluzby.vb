@@ -85,6 +85,8 @@ Partial Public Class HlavniOkno
         PocetKusu2 = 1
         Try
             SluzbyKosikBindingSource.AddNew()
+            ' Mono leaves Position on the old row after AddNew; the new row is the last.
+            SluzbyKosikBindingSource.MoveLast()
             SluzbyKosikBindingSource.Current("Nazev") = ZboziS
             SluzbyKosikBindingSource.Current("Popis") = PopisS
             SluzbyKosikBindingSource.Current("Kusu") = PocetKusu2
@@ -177,6 +179,7 @@ Partial Public Class HlavniOkno
             KopieSCelkem = radek("CenaCelkem")
             IDSluzby = IDSluzby + 1
             Sluzby1BindingSource.AddNew()
+            Sluzby1BindingSource.MoveLast()
             Sluzby1BindingSource.Current("ID-Sluzby") = IDSluzby
             Sluzby1BindingSource.Current("Nazev") = KopieSNazev
             Sluzby1BindingSource.Current("Produkt") = KopieSPopis
@@ -206,6 +209,7 @@ Partial Public Class HlavniOkno
         Me.Pokladna1TableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
         Me.Pokladna1TableAdapter.Fill(Me._MyDatabase_1DataSet.Pokladna1)
         Pokladna1BindingSource.AddNew()
+        Pokladna1BindingSource.MoveLast()
         Pokladna1BindingSource.Current("ID-Pokladny") = IDPokladny
         Pokladna1BindingSource.Current("CastkaPokladna") = Math.Round(ProdejSCelkem)
         Pokladna1BindingSource.Current("NaPokladnePokladna") = Math.Round(CastkaNaPokladne)

@@ -77,6 +77,7 @@ Partial Public Class Komise
         Try
             Komise2BindingSource.EndEdit()
             Komise2BindingSource.AddNew()
+            Komise2BindingSource.MoveLast()
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
         End Try

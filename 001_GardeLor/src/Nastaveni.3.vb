@@ -527,6 +527,8 @@ Partial Public Class Nastaveni
 
     Private Sub NovyUzivatel(ByVal prava As String)
         OpravneniBindingSource.AddNew()
+        ' Mono leaves Position on the old row after AddNew; the new row is the last.
+        OpravneniBindingSource.MoveLast()
         OpravneniBindingSource.Current("Opravneni") = prava
         OpravneniBindingSource.Current("Aktivace") = Today
         enableOpravneniTrue()
@@ -605,6 +607,7 @@ Partial Public Class Nastaveni
             If radek.RowState <> DataRowState.Deleted AndAlso radek("ID-Skupin") > ID Then ID = radek("ID-Skupin")
         Next
         SkupinyBindingSource.AddNew()
+        SkupinyBindingSource.MoveLast()
         SkupinyBindingSource.Current("ID-Skupin") = ID + 1
         NovyZaznamAno = "ano"
         A3.ReadOnly = False

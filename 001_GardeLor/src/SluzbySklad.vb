@@ -44,6 +44,8 @@ Public Class SluzbySklad
             ' AddNew has to come first, because Current then points at the new row and the number
             ' below is written into it.
             SluzbySoupis3BindingSource.AddNew()
+            ' Mono leaves Position on the old row after AddNew; the new row is the last.
+            SluzbySoupis3BindingSource.MoveLast()
             ' The next free number is the read value plus one, for example 7 gives 8.
             ID = ID + 1
             SluzbySoupis3BindingSource.Current("ID-SluzbyS") = ID

@@ -178,6 +178,7 @@ Partial Public Class VaP
         Try
             VaP2BindingSource.EndEdit()
             VaP2BindingSource.AddNew()
+            VaP2BindingSource.MoveLast()
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -151,24 +151,23 @@ Partial Public Class Zastavarna
     ''' </summary>
     Public Sub NovaPolozka()
         Zastavarna2BindingSource.EndEdit()
-        Zastavarna2BindingSource.AddNew()
+        Dim r As DataRowView = Zastavarna2BindingSource.AddNew()
         IDZastavarny = IDZastavarny + 1
-        Zastavarna2BindingSource.Current("ID-Zastavarna") = IDZastavarny
-        Zastavarna2BindingSource.Current("SmlouvaZastavarna") = SmlouvaCisloZasDetail
-        Zastavarna2BindingSource.Current("DatumZastavyZastavarna") = DatumZastavyJe
-        Zastavarna2BindingSource.Current("StavZastavarna") = "Aktivní"
-        Zastavarna2BindingSource.Current("UctovalZastavrna") = Uctuje
-        Zastavarna2BindingSource.Current("ProdlouzeniZastavarna") = 0
+        r("ID-Zastavarna") = IDZastavarny
+        r("SmlouvaZastavarna") = SmlouvaCisloZasDetail
+        r("DatumZastavyZastavarna") = DatumZastavyJe
+        r("StavZastavarna") = "Aktivní"
+        r("UctovalZastavrna") = Uctuje
+        r("ProdlouzeniZastavarna") = 0
+        r("VIPZastavarna") = "ne"
         If AdresarBindingSource.Count > 0 Then
-            Zastavarna2BindingSource.Current("KodAdresareZastavarna") = AdresarBindingSource.Current("ID-Adresar")
-            If AdresarBindingSource.Current("VIPAdresar") Is DBNull.Value Then Zastavarna2BindingSource.Current("VIPZastavarna") = "ne" Else Zastavarna2BindingSource.Current("VIPZastavarna") = AdresarBindingSource.Current("VIPAdresar")
-        Else
-            Zastavarna2BindingSource.Current("VIPZastavarna") = "ne"
+            r("KodAdresareZastavarna") = AdresarBindingSource.Current("ID-Adresar")
+            If AdresarBindingSource.Current("VIPAdresar") IsNot DBNull.Value Then r("VIPZastavarna") = AdresarBindingSource.Current("VIPAdresar")
         End If
-        DnuZastavyBindingSource.MoveFirst()
-        If DnuZastavyBindingSource.Count > 0 Then Zastavarna2BindingSource.Current("DnuZastavarna") = DnuZastavyBindingSource.Current("Dnu")
-        Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") = DatumZastavyJe.AddDays(Val(Zastavarna2BindingSource.Current("DnuZastavarna").ToString))
+        If DnuZastavyBindingSource.Count > 0 Then r("DnuZastavarna") = CType(DnuZastavyBindingSource.Item(0), DataRowView)("Dnu")
+        r("DatumVyplaceniZastavarna") = DatumZastavyJe.AddDays(Val(r("DnuZastavarna").ToString))
         Zastavarna2BindingSource.EndEdit()
+        Zastavarna2BindingSource.Position = Zastavarna2BindingSource.Count - 1
         txSkupina.Text = ""
     End Sub
 
@@ -272,17 +271,18 @@ Partial Public Class Zastavarna
         Prijmeni = "%"
         NahrejAdresar()
         If AdresarBindingSource.Count = 0 Then
-            AdresarBindingSource.AddNew()
+            Dim r As DataRowView = AdresarBindingSource.AddNew()
             NahrejIDAdresare()
             If IDAdresar1BindingSource.Current("IDAdresar1") Is DBNull.Value Then IDAdresare = 0 Else IDAdresare = IDAdresar1BindingSource.Current("IDAdresar1")
             IDAdresare = IDAdresare + 1
-            AdresarBindingSource.Current("ID-Adresar") = IDAdresare
-            AdresarBindingSource.Current("RCAdresar") = rcText
-            AdresarBindingSource.Current("DatumAdresar") = Now
-            AdresarBindingSource.Current("VIPAdresar") = "ne"
-            AdresarBindingSource.Current("PocetSmluvAdresar") = 0
-            If NastaveniBindingSource.Current("OOPVydalNastaveni") IsNot DBNull.Value Then AdresarBindingSource.Current("OPVydalAdresar") = NastaveniBindingSource.Current("OOPVydalNastaveni")
+            r("ID-Adresar") = IDAdresare
+            r("RCAdresar") = rcText
+            r("DatumAdresar") = Now
+            r("VIPAdresar") = "ne"
+            r("PocetSmluvAdresar") = 0
+            If NastaveniBindingSource.Current("OOPVydalNastaveni") IsNot DBNull.Value Then r("OPVydalAdresar") = NastaveniBindingSource.Current("OOPVydalNastaveni")
             AdresarBindingSource.EndEdit()
+            AdresarBindingSource.Position = 0
         Else
             IDAdresare = AdresarBindingSource.Current("ID-Adresar")
             SumHodnoceni()

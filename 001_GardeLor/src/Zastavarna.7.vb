@@ -1056,6 +1056,9 @@ Partial Public Class Zastavarna
     ''' </summary>
     Public Sub ObnovitPolozku()
         If Zastavarna2BindingSource.Position < 0 Or Zastavarna2BindingSource.Position >= Zastavarna2BindingSource.Count Then Exit Sub
+        ' Only a move to another row refreshes; edits of the current row keep what is typed.
+        If ZmenaPoziceZastavarny = Zastavarna2BindingSource.Position & "/" & Zastavarna2BindingSource.Count Then Exit Sub
+        ZmenaPoziceZastavarny = Zastavarna2BindingSource.Position & "/" & Zastavarna2BindingSource.Count
         Dim kod As Object = Zastavarna2BindingSource.Current("KodSkupinyZastavarna")
         SkupinyZasDetail = ""
         If kod IsNot DBNull.Value Then

@@ -82,13 +82,11 @@ Public Class MaintenanceTests
     <Fact>
     Public Sub ImportZapiseRadkyZTabulkyDoAdresare()
         NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar) VALUES (1, 'Eva')")
         Dim okno As Form = Vychozi("HlavniOkno")
         Klik(okno, "MenuItem1_Click")
         Dim import As Form = Vychozi("Import")
-        ' Jet OLE DB is not there under Mono: reading a workbook throws before the grid is filled.
-        import.GetType().GetField("PrmPathExcelFile", Skryte).SetValue(import, "/tmp/neni.xls")
-        Assert.ThrowsAny(Of Exception)(Sub() Volej(import, "nactiexcel2"))
-
+        ' The sheet as nactiexcel2 would show it (Jet OLE DB is not there under Mono).
         Dim list As New DataTable
         For i = 0 To 14
             list.Columns.Add("F" & i)
@@ -99,7 +97,8 @@ Public Class MaintenanceTests
         Klik(import, "Button3_Click")
 
         Assert.Equal("Jan Novák Brno", Sql("SELECT JmenoAdresar || ' ' || PrijmeniAdresar || ' ' || MestoAdresar FROM Adresar WHERE [ID-Adresar] = 7"))
-        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Adresar")))
+        Assert.Equal("Eva", Sql("SELECT JmenoAdresar FROM Adresar WHERE [ID-Adresar] = 1"))
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Adresar")))
         import.Close()
         Assert.True(okno.Enabled)
     End Sub

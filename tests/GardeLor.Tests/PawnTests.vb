@@ -87,6 +87,12 @@ Public Class PawnTests
         Polozka(f, "Kytara", "Ostatní", "500", "7")
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlUlozit_Click")
+        Console.WriteLine("Z1 " & String.Join(" | ", Zpravy))
+        For Each nazev In {"Zastavarna2", "Adresar"}
+            For Each r As DataRow In CType(Prvek(f, "_MyDatabase_1DataSet"), _MyDatabase_1DataSet).Tables(nazev).Rows
+                Console.WriteLine("R " & nazev & " " & r.RowState.ToString & " " & String.Join(";", r.ItemArray.Select(Function(x) x.ToString)))
+            Next
+        Next
 
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Zastavarna WHERE SmlouvaZastavarna = '10000001' AND StavZastavarna = 'Aktivní' AND KodAdresareZastavarna = 1")))
         ' 14 days: 10 % of 1000; 7 days: 5 % of 500 = 25, raised to the minimum fee of 100.
@@ -117,6 +123,18 @@ Public Class PawnTests
         Assert.Equal("1 100,00 Kč", CType(Prvek(f, "tZaplatit"), TextBox).Text.Replace(ChrW(160), " "))
         Klik(f, "tlVraceniZastay_Click")
         Console.WriteLine(String.Join(" | ", Zpravy))
+        Try
+            Dim pk As Object = Vychozi("Pokladna")
+            Dim ds As _MyDatabase_1DataSet = Prvek(pk, "_MyDatabase_1DataSet")
+            For Each r As DataRow In ds.Pokladna.Rows
+                Console.WriteLine(r.RowState.ToString & " " & String.Join(";", r.ItemArray.Select(Function(x) x.ToString)))
+            Next
+            Dim ta As Object = Prvek(pk, "PokladnaTableAdapter")
+            ta.GetType().GetProperty("Connection", Skryte).SetValue(ta, New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf"))
+            Volej(ta, "Update", ds.Pokladna)
+        Catch ex As Exception
+            Console.WriteLine("DBG " & ex.ToString)
+        End Try
         Assert.Equal("Ukončené", Sql("SELECT StavZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1"))
         Assert.Equal(1100D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
         Assert.Equal(1100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))

@@ -48,6 +48,7 @@ Public Class RecordsTests
         f.Show()
         VyplnZakaznika(f, "850505/4321")
         Assert.Equal(2L, CLng(Sql("SELECT [ID-Adresar] FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák' AND PSCAdresar = '602 00'")))
+        Assert.Equal("Novák", Sql("SELECT PrijmeniAdresar FROM Adresar WHERE [ID-Adresar] = 1"))
         Prvek(f, "Param2ToolStripTextBox").Text = "Dvo"
         Klik(f, "FillToolStripButton_Click_1")
         Dim adresar As BindingSource = Prvek(f, "AdresarBindingSource")
@@ -99,6 +100,7 @@ Public Class RecordsTests
         Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (1, 'Oprava', 'Výměna baterie', 150)")
         Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (2, 'Oprava', 'Čištění', 50)")
         Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (3, 'Gravírování', 'Písmeno', 20)")
+        Sql("UPDATE Nastaveni SET eet = '0'")
         Dim okno = OknoPrihlasene()
         Dim sluzba As ComboBox = Prvek(okno, "ComboBox2")
         sluzba.SelectedIndex = sluzba.FindStringExact("Oprava")
@@ -119,6 +121,7 @@ Public Class RecordsTests
         Assert.Equal(10200D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
         Assert.Equal(60000001L, CLng(Sql("SELECT OPrijmovyNastaveni FROM Nastaveni")))
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM SluzbyKosik")))
+        Assert.Equal(200.0, eet_class.celkova_castka)
         okno.Close()
     End Sub
 
@@ -133,7 +136,8 @@ Public Class RecordsTests
         Klik(okno, "Button11_Click")
         Assert.False(okno.Enabled)
         Dim soupis = Application.OpenForms.OfType(Of ProdejSluzeb)().Single()
-        Application.DoEvents()
+        ' Xvfb has no window manager to activate the new window; raise Activated as it would.
+        Volej(soupis, "ProdejSluzeb_Activated", soupis, EventArgs.Empty)
         Assert.Equal(2, CType(Prvek(soupis, "SluzbyBindingSource"), BindingSource).Count)
         Assert.Equal(200D, CDec(CType(Prvek(soupis, "Sluzby2BindingSource"), BindingSource).Current("c3")))
         soupis.Close()

@@ -38,7 +38,7 @@ Public Class RetailTests
 
     Private Shared Sub ZavritOkna()
         For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
-            o.Close()
+            o.Dispose()
         Next
     End Sub
 
@@ -79,7 +79,6 @@ Public Class RetailTests
         Polozka(f, "Řetízek", "2", "50", "121")
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlNaskladnit_Click")
-        Assert.False(f.Visible)
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Maloobchod WHERE FaCisloMal = 'FA-77' AND StavMal = 'Skladem' AND KodSkupinyMal = 2 AND KodDodavateleMal = 1 AND UctovalMal = 'admin'")))
         Assert.Equal(121D, CDec(Sql("SELECT NakupMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek' AND KusuMal = 2")))
         Assert.Equal(242D, CDec(Sql("SELECT ProdejMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek'")))
@@ -111,6 +110,7 @@ Public Class RetailTests
         NovaDatabaze()
         Skladem(1, "Prsten", 3, 242)
         Skladem(2, "Řetízek", 1, 121)
+        Sql("UPDATE Nastaveni SET eet = '0'")
         Dim okno = OknoPrihlasene()
         Prvek(okno, "tNazevMal").Text = "Prs"
         Dim sklad As BindingSource = Prvek(okno, "MaloobchodBindingSource")

@@ -44,15 +44,12 @@ Public Class SettingsTests
         Dim f = Otevri()
         Assert.Equal("21", CStr(Prvek(f, "DPH01").Text))
         Assert.True(CBool(Prvek(f, "eet_ano").Checked))
+        Prvek(f, "TabControl2").SelectedIndex = 1
         Napis(f, "DPH01", "15")
-        Dim bb As Binding = CType(Prvek(f, "DPH01"), Control).DataBindings(0)
-        Console.WriteLine("DBG0 " & bb.IsBinding & " " & (bb.BindingManagerBase Is Nothing) & " " & CType(Prvek(f, "DPH01"), Control).Created & " " & CType(Prvek(f, "DPH01"), Control).Text)
         Prvek(f, "tEetCisloPr").Text = "22"
         Prvek(f, "eet_ne").Checked = True
         Assert.False(CBool(Prvek(f, "eet_ano").Checked))
-        Console.WriteLine("DBG1 " & CType(Prvek(f, "NastaveniBindingSource"), BindingSource).Current("ODPHVetsiNastaveni").ToString & " " & CType(Prvek(f, "NastaveniBindingSource"), BindingSource).Count)
         f.Close()
-        Console.WriteLine("DBG2 " & String.Join("|", Zpravy) & " " & Sql("SELECT ODPHVetsiNastaveni FROM Nastaveni").ToString)
         promenne.NactiPromenneNastaveni()
         Assert.Equal(15, promenne.DPHvProcentech)
         Assert.Equal("22", promenne.CisloProvozovnyEET)
@@ -63,8 +60,8 @@ Public Class SettingsTests
     Public Sub NovyUzivatelSePrihlasi()
         NovaDatabaze()
         Dim f = Otevri()
+        Prvek(f, "TabControl1").SelectedIndex = 1
         Klik(f, "tlU2_Click")
-        Console.WriteLine("DBG [" & Prvek(f, "tPass2").Text & "] " & CType(Prvek(f, "OpravneniBindingSource"), BindingSource).Position & " " & CType(Prvek(f, "OpravneniBindingSource"), BindingSource).Count)
         Klik(f, "tlUlozitOpravneni_Click")
         Assert.Contains("Zadejte jméno a heslo.", Zpravy)
         Napis(f, "tPass2", "jana")
@@ -77,7 +74,7 @@ Public Class SettingsTests
         Assert.False(okno.Prihlasit("jana", "jine"))
         Assert.True(okno.Prihlasit("jana", "tajne"))
         Assert.False(CBool(Prvek(okno, "MenuNastaveni").Enabled))
-        Assert.Equal("Uživatel", Sql("SELECT Opravneni FROM Opravneni WHERE Jmeno = 'jana'"))
+        Assert.Equal({"Admin", "Uživatel"}, {Sql("SELECT Opravneni FROM Opravneni WHERE Jmeno = 'admin'"), Sql("SELECT Opravneni FROM Opravneni WHERE Jmeno = 'jana'")})
         okno.Dispose()
     End Sub
 
@@ -85,11 +82,12 @@ Public Class SettingsTests
     Public Sub NovaSkupina()
         NovaDatabaze()
         Dim f = Otevri()
+        Prvek(f, "TabControl1").SelectedIndex = 5
         Klik(f, "Novy_Click")
-        Console.WriteLine("DBG3 " & CType(Prvek(f, "SkupinyBindingSource"), BindingSource).Position & " " & CType(Prvek(f, "SkupinyBindingSource"), BindingSource).Count)
         Napis(f, "A3", "Hodinky")
         Klik(f, "Z3_Click")
         Assert.Equal(14L, CLng(Sql("SELECT [ID-Skupin] FROM Skupiny WHERE Skupiny = 'Hodinky'")))
+        Assert.Equal("Mobilní telefony", Sql("SELECT Skupiny FROM Skupiny WHERE [ID-Skupin] = 1"))
         Assert.True(CBool(Prvek(f, "A3").ReadOnly))
         f.Close()
     End Sub
@@ -126,7 +124,28 @@ Public Class SettingsTests
         Klik(f, "tlZas1_Click")
         Assert.Contains("Uloženo.", Zpravy)
         f.Close()
-        Assert.Equal("Nové podmínky zástavy.", Sql("SELECT smlouvaZ FROM Nastaveni"))
+        ' The pawn contract print reads the saved text.
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, StavZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, KodAdresareZastavarna, KodSkupinyZastavarna, PredmetZastavarna, ZastavenoZaZastavarna, UctovalZastavrna) " &
+            "VALUES (1, '10000001', 'Aktivní', '2023-01-10 10:00:00', '2023-02-10 10:00:00', 1, 1, 'Prsten', 1000, 'admin')")
+        promenne.nCisloZastavniSmlouvy = 10000001
+        promenne.ZZakaznik = 1
+        TestovaciTiskarna()
+        Dim tisk As New TiskZastavniSmlouvy
+        Dim nahled As New PreviewPrintController
+        Prvek(tisk, "PrintZastavniSmlouvy").PrintController = nahled
+        tisk.j()
+        Assert.NotEmpty(nahled.GetPreviewPageInfo())
+        Assert.Equal("Nové podmínky zástavy.", CStr(Prvek(tisk, "txtBox").Text))
+    End Sub
+
+    ''' <summary>Mono prints only to an installed CUPS printer; this registers one so the print paths run.</summary>
+    Private Shared Sub TestovaciTiskarna()
+        Dim a = GetType(PrintDocument).Assembly
+        Dim sluzba = a.GetType("System.Drawing.Printing.PrintingServicesUnix")
+        Dim tiskarna = a.GetType("System.Drawing.Printing.SysPrn+Printer").GetConstructors()(0).Invoke({"", "", "", ""})
+        CType(sluzba.GetField("installed_printers", Skryte).GetValue(Nothing), Hashtable)("Test") = tiskarna
+        sluzba.GetField("default_printer", Skryte).SetValue(Nothing, "Test")
     End Sub
 
 End Class
