@@ -248,4 +248,13 @@ Partial Public Class Vraceni
         Catch ex As Exception
         End Try
     End Sub
+    Public Sub UlozitNastaveni()
+        Try
+            NastaveniTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=DB_PASSWORD_PLACEHOLDER")
+            NastaveniBindingSource.EndEdit()
+            NastaveniTableAdapter.Update(Me._MyDatabase_1DataSet.Nastaveni)
+        Catch ex As Exception
+            MessageBox.Show("Chyba uložení nastavení.")
+        End Try
+    End Sub
 End Class

@@ -388,7 +388,7 @@ Partial Public Class Vraceni
     Public Sub UlozitVse()
         UlozitSmlouvuZastavarny()
         UlozitPokladnu()
-        spojeni.UlozitNastaveni()
+        UlozitNastaveni()
     End Sub
 
     Public Sub PokladnaZauctovaniZtraty() ' je hotovo - menime nastaveni, doplnuje za pochybuz, rovnou ukládá

@@ -62,7 +62,7 @@ Partial Public Class Vraceni
     Public Sub UlozitVseZtraty()
         ' The cash record is saved before the settings that carry its balance.
         UlozitPokladnu()
-        spojeni.UlozitNastaveni()
+        UlozitNastaveni()
     End Sub
 #End Region
 #Region "PLATEBNI METODY A PŘEPOČTY"

@@ -203,4 +203,13 @@ Partial Public Class Vraceni2
         ZapsatPromenePokladna()
         ZapsatPromenneNastaveni()
     End Sub
+    Public Sub UlozitNastaveni()
+        Try
+            NastaveniTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            NastaveniBindingSource.EndEdit()
+            NastaveniTableAdapter.Update(Me._MyDatabase_1DataSet.Nastaveni)
+        Catch ex As Exception
+            MessageBox.Show("Chyba uložení nastavení.")
+        End Try
+    End Sub
 End Class

@@ -61,7 +61,7 @@ Partial Public Class Vraceni2
     Public Sub UlozitVse()
         UlozitSmlouvuZastavarny()
         UlozitPokladnu()
-        spojeni.UlozitNastaveni()
+        UlozitNastaveni()
     End Sub
 
     ''' <summary>
@@ -147,7 +147,7 @@ Partial Public Class Vraceni2
 
     Public Sub UlozitVseZtraty()
         UlozitPokladnu()
-        spojeni.UlozitNastaveni()
+        UlozitNastaveni()
     End Sub
 
 

@@ -109,7 +109,7 @@ Public Module eet_class
         Dim cert As X509Certificate2
         Try
             cert = New X509Certificate2(cestaCrt, hesloCrt, X509KeyStorageFlags.Exportable)
-        Catch ex As CryptographicException
+        Catch ex As Exception
             MessageBox.Show("Certifikát pro EET nelze načíst (" & cestaCrt & "), tržba nebyla odeslána.")
             Exit Sub
         End Try

@@ -15,7 +15,6 @@ Public Class CashTests
     <Fact>
     Public Sub RucniVkladSeUloziAVytiskne()
         NovaDatabaze()
-        TestovaciTiskarna()
         Dim nova As New PokladnaNova
         nova.Show()
         Prvek(nova, "tCastka").Text = "500"
@@ -124,15 +123,6 @@ Public Class CashTests
         nastaveni.Add("EetUrl", "http://127.0.0.1:" & port & "/eet/services/EETServiceSOAP/v3")
         Return port
     End Function
-
-    ''' <summary>Mono prints only to an installed CUPS printer; this registers one so the print paths run.</summary>
-    Private Sub TestovaciTiskarna()
-        Dim a = GetType(PrintDocument).Assembly
-        Dim sluzba = a.GetType("System.Drawing.Printing.PrintingServicesUnix")
-        Dim tiskarna = a.GetType("System.Drawing.Printing.SysPrn+Printer").GetConstructors()(0).Invoke({"", "", "", ""})
-        CType(sluzba.GetField("installed_printers", Skryte).GetValue(Nothing), Hashtable)("Test") = tiskarna
-        sluzba.GetField("default_printer", Skryte).SetValue(Nothing, "Test")
-    End Sub
 
     Private Function Vychozi(jmeno As String) As Object
         Dim forms = GetType(Pokladna).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)

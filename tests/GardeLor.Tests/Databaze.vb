@@ -17,6 +17,10 @@ Public Module Databaze
         Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & Path.Combine(slozka, "Data.sdf") & """ "".read '" & skript & "'""") With {.UseShellExecute = False})
         p.WaitForExit()
         AppDomain.CurrentDomain.SetData("DataDirectory", slozka)
+        ' As the program's Startup does: Mono's cs-CZ culture has an empty NaN symbol.
+        Dim kultura = CType(Globalization.CultureInfo.CurrentCulture.Clone(), Globalization.CultureInfo)
+        If kultura.NumberFormat.NaNSymbol = "" Then kultura.NumberFormat.NaNSymbol = "NaN"
+        Threading.Thread.CurrentThread.CurrentCulture = kultura
         Zpravy.Clear()
         ZavirejDialogy()
         Return slozka

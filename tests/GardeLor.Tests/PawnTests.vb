@@ -65,6 +65,8 @@ Public Class PawnTests
         Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar, VIPAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234', 'ne')")
         Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, PredmetZastavarna, KodSkupinyZastavarna, KodAdresareZastavarna, StavZastavarna, ProdlouzeniZastavarna, ZastavenoZaZastavarna, PoplatekZastavarna, VracenoZastavarna, DnuZastavarna, VIPZastavarna, UctovalZastavrna, GramuZastavarna, KcZaGramZastavarna, ProdejZastavarna, PocetKovuZastavarna) VALUES (1, '10000001', '" &
             Today.AddDays(-10).ToString("yyyy-MM-dd") & "', '" & Today.AddDays(4).ToString("yyyy-MM-dd") & "', 'Prsten', 2, 1, 'Aktivní', 0, 1000, 100, 1100, 14, 'ne', 'admin', 0, 0, 0, 0)")
+        ' The cash form's default instance lives across tests; its rows belong to the previous database.
+        CType(Prvek(Vychozi("Pokladna"), "_MyDatabase_1DataSet"), _MyDatabase_1DataSet).Pokladna.Clear()
         Dim h As Object = Vychozi("HlavniOkno")
         Dim ta As Object = Prvek(h, "ZastavarnaTableAdapter")
         ta.GetType().GetProperty("Connection", Skryte).SetValue(ta, New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf"))
@@ -87,12 +89,6 @@ Public Class PawnTests
         Polozka(f, "Kytara", "Ostatní", "500", "7")
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlUlozit_Click")
-        Console.WriteLine("Z1 " & String.Join(" | ", Zpravy))
-        For Each nazev In {"Zastavarna2", "Adresar"}
-            For Each r As DataRow In CType(Prvek(f, "_MyDatabase_1DataSet"), _MyDatabase_1DataSet).Tables(nazev).Rows
-                Console.WriteLine("R " & nazev & " " & r.RowState.ToString & " " & String.Join(";", r.ItemArray.Select(Function(x) x.ToString)))
-            Next
-        Next
 
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Zastavarna WHERE SmlouvaZastavarna = '10000001' AND StavZastavarna = 'Aktivní' AND KodAdresareZastavarna = 1")))
         ' 14 days: 10 % of 1000; 7 days: 5 % of 500 = 25, raised to the minimum fee of 100.
@@ -122,19 +118,6 @@ Public Class PawnTests
         f.Show()
         Assert.Equal("1 100,00 Kč", CType(Prvek(f, "tZaplatit"), TextBox).Text.Replace(ChrW(160), " "))
         Klik(f, "tlVraceniZastay_Click")
-        Console.WriteLine(String.Join(" | ", Zpravy))
-        Try
-            Dim pk As Object = Vychozi("Pokladna")
-            Dim ds As _MyDatabase_1DataSet = Prvek(pk, "_MyDatabase_1DataSet")
-            For Each r As DataRow In ds.Pokladna.Rows
-                Console.WriteLine(r.RowState.ToString & " " & String.Join(";", r.ItemArray.Select(Function(x) x.ToString)))
-            Next
-            Dim ta As Object = Prvek(pk, "PokladnaTableAdapter")
-            ta.GetType().GetProperty("Connection", Skryte).SetValue(ta, New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf"))
-            Volej(ta, "Update", ds.Pokladna)
-        Catch ex As Exception
-            Console.WriteLine("DBG " & ex.ToString)
-        End Try
         Assert.Equal("Ukončené", Sql("SELECT StavZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1"))
         Assert.Equal(1100D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
         Assert.Equal(1100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))

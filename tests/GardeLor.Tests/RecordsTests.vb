@@ -1,4 +1,5 @@
 Imports System.Data.SqlServerCe
+Imports System.Drawing.Printing
 Imports System.Reflection
 Imports GardeLor
 
@@ -40,6 +41,13 @@ Public Class RecordsTests
         Klik(f, "Z3_Click")
     End Sub
 
+    ''' <summary>Mono leaves tool strip text boxes undisposed; their finalizers fail at unload, so they go first.</summary>
+    Private Shared Sub Zavri(f As Adresar)
+        CType(Prvek(f, "Param1ToolStripTextBox"), IDisposable).Dispose()
+        CType(Prvek(f, "Param2ToolStripTextBox"), IDisposable).Dispose()
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub ZakaznikPridanANalezenFiltrem()
         NovaDatabaze()
@@ -54,7 +62,7 @@ Public Class RecordsTests
         Dim adresar As BindingSource = Prvek(f, "AdresarBindingSource")
         Assert.Equal(1, adresar.Count)
         Assert.Equal("850505/4321", adresar.Current("RCAdresar"))
-        f.Close()
+        Zavri(f)
     End Sub
 
     <Fact>
@@ -65,7 +73,7 @@ Public Class RecordsTests
         VyplnZakaznika(f, "")
         Assert.Contains("Nezadali jste potřební údaje.", Zpravy)
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Adresar")))
-        f.Close()
+        Zavri(f)
     End Sub
 
     <Fact>
@@ -85,8 +93,18 @@ Public Class RecordsTests
         Assert.False(f.Visible)
     End Sub
 
+    Private Shared Sub TestovaciTiskarna()
+        Dim skryte = BindingFlags.Static Or BindingFlags.NonPublic
+        Dim sluzba = GetType(PrintDocument).Assembly.GetType("System.Drawing.Printing.PrintingServicesUnix")
+        Dim tiskarna = GetType(PrintDocument).Assembly.GetType("System.Drawing.Printing.SysPrn+Printer").GetConstructors()(0).Invoke({"", "", "", ""})
+        CType(sluzba.GetField("installed_printers", skryte).GetValue(Nothing), Hashtable)("Test") = tiskarna
+        sluzba.GetField("default_printer", skryte).SetValue(Nothing, "Test")
+    End Sub
+
+    ' The program's main window is the default instance; child forms re-enable it by that name.
     Private Shared Function OknoPrihlasene() As HlavniOkno
-        Dim okno As New HlavniOkno
+        Dim formy = GetType(HlavniOkno).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim okno As HlavniOkno = formy.GetType().GetProperty("HlavniOkno").GetValue(formy)
         okno.Show()
         okno.Prihlasit("admin", "admin")
         Dim zalozky As TabControl = Prvek(okno, "TabForm")
@@ -114,7 +132,14 @@ Public Class RecordsTests
         Volej(okno, "tl50S_Click", Prvek(okno, "tl500S"), EventArgs.Empty)
         Assert.Equal(FormatCurrency(300), Prvek(okno, "tVratiSluzby").Text)
 
+        ' Receipt ticked: printed on a stand-in printer into a preview.
+        TestovaciTiskarna()
+        CType(Prvek(okno, "ChDokladSluzby"), CheckBox).Checked = True
+        Dim nahled As New PreviewPrintController
+        CType(Prvek(okno, "PrintDocument2"), PrintDocument).PrintController = nahled
         Klik(okno, "tlProdatSluzbu_Click")
+        Dim stranka As Bitmap = nahled.GetPreviewPageInfo().Single().Image
+        Assert.True(Enumerable.Range(0, stranka.Width \ 4).Any(Function(x) Enumerable.Range(0, stranka.Height \ 4).Any(Function(y) stranka.GetPixel(x * 4, y * 4).R < 128)))
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Sluzby WHERE DokladSluzby = '60000001' AND Nazev = 'Oprava'")))
         Assert.Equal(150D, CDec(Sql("SELECT [Cena celkem] FROM Sluzby WHERE Produkt = 'Výměna baterie'")))
         Assert.Equal(200D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE CisloDokladuPokladna = '60000001' AND StavPokladna = 'Vklad' AND UctovalPokladna = 'admin'")))
@@ -141,6 +166,7 @@ Public Class RecordsTests
         Assert.Equal(2, CType(Prvek(soupis, "SluzbyBindingSource"), BindingSource).Count)
         Assert.Equal(200D, CDec(CType(Prvek(soupis, "Sluzby2BindingSource"), BindingSource).Current("c3")))
         soupis.Close()
+        Assert.True(okno.Enabled)
         okno.Close()
     End Sub
 

@@ -36,6 +36,10 @@ Public Class RetailTests
             "100, 21, 121, " & 100 * kusu & ", " & 21 * kusu & ", " & 121 * kusu & ", " & prodej * 100 \ 121 & ", " & prodej * 21 \ 121 & ", " & prodej & ", 0, 0, " & prodej * kusu & ")")
     End Sub
 
+    Private Shared Sub Zacni()
+        NovaDatabaze()
+    End Sub
+
     Private Shared Sub ZavritOkna()
         For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
             o.Dispose()
@@ -70,7 +74,7 @@ Public Class RetailTests
 
     <Fact>
     Public Sub PrijemDvouPolozekSVydajemZPokladny()
-        NovaDatabaze()
+        Zacni()
         Dim okno = OknoPrihlasene()
         Dim f = Prijem(okno)
         Polozka(f, "Prsten", "1", "100", "242")
@@ -90,7 +94,7 @@ Public Class RetailTests
 
     <Fact>
     Public Sub PolozkaBezNakupniCenyOdmitnuta()
-        NovaDatabaze()
+        Zacni()
         Dim okno = OknoPrihlasene()
         Dim f = Prijem(okno)
         Prvek(f, "tPredmet").Text = "Prsten"
@@ -107,7 +111,7 @@ Public Class RetailTests
 
     <Fact>
     Public Sub ProdejZKosikuSVracenimAPrijmem()
-        NovaDatabaze()
+        Zacni()
         Skladem(1, "Prsten", 3, 242)
         Skladem(2, "Řetízek", 1, 121)
         Sql("UPDATE Nastaveni SET eet = '0'")
@@ -131,7 +135,7 @@ Public Class RetailTests
 
     <Fact>
     Public Sub ZruseniZboziVeSkladu()
-        NovaDatabaze()
+        Zacni()
         Skladem(1, "Prsten", 1, 242)
         Dim okno = OknoPrihlasene()
         Klik(okno, "tlNahledMal_Click")

@@ -49,8 +49,12 @@ Public Class SettingsTests
         Prvek(f, "tEetCisloPr").Text = "22"
         Prvek(f, "eet_ne").Checked = True
         Assert.False(CBool(Prvek(f, "eet_ano").Checked))
+        Prvek(f, "TabControl1").SelectedIndex = 7
+        Napis(f, "editNazev", "Zastavárna U Mostu")
         f.Close()
         promenne.NactiPromenneNastaveni()
+        promenne.Firma()
+        Assert.Equal("Zastavárna U Mostu", promenne.FyNazev)
         Assert.Equal(15, promenne.DPHvProcentech)
         Assert.Equal("22", promenne.CisloProvozovnyEET)
         Assert.Equal("2", promenne.EET)
@@ -125,27 +129,23 @@ Public Class SettingsTests
         Assert.Contains("Uloženo.", Zpravy)
         f.Close()
         ' The pawn contract print reads the saved text.
-        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar, OPAdresar, OPVydalAdresar, UliceAdresar, MestoAdresar, PSCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234', '123456', 'Praha', 'Dlouhá 1', 'Praha', '110 00')")
         Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, StavZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, KodAdresareZastavarna, KodSkupinyZastavarna, PredmetZastavarna, ZastavenoZaZastavarna, UctovalZastavrna) " &
             "VALUES (1, '10000001', 'Aktivní', '2023-01-10 10:00:00', '2023-02-10 10:00:00', 1, 1, 'Prsten', 1000, 'admin')")
         promenne.nCisloZastavniSmlouvy = 10000001
         promenne.ZZakaznik = 1
-        TestovaciTiskarna()
+        ' j() loads the contract; its page setup is left without PageSettings under Mono, so the
+        ' page is drawn here with the settings the dialog would hand back.
         Dim tisk As New TiskZastavniSmlouvy
-        Dim nahled As New PreviewPrintController
-        Prvek(tisk, "PrintZastavniSmlouvy").PrintController = nahled
+        Dim doc As PrintDocument = Prvek(tisk, "PrintZastavniSmlouvy")
+        Dim ps = doc.DefaultPageSettings
         tisk.j()
-        Assert.NotEmpty(nahled.GetPreviewPageInfo())
-        Assert.Equal("Nové podmínky zástavy.", CStr(Prvek(tisk, "txtBox").Text))
-    End Sub
-
-    ''' <summary>Mono prints only to an installed CUPS printer; this registers one so the print paths run.</summary>
-    Private Shared Sub TestovaciTiskarna()
-        Dim a = GetType(PrintDocument).Assembly
-        Dim sluzba = a.GetType("System.Drawing.Printing.PrintingServicesUnix")
-        Dim tiskarna = a.GetType("System.Drawing.Printing.SysPrn+Printer").GetConstructors()(0).Invoke({"", "", "", ""})
-        CType(sluzba.GetField("installed_printers", Skryte).GetValue(Nothing), Hashtable)("Test") = tiskarna
-        sluzba.GetField("default_printer", Skryte).SetValue(Nothing, "Test")
+        doc.DefaultPageSettings = ps
+        Using bmp As New Bitmap(ps.Bounds.Width, ps.Bounds.Height), g = Graphics.FromImage(bmp)
+            Volej(tisk, "PrintZastavniSmlouvy_PrintPage", doc, New PrintPageEventArgs(g, ps.Bounds, ps.Bounds, ps))
+        End Using
+        Dim vytisteno As TextBox = GetType(Nastaveni).Assembly.GetType("GardeLor.Module1").GetField("txtBox", Skryte).GetValue(Nothing)
+        Assert.Equal("Nové podmínky zástavy.", vytisteno.Text)
     End Sub
 
 End Class
