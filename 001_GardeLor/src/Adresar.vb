@@ -77,6 +77,9 @@ Public Class Adresar
         Me.HodnoceniTableAdapter.Fill(Me._MyDatabase_1DataSet.Hodnoceni)
         Me.NastaveniTableAdapter.Fill(Me._MyDatabase_1DataSet.Nastaveni)
 
+        ' Mono sizes tool strip text boxes to zero width; their text boxes get the designed width.
+        Param1ToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
+        Param2ToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
         nahrejAdresar()
         A3.Select()
     End Sub
@@ -132,6 +135,10 @@ Public Class Adresar
             ' Index 1 is "ano" in the item list, so a new customer starts with VIP set to "ano".
             ChVip.SelectedIndex = 1
             A51.Text = 0
+            ' Mono writes a bound box back only when it is validated, so the values set above go into the row too.
+            AdresarBindingSource.Current("OPVydalAdresar") = OPVydal
+            AdresarBindingSource.Current("VIPAdresar") = ChVip.Text
+            AdresarBindingSource.Current("PocetSmluvAdresar") = 0
             NovyZaznamAno = "ano"
             readAdrFalse()
             Z3.Visible = True

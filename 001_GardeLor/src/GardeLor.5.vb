@@ -134,9 +134,9 @@ Partial Public Class HlavniOkno
         ' record.
         If ZastavarnaBindingSource.Count > 0 Then
 
-            ' Assigning Nothing gives PrintDocument4 fresh default page settings. The page setup
+            ' New page settings (Mono keeps Nothing as Nothing) give PrintDocument4 fresh defaults. The page setup
             ' dialog then opens on defaults rather than on the last choices.
-            PrintDocument4.DefaultPageSettings = Nothing
+            PrintDocument4.DefaultPageSettings = New System.Drawing.Printing.PageSettings
             ToolStripProgressBar1.Value = 3
             SubTiskFiltr()
             ToolStripProgressBar1.Value = 0

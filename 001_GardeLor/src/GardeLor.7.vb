@@ -7,6 +7,16 @@ Partial Public Class HlavniOkno
 
     Private Sub MPrihlaseni_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MPrihlaseni.Click
         PrihlaseniUzivatele()
+        VychoziFiltry()
+    End Sub
+
+    ''' <summary>
+    ''' Refilled user and group lists put their first row into the filter boxes; the filters start again.
+    ''' </summary>
+    Sub VychoziFiltry()
+        ZasVamazFiltr_Click(Nothing, Nothing)
+        VaPVamazFiltr_Click(Nothing, Nothing)
+        KomiseVamazFiltr_Click(Nothing, Nothing)
     End Sub
 
     Private Sub MenuAdresar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuAdresar.Click
@@ -29,6 +39,7 @@ Partial Public Class HlavniOkno
         NahrejInfoFy()
         NahrejSkupiny()
         NahrejOpravneni()
+        VychoziFiltry()
     End Sub
 
     Private Sub MenuItem15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
@@ -63,7 +74,11 @@ Partial Public Class HlavniOkno
         MessageBox.Show("objednavky@vendor.example" & vbCrLf & "555 000 111", "Kontakt")
     End Sub
 
-    Private Sub MAktualizace_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAktualizace.Click, MenuItem17.Click
+    Private Sub MAktualizace_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MAktualizace.Click
+        Aktualizace.Show()
+    End Sub
+
+    Private Sub MenuItem17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem17.Click
         Process.Start(Path.Combine(Application.StartupPath, "UpdateGardeLor.exe"))
         Me.Close()
     End Sub

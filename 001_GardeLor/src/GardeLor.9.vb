@@ -259,12 +259,13 @@ Partial Public Class HlavniOkno
             Case "nahled" : NahledVaP = "ano"
             Case "reklamace" : ReklamaceVaP = "ano"
         End Select
+        RCVaPForm = ""
         If rezim = "prodej" Or rezim = "nahled" Or rezim = "reklamace" Then
             If VaPBindingSource.Count = 0 Then Exit Sub
             SmlouvaVaPForm = CStr(VaPBindingSource.Current("SmlouvaVaP"))
             DokladVaPForm = IIf(rezim = "nahled", "%", CStr(VaPBindingSource.Current("DokladVaP")))
+            RCVaPForm = VaPBindingSource.Current("RCAdresar").ToString
         End If
-        RCVaPForm = ""
         Dim f As New VaP
         f.Show()
         Me.Enabled = False
@@ -324,6 +325,7 @@ Partial Public Class HlavniOkno
             If KomiseBindingSource.Count = 0 Then Exit Sub
             SmlouvaKomiseForm = CStr(KomiseBindingSource.Current("SmlouvaKomise"))
             DokladKomiseForm = IIf(rezim = "nahled", "%", CStr(KomiseBindingSource.Current("DokladKomise")))
+            RCKomiseForm = KomiseBindingSource.Current("RCAdresar").ToString
         End If
         Dim f As New Komise
         f.Show()

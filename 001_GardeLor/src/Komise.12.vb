@@ -23,6 +23,7 @@ Partial Public Class Komise
         If Not n("VZlatoProdejNastaveni") Is DBNull.Value Then NastaveniZlatoProdej = n("VZlatoProdejNastaveni")
         If Not n("VStribroProdejNastaveni") Is DBNull.Value Then NastaveniStribroVaP = n("VStribroProdejNastaveni")
         If n("KProvizeNastaveni") Is DBNull.Value Then ProvizeKomise = 0 Else ProvizeKomise = n("KProvizeNastaveni")
+        If n("KMinPoplatekNastaveni") Is DBNull.Value Then MinPoplatekKomise = 0 Else MinPoplatekKomise = n("KMinPoplatekNastaveni")
         If n("KSmlouvaNastaveni") Is DBNull.Value Then SmlouvaCisloKomiseDetail = 1 Else SmlouvaCisloKomiseDetail = n("KSmlouvaNastaveni") + 1
         If n("KDokladNastaveni") Is DBNull.Value Then DokladCisloKomiseDetail = 0 Else DokladCisloKomiseDetail = n("KDokladNastaveni")
     End Sub
@@ -87,6 +88,7 @@ Partial Public Class Komise
         Try
             Me.PokladnaBindingSource.EndEdit()
             Me.PokladnaBindingSource.AddNew()
+            Me.PokladnaBindingSource.MoveLast()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -184,6 +186,7 @@ Partial Public Class Komise
         eet_class.id_pokladny = IDPokladny
         eet_class.datum_odelsani_off = ""
         eet_class.datum_odpovedi_off = ""
+        eet_class.fik = "" : eet_class.bkp = "" : eet_class.pkp = ""
     End Sub
 
     Public Sub PokladnaZauctovaniPD()
@@ -234,11 +237,19 @@ Partial Public Class Komise
     ''' <summary>Mono writes a bound box back to its row only on Validating, not on EndEdit as .NET does; the item boxes are set from code (calculation, new item), so their bindings write at once.</summary>
     Sub VazbyIhned(ByVal c As Control)
         For Each b As Binding In c.DataBindings
-            If b.DataSource Is Komise2BindingSource Then b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            If b.DataSource Is Komise2BindingSource Then
+                b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                AddHandler b.Parse, AddressOf PrazdnyText
+            End If
         Next
         For Each d As Control In c.Controls
             VazbyIhned(d)
         Next
+    End Sub
+
+    ''' <summary>An empty box gives DBNull to a number or date column (as .NET does with formatting on).</summary>
+    Sub PrazdnyText(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso e.Value = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
 
     Private Sub Komise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -85,7 +85,7 @@ Partial Public Class Komise
 
         ' Assigning Nothing makes PrintDocument create new default page settings, so the dialog
         ' opens on the printer defaults rather than the choices from the previous print.
-        PrintDocument1.DefaultPageSettings = Nothing
+        PrintDocument1.DefaultPageSettings = New Printing.PageSettings
         PageSetupDialog1.PageSettings = PrintDocument1.DefaultPageSettings
         PageSetupDialog1.AllowOrientation = False
         ' Cancelling the page setup skips printing entirely.

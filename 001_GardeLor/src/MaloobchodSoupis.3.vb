@@ -434,7 +434,7 @@ Partial Public Class MaloobchodSoupis
 
         ' An empty listing is not printed.
         If MaloobchodNahledBindingSource.Count > 0 Then
-            PrintVaP1.DefaultPageSettings = Nothing
+            PrintVaP1.DefaultPageSettings = New System.Drawing.Printing.PageSettings
             ToolStripProgressBar1.Value = 3
             SubTiskFiltrVaP()
             ToolStripProgressBar1.Value = 0

@@ -260,7 +260,7 @@ Partial Public Class MaloobchodSoupis
         ' An empty result prints nothing and shows no message.
         If MaloobchodSkladBindingSource.Count > 0 Then
 
-            PrintDocument1.DefaultPageSettings = Nothing
+            PrintDocument1.DefaultPageSettings = New System.Drawing.Printing.PageSettings
             ' Print runs to completion before the bar is set back to 0.
             ToolStripProgressBar1.Value = 3
             SubTiskFiltrVaP2()

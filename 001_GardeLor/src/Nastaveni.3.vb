@@ -421,6 +421,11 @@ Partial Public Class Nastaveni
             Me.HodnoceniTableAdapter.Fill(Me._MyDatabase_1DataSet.Hodnoceni)
             DnuZastavyTableAdapter.Connection = New SqlCeConnection(conStr1)
             Me.DnuZastavyTableAdapter.Fill(Me._MyDatabase_1DataSet.DnuZastavy)
+            ' Mono's grid with a new-row line adds an empty row while the table is still empty and
+            ' shows none of the filled rows until bound again.
+            DnuZastavyBindingSource.CancelEdit()
+            DnuZastavyDataGridView.DataSource = Nothing
+            DnuZastavyDataGridView.DataSource = DnuZastavyBindingSource
             SkupinyTableAdapter.Connection = New SqlCeConnection(conStr1)
             Me.SkupinyTableAdapter.Fill(Me._MyDatabase_1DataSet.Skupiny)
             DochazkaTableAdapter.Connection = New SqlCeConnection(conStr1)
@@ -560,11 +565,10 @@ Partial Public Class Nastaveni
     End Sub
 
     ''' <summary>
-    ''' A new row is dropped; for an existing one the user is asked whether to delete it, else the
-    ''' edit is undone.
+    ''' "Zrušit oprávnění": a new row is dropped, an existing user (opened by Upravit) is deleted.
     ''' </summary>
     Private Sub tlZrusitOpravneni_Click(sender As Object, e As EventArgs) Handles tlZrusitOpravneni.Click
-        If NovyZaznamAno <> "ano" AndAlso MessageBox.Show("Smazat uživatele " & tPass2.Text & "?", "Upozornění", MessageBoxButtons.YesNo) = DialogResult.Yes Then
+        If NovyZaznamAno <> "ano" And OpravneniBindingSource.Count > 0 Then
             OpravneniBindingSource.RemoveCurrent()
             Try
                 OpravneniTableAdapter.Connection = New SqlCeConnection(SpojeniCon(conStr1))

@@ -937,9 +937,10 @@ Public Class Pokladna
     End Sub
 
     Sub TiskPokladnyPD()
-        ' Assigning Nothing resets PrintDocument3's page settings to defaults, and those defaults
-        ' seed the voucher's page dialog instead of the report's last settings.
-        PrintDocument3.DefaultPageSettings = Nothing
+        ' A fresh PageSettings (what Nothing gives under .NET; Mono keeps Nothing) resets
+        ' PrintDocument3's page settings to defaults, and those defaults seed the voucher's page
+        ' dialog instead of the report's last settings.
+        PrintDocument3.DefaultPageSettings = New PageSettings
 
         PageSetupDialog1.PageSettings = PrintDocument3.DefaultPageSettings
         PageSetupDialog1.AllowOrientation = False

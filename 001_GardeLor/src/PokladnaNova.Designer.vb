@@ -66,6 +66,7 @@ Partial Class PokladnaNova
         Me.rbVklad.Checked = True
         Me.rbVklad.Location = New System.Drawing.Point(15, 12)
         Me.rbVklad.Name = "rbVklad"
+        Me.rbVklad.Size = New System.Drawing.Size(52, 17)
         Me.rbVklad.TabStop = True
         Me.rbVklad.Text = "Vklad"
         '
@@ -74,6 +75,7 @@ Partial Class PokladnaNova
         Me.rbVyber.AutoSize = True
         Me.rbVyber.Location = New System.Drawing.Point(100, 12)
         Me.rbVyber.Name = "rbVyber"
+        Me.rbVyber.Size = New System.Drawing.Size(52, 17)
         Me.rbVyber.Text = "Výběr"
         '
         'Label1

@@ -18,9 +18,9 @@ Public Class TiskPD
     '-------------------------------------------TISK PRIMO----------------------
     Private Sub TiskPokladnyPD()
 
-        ' Assigning Nothing makes PrintDocument create a new PageSettings, so the dialog starts
-        ' from defaults and not from the previous run's choices.
-        PrintPD.DefaultPageSettings = Nothing
+        ' A new PageSettings (Nothing under .NET makes one; Mono keeps Nothing), so the dialog
+        ' starts from defaults and not from the previous run's choices.
+        PrintPD.DefaultPageSettings = New Printing.PageSettings
         PageSetupDialogPD.PageSettings = PrintPD.DefaultPageSettings
         ' The layout uses fixed offsets, so orientation is locked.
         PageSetupDialogPD.AllowOrientation = False
@@ -307,7 +307,7 @@ Public Class TiskPD
     Private Sub TiskPokladnyPDSeSeznamem()
 
         ' Same reset as in TiskPokladnyPD. The page setup dialog is shared by both documents.
-        PrintPDSeSeznamem.DefaultPageSettings = Nothing
+        PrintPDSeSeznamem.DefaultPageSettings = New Printing.PageSettings
         PageSetupDialogPD.PageSettings = PrintPDSeSeznamem.DefaultPageSettings
         PageSetupDialogPD.AllowOrientation = False
 

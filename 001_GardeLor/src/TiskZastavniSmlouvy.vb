@@ -78,7 +78,7 @@ Public Class TiskZastavniSmlouvy
 
         ' Discards the previous page settings so the page setup dialog opens on fresh defaults
         ' each time.
-        PrintZastavniSmlouvy.DefaultPageSettings = Nothing
+        PrintZastavniSmlouvy.DefaultPageSettings = New Printing.PageSettings
 
         PageSetupDialogZastavniSmlouvy.PageSettings = PrintZastavniSmlouvy.DefaultPageSettings
         ' Orientation stays locked because every position in PrintPage assumes the same fixed

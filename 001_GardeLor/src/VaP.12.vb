@@ -188,6 +188,7 @@ Partial Public Class VaP
         Try
             Me.PokladnaBindingSource.EndEdit()
             Me.PokladnaBindingSource.AddNew()
+            Me.PokladnaBindingSource.MoveLast()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -304,11 +305,19 @@ Partial Public Class VaP
     ''' <summary>Mono writes a bound box back to its row only on Validating, not on EndEdit as .NET does; the item boxes are set from code (calculation, new item), so their bindings write at once.</summary>
     Sub VazbyIhned(ByVal c As Control)
         For Each b As Binding In c.DataBindings
-            If b.DataSource Is VaP2BindingSource Then b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            If b.DataSource Is VaP2BindingSource Then
+                b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                AddHandler b.Parse, AddressOf PrazdnyText
+            End If
         Next
         For Each d As Control In c.Controls
             VazbyIhned(d)
         Next
+    End Sub
+
+    ''' <summary>An empty box gives DBNull to a number or date column (as .NET does with formatting on).</summary>
+    Sub PrazdnyText(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso e.Value = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
 
     Private Sub VaP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -352,6 +361,7 @@ Partial Public Class VaP
             If ProdejVaP = "ano" Then
                 txVratit.ReadOnly = False
                 tlProdat.Visible = True
+                tlPrecenit.Visible = True
             End If
             If ReklamaceVaP = "ano" Then tlReklamace.Visible = True
             VaP2BindingSource_PositionChanged(Nothing, Nothing)
@@ -529,6 +539,20 @@ Partial Public Class VaP
         NahrejInfoFy()
         PokladnaZauctovaniPD()
         Close()
+    End Sub
+
+    Private Sub tlPrecenit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlPrecenit.Click
+        If VaP2BindingSource.Count = 0 Then Exit Sub
+        StaraCena = Val(VaP2BindingSource.Current("ProdejVaP").ToString)
+        NovaCena = Val(InputBox("Zadejte novou prodejní částku.", "Přecenění", StaraCena))
+        If NovaCena <= 0 Or NovaCena = StaraCena Then Exit Sub
+        PoznZmenaCeny = "Přeceněno z " & StaraCena & " na " & NovaCena & " (" & Now.ToShortDateString & ")" & If(VaP2BindingSource.Current("Poznamka2VaP").ToString = "", "", ", " & VaP2BindingSource.Current("Poznamka2VaP").ToString)
+        If PoznZmenaCeny.Length > 500 Then PoznZmenaCeny = PoznZmenaCeny.Substring(0, 500)
+        VaP2BindingSource.Current("ProdejVaP") = NovaCena
+        VaP2BindingSource.Current("Poznamka2VaP") = PoznZmenaCeny
+        VaP2BindingSource.EndEdit()
+        UlozitSmlouvuVaP()
+        NahrejSoucet()
     End Sub
 
     Private Sub tlReklamace_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlReklamace.Click

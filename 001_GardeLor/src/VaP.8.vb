@@ -7,7 +7,7 @@ Partial Public Class VaP
 
         ' Assigning Nothing gives the document fresh default page settings, so the dialog opens on
         ' defaults rather than on the previous choices.
-        PrintDocument1.DefaultPageSettings = Nothing
+        PrintDocument1.DefaultPageSettings = New Printing.PageSettings
         PageSetupDialog1.PageSettings = PrintDocument1.DefaultPageSettings
 
         ' Portrait only; every position below is a fixed offset from the margins.

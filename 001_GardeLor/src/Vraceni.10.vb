@@ -68,7 +68,7 @@ Partial Public Class Vraceni
 
     Sub SubTiskSklad03()
         ' PrintDocument2 (the cash voucher) twin of SubTiskSklad02.
-        PrintDocument2.DefaultPageSettings = Nothing
+        PrintDocument2.DefaultPageSettings = New Printing.PageSettings
         PageSetupDialog2.PageSettings = PrintDocument2.DefaultPageSettings
         PageSetupDialog2.AllowOrientation = False
         If PageSetupDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -149,11 +149,13 @@ Partial Public Class Vraceni
     Public Sub NovyZaznam()
         Zastavarna2BindingSource.EndEdit()
         Zastavarna2BindingSource.AddNew()
+        Zastavarna2BindingSource.MoveLast()
     End Sub
 
     Public Sub NovyZaznamPokl()
         PokladnaBindingSource.EndEdit()
         PokladnaBindingSource.AddNew()
+        PokladnaBindingSource.MoveLast()
     End Sub
 
     Public Sub UlozitPokladnu()

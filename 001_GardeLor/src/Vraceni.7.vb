@@ -10,7 +10,7 @@ Partial Public Class Vraceni
 
         ' Assigning Nothing gives fresh default settings, so the dialog does not open with the
         ' previous margins.
-        PrintDocument1.DefaultPageSettings = Nothing
+        PrintDocument1.DefaultPageSettings = New Printing.PageSettings
 
         PageSetupDialog1.PageSettings = PrintDocument1.DefaultPageSettings
 

@@ -58,7 +58,7 @@ Partial Public Class Vraceni2
 
     Sub SubTiskSklad03()
         ' PrintDocument2 (the cash voucher) twin of SubTiskSklad02.
-        PrintDocument2.DefaultPageSettings = Nothing
+        PrintDocument2.DefaultPageSettings = New Printing.PageSettings
         PageSetupDialog2.PageSettings = PrintDocument2.DefaultPageSettings
         PageSetupDialog2.AllowOrientation = False
         If PageSetupDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -139,11 +139,13 @@ Partial Public Class Vraceni2
     Public Sub NovyZaznam()
         Zastavarna2BindingSource.EndEdit()
         Zastavarna2BindingSource.AddNew()
+        Zastavarna2BindingSource.MoveLast()
     End Sub
 
     Public Sub NovyZaznamPokl()
         PokladnaBindingSource.EndEdit()
         PokladnaBindingSource.AddNew()
+        PokladnaBindingSource.MoveLast()
     End Sub
 
     Public Sub UlozitPokladnu()

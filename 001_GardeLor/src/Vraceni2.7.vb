@@ -12,7 +12,7 @@ Partial Public Class Vraceni2
     Public Sub SubTiskSklad02()
         ' Setting Nothing makes PrintDocument create new page settings, so the dialog starts from
         ' defaults instead of a setup chosen earlier.
-        Me.PrintDocument1.DefaultPageSettings = Nothing
+        Me.PrintDocument1.DefaultPageSettings = New Printing.PageSettings
 
         Me.PageSetupDialog1.PageSettings = Me.PrintDocument1.DefaultPageSettings
         Me.PageSetupDialog1.AllowOrientation = False

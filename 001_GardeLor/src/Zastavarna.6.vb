@@ -104,6 +104,7 @@ Partial Public Class Zastavarna
                 NactiKopii()
                 _MyDatabase_1DataSet.Zastavarna2.Clear()
                 NovaSmlouva()
+                NahrejSoucet()
                 ZapisKopii()
             End If
         End If
@@ -203,6 +204,8 @@ Partial Public Class Zastavarna
         Zastavarna2BindingSource.Current("DnuZastavarna") = KopieDnu
         Zastavarna2BindingSource.Current("PocetKovuZastavarna") = KopiePocetKovu
         Zastavarna2BindingSource.EndEdit()
+        Zastavarna2BindingSource.ResetBindings(False)
+        ZmenaPoziceZastavarny = ""
         ObnovitPolozku()
         VypocetPoplatku()
     End Sub
@@ -222,6 +225,8 @@ Partial Public Class Zastavarna
     End Sub
 
     Private Sub Zastavarna_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono validates every bound box on close; an empty number box would keep the window open.
+        e.Cancel = False
         Timer1.Stop()
         HlavniOkno.TopMost = False
         HlavniOkno.Enabled = True
@@ -386,7 +391,7 @@ Partial Public Class Zastavarna
     ''' Page setup, column positions and fonts, then the contract twice (Vraceni.7 pattern).
     ''' </summary>
     Sub SubTiskSklad02()
-        PrintDocument1.DefaultPageSettings = Nothing
+        PrintDocument1.DefaultPageSettings = New Printing.PageSettings
         PageSetupDialog1.PageSettings = PrintDocument1.DefaultPageSettings
         PageSetupDialog1.AllowOrientation = False
         If PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -400,7 +405,7 @@ Partial Public Class Zastavarna
     End Sub
 
     Sub SubTiskSklad03()
-        PrintDocument2.DefaultPageSettings = Nothing
+        PrintDocument2.DefaultPageSettings = New Printing.PageSettings
         PageSetupDialog2.PageSettings = PrintDocument2.DefaultPageSettings
         PageSetupDialog2.AllowOrientation = False
         If PageSetupDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -969,6 +969,7 @@ Partial Public Class Zastavarna
     Private Sub LbDnyZastavy_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LbDnyZastavy.SelectedIndexChanged
         If LbDnyZastavy.Focused And LbDnyZastavy.SelectedIndex >= 0 Then
             txDny.Text = LbDnyZastavy.Text
+            Zastavarna2BindingSource.Current("DnuZastavarna") = Val(LbDnyZastavy.Text)
             VypocetZastavy()
         End If
     End Sub

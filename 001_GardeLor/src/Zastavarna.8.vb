@@ -371,6 +371,9 @@ Partial Public Class Zastavarna
         If r("StavZastavarna").ToString = "" Then r("StavZastavarna") = "Aktivní"
         If r("UctovalZastavrna").ToString = "" Then r("UctovalZastavrna") = Uctuje
         If r("VIPZastavarna").ToString = "" Then r("VIPZastavarna") = "ne"
+        For Each sloupec As String In New String() {"GramuZastavarna", "KcZaGramZastavarna", "ProdejZastavarna", "PocetKovuZastavarna"}
+            If r(sloupec) Is DBNull.Value Then r(sloupec) = 0
+        Next
         If r("PredmetZastavarna").ToString = "" Then
             MessageBox.Show("Nezadali jste potřební údaje.", "Upozornění")
             txPredmet.Focus()
@@ -494,6 +497,7 @@ Partial Public Class Zastavarna
     Public Sub NovyZaznamPokl()
         PokladnaBindingSource.EndEdit()
         PokladnaBindingSource.AddNew()
+        PokladnaBindingSource.MoveLast()
     End Sub
 
     Public Sub UlozitSmlouvuZastavarny()

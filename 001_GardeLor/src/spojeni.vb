@@ -259,6 +259,7 @@ Public Class spojeni
             ' is kept.
             Pokladna.PokladnaBindingSource.EndEdit()
             Pokladna.PokladnaBindingSource.AddNew()
+            Pokladna.PokladnaBindingSource.MoveLast()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -19,28 +19,19 @@ Public Class CashTests
         nova.Show()
         Prvek(nova, "tCastka").Text = "500"
         Prvek(nova, "cbPoznamka").Text = "Vklad do pokladny"
+        Dim pokl = Vychozi("Pokladna")
+        Dim stran = 0
+        AddHandler CType(Prvek(pokl, "PrintDocument1"), PrintDocument).PrintPage, Sub() stran += 1
         Klik(nova, "btUlozit_Click")
 
         Assert.Equal({"Ostatní", "60000001", "500", "Vklad do pokladny", "Vklad", "10500"},
                      Dotaz("SELECT TypPlatbyPokladna, CisloDokladuPokladna, CastkaPokladna, PoznamkaPokladna, StavPokladna, NaPokladnePokladna FROM Pokladna"))
         Assert.Equal({"60000001", "10500"}, Dotaz("SELECT OPrijmovyNastaveni, ONaPokladne FROM Nastaveni"))
-        ' Pokladna was reopened on the new entry; its voucher is drawn from that row.
-        Dim pokl = Vychozi("Pokladna")
-        Assert.True(Vykresli(pokl, "PrintDocument1"))
+        ' Pokladna was reopened on the new entry and printed its voucher from that row.
+        Assert.Equal(1, stran)
         Assert.Equal("60000001", pokl.PDCislo)
         Assert.Equal(500.0, pokl.CastakSPokladny)
     End Sub
-
-    ''' <summary>Draws the form's document page (its PrintPage handler) into a bitmap; True when something was drawn.</summary>
-    Private Function Vykresli(form As Object, dokument As String) As Boolean
-        Dim doc As PrintDocument = Prvek(form, dokument)
-        Dim ps = doc.DefaultPageSettings
-        Using bmp As New Bitmap(ps.Bounds.Width, ps.Bounds.Height), g = Graphics.FromImage(bmp)
-            g.Clear(Color.White)
-            Volej(form, dokument & "_PrintPage", doc, New PrintPageEventArgs(g, ps.Bounds, ps.Bounds, ps))
-            Return Enumerable.Range(0, bmp.Width \ 4).Any(Function(x) Enumerable.Range(0, bmp.Height \ 4).Any(Function(y) bmp.GetPixel(x * 4, y * 4).R < 128))
-        End Using
-    End Function
 
     <Fact>
     Public Sub ProdejOdeslanNaEetSFikBkpPkp()

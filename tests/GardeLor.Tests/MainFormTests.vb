@@ -119,4 +119,45 @@ Public Class MainFormTests
         okno.Close()
     End Sub
 
+    ''' <summary>Runs akce with the file dialog confirmed (its Open button) and message boxes answered Yes (the Databaze timer paused).</summary>
+    Private Shared Sub OdpovidejAno(akce As Action)
+        Dim hodiny = CType(GetType(Databaze).GetProperty("Hodiny", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
+        hodiny.Stop()
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.Modal Then
+                                       Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       If text IsNot Nothing Then
+                                           Zpravy.Add(CStr(text.GetValue(f)))
+                                           f.DialogResult = DialogResult.Yes
+                                       Else
+                                           f.AcceptButton.PerformClick()
+                                       End If
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        akce()
+        t.Stop()
+        hodiny.Start()
+    End Sub
+
+    <Fact>
+    Public Sub NahratDatabaziZPosledniZalohy()
+        Dim slozka = NovaDatabaze()
+        Sql("UPDATE Nastaveni SET OCestaZalozyNastaveni = '" & Path.Combine(slozka, "z1") & "', OCestaZalohy2Nastaveni = '" & Path.Combine(slozka, "z2") & "'")
+        Dim okno = Otevri()
+        Klik(okno, "MZaloha_Click")
+        Dim konec = Now.AddSeconds(20)
+        Do While Not Zpravy.Any(Function(z) z.StartsWith("Záloha")) And Now < konec
+            Application.DoEvents()
+        Loop
+        Sql("INSERT INTO Skupiny ([ID-Skupin], Skupiny) VALUES (99, 'Po záloze')")
+        OdpovidejAno(Sub() Klik(okno, "MNahratData_Click"))
+        Assert.Contains("Databáze nahrána.", Zpravy)
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Skupiny WHERE Skupiny = 'Po záloze'")))
+        okno.Close()
+    End Sub
+
 End Class

@@ -94,6 +94,8 @@ Public Class PawnTests
         ' 14 days: 10 % of 1000; 7 days: 5 % of 500 = 25, raised to the minimum fee of 100.
         Assert.Equal(1100D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Vrtačka' AND KodSkupinyZastavarna = 8")))
         Assert.Equal(600D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Kytara' AND KodSkupinyZastavarna = 9")))
+        ' Vrácení reads these as numbers; an item without gold details stores 0, not NULL.
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Zastavarna WHERE GramuZastavarna IS NULL OR KcZaGramZastavarna IS NULL OR ProdejZastavarna IS NULL OR PocetKovuZastavarna IS NULL")))
         Assert.Equal(-1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND CisloDokladuPokladna = '50000001' AND CisloSmluvPokladna = '10000001'")))
         Assert.Equal(8500D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
         Assert.Equal("10000001", Sql("SELECT ZSmlouvaNastaveni FROM Nastaveni").ToString)

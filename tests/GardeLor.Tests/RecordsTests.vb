@@ -55,7 +55,7 @@ Public Class RecordsTests
         Dim f As New Adresar
         f.Show()
         VyplnZakaznika(f, "850505/4321")
-        Assert.Equal(2L, CLng(Sql("SELECT [ID-Adresar] FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák' AND PSCAdresar = '602 00'")))
+        Assert.Equal(2L, CLng(Sql("SELECT [ID-Adresar] FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák' AND PSCAdresar = '602 00' AND VIPAdresar = 'ano'")))
         Assert.Equal("Novák", Sql("SELECT PrijmeniAdresar FROM Adresar WHERE [ID-Adresar] = 1"))
         Prvek(f, "Param2ToolStripTextBox").Text = "Dvo"
         Klik(f, "FillToolStripButton_Click_1")
@@ -119,6 +119,9 @@ Public Class RecordsTests
         Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (2, 'Oprava', 'Čištění', 50)")
         Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (3, 'Gravírování', 'Písmeno', 20)")
         Sql("UPDATE Nastaveni SET eet = '0'")
+        ' Earlier rows must stay as they are (Mono's AddNew leaves Current on the first row).
+        Sql("INSERT INTO Pokladna ([ID-Pokladny], CastkaPokladna, StavPokladna) VALUES (1, 70, 'Vklad')")
+        Sql("INSERT INTO Sluzby ([ID-Sluzby], Nazev, Produkt, [Cena celkem]) VALUES (1, 'Gravírování', 'Písmeno', 20)")
         Dim okno = OknoPrihlasene()
         Dim sluzba As ComboBox = Prvek(okno, "ComboBox2")
         sluzba.SelectedIndex = sluzba.FindStringExact("Oprava")
@@ -140,7 +143,9 @@ Public Class RecordsTests
         Klik(okno, "tlProdatSluzbu_Click")
         Dim stranka As Bitmap = nahled.GetPreviewPageInfo().Single().Image
         Assert.True(Enumerable.Range(0, stranka.Width \ 4).Any(Function(x) Enumerable.Range(0, stranka.Height \ 4).Any(Function(y) stranka.GetPixel(x * 4, y * 4).R < 128)))
-        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Sluzby WHERE DokladSluzby = '60000001' AND Nazev = 'Oprava'")))
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Sluzby WHERE DokladSluzby = '60000001' AND Nazev = 'Oprava' AND [ID-Sluzby] > 1")))
+        Assert.Equal(70D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE [ID-Pokladny] = 1")))
+        Assert.Equal("Písmeno", Sql("SELECT Produkt FROM Sluzby WHERE [ID-Sluzby] = 1"))
         Assert.Equal(150D, CDec(Sql("SELECT [Cena celkem] FROM Sluzby WHERE Produkt = 'Výměna baterie'")))
         Assert.Equal(200D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE CisloDokladuPokladna = '60000001' AND StavPokladna = 'Vklad' AND UctovalPokladna = 'admin'")))
         Assert.Equal(10200D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
@@ -148,6 +153,25 @@ Public Class RecordsTests
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM SluzbyKosik")))
         Assert.Equal(200.0, eet_class.celkova_castka)
         okno.Close()
+    End Sub
+
+    <Fact>
+    Public Sub KatalogSluzebNovaAUpravena()
+        NovaDatabaze()
+        Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (4, 'Oprava', 'Čištění', 50)")
+        Dim f As New SluzbySklad
+        f.Show()
+        Dim mrizka As DataGridView = Prvek(f, "AdresarDataGridView")
+        mrizka.Rows(0).Cells("CenaZaKsDataGridViewTextBoxColumn").Value = 60
+        Klik(f, "NovýZáznamToolStripMenuItem_Click")
+        Dim novy = mrizka.Rows(1)
+        novy.Cells("NazevDataGridViewTextBoxColumn").Value = "Gravírování"
+        novy.Cells("ProduktDataGridViewTextBoxColumn").Value = "Písmeno"
+        novy.Cells("CenaZaKsDataGridViewTextBoxColumn").Value = 20
+        Klik(f, "Z3_Click")
+        Assert.Equal("Písmeno", Sql("SELECT Produkt FROM SluzbySoupis WHERE [ID-SluzbyS] = 5 AND Nazev = 'Gravírování' AND [Cena za ks] = 20"))
+        Assert.Equal(60D, CDec(Sql("SELECT [Cena za ks] FROM SluzbySoupis WHERE [ID-SluzbyS] = 4 AND Produkt = 'Čištění'")))
+        f.Close()
     End Sub
 
     <Fact>

@@ -93,6 +93,20 @@ Public Class RetailTests
     End Sub
 
     <Fact>
+    Public Sub PrijemNajdeZboziPodleUlozenehoEan()
+        Zacni()
+        Skladem(1, "Prsten", 1, 242)
+        Dim f = Prijem(OknoPrihlasene())
+        Prvek(f, "tEan").Text = "8591"
+        Volej(f, "ProjdiDetailEan")
+        Assert.Equal("Prsten", Prvek(f, "tPredmet").Text)
+        Dim novy As New MaloobchodNovy
+        Volej(novy, "NahrejPredmet2")
+        Assert.Equal(242D, CDec(CType(Prvek(novy, "_MyDatabase_1DataSet"), DataSet).Tables("MaloobchodPredmet2").Rows(0)("ProdejMalSPDH")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
     Public Sub PolozkaBezNakupniCenyOdmitnuta()
         Zacni()
         Dim okno = OknoPrihlasene()

@@ -83,6 +83,44 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub UzivatelUpravenAZrusen()
+        NovyUzivatelSePrihlasi()
+        Zpravy.Clear()
+        Dim f = Otevri()
+        Prvek(f, "TabControl1").SelectedIndex = 1
+        Dim uzivatele As BindingSource = Prvek(f, "OpravneniBindingSource")
+        uzivatele.Position = uzivatele.Find("Jmeno", "jana")
+        Klik(f, "Button1_Click")
+        Napis(f, "tPass3", "nove")
+        Klik(f, "tlUlozitOpravneni_Click")
+        Assert.Equal("nove", Sql("SELECT Heslo FROM Opravneni WHERE Jmeno = 'jana'"))
+        uzivatele.Position = uzivatele.Find("Jmeno", "jana")
+        Klik(f, "Button1_Click")
+        Klik(f, "tlZrusitOpravneni_Click")
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Opravneni WHERE Jmeno = 'jana'")))
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Opravneni")))
+        Assert.Empty(Zpravy)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RocniVysledkyVytisteny()
+        NovaDatabaze()
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], StavZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, ZastavenoZaZastavarna, VracenoZastavarna) VALUES (1, 'Ukončené', '2023-03-05 10:00:00', '2023-04-02 10:00:00', 5000, 6000)")
+        Dim f = Otevri()
+        Prvek(f, "NumericUpDown9").Value = 2023
+        Assert.Equal(FormatCurrency(1000, 0), CStr(Prvek(f, "txC").Text))
+        ' The page setup and the preview are answered OK; the preview's Print button then prints.
+        Klik(f, "ZasTisk_Click")
+        Dim doc As PrintDocument = Prvek(f, "PrintDocument4")
+        Dim nahled As New PreviewPrintController
+        doc.PrintController = nahled
+        doc.Print()
+        Assert.Single(nahled.GetPreviewPageInfo())
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub NovaSkupina()
         NovaDatabaze()
         Dim f = Otevri()

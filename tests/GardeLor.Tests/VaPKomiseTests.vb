@@ -63,6 +63,50 @@ Public Class VaPKomiseTests
         Nastav("RCVaPForm", "%")
     End Sub
 
+    Private Shared Sub KomiseRadek(stav As String)
+        Sql("INSERT INTO Komise ([ID-Komise], SmlouvaKomise, DokladKomise, StavKomise, PredmetKomise, KodSkupinyKomise, KodAdresareKomise, NakupKomise, RabatKomise, ProdejKomise, DoporucenyKomise) " &
+            "VALUES (1, '30000001', '1', '" & stav & "', 'Kolo', 1, 0, 1000, 200, 1200, 1200)")
+        Nastav("SmlouvaKomiseForm", "30000001")
+        Nastav("DokladKomiseForm", "1")
+        Nastav("RCKomiseForm", "%")
+    End Sub
+
+    <Fact>
+    Public Sub ProdejBezNakupuZapiseVydejIPrijem()
+        BezEET()
+        Nastav("ProdejVaPBezN", "ano")
+        Dim f As New VaP
+        f.Show()
+        Polozka(f, "Kolo", "Sportovní potřeby", "700", "1100")
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(f, "tlProdetBezNakupu_Click")
+        Assert.Equal("Prodáno", Sql("SELECT StavVaP FROM VaP"))
+        Assert.Equal(-700D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr'")))
+        Assert.Equal(1100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad'")))
+        Assert.Equal(10400D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+    End Sub
+
+    <Fact>
+    Public Sub KomiseVraceniAReklamace()
+        BezEET()
+        KomiseRadek("Skladem")
+        Nastav("VraceniMajiteliKomise", "ano")
+        Dim f As New Komise
+        f.Show()
+        Klik(f, "tlVratit_Click")
+        Assert.Equal("Vrácení zboží", Sql("SELECT StavKomise FROM Komise"))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
+
+        Sql("UPDATE Komise SET StavKomise = 'Prodáno'")
+        Nastav("ReklamaceKomise", "ano")
+        f = New Komise
+        f.Show()
+        Klik(f, "tlReklamace_Click")
+        Assert.Equal("V reklamační lhůtě", Sql("SELECT StavKomise FROM Komise"))
+        Assert.Equal(-1200D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'Komise'")))
+        Assert.Equal(8800D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+    End Sub
+
     <Fact>
     Public Sub NakupDvouPolozekSeZapisemDoPokladny()
         BezEET()

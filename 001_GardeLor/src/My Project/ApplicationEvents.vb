@@ -9,6 +9,10 @@ Namespace My
             If kultura.NumberFormat.NaNSymbol = "" Then kultura.NumberFormat.NaNSymbol = "NaN"
             Threading.Thread.CurrentThread.CurrentCulture = kultura
             Globalization.CultureInfo.DefaultThreadCurrentCulture = kultura
+            ' Mono ends the program on an error in an event handler; .NET Framework shows this dialog.
+            AddHandler Windows.Forms.Application.ThreadException, Sub(s, a)
+                                                                       If New Windows.Forms.ThreadExceptionDialog(a.Exception).ShowDialog() = Windows.Forms.DialogResult.Abort Then Windows.Forms.Application.Exit()
+                                                                   End Sub
         End Sub
     End Class
 End Namespace

@@ -110,6 +110,8 @@ Namespace _MyDatabase_1DataSetTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "MaloobchodPredmet2"
             tableMapping.ColumnMappings.Add("PredmetMal", "PredmetMal")
+            tableMapping.ColumnMappings.Add("ProdejMalBezDPH", "ProdejMalBezDPH")
+            tableMapping.ColumnMappings.Add("ProdejMalSPDH", "ProdejMalSPDH")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -126,9 +128,10 @@ Namespace _MyDatabase_1DataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        PredmetMal"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+            Me._commandCollection(0).CommandText = "SELECT        PredmetMal, ProdejMalBezDPH, ProdejMalSPDH"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "FROM            Maloobchod"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "GROUP BY PredmetMal"
+                "WHERE        [ID-Mal] IN (SELECT MAX([ID-Mal]) FROM Maloobchod GROUP BY PredmetMal)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "ORDER BY PredmetMal"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

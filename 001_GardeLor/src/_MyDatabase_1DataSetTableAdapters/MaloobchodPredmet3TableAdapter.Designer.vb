@@ -134,7 +134,7 @@ Namespace _MyDatabase_1DataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT        Maloobchod.PredmetMal, Maloobchod.ProdejMalBezDPH, Maloobchod.Prod"& _ 
                 "ejMalSPDH, Maloobchod.KodSkupinyMal, MaloobchodSkupiny.Nazev, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                         Maloobchod.DatumNakupuMal, Maloobchod.Poznamka2Mal"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                         Maloobchod.DatumNakupuMal, Maloobchod.EanMal AS Poznamka2Mal"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "FROM            Maloobchod INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         MaloobchodSkupiny ON Maloobchod.KodSkupinyMal = Maloobc"& _ 
                 "hodSkupiny.[ID-Skupiny]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
