@@ -17,6 +17,11 @@ Public Module Databaze
         Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & Path.Combine(slozka, "Data.sdf") & """ "".read '" & skript & "'""") With {.UseShellExecute = False})
         p.WaitForExit()
         AppDomain.CurrentDomain.SetData("DataDirectory", slozka)
+        ' Each test starts like a fresh program: the previous test's default form instances go.
+        Dim forms = GetType(GardeLor.HlavniOkno).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        For Each f In forms.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance).Where(Function(x) x.CanWrite)
+            f.SetValue(forms, Nothing)
+        Next
         ' As the program's Startup does: Mono's cs-CZ culture has an empty NaN symbol.
         Dim kultura = CType(Globalization.CultureInfo.CurrentCulture.Clone(), Globalization.CultureInfo)
         If kultura.NumberFormat.NaNSymbol = "" Then kultura.NumberFormat.NaNSymbol = "NaN"
