@@ -115,15 +115,6 @@ Public Class CashTests
         Return port
     End Function
 
-    Private Function Vychozi(jmeno As String) As Object
-        Dim forms = GetType(Pokladna).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)
-        Return forms.GetType().GetProperty(jmeno, Skryte).GetValue(forms)
-    End Function
-
-    Private Function Prvek(o As Object, jmeno As String) As Object
-        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
-    End Function
-
     Private Sub Spust(program As String, argumenty As String, slozka As String)
         Dim p = Process.Start(New ProcessStartInfo(program, argumenty) With {.WorkingDirectory = slozka, .UseShellExecute = False, .RedirectStandardError = True})
         p.StandardError.ReadToEnd()

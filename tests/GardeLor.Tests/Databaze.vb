@@ -58,4 +58,41 @@ Public Module Databaze
     Public Function Klik(o As Object, jmeno As String) As Object
         Return Volej(o, jmeno, o, EventArgs.Empty)
     End Function
+
+    Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    ''' <summary>Runs one SQL command on the test's Data.sdf; the first value of the answer.</summary>
+    Public Function Sql(prikaz As String) As Object
+        Using spojeni As New SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
+            spojeni.Open()
+            Using c As New SqlServerCe.SqlCeCommand(prikaz, spojeni)
+                Return c.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A control or component of a form by its field name (designer fields are Friend).</summary>
+    Public Function Prvek(o As Object, jmeno As String) As Object
+        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
+    End Function
+
+    ''' <summary>The default instance (My.Forms) of a form, as the program opens it.</summary>
+    Public Function Vychozi(jmeno As String) As Object
+        Dim forms = GetType(GardeLor.HlavniOkno).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)
+        Return forms.GetType().GetProperty(jmeno, Skryte).GetValue(forms)
+    End Function
+
+    ''' <summary>Sets a global of Module1 (a Friend module), as the main window's buttons do.</summary>
+    Public Sub Nastav(jmeno As String, hodnota As Object)
+        GetType(GardeLor.HlavniOkno).Assembly.GetType("GardeLor.Module1").GetField(jmeno).SetValue(Nothing, hodnota)
+    End Sub
+
+    ''' <summary>Types into a bound box and leaves it, as the user does (the binding writes its value).</summary>
+    Public Sub Napis(f As Object, jmeno As String, text As String)
+        Dim box As Control = Prvek(f, jmeno)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
 End Module

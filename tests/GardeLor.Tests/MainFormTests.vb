@@ -5,20 +5,6 @@ Imports GardeLor
 
 Public Class MainFormTests
 
-    Private Shared Function Sql(prikaz As String) As Object
-        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
-            spojeni.Open()
-            Using c As New SqlCeCommand(prikaz, spojeni)
-                Return c.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    ''' <summary>A Friend control or component of the window.</summary>
-    Private Shared Function Prvek(o As Object, jmeno As String) As Object
-        Return o.GetType().GetProperty(jmeno, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(o)
-    End Function
-
     Private Shared Function Den(dnu As Integer) As String
         Return Today.AddDays(dnu).ToString("yyyy-MM-dd HH:mm:ss")
     End Function

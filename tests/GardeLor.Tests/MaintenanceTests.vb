@@ -7,24 +7,6 @@ Imports GardeLor
 Public Class MaintenanceTests
     Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
 
-    Private Shared Function Vychozi(jmeno As String) As Object
-        Dim forms = GetType(HlavniOkno).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)
-        Return forms.GetType().GetProperty(jmeno, Skryte).GetValue(forms)
-    End Function
-
-    Private Shared Function Prvek(o As Object, jmeno As String) As Object
-        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
-    End Function
-
-    Private Shared Function Sql(prikaz As String) As Object
-        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
-            spojeni.Open()
-            Using c As New SqlCeCommand(prikaz, spojeni)
-                Return c.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     <Fact>
     Public Sub GeneratorUkazeDnyAKlicSCislemPokladnyADatem()
         NovaDatabaze()

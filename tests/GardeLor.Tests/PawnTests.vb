@@ -4,40 +4,7 @@ Imports GardeLor
 
 Public Class PawnTests
 
-    Private Shared Function Sql(prikaz As String) As Object
-        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
-            spojeni.Open()
-            Using c As New SqlCeCommand(prikaz, spojeni)
-                Return c.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
-
-    Private Shared Function Prvek(o As Object, jmeno As String) As Object
-        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
-    End Function
-
-    ''' <summary>Sets a global of Module1 (a Friend module), as the main window's buttons do.</summary>
-    Private Shared Sub Nastav(jmeno As String, hodnota As Object)
-        GetType(Zastavarna).Assembly.GetType("GardeLor.Module1").GetField(jmeno).SetValue(Nothing, hodnota)
-    End Sub
-
-    ''' <summary>The default instance (My.Forms) the main window opens.</summary>
-    Private Shared Function Vychozi(jmeno As String) As Object
-        Dim forms = GetType(Zastavarna).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)
-        Return forms.GetType().GetProperty(jmeno, Skryte).GetValue(forms)
-    End Function
-
-    ''' <summary>Types into a box and leaves it (the binding writes on validation).</summary>
-    Private Shared Sub Napis(f As Object, jmeno As String, text As String)
-        Dim box As Control = Prvek(f, jmeno)
-        box.Text = text
-        For Each b As Binding In box.DataBindings
-            b.WriteValue()
-        Next
-    End Sub
 
     Private Shared Sub Enter(f As Object, jmeno As String)
         Volej(f, jmeno & "_KeyPress", Prvek(f, jmeno), New KeyPressEventArgs(ChrW(13)))

@@ -5,29 +5,6 @@ Imports GardeLor
 
 Public Class RecordsTests
 
-    Private Shared Function Sql(prikaz As String) As Object
-        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
-            spojeni.Open()
-            Using c As New SqlCeCommand(prikaz, spojeni)
-                Return c.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    ''' <summary>A control or component of the form by its field name (designer fields are Friend).</summary>
-    Private Shared Function Prvek(o As Object, jmeno As String) As Object
-        Return o.GetType().GetProperty(jmeno, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
-    End Function
-
-    ''' <summary>Types into a bound box and leaves it, as the user does (the binding writes on validation).</summary>
-    Private Shared Sub Napis(f As Object, jmeno As String, text As String)
-        Dim box As Control = Prvek(f, jmeno)
-        box.Text = text
-        For Each b As Binding In box.DataBindings
-            b.WriteValue()
-        Next
-    End Sub
-
     Private Shared Sub VyplnZakaznika(f As Adresar, rc As String)
         Klik(f, "NovýZáznamToolStripMenuItem_Click")
         If rc <> "" Then Napis(f, "A3", rc)

@@ -4,19 +4,6 @@ Imports GardeLor
 
 Public Class RetailTests
 
-    Private Shared Function Sql(prikaz As String) As Object
-        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
-            spojeni.Open()
-            Using c As New SqlCeCommand(prikaz, spojeni)
-                Return c.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Shared Function Prvek(o As Object, jmeno As String) As Object
-        Return o.GetType().GetProperty(jmeno, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
-    End Function
-
     ''' <summary>Types into a box and leaves it (bound boxes write on leaving, LostFocus recalculates).</summary>
     Private Shared Sub Napis(f As Object, jmeno As String, text As String)
         Dim box As Control = Prvek(f, jmeno)

@@ -8,28 +8,6 @@ Imports GardeLor
 Public Class SettingsTests
     Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
 
-    Private Shared Function Sql(prikaz As String) As Object
-        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
-            spojeni.Open()
-            Using c As New SqlCeCommand(prikaz, spojeni)
-                Return c.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Shared Function Prvek(o As Object, jmeno As String) As Object
-        Return o.GetType().GetProperty(jmeno, Skryte).GetValue(o)
-    End Function
-
-    ''' <summary>Types into a box and leaves it (a bound box writes its value on leaving).</summary>
-    Private Shared Sub Napis(f As Object, jmeno As String, text As String)
-        Dim box As Control = Prvek(f, jmeno)
-        box.Text = text
-        For Each b As Binding In box.DataBindings
-            b.WriteValue()
-        Next
-    End Sub
-
     ''' <summary>The default instance, as Admin > Nastavení and promenne use it; shown, so Load runs.</summary>
     Private Shared Function Otevri() As Nastaveni
         Dim forms = GetType(Nastaveni).Assembly.GetType("GardeLor.My.MyProject").GetProperty("Forms", Skryte).GetValue(Nothing)

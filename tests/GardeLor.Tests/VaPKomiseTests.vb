@@ -4,24 +4,6 @@ Imports GardeLor
 
 Public Class VaPKomiseTests
 
-    Private Shared Function Sql(prikaz As String) As Object
-        Using spojeni As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
-            spojeni.Open()
-            Using c As New SqlCeCommand(prikaz, spojeni)
-                Return c.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Shared Function Prvek(o As Object, jmeno As String) As Object
-        Return o.GetType().GetProperty(jmeno, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(o)
-    End Function
-
-    ''' <summary>Sets a global of Module1 (a Friend module), as the main window's buttons do.</summary>
-    Private Shared Sub Nastav(jmeno As String, hodnota As Object)
-        GetType(VaP).Assembly.GetType("GardeLor.Module1").GetField(jmeno).SetValue(Nothing, hodnota)
-    End Sub
-
     Private Shared Function Hodnota(jmeno As String) As Object
         Return GetType(VaP).Assembly.GetType("GardeLor.Module1").GetField(jmeno).GetValue(Nothing)
     End Function
