@@ -1,11 +1,8 @@
 ' Maintenance: the trial key generator, the reset of the database (Vymaz), the help window and the
 ' Excel import's grid-to-table path, each opened from the main window's menu.
-Imports System.Data.SqlServerCe
-Imports System.Reflection
 Imports GardeLor
 
 Public Class MaintenanceTests
-    Private Const Skryte = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
 
     <Fact>
     Public Sub GeneratorUkazeDnyAKlicSCislemPokladnyADatem()

@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Imports System.Drawing.Printing
 Imports System.Reflection
 Imports GardeLor

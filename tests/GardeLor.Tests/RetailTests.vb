@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Imports System.Reflection
 Imports GardeLor
 

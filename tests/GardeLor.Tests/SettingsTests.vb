@@ -1,6 +1,5 @@
 ' Settings window (Nastaveni): settings saved and read back by promenne, users that can log in,
 ' groups, the Zastavárna statistics and the contract texts.
-Imports System.Data.SqlServerCe
 Imports System.Drawing.Printing
 Imports System.Reflection
 Imports GardeLor

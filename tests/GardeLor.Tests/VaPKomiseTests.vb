@@ -1,5 +1,3 @@
-Imports System.Data.SqlServerCe
-Imports System.Reflection
 Imports GardeLor
 
 Public Class VaPKomiseTests
