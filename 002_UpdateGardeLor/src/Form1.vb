@@ -48,7 +48,7 @@ Public Class Form1
                 Label3.Visible = True
             End If
             Me.Close()
-            System.Diagnostics.Process.Start(My.Computer.FileSystem.CurrentDirectory & "\GardeLor.exe")
+            System.Diagnostics.Process.Start(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "GardeLor.exe"))
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

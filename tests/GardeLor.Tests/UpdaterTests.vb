@@ -5,7 +5,7 @@ Imports System.Net
 Public Class UpdaterTests
     Private ReadOnly Bin As String = AppDomain.CurrentDomain.BaseDirectory
     Private ReadOnly Slozka As String = Path.Combine(Path.GetTempPath(), "gardelor-upd-" & Guid.NewGuid().ToString("N"))
-    ' Started without arguments UpdateServer.exe exits at once: it stands in for the GardeLor.exe the updater restarts.
+    ' Started without arguments UpdateServer.exe exits at once: it stands in for an installed GardeLor.exe.
     Private ReadOnly Kratky As String = Path.Combine(Bin, "UpdateServer.exe")
 
     Private Sub Aktualizuj(verze As String, mistni As String, naServeru As String)
@@ -43,10 +43,29 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub NovaVerzeNahradiGardeLor()
-        Aktualizuj("1.0.0.1", Path.Combine(Bin, "GardeLor.exe"), Kratky)
-        Assert.Equal(File.ReadAllBytes(Kratky), File.ReadAllBytes(Path.Combine(Slozka, "GardeLor.exe")))
+    Public Sub NovaVerzeNahradiGardeLorAPustiHo()
+        ' The program folder holds GardeLor's assemblies; the downloaded GardeLor.exe is the real one.
+        Directory.CreateDirectory(Slozka)
+        For Each dll In Directory.GetFiles(Bin, "*.dll")
+            File.Copy(dll, Path.Combine(Slozka, Path.GetFileName(dll)))
+        Next
+        Aktualizuj("1.0.0.1", Kratky, Path.Combine(Bin, "GardeLor.exe"))
+        Assert.Equal(File.ReadAllBytes(Path.Combine(Bin, "GardeLor.exe")), File.ReadAllBytes(Path.Combine(Slozka, "GardeLor.exe")))
         Assert.False(File.Exists(Path.Combine(Slozka, "GardeLor.exe.rem")))
+        ' The restarted GardeLor has the program folder as its base folder: it loads System.Data.SqlServerCe from there.
+        Dim sqlCe = Path.Combine(Slozka, "System.Data.SqlServerCe.dll"), pid = 0
+        Dim konec = Date.Now.AddSeconds(30)
+        While pid = 0 AndAlso Date.Now < konec
+            For Each d In Directory.GetDirectories("/proc")
+                Try
+                    If File.ReadAllText(Path.Combine(d, "maps")).Contains(sqlCe) Then pid = CInt(Path.GetFileName(d))
+                Catch
+                End Try
+            Next
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.NotEqual(0, pid)
+        Process.GetProcessById(pid).Kill()
     End Sub
 
     <Fact>
