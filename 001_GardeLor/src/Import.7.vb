@@ -369,7 +369,8 @@ Partial Public Class Import
         ' cash-desk import.
         cisloRadkuID = DochazkaImportBindingSource.Count + 1
         cisloRadku = -1
-        For i = 0 To DataGridView11.RowCount
+        For i = 0 To DataGridView11.RowCount - 1
+            If DataGridView11.Rows(i).IsNewRow Then Exit For
             cisloRadku = cisloRadku + 1
             DochazkaImportBindingSource.AddNew()
             DochazkaImportBindingSource.MoveLast()

@@ -59,7 +59,7 @@ Public Class MaintenanceTests
     End Sub
 
     <Fact>
-    Public Sub ImportZapiseRadkyZTabulkyDoAdresare()
+    Public Sub ImportZapiseRadkyZTabulkyDoAdresareADochazky()
         NovaDatabaze()
         Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar) VALUES (1, 'Eva')")
         Dim okno As Form = Vychozi("HlavniOkno")
@@ -78,6 +78,18 @@ Public Class MaintenanceTests
         Assert.Equal("Jan Novák Brno", Sql("SELECT JmenoAdresar || ' ' || PrijmeniAdresar || ' ' || MestoAdresar FROM Adresar WHERE [ID-Adresar] = 7"))
         Assert.Equal("Eva", Sql("SELECT JmenoAdresar FROM Adresar WHERE [ID-Adresar] = 1"))
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Adresar")))
+
+        ' Attendance (tab Docházka, nactiexcel7): only the sheet's rows are saved.
+        Dim dochazka As New DataTable
+        For i = 0 To 3
+            dochazka.Columns.Add("F" & i)
+        Next
+        dochazka.Rows.Add("Eva Malá", "2020-05-04 08:00", "2020-05-04 16:00", "8")
+        Prvek(import, "DataGridView11").DataSource = dochazka
+        Klik(import, "Button19_Click")
+        Klik(import, "Button17_Click")
+        Assert.Equal("Eva Malá", Sql("SELECT group_concat(Jmeno) FROM Dochazka"))
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Dochazka")))
         import.Close()
         Assert.True(okno.Enabled)
     End Sub
