@@ -42,7 +42,7 @@ Public Module eet_class
     End Sub
 
     ''' <summary>
-    ''' Sends again every sale stored with PKP but without an answer (StavEET = 0). id_pokladny and
+    ''' Sends again every sale stored without an answer (StavEET = 0). id_pokladny and
     ''' the sale fields are left as they were.
     ''' </summary>
     Public Sub KontrolaNeodeslanych()
@@ -111,6 +111,13 @@ Public Module eet_class
             cert = New X509Certificate2(cestaCrt, hesloCrt, X509KeyStorageFlags.Exportable)
         Catch ex As Exception
             MessageBox.Show("Certifikát pro EET nelze načíst (" & cestaCrt & "), tržba nebyla odeslána.")
+            Using con As New SqlCeConnection(spojeni.SpojeniCon(spojeni.conStr1))
+                con.Open()
+                Dim cmd As New SqlCeCommand("UPDATE Pokladna SET StavEET=@stav WHERE [ID-Pokladny]=@id", con)
+                cmd.Parameters.AddWithValue("@stav", 0)
+                cmd.Parameters.AddWithValue("@id", idRadku)
+                cmd.ExecuteNonQuery()
+            End Using
             Exit Sub
         End Try
         Dim klic As RSA = cert.GetRSAPrivateKey()

@@ -73,6 +73,25 @@ Public Class CashTests
     End Sub
 
     <Fact>
+    Public Sub BezCertifikatuZustaneNeodeslanaAPakSeOdesle()
+        Dim port = PripravEet("1")
+        Dim crt = Dotaz("SELECT cestaCrt FROM Nastaveni")(0)
+        Prikaz("UPDATE Nastaveni SET cestaCrt='chybi.p12'")
+        eet_class.MainEET("VaP")
+        Assert.StartsWith("Certifikát pro EET nelze načíst", Zpravy.Single())
+        Assert.Equal({"", "0"}, Dotaz("SELECT pkp, StavEET FROM Pokladna WHERE [ID-Pokladny]=1"))
+
+        Prikaz("UPDATE Nastaveni SET cestaCrt=@c", crt)
+        Dim server = EetServer.Server.Spustit(port)
+        Try
+            eet_class.KontrolaNeodeslanych()
+        Finally
+            server.Stop()
+        End Try
+        Assert.Equal({EetServer.Server.Pozadavky.Last(), "1"}, Dotaz("SELECT fik, StavEET FROM Pokladna WHERE [ID-Pokladny]=1"))
+    End Sub
+
+    <Fact>
     Public Sub EetVypnutoNicNeodesila()
         Dim port = PripravEet("0")
         Prikaz("INSERT INTO Pokladna ([ID-Pokladny], CisloDokladuPokladna, DatumZaplaceniPokladna, CastkaPokladna, StavEET) VALUES (2, '8', @d, 100, 0)", Now)
