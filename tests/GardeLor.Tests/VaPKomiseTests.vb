@@ -44,12 +44,31 @@ Public Class VaPKomiseTests
     End Sub
 
     Private Shared Sub KomiseRadek(stav As String)
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
         Sql("INSERT INTO Komise ([ID-Komise], SmlouvaKomise, DokladKomise, StavKomise, PredmetKomise, KodSkupinyKomise, KodAdresareKomise, NakupKomise, RabatKomise, ProdejKomise, DoporucenyKomise) " &
-            "VALUES (1, '30000001', '1', '" & stav & "', 'Kolo', 1, 0, 1000, 200, 1200, 1200)")
+            "VALUES (1, '30000001', '1', '" & stav & "', 'Kolo', 1, 1, 1000, 200, 1200, 1200)")
         Nastav("SmlouvaKomiseForm", "30000001")
         Nastav("DokladKomiseForm", "1")
         Nastav("RCKomiseForm", "%")
     End Sub
+
+    ''' <summary>The main window the VaP and Komise forms re-enable (its default instance), shown and logged in.</summary>
+    Private Shared Function Hlavni() As HlavniOkno
+        Dim h As HlavniOkno = Vychozi("HlavniOkno")
+        h.Show()
+        h.Prihlasit("admin", "admin")
+        Return h
+    End Function
+
+    ''' <summary>The rows the main window lists on the VaP ("V") or Komise ("K") tab for a state over the last week.</summary>
+    Private Shared Function Seznam(tab As String, stav As String) As Integer
+        Dim h = Hlavni()
+        CType(Prvek(h, tab & "DatumOd"), DateTimePicker).Value = Today.AddDays(-7)
+        CType(Prvek(h, tab & "DatumDo"), DateTimePicker).Value = Today.AddDays(1)
+        Prvek(h, tab & "Stav").Text = stav
+        Klik(h, If(tab = "V", "VaPFiltrovat_Click", "KomiseFiltrovat_Click"))
+        Return CInt(Prvek(h, If(tab = "V", "VaPBindingSource", "KomiseBindingSource")).Count)
+    End Function
 
     <Fact>
     Public Sub ProdejBezNakupuZapiseVydejIPrijem()
@@ -57,13 +76,19 @@ Public Class VaPKomiseTests
         Nastav("ProdejVaPBezN", "ano")
         Dim f As New VaP
         f.Show()
-        Polozka(f, "Kolo", "Sportovní potřeby", "700", "1100")
+        ' An item left without a name gets the form's own message.
+        Pis(f, "txSkupina", "Sportovní potřeby", "txVykup", "700", "txVratit", "1100")
         ZavirejDialogy(DialogResult.Yes)
+        Klik(f, "tlProdetBezNakupu_Click")
+        Assert.Contains("Nezadali jste potřební údaje.", Zpravy)
+        Polozka(f, "Kolo", "Sportovní potřeby", "700", "1100")
         Klik(f, "tlProdetBezNakupu_Click")
         Assert.Equal("Prodáno", Sql("SELECT StavVaP FROM VaP"))
         Assert.Equal(-700D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr'")))
         Assert.Equal(1100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad'")))
         Assert.Equal(10400D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        ' The sale has no customer; the main window lists it all the same.
+        Assert.Equal(1, Seznam("V", "Prodáno"))
     End Sub
 
     <Fact>
@@ -76,8 +101,9 @@ Public Class VaPKomiseTests
         Klik(f, "tlVratit_Click")
         Assert.Equal("Vrácení zboží", Sql("SELECT StavKomise FROM Komise"))
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
+        Assert.Equal(1, Seznam("K", "Vrácení zboží"))
 
-        Sql("UPDATE Komise SET StavKomise = 'Prodáno'")
+        Sql("UPDATE Komise SET StavKomise = 'Prodáno', DatumProdejeKomise = '" & Today.AddDays(-30).ToString("yyyy-MM-dd") & "'")
         Nastav("ReklamaceKomise", "ano")
         f = New Komise
         f.Show()
@@ -85,6 +111,8 @@ Public Class VaPKomiseTests
         Assert.Equal("V reklamační lhůtě", Sql("SELECT StavKomise FROM Komise"))
         Assert.Equal(-1200D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'Komise'")))
         Assert.Equal(8800D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        ' Sold a month ago, claimed today: listed among this week's claims.
+        Assert.Equal(1, Seznam("K", "V reklamační lhůtě"))
     End Sub
 
     <Fact>
@@ -141,6 +169,7 @@ Public Class VaPKomiseTests
     Public Sub ReklamaceVratiCastku()
         BezEET()
         VaPRadek("Prodáno", 1500)
+        Sql("UPDATE VaP SET DatumProdejeVaP = '" & Today.AddDays(-30).ToString("yyyy-MM-dd") & "'")
         Nastav("ReklamaceVaP", "ano")
         Dim f As New VaP
         f.Show()
@@ -148,6 +177,7 @@ Public Class VaPKomiseTests
         Assert.Equal("V reklamační lhůtě", Sql("SELECT StavVaP FROM VaP"))
         Assert.Equal(-1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND CisloDokladuPokladna = '50000001'")))
         Assert.Equal(8500D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+        Assert.Equal(1, Seznam("V", "V reklamační lhůtě"))
     End Sub
 
     <Fact>
@@ -157,6 +187,9 @@ Public Class VaPKomiseTests
         Dim f As New Komise
         f.Show()
         Zakaznik(f)
+        Polozka(f, "Helma", "Sportovní potřeby", "300", "0")
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(f, "tlUlozit_Click")
         Polozka(f, "Kolo", "Sportovní potřeby", "1000", "0")
         Assert.Equal("1200", CStr(Prvek(f, "txVratit").Text))
         ZavirejDialogy(DialogResult.No)
@@ -165,22 +198,42 @@ Public Class VaPKomiseTests
         Assert.Equal(30000001L, CLng(Sql("SELECT KSmlouvaNastaveni FROM Nastaveni")))
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
 
+        ' In the main window the bike (the newest row) is sold; the helmet stays in stock.
         ZavirejDialogy(DialogResult.Cancel)
-        Nastav("SmlouvaKomiseForm", "30000001") : Nastav("DokladKomiseForm", "%") : Nastav("RCKomiseForm", "%")
-        Nastav("ProdejKomise", "ano")
-        f = New Komise
-        f.Show()
-        Klik(f, "tlProdat_Click")
-        Assert.Equal("Prodáno", Sql("SELECT StavKomise FROM Komise"))
+        Assert.Equal(2, Seznam("K", "Skladem"))
+        Dim okno As HlavniOkno = Vychozi("HlavniOkno")
+        Klik(okno, "tlProdejKomise_Click")
+        Klik(Application.OpenForms.OfType(Of Komise).Single(), "tlProdat_Click")
+        Assert.Equal("Prodáno", Sql("SELECT StavKomise FROM Komise WHERE PredmetKomise = 'Kolo'"))
         Assert.Equal(1200D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND TypPlatbyPokladna = 'Komise'")))
 
-        Nastav("VyplaceniKomise", "ano")
-        f = New Komise
-        f.Show()
+        ' The contract's preview (opened on the helmet) pays out the sold item only.
+        Klik(okno, "tlNahledKomise_Click")
+        f = Application.OpenForms.OfType(Of Komise).Single()
+        Assert.True(CType(Prvek(f, "tlVyplatit"), Button).Visible)
         Klik(f, "tlVyplatit_Click")
         Assert.Equal(-1000D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'Komise'")))
-        Assert.False(Sql("SELECT DatumVyplaceniKomise FROM Komise") Is DBNull.Value)
+        Assert.Equal("Kolo", Sql("SELECT PredmetKomise FROM Komise WHERE DatumVyplaceniKomise IS NOT NULL"))
         Assert.Equal(10200D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
+    End Sub
+
+    <Fact>
+    Public Sub VraceniDoZastavarnyJenJednou()
+        BezEET()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar, VIPAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234', 'ne')")
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, PredmetZastavarna, KodSkupinyZastavarna, KodAdresareZastavarna, StavZastavarna, ProdlouzeniZastavarna, ZastavenoZaZastavarna, PoplatekZastavarna, VracenoZastavarna, DnuZastavarna, VIPZastavarna, UctovalZastavrna, GramuZastavarna, KcZaGramZastavarna, ProdejZastavarna, PocetKovuZastavarna) VALUES (1, '10000001', '" &
+            Today.AddDays(-120).ToString("yyyy-MM-dd") & "', '" & Today.AddDays(-90).ToString("yyyy-MM-dd") & "', 'Prsten', 2, 1, 'Aktivní', 0, 1000, 150, 1150, 30, 'ne', 'admin', 0, 0, 1500, 0)")
+        ' Starting, the main window moves the forfeited pledge into VaP as "Skladem ze zastavárny".
+        Dim okno = Hlavni()
+        Klik(okno, "tlVraceniVaP_Click")
+        Klik(Vychozi("ZastavarnaUkPr"), "tlVraceniZastay_Click")
+        Assert.Equal("Vrácení zástavy majiteli", Sql("SELECT StavVaP FROM VaP"))
+        Assert.Equal(0, CInt(Prvek(okno, "VaPBindingSource").Count))
+        ' A returned item does not go back a second time.
+        Assert.Equal(1, Seznam("V", "Vrácení zástavy majiteli"))
+        Klik(okno, "tlVraceniVaP_Click")
+        Assert.True(okno.Enabled)
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Pokladna WHERE TypPlatbyPokladna = 'Zastavárna'")))
     End Sub
 
 End Class
