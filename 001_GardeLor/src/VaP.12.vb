@@ -211,7 +211,7 @@ Partial Public Class VaP
         For Each sl As String In {"NakupVaP", "RabatVaP", "ProdejVaP", "DoporucenyVaP", "GramuVaP", "KcZaGramVaP", "PocetKovuVaP"}
             r(sl) = 0
         Next
-        For Each sl As String In {"PoznamkaVaP", "Poznamka2VaP", "PrislusenstviVaP", "SerioveCisloVaP"}
+        For Each sl As String In {"PredmetVaP", "PoznamkaVaP", "Poznamka2VaP", "PrislusenstviVaP", "SerioveCisloVaP"}
             r(sl) = ""
         Next
     End Sub
