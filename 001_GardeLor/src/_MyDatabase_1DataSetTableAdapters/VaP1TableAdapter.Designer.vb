@@ -153,11 +153,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
             Me._commandCollection(0).CommandText = "SELECT        SUM(VaP.NakupVaP) AS NakupVaP1, SUM(VaP.RabatVaP) AS RabatVaP2, SUM(V"& _ 
                 "aP.ProdejVaP) AS ProdejVaP3, SUM(VaP.DoporucenyVaP) AS DoporucenyVaP4"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   "& _ 
                 "         VaP INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-S"& _ 
-                "kupin] INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
+                "kupin] LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
                 "resar]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AN"& _ 
                 "D (VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
-                "     (VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9"& _ 
-                ") AND (Adresar.RCAdresar LIKE @Param10) AND (VaP.DatumVykupuVaP BETWEEN "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"     "& _ 
+                "     (VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9"& _ 
+                ") AND (COALESCE(Adresar.RCAdresar, '') LIKE @Param10) AND (VaP.DatumVykupuVaP BETWEEN "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"     "& _ 
                 "                    @Param1 AND @Param11) AND (Skupiny.Skupiny LIKE @Param2)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Param4", Global.System.Data.SqlDbType.NVarChar, 100, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "SmlouvaVaP", Global.System.Data.DataRowVersion.Current, Nothing))
@@ -175,11 +175,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
             Me._commandCollection(1).CommandText = "SELECT        SUM(VaP.NakupVaP) AS NakupVaP1, SUM(VaP.RabatVaP) AS RabatVaP2, SUM(V"& _ 
                 "aP.ProdejVaP) AS ProdejVaP3, SUM(VaP.DoporucenyVaP) AS DoporucenyVaP4"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   "& _ 
                 "         VaP INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-S"& _ 
-                "kupin] INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
+                "kupin] LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
                 "resar]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AN"& _ 
                 "D (VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
-                "     (VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9"& _ 
-                ") AND (Adresar.RCAdresar LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) "& _ 
+                "     (VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9"& _ 
+                ") AND (COALESCE(Adresar.RCAdresar, '') LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) "& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         AND (VaP.DatumProdejeVaP BETWEEN @Param1 AND @Param11)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Param4", Global.System.Data.SqlDbType.NVarChar, 100, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "SmlouvaVaP", Global.System.Data.DataRowVersion.Current, Nothing))
@@ -197,11 +197,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
             Me._commandCollection(2).CommandText = "SELECT        SUM(VaP.NakupVaP) AS NakupVaP1, SUM(VaP.RabatVaP) AS RabatVaP2, SUM(V"& _ 
                 "aP.ProdejVaP) AS ProdejVaP3, SUM(VaP.DoporucenyVaP) AS DoporucenyVaP4"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   "& _ 
                 "         VaP INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-S"& _ 
-                "kupin] INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
+                "kupin] LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
                 "resar]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AN"& _ 
                 "D (VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
-                "     (VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9"& _ 
-                ") AND (Adresar.RCAdresar LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) "& _ 
+                "     (VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9"& _ 
+                ") AND (COALESCE(Adresar.RCAdresar, '') LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) "& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         AND (VaP.DatumZruseniVaP BETWEEN @Param1 AND @Para"& _ 
                 "m11)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
@@ -220,11 +220,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
             Me._commandCollection(3).CommandText = "SELECT        SUM(VaP.NakupVaP) AS NakupVaP1, SUM(VaP.RabatVaP) AS RabatVaP2, SUM(V"& _ 
                 "aP.ProdejVaP) AS ProdejVaP3, SUM(VaP.DoporucenyVaP) AS DoporucenyVaP4"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   "& _ 
                 "         VaP INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-S"& _ 
-                "kupin] INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
+                "kupin] LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
                 "resar]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AN"& _ 
                 "D (VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
-                "     (VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9"& _ 
-                ") AND (Adresar.RCAdresar LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) "& _ 
+                "     (VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9"& _ 
+                ") AND (COALESCE(Adresar.RCAdresar, '') LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) "& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         AND (VaP.DatumReklamaceVaP BETWEEN @Param1 AND @Para"& _ 
                 "m11)"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
@@ -243,11 +243,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
             Me._commandCollection(4).CommandText = "SELECT        SUM(VaP.NakupVaP) AS NakupVaP1, SUM(VaP.RabatVaP) AS RabatVaP2, SUM(V"& _ 
                 "aP.ProdejVaP) AS ProdejVaP3, SUM(VaP.DoporucenyVaP) AS DoporucenyVaP4"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   "& _ 
                 "         VaP INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-S"& _ 
-                "kupin] INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
+                "kupin] LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Ad"& _ 
                 "resar]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AN"& _ 
                 "D (VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
-                "     (VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9"& _ 
-                ") AND (Adresar.RCAdresar LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) "& _ 
+                "     (VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9"& _ 
+                ") AND (COALESCE(Adresar.RCAdresar, '') LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) "& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         AND (VaP.DatumPrevoduVaP BETWEEN @Param1 AND @Para"& _ 
                 "m11)"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text

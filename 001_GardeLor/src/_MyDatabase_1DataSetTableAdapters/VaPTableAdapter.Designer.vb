@@ -184,11 +184,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
                 "aP.DatumPrevoduVaP, Skupiny.Skupiny, Adresar.PrijmeniAdresar, Adresar.JmenoAdresa"& _ 
                 "r, Adresar.RCAdresar, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.DatumReklamaceVaP" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM           "& _ 
                 " VaP INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-Skupin]"& _ 
-                " INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
+                " LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
                 "sar]" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AND "& _ 
                 "(VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         ("& _ 
-                "VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9) AND (Adre"& _ 
-                "sar.RCAdresar LIKE @Param10) AND (VaP.DatumVykupuVaP BETWEEN " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         @Par"& _ 
+                "VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9) AND (COALESCE(Adre"& _ 
+                "sar.RCAdresar, '') LIKE @Param10) AND (VaP.DatumVykupuVaP BETWEEN " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         @Par"& _ 
                 "am1 AND @Param11) AND (Skupiny.Skupiny LIKE @Param2)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "GROUP BY VaP.SmlouvaVaP, VaP.DokladVaP, Va"& _ 
                 "P.DatumVykupuVaP, VaP.DatumProdejeVaP, VaP.SmlouvaPrevodVaP, VaP.DatumZruseniVaP,"& _ 
                 " VaP.KodSkupinyVaP, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.KodAdresareVaP, VaP.PredmetVaP, VaP.Poznamka"& _ 
@@ -221,11 +221,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
                 "aP.DatumPrevoduVaP, Skupiny.Skupiny, Adresar.PrijmeniAdresar, Adresar.JmenoAdresa"& _ 
                 "r, Adresar.RCAdresar, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.DatumReklamaceVaP" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM           "& _ 
                 " VaP INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-Skupin]"& _ 
-                " INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
+                " LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
                 "sar]" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AND "& _ 
                 "(VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         ("& _ 
-                "VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9) AND (Adre"& _ 
-                "sar.RCAdresar LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         AND (V"& _ 
+                "VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9) AND (COALESCE(Adre"& _ 
+                "sar.RCAdresar, '') LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         AND (V"& _ 
                 "aP.DatumProdejeVaP BETWEEN @Param1 AND @Param11)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "GROUP BY VaP.SmlouvaVaP, VaP.DokladVaP, VaP.Da"& _ 
                 "tumVykupuVaP, VaP.DatumProdejeVaP, VaP.SmlouvaPrevodVaP, VaP.DatumZruseniVaP, Va"& _ 
                 "P.KodSkupinyVaP, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.KodAdresareVaP, VaP.PredmetVaP, VaP.Pozna"& _ 
@@ -258,11 +258,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
                 "aP.DatumPrevoduVaP, Skupiny.Skupiny, Adresar.PrijmeniAdresar, Adresar.JmenoAdresa"& _ 
                 "r, Adresar.RCAdresar, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.DatumReklamaceVaP" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM           "& _ 
                 " VaP INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-Skupin]"& _ 
-                " INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
+                " LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
                 "sar]" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AND "& _ 
                 "(VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         ("& _ 
-                "VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9) AND (Adre"& _ 
-                "sar.RCAdresar LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         AND (V"& _ 
+                "VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9) AND (COALESCE(Adre"& _ 
+                "sar.RCAdresar, '') LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         AND (V"& _ 
                 "aP.DatumZruseniVaP BETWEEN @Param1 AND @Param11)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "GROUP BY VaP.SmlouvaVaP, VaP.DokladVaP, VaP.Da"& _ 
                 "tumVykupuVaP, VaP.DatumProdejeVaP, VaP.SmlouvaPrevodVaP, VaP.DatumZruseniVaP, Va"& _ 
                 "P.KodSkupinyVaP, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.KodAdresareVaP, VaP.PredmetVaP, VaP.Pozna"& _ 
@@ -295,11 +295,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
                 "aP.DatumPrevoduVaP, Skupiny.Skupiny, Adresar.PrijmeniAdresar, Adresar.JmenoAdresa"& _ 
                 "r, Adresar.RCAdresar, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.DatumReklamaceVaP" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM           "& _ 
                 " VaP INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-Skupin]"& _ 
-                " INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
+                " LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
                 "sar]" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AND "& _ 
                 "(VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         ("& _ 
-                "VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9) AND (Adre"& _ 
-                "sar.RCAdresar LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         AND (V"& _ 
+                "VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9) AND (COALESCE(Adre"& _ 
+                "sar.RCAdresar, '') LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         AND (V"& _ 
                 "aP.DatumReklamaceVaP BETWEEN @Param1 AND @Param11)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "GROUP BY VaP.SmlouvaVaP, VaP.DokladVaP, VaP.Da"& _ 
                 "tumVykupuVaP, VaP.DatumProdejeVaP, VaP.SmlouvaPrevodVaP, VaP.DatumZruseniVaP, Va"& _ 
                 "P.KodSkupinyVaP, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.KodAdresareVaP, VaP.PredmetVaP, VaP.Pozna"& _ 
@@ -332,11 +332,11 @@ Namespace _MyDatabase_1DataSetTableAdapters
                 "aP.DatumPrevoduVaP, Skupiny.Skupiny, Adresar.PrijmeniAdresar, Adresar.JmenoAdresa"& _ 
                 "r, Adresar.RCAdresar, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.DatumReklamaceVaP" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM           "& _ 
                 " VaP INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Skupiny ON VaP.KodSkupinyVaP = Skupiny.[ID-Skupin]"& _ 
-                " INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
+                " LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Adresar ON VaP.KodAdresareVaP = Adresar.[ID-Adre"& _ 
                 "sar]" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE        (VaP.SmlouvaVaP LIKE @Param4) AND (VaP.PredmetVaP LIKE @Param5) AND "& _ 
                 "(VaP.StavVaP LIKE @Param6) AND (VaP.VIPVaP LIKE @Param7) AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         ("& _ 
-                "VaP.UctovalVaP LIKE @Param8) AND (Adresar.PrijmeniAdresar LIKE @Param9) AND (Adre"& _ 
-                "sar.RCAdresar LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         AND (V"& _ 
+                "VaP.UctovalVaP LIKE @Param8) AND (COALESCE(Adresar.PrijmeniAdresar, '') LIKE @Param9) AND (COALESCE(Adre"& _ 
+                "sar.RCAdresar, '') LIKE @Param10) AND (Skupiny.Skupiny LIKE @Param2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         AND (V"& _ 
                 "aP.DatumPrevoduVaP BETWEEN @Param1 AND @Param11)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "GROUP BY VaP.SmlouvaVaP, VaP.DokladVaP, VaP.Da"& _ 
                 "tumVykupuVaP, VaP.DatumProdejeVaP, VaP.SmlouvaPrevodVaP, VaP.DatumZruseniVaP, Va"& _ 
                 "P.KodSkupinyVaP, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         VaP.KodAdresareVaP, VaP.PredmetVaP, VaP.Pozna"& _ 
