@@ -298,11 +298,13 @@ Partial Public Class HlavniOkno
     Private Sub tlVraceniVaP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlVraceniVaP.Click
         If VaPBindingSource.Count = 0 Then Exit Sub
         If VaPBindingSource.Current("SmlouvaPrevodVaP").ToString = "" Then Exit Sub
+        If VaPBindingSource.Current("StavVaP").ToString <> "Skladem ze zastavárny" Then Exit Sub
         ZSmluva.Text = VaPBindingSource.Current("SmlouvaPrevodVaP").ToString
         ZStav.Text = ""
         PotrditFiltrZastavarny()
         If ZastavarnaBindingSource.Count = 0 Then Exit Sub
         vVraceniDoZastavarny = "ano"
+        ZavriVaP = "ano"
         ZastavarnaUkPr.Show()
         Me.Enabled = False
     End Sub
