@@ -36,8 +36,8 @@ Public Class VaPKomiseTests
     End Sub
 
     Private Shared Sub VaPRadek(stav As String, prodej As Integer)
-        Sql("INSERT INTO VaP ([ID-VaP], SmlouvaVaP, DokladVaP, StavVaP, PredmetVaP, KodSkupinyVaP, KodAdresareVaP, NakupVaP, RabatVaP, ProdejVaP, DoporucenyVaP) " &
-            "VALUES (1, '20000001', '1', '" & stav & "', 'Telefon', 1, 0, 1000, 500, " & prodej & ", " & prodej & ")")
+        Sql("INSERT INTO VaP ([ID-VaP], SmlouvaVaP, DokladVaP, StavVaP, PredmetVaP, KodSkupinyVaP, KodAdresareVaP, NakupVaP, RabatVaP, ProdejVaP, DoporucenyVaP, UctovalVaP, VIPVaP) " &
+            "VALUES (1, '20000001', '1', '" & stav & "', 'Telefon', 1, 0, 1000, 500, " & prodej & ", " & prodej & ", 'admin', 'ne')")
         Nastav("SmlouvaVaPForm", "20000001")
         Nastav("DokladVaPForm", "1")
         Nastav("RCVaPForm", "%")
@@ -45,8 +45,8 @@ Public Class VaPKomiseTests
 
     Private Shared Sub KomiseRadek(stav As String)
         Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
-        Sql("INSERT INTO Komise ([ID-Komise], SmlouvaKomise, DokladKomise, StavKomise, PredmetKomise, KodSkupinyKomise, KodAdresareKomise, NakupKomise, RabatKomise, ProdejKomise, DoporucenyKomise) " &
-            "VALUES (1, '30000001', '1', '" & stav & "', 'Kolo', 1, 1, 1000, 200, 1200, 1200)")
+        Sql("INSERT INTO Komise ([ID-Komise], SmlouvaKomise, DokladKomise, StavKomise, PredmetKomise, KodSkupinyKomise, KodAdresareKomise, NakupKomise, RabatKomise, ProdejKomise, DoporucenyKomise, UctovalKomise, VIPKomise) " &
+            "VALUES (1, '30000001', '1', '" & stav & "', 'Kolo', 1, 1, 1000, 200, 1200, 1200, 'admin', 'ne')")
         Nastav("SmlouvaKomiseForm", "30000001")
         Nastav("DokladKomiseForm", "1")
         Nastav("RCKomiseForm", "%")
