@@ -35,10 +35,11 @@ Partial Public Class HlavniOkno
     End Sub
 
     ''' <summary>
-    ''' The state picks the date the period filters: purchase, sale, cancel or transfer date.
+    ''' The state picks the date the period filters: purchase, sale, claim, cancel or transfer date.
     ''' </summary>
     Function DotazVaP() As Integer
-        If VStav.Text.StartsWith("Prodáno") Or VStav.Text.StartsWith("V reklamační") Then Return 1
+        If VStav.Text.StartsWith("Prodáno") Then Return 1
+        If VStav.Text.StartsWith("V reklamační") Then Return 4
         If VStav.Text.StartsWith("Zrušeno") Then Return 2
         If VStav.Text = "Vrácení zástavy majiteli" Then Return 3
         Return 0
@@ -58,6 +59,9 @@ Partial Public Class HlavniOkno
                 Case 3
                     Me.VaPTableAdapter.FillBy3(Me._MyDatabase_1DataSet.VaP, SmlouvaVaP, PredmetVaP, StavVaP, VIPVaP, UctujeVaP, PrijmeniVaP, RCVaP, SkupinyVaP, DatumVaP1, DatumVaP2)
                     Me.VaP1TableAdapter.FillBy3(Me._MyDatabase_1DataSet.VaP1, SmlouvaVaP, PredmetVaP, StavVaP, VIPVaP, UctujeVaP, PrijmeniVaP, RCVaP, SkupinyVaP, DatumVaP1, DatumVaP2)
+                Case 4
+                    Me.VaPTableAdapter.FillBy2(Me._MyDatabase_1DataSet.VaP, SmlouvaVaP, PredmetVaP, StavVaP, VIPVaP, UctujeVaP, PrijmeniVaP, RCVaP, SkupinyVaP, DatumVaP1, DatumVaP2)
+                    Me.VaP1TableAdapter.FillBy2(Me._MyDatabase_1DataSet.VaP1, SmlouvaVaP, PredmetVaP, StavVaP, VIPVaP, UctujeVaP, PrijmeniVaP, RCVaP, SkupinyVaP, DatumVaP1, DatumVaP2)
                 Case Else
                     Me.VaPTableAdapter.Fill(Me._MyDatabase_1DataSet.VaP, SmlouvaVaP, PredmetVaP, StavVaP, VIPVaP, UctujeVaP, PrijmeniVaP, RCVaP, DatumVaP1, DatumVaP2, SkupinyVaP)
                     Me.VaP1TableAdapter.Fill(Me._MyDatabase_1DataSet.VaP1, SmlouvaVaP, PredmetVaP, StavVaP, VIPVaP, UctujeVaP, PrijmeniVaP, RCVaP, DatumVaP1, DatumVaP2, SkupinyVaP)
@@ -137,10 +141,11 @@ Partial Public Class HlavniOkno
     End Sub
 
     ''' <summary>
-    ''' The state picks the date the period filters: intake, sale, cancel or return date.
+    ''' The state picks the date the period filters: intake, sale, claim, cancel or return date.
     ''' </summary>
     Function DotazKomise() As Integer
-        If KStav.Text.StartsWith("Prodáno") Or KStav.Text.StartsWith("V reklamační") Then Return 1
+        If KStav.Text.StartsWith("Prodáno") Then Return 1
+        If KStav.Text.StartsWith("V reklamační") Then Return 4
         If KStav.Text.StartsWith("Zrušeno") Then Return 2
         If KStav.Text = "Vrácení zboží" Then Return 3
         Return 0
@@ -158,8 +163,11 @@ Partial Public Class HlavniOkno
                     Me.KomiseTableAdapter.FillBy2(Me._MyDatabase_1DataSet.Komise, SmlouvaKomise, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise, DatumKomise1, DatumKomise2)
                     Me.Komise1TableAdapter.FillBy2(Me._MyDatabase_1DataSet.Komise1, SmlouvaKomise, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise, DatumKomise1, DatumKomise2)
                 Case 3
-                    Me.KomiseTableAdapter.FillBy3(Me._MyDatabase_1DataSet.Komise, SmlouvaKomise, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise, DatumKomise1, DatumKomise2)
-                    Me.Komise1TableAdapter.FillBy3(Me._MyDatabase_1DataSet.Komise1, SmlouvaKomise, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise, DatumKomise1, DatumKomise2)
+                    Me.KomiseTableAdapter.FillBy1(Me._MyDatabase_1DataSet.Komise, SmlouvaKomise, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise, DatumKomise1, DatumKomise2)
+                    Me.Komise1TableAdapter.FillBy1(Me._MyDatabase_1DataSet.Komise1, SmlouvaKomise, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise, DatumKomise1, DatumKomise2)
+                Case 4
+                    Me.KomiseTableAdapter.FillBy4(Me._MyDatabase_1DataSet.Komise, SmlouvaKomise, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise, DatumKomise1, DatumKomise2)
+                    Me.Komise1TableAdapter.FillBy4(Me._MyDatabase_1DataSet.Komise1, SmlouvaKomise, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise, DatumKomise1, DatumKomise2)
                 Case Else
                     Me.KomiseTableAdapter.Fill(Me._MyDatabase_1DataSet.Komise, SmlouvaKomise, DatumKomise1, DatumKomise2, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise)
                     Me.Komise1TableAdapter.Fill(Me._MyDatabase_1DataSet.Komise1, SmlouvaKomise, DatumKomise1, DatumKomise2, PredmetKomise, StavKomise, UctujeKomise, VIPKomise, PrijmeniKomise, RCKomise, SkupinyKomise)
