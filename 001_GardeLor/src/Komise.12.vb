@@ -290,7 +290,7 @@ Partial Public Class Komise
             If ReklamaceKomise = "ano" Then tlReklamace.Visible = True
             If VraceniMajiteliKomise = "ano" Then tlVratit.Visible = True
             If VyplaceniKomise = "ano" Then tlVyplatit.Visible = True
-            If NahledKomise = "ano" AndAlso Komise2BindingSource.Count > 0 AndAlso Komise2BindingSource.Current("StavKomise").ToString = "Prodáno" AndAlso Komise2BindingSource.Current("DatumVyplaceniKomise") Is DBNull.Value Then tlVyplatit.Visible = True
+            If NahledKomise = "ano" AndAlso _MyDatabase_1DataSet.Komise2.Select("StavKomise = 'Prodáno' AND DatumVyplaceniKomise IS NULL").Length > 0 Then tlVyplatit.Visible = True
             Komise2BindingSource_PositionChanged(Nothing, Nothing)
         End If
     End Sub
@@ -470,29 +470,35 @@ Partial Public Class Komise
         Close()
     End Sub
 
+    ''' <summary>
+    ''' Each item of the contract has its own doklad: the sold items not yet paid out are paid, the others stay.
+    ''' </summary>
     Private Sub tlVyplatit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlVyplatit.Click
-        If Not OveritStav("Prodáno", "Vyplatit lze jen prodané zboží.") Then Exit Sub
-        For Each r As DataRowView In Komise2BindingSource.List
-            If Not r("DatumVyplaceniKomise") Is DBNull.Value Then
-                MessageBox.Show("Komitent již je vyplacen.", "Upozornění")
-                Exit Sub
-            End If
-        Next
-        NahrejSoucet()
+        Dim prodane() As DataRow = _MyDatabase_1DataSet.Komise2.Select("StavKomise = 'Prodáno' AND DatumVyplaceniKomise IS NULL")
+        If prodane.Length = 0 Then
+            MessageBox.Show("Vyplatit lze jen prodané zboží, které komitentovi ještě nebylo vyplaceno.", "Upozornění")
+            Exit Sub
+        End If
         NacisNastaveniPokladny()
-        NacteniPromenneSouctu()
+        PohybNaPokladne = 0
+        For Each r As DataRow In prodane
+            PohybNaPokladne += r("NakupKomise")
+        Next
         CisloSmlouvyPokladna = Komise2BindingSource.Current("SmlouvaKomise").ToString
         PoznamkaPokladna = "Vyplacení komitentovi."
         ZapsatPromenePokladna()
         ZapsatPromenneNastaveniVD()
         UlozitVseVD()
-        For Each r As DataRowView In Komise2BindingSource.List
+        Dim zaplacene As String = ""
+        For Each r As DataRow In prodane
             r("DatumVyplaceniKomise") = Now
-            r.EndEdit()
+            zaplacene = zaplacene & If(zaplacene = "", "", ",") & r("ID-Komise").ToString
         Next
         UlozitSmlouvuKomise()
         PohybNaPokladne = PohybNaPokladne * (-1)
         NahrejInfoFy()
+        ' The voucher names the items paid out now.
+        Komise2BindingSource.Filter = "[ID-Komise] IN (" & zaplacene & ")"
         TiskDokladu(PrintDocument2, PageSetupDialog2)
         Close()
     End Sub
