@@ -56,6 +56,7 @@ Public Class MaloobchodDodavatele
             Me.MaloobchodDodavatele1TableAdapter.Fill(Me._MyDatabase_1DataSet.MaloobchodDodavatele1)
             If MaloobchodDodavatele1BindingSource.Current("ID-Dod1") Is DBNull.Value Then ID = 0 Else ID = MaloobchodDodavatele1BindingSource.Current("ID-Dod1")
             MaloobchodDodavateleBindingSource.AddNew()
+            MaloobchodDodavateleBindingSource.MoveLast()
             MaloobchodDodavateleBindingSource.Current("ID-Dod") = ID + 1
             Novy.Enabled = False
         Catch ex As Exception

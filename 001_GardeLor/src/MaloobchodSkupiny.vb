@@ -50,6 +50,7 @@ Public Class MaloobchodSkupiny
             Me.MaloobchodSkupinyIDTableAdapter.Fill(Me._MyDatabase_1DataSet.MaloobchodSkupinyID)
             If MaloobchodSkupinyIDBindingSource.Current("ID-Skupiny1") Is DBNull.Value Then ID = 0 Else ID = MaloobchodSkupinyIDBindingSource.Current("ID-Skupiny1")
             MaloobchodSkupinyBindingSource.AddNew()
+            MaloobchodSkupinyBindingSource.MoveLast()
             MaloobchodSkupinyBindingSource.Current("ID-Skupiny") = ID + 1
             Novy.Enabled = False
         Catch ex As Exception

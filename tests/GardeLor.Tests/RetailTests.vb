@@ -134,6 +134,26 @@ Public Class RetailTests
     End Sub
 
     <Fact>
+    Public Sub NovaSkupinaANovyDodavatel()
+        Zacni()
+        Klik(OknoPrihlasene(), "tlNahledMal_Click")
+        Dim soupis = Application.OpenForms.OfType(Of MaloobchodSoupis).Single()
+        Klik(soupis, "MSkupiny_Click")
+        Dim s = Application.OpenForms.OfType(Of MaloobchodSkupiny).Single()
+        Klik(s, "Novy_Click")
+        CType(Prvek(s, "SkupinyDataGridView"), DataGridView).Rows(3).Cells(1).Value = "Hodinky"
+        Klik(s, "Z3_Click")
+        Klik(soupis, "MDodavatel_Click")
+        Dim d = Application.OpenForms.OfType(Of MaloobchodDodavatele).Single()
+        Klik(d, "Novy_Click")
+        CType(Prvek(d, "DodavateleDataGridView"), DataGridView).Rows(1).Cells(1).Value = "Bazar Novák"
+        Klik(d, "Z3_Click")
+        Assert.Equal("1 Ostatní, 4 Hodinky", CStr(Sql("SELECT group_concat([ID-Skupiny] || ' ' || Nazev, ', ') FROM MaloobchodSkupiny WHERE [ID-Skupiny] IN (1, 4)")))
+        Assert.Equal("1 Vlastní nákup, 2 Bazar Novák", CStr(Sql("SELECT group_concat([ID-Dod] || ' ' || NazevDod, ', ') FROM MaloobchodDodavatele")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
     Public Sub ZruseniZboziVeSkladu()
         Zacni()
         Skladem(1, "Prsten", 1, 242)
