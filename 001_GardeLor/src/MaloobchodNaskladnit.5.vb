@@ -179,6 +179,7 @@ Partial Public Class MaloobchodNaskladnit
                 UlozitMal()
                 PokladnaZauctovani()
                 UlozitVse()
+                PrintPreviewDialog2.ShowDialog()
                 fillMal = "ano"
                 Me.Close()
             End If
