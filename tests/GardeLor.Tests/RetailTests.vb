@@ -102,6 +102,9 @@ Public Class RetailTests
         Prvek(f, "tPredmet").Text = "Prsten"
         Napis(f, "tKs", "1")
         Napis(f, "tP3", "242")
+        Dim odchod As New System.ComponentModel.CancelEventArgs
+        Volej(Prvek(f, "tN2"), "OnValidating", odchod)
+        Assert.False(odchod.Cancel)
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlNaskladnit_Click")
         Assert.Contains("Nemáte vyplněnou nákupní cenu.", Zpravy)
