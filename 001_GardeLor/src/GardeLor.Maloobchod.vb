@@ -90,7 +90,11 @@ Partial Public Class HlavniOkno
             MaloobchodKosikBindingSource.Current("KsKosik") = KusuM
             MaloobchodKosikBindingSource.Current("ZaKsKosik") = ProdejM
             MaloobchodKosikBindingSource.Current("CelkemKosik") = ProdejM * KusuM
-            MaloobchodKosikBindingSource.Current("EANKosik") = tEanMal.Text
+            Me.MaloobchodPredmetTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
+            Me.MaloobchodPredmetTableAdapter.Fill(Me._MyDatabase_1DataSet.MaloobchodPredmet, PredmetFiltrMal, "Skladem")
+            For Each radek As DataRow In Me._MyDatabase_1DataSet.MaloobchodPredmet.Rows
+                If radek("ProdejMalSPDH") = ProdejM Then MaloobchodKosikBindingSource.Current("EANKosik") = radek("EanMal")
+            Next
             MaloobchodKosikBindingSource.EndEdit()
             Me.MaloobchodKosikTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             Me.MaloobchodKosikTableAdapter.Update(Me._MyDatabase_1DataSet.MaloobchodKosik)

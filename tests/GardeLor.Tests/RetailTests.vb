@@ -126,6 +126,7 @@ Public Class RetailTests
         Assert.Equal(1, sklad.Count)
         Prvek(okno, "tKs").Text = "2"
         Klik(okno, "tlOkMal_Click")
+        Assert.Equal("8591", CStr(Sql("SELECT EANKosik FROM MaloobchodKosik")))
         Assert.Equal(FormatCurrency(484), FormatCurrency(CDbl(Prvek(okno, "tZaplatitMal").Text)))
         Volej(okno, "tl50_Click", Prvek(okno, "tl500"), EventArgs.Empty)
         Assert.Equal(FormatCurrency(16), Prvek(okno, "tVratit").Text)
