@@ -66,13 +66,9 @@ Partial Public Class MaloobchodNaskladnit
         tlNaskladnit.Visible = True
         tlVymazatPolozku.Visible = True
         AddHandler Maloobchod2BindingSource.PositionChanged, AddressOf Maloobchod2BindingSource_PositionChanged
-        AddHandler tN2.DataBindings(0).Parse, AddressOf PrazdnyText
+        ' tN2 (read-only) only shows NakupMalSDPH: under Mono its text stays empty after the calculation and cannot be parsed, so it is not written back.
+        tN2.DataBindings(0).DataSourceUpdateMode = DataSourceUpdateMode.Never
         tDodavatel.Select()
-    End Sub
-
-    ''' <summary>An empty box gives DBNull to a number or date column (as .NET does with formatting on).</summary>
-    Sub PrazdnyText(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If TypeOf e.Value Is String AndAlso e.Value = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
 
     Private Sub Maloobchod2BindingSource_PositionChanged(sender As Object, e As System.EventArgs)

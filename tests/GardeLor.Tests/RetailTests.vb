@@ -67,12 +67,15 @@ Public Class RetailTests
         ZavirejDialogy(DialogResult.Yes)
         Klik(f, "tlNaskladnit_Click")
         Polozka(f, "Řetízek", "2", "50", "121")
+        Dim odchod As New System.ComponentModel.CancelEventArgs
+        Volej(Prvek(f, "tN2"), "OnValidating", odchod)
+        Assert.False(odchod.Cancel)
         Dim prijemka As Form = Prvek(f, "PrintPreviewDialog2")
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlNaskladnit_Click")
         Assert.Equal(DialogResult.No, prijemka.DialogResult)
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Maloobchod WHERE FaCisloMal = 'FA-77' AND StavMal = 'Skladem' AND KodSkupinyMal = 2 AND KodDodavateleMal = 1 AND UctovalMal = 'admin'")))
-        Assert.Equal(121D, CDec(Sql("SELECT NakupMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek' AND KusuMal = 2")))
+        Assert.Equal(121D, CDec(Sql("SELECT NakupMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek' AND KusuMal = 2 AND NakupMalSDPH = 60.5")))
         Assert.Equal(242D, CDec(Sql("SELECT ProdejMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek'")))
         Assert.Equal(-242D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'Maloobchod' AND CisloDokladuPokladna = '50000001'")))
         Assert.Equal(9758D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
@@ -102,9 +105,6 @@ Public Class RetailTests
         Prvek(f, "tPredmet").Text = "Prsten"
         Napis(f, "tKs", "1")
         Napis(f, "tP3", "242")
-        Dim odchod As New System.ComponentModel.CancelEventArgs
-        Volej(Prvek(f, "tN2"), "OnValidating", odchod)
-        Assert.False(odchod.Cancel)
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlNaskladnit_Click")
         Assert.Contains("Nemáte vyplněnou nákupní cenu.", Zpravy)
