@@ -66,6 +66,8 @@ Partial Public Class MaloobchodNaskladnit
         tlNaskladnit.Visible = True
         tlVymazatPolozku.Visible = True
         AddHandler Maloobchod2BindingSource.PositionChanged, AddressOf Maloobchod2BindingSource_PositionChanged
+        ' tN2 (read-only) only shows NakupMalSDPH: under Mono its text stays empty after the calculation and cannot be parsed, so it is not written back.
+        tN2.DataBindings(0).DataSourceUpdateMode = DataSourceUpdateMode.Never
         tDodavatel.Select()
     End Sub
 

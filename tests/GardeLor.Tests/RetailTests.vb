@@ -67,10 +67,15 @@ Public Class RetailTests
         ZavirejDialogy(DialogResult.Yes)
         Klik(f, "tlNaskladnit_Click")
         Polozka(f, "Řetízek", "2", "50", "121")
+        Dim odchod As New System.ComponentModel.CancelEventArgs
+        Volej(Prvek(f, "tN2"), "OnValidating", odchod)
+        Assert.False(odchod.Cancel)
+        Dim prijemka As Form = Prvek(f, "PrintPreviewDialog2")
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlNaskladnit_Click")
+        Assert.Equal(DialogResult.No, prijemka.DialogResult)
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Maloobchod WHERE FaCisloMal = 'FA-77' AND StavMal = 'Skladem' AND KodSkupinyMal = 2 AND KodDodavateleMal = 1 AND UctovalMal = 'admin'")))
-        Assert.Equal(121D, CDec(Sql("SELECT NakupMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek' AND KusuMal = 2")))
+        Assert.Equal(121D, CDec(Sql("SELECT NakupMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek' AND KusuMal = 2 AND NakupMalSDPH = 60.5")))
         Assert.Equal(242D, CDec(Sql("SELECT ProdejMalSDPHc FROM Maloobchod WHERE PredmetMal = 'Řetízek'")))
         Assert.Equal(-242D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'Maloobchod' AND CisloDokladuPokladna = '50000001'")))
         Assert.Equal(9758D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
@@ -121,6 +126,7 @@ Public Class RetailTests
         Assert.Equal(1, sklad.Count)
         Prvek(okno, "tKs").Text = "2"
         Klik(okno, "tlOkMal_Click")
+        Assert.Equal("8591", CStr(Sql("SELECT EANKosik FROM MaloobchodKosik")))
         Assert.Equal(FormatCurrency(484), FormatCurrency(CDbl(Prvek(okno, "tZaplatitMal").Text)))
         Volej(okno, "tl50_Click", Prvek(okno, "tl500"), EventArgs.Empty)
         Assert.Equal(FormatCurrency(16), Prvek(okno, "tVratit").Text)
@@ -130,6 +136,26 @@ Public Class RetailTests
         Assert.Equal(484D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND TypPlatbyPokladna = 'Maloobchod' AND CisloDokladuPokladna = '60000001'")))
         Assert.Equal(10484D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM MaloobchodKosik")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
+    Public Sub NovaSkupinaANovyDodavatel()
+        Zacni()
+        Klik(OknoPrihlasene(), "tlNahledMal_Click")
+        Dim soupis = Application.OpenForms.OfType(Of MaloobchodSoupis).Single()
+        Klik(soupis, "MSkupiny_Click")
+        Dim s = Application.OpenForms.OfType(Of MaloobchodSkupiny).Single()
+        Klik(s, "Novy_Click")
+        CType(Prvek(s, "SkupinyDataGridView"), DataGridView).Rows(3).Cells(1).Value = "Hodinky"
+        Klik(s, "Z3_Click")
+        Klik(soupis, "MDodavatel_Click")
+        Dim d = Application.OpenForms.OfType(Of MaloobchodDodavatele).Single()
+        Klik(d, "Novy_Click")
+        CType(Prvek(d, "DodavateleDataGridView"), DataGridView).Rows(1).Cells(1).Value = "Bazar Novák"
+        Klik(d, "Z3_Click")
+        Assert.Equal("1 Ostatní, 4 Hodinky", CStr(Sql("SELECT group_concat([ID-Skupiny] || ' ' || Nazev, ', ') FROM MaloobchodSkupiny WHERE [ID-Skupiny] IN (1, 4)")))
+        Assert.Equal("1 Vlastní nákup, 2 Bazar Novák", CStr(Sql("SELECT group_concat([ID-Dod] || ' ' || NazevDod, ', ') FROM MaloobchodDodavatele")))
         ZavritOkna()
     End Sub
 
