@@ -98,7 +98,9 @@ Public Class Opravy
         PuvodniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna")
         ' After the reload, Current must point to the same record, or the typed values land on
         ' another row.
+        Dim pozice As Integer = Zastavarna2BindingSource.Position
         NahratZastavu()
+        Zastavarna2BindingSource.Position = pozice
         Dim AktualniStav, AktualniPoplatek, AktualniVraceno, AktualniDatumVyplaceni, AktualniDatumZastaveni As String
         AktualniStav = Zastavarna2BindingSource.Current("StavZastavarna")
         AktualniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna")
@@ -205,7 +207,9 @@ Public Class Opravy
         PuvodniProdej = VaP2BindingSource.Current("ProdejVaP")
         PuvodniNakup = VaP2BindingSource.Current("NakupVaP")
 
+        Dim pozice As Integer = VaP2BindingSource.Position
         NahratVaP()
+        VaP2BindingSource.Position = pozice
 
         Dim AktualniStav, AktualniRabat, AktualniProdej, AktualniNakup As String
         AktualniStav = VaP2BindingSource.Current("StavVaP")
@@ -311,7 +315,9 @@ Public Class Opravy
         PuvodniRabat = Komise2BindingSource.Current("RabatKomise")
         PuvodniProdej = Komise2BindingSource.Current("ProdejKomise")
 
+        Dim pozice As Integer = Komise2BindingSource.Position
         NahratKomise()
+        Komise2BindingSource.Position = pozice
         Dim AktualniStav, AktualniRabat, AktualniProdej As String
         AktualniStav = Komise2BindingSource.Current("StavKomise")
         AktualniRabat = Komise2BindingSource.Current("RabatKomise")

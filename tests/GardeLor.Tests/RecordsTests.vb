@@ -69,6 +69,29 @@ Public Class RecordsTests
         Assert.False(f.Visible)
     End Sub
 
+    <Fact>
+    Public Sub OpravaDruhehoRadkuSmlouvy()
+        NovaDatabaze()
+        For Each id In {"1", "2"}
+            Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, StavZastavarna, PoplatekZastavarna, VracenoZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna) VALUES (" & id & ", '10000001', 'Aktivní', 100, 1100, '2024-01-01', '2024-01-15')")
+            Sql("INSERT INTO VaP ([ID-VaP], SmlouvaVaP, DokladVaP, StavVaP, NakupVaP, RabatVaP, ProdejVaP) VALUES (" & id & ", '20000001', '" & id & "', 'Skladem', 1200, 600, 1800)")
+            Sql("INSERT INTO Komise ([ID-Komise], SmlouvaKomise, DokladKomise, StavKomise, RabatKomise, ProdejKomise) VALUES (" & id & ", '30000001', '" & id & "', 'Skladem', 600, 1800)")
+        Next
+        Dim f As New Opravy
+        f.Show()
+        ' Each tab: load the contract, correct the row shown second, save; the correction stays on that row.
+        For Each karta In {({"tlOk_Click", "Zastavarna", "VracenoZastavarna", "tlUlozit_Click"}), ({"tlOkVaP_Click", "VaP", "ProdejVaP", "tlUlozVaP_Click"}), ({"tlOkKomise_Click", "Komise", "ProdejKomise", "tlUlozKomise_Click"})}
+            Klik(f, karta(0))
+            Dim radky As BindingSource = Prvek(f, karta(1) & "2BindingSource")
+            radky.Position = 1
+            Dim upraveny = radky.Current("ID-" & karta(1))
+            radky.Current(karta(2)) = 2000
+            Klik(f, karta(3))
+            Assert.Equal(upraveny.ToString, Sql("SELECT group_concat([ID-" & karta(1) & "]) FROM " & karta(1) & " WHERE " & karta(2) & " = 2000").ToString)
+        Next
+        f.Close()
+    End Sub
+
     Private Shared Sub TestovaciTiskarna()
         Dim skryte = BindingFlags.Static Or BindingFlags.NonPublic
         Dim sluzba = GetType(PrintDocument).Assembly.GetType("System.Drawing.Printing.PrintingServicesUnix")
