@@ -213,6 +213,8 @@ Public Class Adresar
     ''' field gets the message and focus.
     ''' </summary>
     Sub OveritAdresar()
+        ' ChVip's SelectedValue binding writes Nothing back, so the chosen text goes into the row, as in NovyZaznam.
+        AdresarBindingSource.Current("VIPAdresar") = ChVip.Text
         Me.AdresarBindingSource.EndEdit()
 
         If AdresarBindingSource.Current("RCAdresar") Is DBNull.Value Then

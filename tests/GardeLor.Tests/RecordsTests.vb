@@ -14,6 +14,7 @@ Public Class RecordsTests
         Napis(f, "A8", "Hlavní 1")
         Napis(f, "A9", "Brno")
         Napis(f, "A10", "602 00")
+        Napis(f, "ChVip", "ne")
         Klik(f, "Z3_Click")
     End Sub
 
@@ -31,7 +32,7 @@ Public Class RecordsTests
         Dim f As New Adresar
         f.Show()
         VyplnZakaznika(f, "850505/4321")
-        Assert.Equal(2L, CLng(Sql("SELECT [ID-Adresar] FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák' AND PSCAdresar = '602 00' AND VIPAdresar = 'ano'")))
+        Assert.Equal(2L, CLng(Sql("SELECT [ID-Adresar] FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák' AND PSCAdresar = '602 00' AND VIPAdresar = 'ne'")))
         Assert.Equal("Novák", Sql("SELECT PrijmeniAdresar FROM Adresar WHERE [ID-Adresar] = 1"))
         Prvek(f, "Param2ToolStripTextBox").Text = "Dvo"
         Klik(f, "FillToolStripButton_Click_1")
