@@ -251,7 +251,7 @@ Public Class ZastavarnaUkPr
         End If
     End Sub
     Private Sub AktivovatProdlouzeni()
-        If cDnyProdlouzeni.SelectedValue Is Nothing Then ZDnuProdlouzeni = ZDnu Else ZDnuProdlouzeni = cDnyProdlouzeni.SelectedValue
+        If cDnyProdlouzeni.Text = "" Then ZDnuProdlouzeni = ZDnu Else ZDnuProdlouzeni = cDnyProdlouzeni.Text
         ' A paid extension starts today; an unpaid one keeps its start and moves the due date on.
         If chPoplatekZaplacen.CheckState = CheckState.Checked Then
             ZDatumProdlouzeni = ZDatumDnesni

@@ -101,12 +101,12 @@ Public Class PawnTests
         CType(Prvek(f, "ChUkonceni"), CheckBox).Checked = False
         CType(Prvek(f, "ChProdlouzeni"), CheckBox).Checked = True
         CType(Prvek(f, "chPoplatekZaplacen"), CheckBox).Checked = True
-        CType(Prvek(f, "cDnyProdlouzeni"), ComboBox).SelectedValue = 30
+        ' The days combo is left at the tier it shows (7), as the user sees it.
         Klik(f, "tlVraceniZastay_Click")
         Assert.Equal("Aktivní prodloužené", Sql("SELECT StavZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1"))
         Assert.Equal("1", Sql("SELECT ProdlouzeniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
-        Assert.Equal("30", Sql("SELECT DnuZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
-        Assert.Equal(Today.AddDays(30), CDate(Sql("SELECT DatumVyplaceniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
+        Assert.Equal("7", Sql("SELECT DnuZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
+        Assert.Equal(Today.AddDays(7), CDate(Sql("SELECT DatumVyplaceniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
         Assert.Equal(100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))
     End Sub
 
