@@ -235,11 +235,12 @@ Partial Public Class Zastavarna
         SkupinyZasDetail = txSkupina.Text
     End Sub
     Public Sub OtevriSkupinuDetail()
-        ' Only the gold and silver groups overwrite txKcZaGram with the configured price per gram.
+        ' Only the gold and silver groups set the configured price per gram, in txKcZaGram and in the item row.
         ' Other groups leave it as it was.
         If SkupinyZasDetail = "Zlato" Then
             TabControl1.SelectedTab = TabZlato
             txKcZaGram.Text = NastaveniZaZlato
+            Zastavarna2BindingSource.Current("KcZaGramZastavarna") = NastaveniZaZlato
             ' Commits the pending edit on Zastavarna2BindingSource before the first VecZlato item is
             ' selected and focused.
             Zastavarna2BindingSource.EndEdit()
@@ -248,18 +249,21 @@ Partial Public Class Zastavarna
         ElseIf SkupinyZasDetail = "Zlato zlomky" Then
             TabControl1.SelectedTab = TabZlato
             txKcZaGram.Text = NastaveniZlatoZlomky
+            Zastavarna2BindingSource.Current("KcZaGramZastavarna") = NastaveniZlatoZlomky
             Zastavarna2BindingSource.EndEdit()
             VecZlato.SelectedIndex = 0
             VecZlato.Focus()
         ElseIf SkupinyZasDetail = "Stříbro" Then
             TabControl1.SelectedTab = TabZlato
             txKcZaGram.Text = NastaveniZaStribro
+            Zastavarna2BindingSource.Current("KcZaGramZastavarna") = NastaveniZaStribro
             Zastavarna2BindingSource.EndEdit()
             VecZlato.SelectedIndex = 0
             VecZlato.Focus()
         ElseIf SkupinyZasDetail = "Stříbro zlomky" Then
             TabControl1.SelectedTab = TabZlato
             txKcZaGram.Text = NastaveniZaStribro
+            Zastavarna2BindingSource.Current("KcZaGramZastavarna") = NastaveniZaStribro
             Zastavarna2BindingSource.EndEdit()
             VecZlato.SelectedIndex = 0
             VecZlato.Focus()

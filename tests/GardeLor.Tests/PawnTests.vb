@@ -53,14 +53,19 @@ Public Class PawnTests
         Polozka(f, "Vrtačka", "Nářadí", "1000", "14")
         ZavirejDialogy(DialogResult.Yes)
         Klik(f, "tlUlozit_Click")
-        Polozka(f, "Kytara", "Ostatní", "500", "7")
+        ' A gold item: picking the group puts the price per gram from Nastaveni (1000 Kč) into the item.
+        Dim skupiny As ComboBox = Prvek(f, "LbSkupina")
+        skupiny.SelectedIndex = skupiny.FindStringExact("Zlato")
+        Enter(f, "LbSkupina")
+        Napis(f, "txGramu", "0,5")
+        Polozka(f, "Prsten", "Zlato", "500", "7")
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlUlozit_Click")
 
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Zastavarna WHERE SmlouvaZastavarna = '10000001' AND StavZastavarna = 'Aktivní' AND KodAdresareZastavarna = 1")))
         ' 14 days: 10 % of 1000; 7 days: 5 % of 500 = 25, raised to the minimum fee of 100.
         Assert.Equal(1100D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Vrtačka' AND KodSkupinyZastavarna = 8")))
-        Assert.Equal(600D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Kytara' AND KodSkupinyZastavarna = 9")))
+        Assert.Equal(600D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Prsten' AND KodSkupinyZastavarna = 10 AND KcZaGramZastavarna = 1000")))
         ' Vrácení reads these as numbers; an item without gold details stores 0, not NULL.
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Zastavarna WHERE GramuZastavarna IS NULL OR KcZaGramZastavarna IS NULL OR ProdejZastavarna IS NULL OR PocetKovuZastavarna IS NULL")))
         Assert.Equal(-1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND CisloDokladuPokladna = '50000001' AND CisloSmluvPokladna = '10000001'")))
