@@ -106,6 +106,8 @@ Partial Public Class Zastavarna
                 NovaSmlouva()
                 NahrejSoucet()
                 ZapisKopii()
+                ' Nothing of the copy is stored yet, so its totals are those of its one item.
+                _MyDatabase_1DataSet.ZastavarnaSoucet.AddZastavarnaSoucetRow(ZastavenoZaZasVypocet, PoplatekZasVypocet, VracenoZasVypocet, SmlouvaZastavarnaForm)
             End If
         End If
     End Sub

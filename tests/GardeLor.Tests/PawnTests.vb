@@ -116,6 +116,20 @@ Public Class PawnTests
     End Sub
 
     <Fact>
+    Public Sub KopieSmlouvySVlastnimSouctem()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, PredmetZastavarna, KodSkupinyZastavarna, KodAdresareZastavarna, StavZastavarna, ZastavenoZaZastavarna, PoplatekZastavarna, VracenoZastavarna, DnuZastavarna) VALUES (2, '10000001', 'Kytara', 9, 1, 'Aktivní', 1000, 100, 1100, 14)")
+        Sql("UPDATE Nastaveni SET ZSmlouvaNastaveni = '10000001'")
+        Klik(Vychozi("HlavniOkno"), "tlKopieZastavy_Click")
+        ' The copy has one item of the two: 1000 Kč and 100 Kč fee, not the source's 2000 / 2200.
+        Dim f As Zastavarna = Vychozi("Zastavarna")
+        Assert.Equal("1000", CType(Prvek(f, "CelkemPujceno"), TextBox).Text)
+        Assert.Equal("1100", CType(Prvek(f, "CelkemVraceno"), TextBox).Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub SmlouvaZrusena()
         NovaDatabaze()
         SmlouvaVHlavnimOkne()
