@@ -53,14 +53,19 @@ Public Class PawnTests
         Polozka(f, "Vrtačka", "Nářadí", "1000", "14")
         ZavirejDialogy(DialogResult.Yes)
         Klik(f, "tlUlozit_Click")
-        Polozka(f, "Kytara", "Ostatní", "500", "7")
+        ' A gold item: picking the group puts the price per gram from Nastaveni (1000 Kč) into the item.
+        Dim skupiny As ComboBox = Prvek(f, "LbSkupina")
+        skupiny.SelectedIndex = skupiny.FindStringExact("Zlato")
+        Enter(f, "LbSkupina")
+        Napis(f, "txGramu", "0,5")
+        Polozka(f, "Prsten", "Zlato", "500", "7")
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlUlozit_Click")
 
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Zastavarna WHERE SmlouvaZastavarna = '10000001' AND StavZastavarna = 'Aktivní' AND KodAdresareZastavarna = 1")))
         ' 14 days: 10 % of 1000; 7 days: 5 % of 500 = 25, raised to the minimum fee of 100.
         Assert.Equal(1100D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Vrtačka' AND KodSkupinyZastavarna = 8")))
-        Assert.Equal(600D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Kytara' AND KodSkupinyZastavarna = 9")))
+        Assert.Equal(600D, CDec(Sql("SELECT VracenoZastavarna FROM Zastavarna WHERE PredmetZastavarna = 'Prsten' AND KodSkupinyZastavarna = 10 AND KcZaGramZastavarna = 1000")))
         ' Vrácení reads these as numbers; an item without gold details stores 0, not NULL.
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Zastavarna WHERE GramuZastavarna IS NULL OR KcZaGramZastavarna IS NULL OR ProdejZastavarna IS NULL OR PocetKovuZastavarna IS NULL")))
         Assert.Equal(-1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND CisloDokladuPokladna = '50000001' AND CisloSmluvPokladna = '10000001'")))
@@ -101,13 +106,27 @@ Public Class PawnTests
         CType(Prvek(f, "ChUkonceni"), CheckBox).Checked = False
         CType(Prvek(f, "ChProdlouzeni"), CheckBox).Checked = True
         CType(Prvek(f, "chPoplatekZaplacen"), CheckBox).Checked = True
-        CType(Prvek(f, "cDnyProdlouzeni"), ComboBox).SelectedValue = 30
+        ' The days combo is left at the tier it shows (7), as the user sees it.
         Klik(f, "tlVraceniZastay_Click")
         Assert.Equal("Aktivní prodloužené", Sql("SELECT StavZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1"))
         Assert.Equal("1", Sql("SELECT ProdlouzeniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
-        Assert.Equal("30", Sql("SELECT DnuZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
-        Assert.Equal(Today.AddDays(30), CDate(Sql("SELECT DatumVyplaceniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
+        Assert.Equal("7", Sql("SELECT DnuZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
+        Assert.Equal(Today.AddDays(7), CDate(Sql("SELECT DatumVyplaceniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
         Assert.Equal(100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub KopieSmlouvySVlastnimSouctem()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, PredmetZastavarna, KodSkupinyZastavarna, KodAdresareZastavarna, StavZastavarna, ZastavenoZaZastavarna, PoplatekZastavarna, VracenoZastavarna, DnuZastavarna) VALUES (2, '10000001', 'Kytara', 9, 1, 'Aktivní', 1000, 100, 1100, 14)")
+        Sql("UPDATE Nastaveni SET ZSmlouvaNastaveni = '10000001'")
+        Klik(Vychozi("HlavniOkno"), "tlKopieZastavy_Click")
+        ' The copy has one item of the two: 1000 Kč and 100 Kč fee, not the source's 2000 / 2200.
+        Dim f As Zastavarna = Vychozi("Zastavarna")
+        Assert.Equal("1000", CType(Prvek(f, "CelkemPujceno"), TextBox).Text)
+        Assert.Equal("1100", CType(Prvek(f, "CelkemVraceno"), TextBox).Text)
+        f.Close()
     End Sub
 
     <Fact>

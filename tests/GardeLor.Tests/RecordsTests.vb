@@ -14,6 +14,7 @@ Public Class RecordsTests
         Napis(f, "A8", "Hlavní 1")
         Napis(f, "A9", "Brno")
         Napis(f, "A10", "602 00")
+        Napis(f, "ChVip", "ne")
         Klik(f, "Z3_Click")
     End Sub
 
@@ -31,7 +32,7 @@ Public Class RecordsTests
         Dim f As New Adresar
         f.Show()
         VyplnZakaznika(f, "850505/4321")
-        Assert.Equal(2L, CLng(Sql("SELECT [ID-Adresar] FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák' AND PSCAdresar = '602 00' AND VIPAdresar = 'ano'")))
+        Assert.Equal(2L, CLng(Sql("SELECT [ID-Adresar] FROM Adresar WHERE RCAdresar = '850505/4321' AND PrijmeniAdresar = 'Dvořák' AND PSCAdresar = '602 00' AND VIPAdresar = 'ne'")))
         Assert.Equal("Novák", Sql("SELECT PrijmeniAdresar FROM Adresar WHERE [ID-Adresar] = 1"))
         Prvek(f, "Param2ToolStripTextBox").Text = "Dvo"
         Klik(f, "FillToolStripButton_Click_1")
@@ -67,6 +68,29 @@ Public Class RecordsTests
         Klik(f, "tlZmenit_Click")
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM VaP WHERE KodAdresareVaP = 2")))
         Assert.False(f.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub OpravaDruhehoRadkuSmlouvy()
+        NovaDatabaze()
+        For Each id In {"1", "2"}
+            Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, StavZastavarna, PoplatekZastavarna, VracenoZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna) VALUES (" & id & ", '10000001', 'Aktivní', 100, 1100, '2024-01-01', '2024-01-15')")
+            Sql("INSERT INTO VaP ([ID-VaP], SmlouvaVaP, DokladVaP, StavVaP, NakupVaP, RabatVaP, ProdejVaP) VALUES (" & id & ", '20000001', '" & id & "', 'Skladem', 1200, 600, 1800)")
+            Sql("INSERT INTO Komise ([ID-Komise], SmlouvaKomise, DokladKomise, StavKomise, RabatKomise, ProdejKomise) VALUES (" & id & ", '30000001', '" & id & "', 'Skladem', 600, 1800)")
+        Next
+        Dim f As New Opravy
+        f.Show()
+        ' Each tab: load the contract, correct the row shown second, save; the correction stays on that row.
+        For Each karta In {({"tlOk_Click", "Zastavarna", "VracenoZastavarna", "tlUlozit_Click"}), ({"tlOkVaP_Click", "VaP", "ProdejVaP", "tlUlozVaP_Click"}), ({"tlOkKomise_Click", "Komise", "ProdejKomise", "tlUlozKomise_Click"})}
+            Klik(f, karta(0))
+            Dim radky As BindingSource = Prvek(f, karta(1) & "2BindingSource")
+            radky.Position = 1
+            Dim upraveny = radky.Current("ID-" & karta(1))
+            radky.Current(karta(2)) = 2000
+            Klik(f, karta(3))
+            Assert.Equal(upraveny.ToString, Sql("SELECT group_concat([ID-" & karta(1) & "]) FROM " & karta(1) & " WHERE " & karta(2) & " = 2000").ToString)
+        Next
+        f.Close()
     End Sub
 
     Private Shared Sub TestovaciTiskarna()
