@@ -90,8 +90,9 @@ Partial Public Class Import
         ' existing records the first imported row gets ID 7.
         cisloRadkuID = ZastavarnaImportBindingSource.Count + 1
         cisloRadku = -1
-        ' Runs RowCount + 1 times, with cisloRadku going from 0 to RowCount.
-        For index = 0 To dgViewSample.RowCount
+        ' Runs once per sheet row and stops at the grid's new-row line.
+        For index = 0 To dgViewSample.RowCount - 1
+            If dgViewSample.Rows(index).IsNewRow Then Exit For
             cisloRadku = cisloRadku + 1
             ' AddNew must come first because it makes the new record Current, and ZapisRadekZas
             ' writes into Current.

@@ -500,9 +500,10 @@ Partial Public Class Import
         cisloRadku = -1
 
 
-        ' 0 To RowCount is inclusive, so this runs RowCount + 1 times. It exits early when
+        ' Runs once per sheet row and stops at the grid's new-row line. It exits early when
         ' KonecAdr comes back as "ano", after resetting the flag for the next run.
-        For i As Integer = 0 To DataGridView5.RowCount
+        For i As Integer = 0 To DataGridView5.RowCount - 1
+            If DataGridView5.Rows(i).IsNewRow Then Exit For
 
             cisloRadku = cisloRadku + 1
             ' A new record is added first, because the row writer fills BindingSource.Current.

@@ -202,7 +202,8 @@ Partial Public Class Import
         cisloRadkuID = MaloobchodImportBindingSource.Count + 1
         ' The counter starts at -1 so the first increment inside the loop gives grid row 0.
         cisloRadku = -1
-        For iii = 0 To DataGridView7.RowCount
+        For iii = 0 To DataGridView7.RowCount - 1
+            If DataGridView7.Rows(iii).IsNewRow Then Exit For
             cisloRadku = cisloRadku + 1
             MaloobchodImportBindingSource.AddNew()
             MaloobchodImportBindingSource.MoveLast()

@@ -197,7 +197,8 @@ Partial Public Class Import
         ' so the first imported row gets ID 5.
         cisloRadkuID = (PokladnaImportBindingSource.Count) + 1
         cisloRadku = -1
-        For i = 0 To (DataGridView9.RowCount)
+        For i = 0 To (DataGridView9.RowCount) - 1
+            If DataGridView9.Rows(i).IsNewRow Then Exit For
             cisloRadku = cisloRadku + 1
             ' AddNew must come before the writer, because the writer fills whatever row is
             ' Current.

@@ -90,6 +90,30 @@ Public Class MaintenanceTests
         Klik(import, "Button17_Click")
         Assert.Equal("Eva Malá", Sql("SELECT group_concat(Jmeno) FROM Dochazka"))
         Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Dochazka")))
+
+        ' Retail stock (Maloobchod) and cash book (Pokladna): a two-row sheet adds two rows, no more.
+        Dim zbozi As New DataTable
+        For i = 0 To 26
+            zbozi.Columns.Add("F" & i)
+        Next
+        zbozi.Rows.Add("", "2020-05-01", Nothing, Nothing, "Prsten")
+        zbozi.Rows.Add("", "2020-05-02", Nothing, Nothing, "Řetízek")
+        Prvek(import, "DataGridView7").DataSource = zbozi
+        Klik(import, "Button13_Click")
+        Klik(import, "Button11_Click")
+        Assert.Equal("Prsten,Řetízek", Sql("SELECT group_concat(PredmetMal) FROM Maloobchod"))
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Maloobchod")))
+        Dim pokladna As New DataTable
+        For i = 0 To 9
+            pokladna.Columns.Add("F" & i)
+        Next
+        pokladna.Rows.Add("Hotově", "1", "101", "2020-05-01", "500", "500", "", "admin", "", "2020-05-01 10:00")
+        pokladna.Rows.Add("Hotově", "2", "102", "2020-05-02", "-200", "300", "", "admin", "", "2020-05-02 11:00")
+        Prvek(import, "DataGridView9").DataSource = pokladna
+        Klik(import, "Button16_Click")
+        Klik(import, "Button14_Click")
+        Assert.Equal("Vklad,Výběr", Sql("SELECT group_concat(StavPokladna) FROM Pokladna"))
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
         import.Close()
         Assert.True(okno.Enabled)
     End Sub
