@@ -43,7 +43,8 @@ Public Module eet_class
 
     ''' <summary>
     ''' Sends again every sale stored without an answer (StavEET = 0). id_pokladny and
-    ''' the sale fields are left as they were.
+    ''' the sale fields are left as they were. Like an unanswered send, a certificate that
+    ''' can't be loaded leaves the sales waiting without a message.
     ''' </summary>
     Public Sub KontrolaNeodeslanych()
         NahrejNastaveniEET()
@@ -63,7 +64,7 @@ Public Module eet_class
             PDPH1 = celkova_castka
             CisloPoklD = Val(r("CisloDokladuPokladna").ToString)
             prvni_zaslani = 0
-            OdeslatTrzbu(r("ID-Pokladny"), r("DatumZaplaceniPokladna"))
+            OdeslatTrzbu(r("ID-Pokladny"), r("DatumZaplaceniPokladna"), False)
         Next
         celkova_castka = castka : PDPH1 = zbozi : CisloPoklD = cislo : prvni_zaslani = prvni
         id_pokladny = puvodniId
@@ -105,12 +106,12 @@ Public Module eet_class
     ''' PKP, BKP and the signed SOAP message for one sale; the answer's FIK (or none) is stored in
     ''' the Pokladna row together with the EET dates and the sent flag.
     ''' </summary>
-    Private Sub OdeslatTrzbu(ByVal idRadku As Integer, ByVal datumTrzby As Date)
+    Private Sub OdeslatTrzbu(ByVal idRadku As Integer, ByVal datumTrzby As Date, Optional ByVal hlasit As Boolean = True)
         Dim cert As X509Certificate2
         Try
             cert = New X509Certificate2(cestaCrt, hesloCrt, X509KeyStorageFlags.Exportable)
         Catch ex As Exception
-            MessageBox.Show("Certifikát pro EET nelze načíst (" & cestaCrt & "), tržba nebyla odeslána.")
+            If hlasit Then MessageBox.Show("Certifikát pro EET nelze načíst (" & cestaCrt & "), tržba nebyla odeslána.")
             Using con As New SqlCeConnection(spojeni.SpojeniCon(spojeni.conStr1))
                 con.Open()
                 Dim cmd As New SqlCeCommand("UPDATE Pokladna SET StavEET=@stav WHERE [ID-Pokladny]=@id", con)

@@ -80,6 +80,13 @@ Public Class CashTests
         eet_class.MainEET("VaP")
         Assert.StartsWith("Certifikát pro EET nelze načíst", Zpravy.Single())
         Assert.Equal({"", "0"}, Dotaz("SELECT pkp, StavEET FROM Pokladna WHERE [ID-Pokladny]=1"))
+        ' A second sale shows its own message; the resend of both waiting sales shows none.
+        Prikaz("INSERT INTO Pokladna ([ID-Pokladny], CisloDokladuPokladna, DatumZaplaceniPokladna, CastkaPokladna) VALUES (2, '8', @d, 100)", Now)
+        eet_class.id_pokladny = 2
+        eet_class.MainEET("VaP")
+        eet_class.KontrolaNeodeslanych()
+        Assert.Equal(2, Zpravy.Count)
+        Assert.Equal({"0,0"}, Dotaz("SELECT group_concat(StavEET) FROM Pokladna"))
 
         Prikaz("UPDATE Nastaveni SET cestaCrt=@c", crt)
         Dim server = EetServer.Server.Spustit(port)
@@ -88,7 +95,8 @@ Public Class CashTests
         Finally
             server.Stop()
         End Try
-        Assert.Equal({EetServer.Server.Pozadavky.Last(), "1"}, Dotaz("SELECT fik, StavEET FROM Pokladna WHERE [ID-Pokladny]=1"))
+        Assert.Equal({"1"}, Dotaz("SELECT StavEET FROM Pokladna WHERE [ID-Pokladny]=1"))
+        Assert.Equal({EetServer.Server.Pozadavky.Last(), "1"}, Dotaz("SELECT fik, StavEET FROM Pokladna WHERE [ID-Pokladny]=2"))
     End Sub
 
     <Fact>
