@@ -9,8 +9,8 @@ Partial Public Class HlavniOkno
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Loads user groups into the shared dataset; any error is swallowed, so callers cannot tell
-    ''' whether the table was filled.
+    ''' Loads user groups into the shared dataset; an error is reported to the user in a message
+    ''' box.
     ''' </summary>
     Public Sub NahrejSkupiny()
         Try
@@ -19,18 +19,20 @@ Partial Public Class HlavniOkno
             Me.SkupinyTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             Me.SkupinyTableAdapter.Fill(Me._MyDatabase_1DataSet.Skupiny)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Loads permissions the same way as the groups; a failure leaves the table as it was, without
-    ''' any message.
+    ''' Loads permissions the same way as the groups; a failure leaves the table as it was and is
+    ''' reported in a message box.
     ''' </summary>
     Public Sub NahrejOpravneni()
         Try
             Me.OpravneniTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             Me.OpravneniTableAdapter.Fill(Me._MyDatabase_1DataSet.Opravneni)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -43,9 +45,11 @@ Partial Public Class HlavniOkno
             Me.NastaveniTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             Me.NastaveniTableAdapter.Fill(Me._MyDatabase_1DataSet.Nastaveni)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
-        ' Runs outside the Try, so the till balance is refreshed even when the fill failed, from
-        ' whatever rows the binding source already holds.
+        ' Runs only after a successful fill; a failed fill returns before the till balance is
+        ' refreshed.
         VyplnitPokladnu()
     End Sub
 
@@ -73,7 +77,7 @@ Partial Public Class HlavniOkno
     End Sub
 
     ''' <summary>
-    ''' Loads company details; a failed fill is silently ignored.
+    ''' Loads company details; a failed fill is reported in a message box.
     ''' </summary>
     Public Sub NahrejInfoFy()
         Try
@@ -81,6 +85,7 @@ Partial Public Class HlavniOkno
             Me.InfoFyTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             Me.InfoFyTableAdapter.Fill(Me._MyDatabase_1DataSet.InfoFy)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
