@@ -32,7 +32,7 @@ Partial Public Class HlavniOkno
                 End If
                 If ZObdobi.Text = "Pololetí" Then
                     rok = Today.Year
-                    mesic = 7
+                    mesic = If(Today.Month >= 7, 7, 1)
                     den = 1
                     DatumZastavarna1 = den & "." & mesic & "." & rok
                 End If
@@ -156,12 +156,12 @@ Partial Public Class HlavniOkno
                 TitleFont03 = New Font("Arial", 16, FontStyle.Bold)
                 ' x1 and x1a are set from the margin on every print before Pozice adds the column
                 ' offsets to them. Pozice needs them set first.
-                x1 = PrintDocument4.DefaultPageSettings.Margins.Right
+                x1 = PrintDocument4.DefaultPageSettings.Margins.Left
                 With PrintDocument4.DefaultPageSettings
                     pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
                 End With
-                x1a = PrintDocument4.DefaultPageSettings.Margins.Right
+                x1a = PrintDocument4.DefaultPageSettings.Margins.Left
                 With PrintDocument4.DefaultPageSettings
                     pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -180,7 +180,7 @@ Partial Public Class HlavniOkno
             Else ' the user clicked the cancel button on the page setup dialog
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -228,7 +228,7 @@ Partial Public Class HlavniOkno
         w4 = x5 - x4
         w5 = x6 - x5
         w6 = x7 - x6
-        w7 = w8 - x7
+        w7 = x8 - x7
         w8 = x9 - x8
         ' w9 takes whatever page width is left after the other eight widths.
         w9 = pageWidth - w1 - w2 - w3 - w4 - w5 - w6 - w7 - w8
