@@ -107,10 +107,11 @@ Partial Public Class Import
 
             Try
 
-                ' For an empty ID cell in a grid of 10 rows, the ID becomes 11. A failure here is
-                ' the only thing that sets KonecAdr.
+                ' An empty ID cell takes the next value of cisloRadkuID. A failure here or in
+                ' the final EndEdit sets KonecAdr.
                 If DataGridView1.Item(1, cisloRadku).Value Is DBNull.Value Then
-                    Adresar1BindingSource.Current("ID-Adresar") = DataGridView1.RowCount + 1
+                    Adresar1BindingSource.Current("ID-Adresar") = cisloRadkuID
+                    cisloRadkuID = cisloRadkuID + 1
                 Else
                     Adresar1BindingSource.Current("ID-Adresar") = DataGridView1.Item(1, cisloRadku).Value
                 End If
@@ -217,7 +218,10 @@ Partial Public Class Import
 
 
 
-        Catch
+        Catch ex As Exception
+            Adresar1BindingSource.CancelEdit()
+            KonecAdr = "ano"
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
