@@ -46,10 +46,10 @@ Partial Public Class Import
 
             End Try
             ' Any exception not caught by an inner Try lands here. It skips every later field and
-            ' EndEdit, for example when column 9, 40 or 18 holds no value.
+            ' EndEdit.
             Try
-                Dim PoznamkaVaP As String = DataGridView3.Item(9, cisloRadku).Value.ToString
-                Dim HlavniPoznamka As String = DataGridView3.Item(40, cisloRadku).Value.ToString
+                Dim PoznamkaVaP As String = Convert.ToString(DataGridView3.Item(9, cisloRadku).Value)
+                Dim HlavniPoznamka As String = Convert.ToString(DataGridView3.Item(40, cisloRadku).Value)
                 ' The main note comes first, then the row note, as in "main, row".
                 VaPImportBindingSource.Current("PoznamkaVaP") = HlavniPoznamka & ", " & PoznamkaVaP
                 ' Only "X" and "Y" are mapped. Any other value is stored unchanged.
@@ -193,7 +193,7 @@ Partial Public Class Import
 
                 End Try
                 Dim gram As Double
-                Dim GramyStr As String = DataGridView3.Item(18, cisloRadku).Value.ToString
+                Dim GramyStr As String = Convert.ToString(DataGridView3.Item(18, cisloRadku).Value)
 
                 ' The dot becomes a comma, so "12.5" turns into "12,5" before the check.
                 ' Non-numeric text stores 0 grams.
