@@ -12,7 +12,7 @@ Partial Public Class Import
         Try
             Dim pom As String
             Try
-                pom = DataGridView11.Item(0, cisloRadku).Value
+                pom = Convert.ToString(DataGridView11.Item(0, cisloRadku).Value)
                 ' A blank name becomes the fixed director label. A cell already holding that label
                 ' is stored without the " * jednatel" suffix.
                 If pom = "" Then
