@@ -214,6 +214,7 @@ Partial Public Class Komise
 
         Format3.Alignment = StringAlignment.Far
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -227,6 +228,7 @@ Partial Public Class Komise
         Dim Format6 As New Drawing.StringFormat
         Format6.Alignment = StringAlignment.Near
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         '4.12.2017
@@ -379,6 +381,7 @@ Partial Public Class Komise
         y3 = y
 
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         y2 = y + 50
@@ -554,6 +557,7 @@ Partial Public Class Komise
 
         Format3.Alignment = StringAlignment.Far
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -565,6 +569,7 @@ Partial Public Class Komise
         Format6.Alignment = StringAlignment.Near
 
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -704,6 +709,7 @@ Partial Public Class Komise
         y3 = y
 
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         y2 = y + 50
@@ -731,6 +737,13 @@ Partial Public Class Komise
 
         e.Graphics.DrawString("Podpis ", tableFont, Brushes.Black, x7, y)
 
+
+        Format1.Dispose()
+        Format2.Dispose()
+        Format3.Dispose()
+        Format4.Dispose()
+        Format5.Dispose()
+        Format6.Dispose()
 
         e.HasMorePages = False
 
