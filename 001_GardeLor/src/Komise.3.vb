@@ -92,6 +92,7 @@ Partial Public Class Komise
         FormatowaniDolu.Alignment = StringAlignment.Far
 
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -106,6 +107,7 @@ Partial Public Class Komise
         FormatowaniDalsi = New StringFormat
         FormatowaniDalsi.Alignment = StringAlignment.Near
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         ' The contract number is read once and used in the item line of both copies.
@@ -447,6 +449,7 @@ Partial Public Class Komise
 
         y = y + 30
         ''''''''' částka
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         Line = y + 70
         With PrintDocument3.DefaultPageSettings
