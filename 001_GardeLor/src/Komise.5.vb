@@ -415,9 +415,9 @@ Partial Public Class Komise
          MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" & delka, "Upozornění")
          Dim povolenadelka As Integer
          povolenadelka = delka - 100
-         ' This keeps the last 100 characters. For example, 130 characters drop the first 30.
+         ' This keeps the first 100 characters. For example, 130 characters drop the last 30.
          ' Setting Text raises TextChanged again, but at length 100 this branch does not repeat.
-         txPredmet.Text = txPredmet.Text.Substring(povolenadelka)
+         txPredmet.Text = txPredmet.Text.Substring(0, delka - povolenadelka)
       End If
 
    End Sub
