@@ -432,7 +432,7 @@ Partial Public Class Komise
         If DetailZlato.Focused Then
             If txSkupina.Text = "Zlato" Then
 
-                If txKcZaGram.Text < 0 Then txKcZaGram.Text = 0
+                If Val(txKcZaGram.Text) < 0 Then txKcZaGram.Text = 0
 
                 ' Each of the three details moves the price per gram by 20 when checked and moves
                 ' it back when unchecked. Example: 1000 with Č. punc and VIP Klient checked gives
