@@ -26,7 +26,11 @@ Partial Public Class Komise
             Komise2BindingSource.Current("PrislusenstviKomise") = TextMobilu
         Else
             Komise2BindingSource.EndEdit()
-            TextMobilu = Komise2BindingSource.Current("PrislusenstviKomise") & ", " & TextMobilu
+            If TextMobilu = "" Then
+                TextMobilu = Komise2BindingSource.Current("PrislusenstviKomise")
+            Else
+                TextMobilu = Komise2BindingSource.Current("PrislusenstviKomise") & ", " & TextMobilu
+            End If
             Komise2BindingSource.Current("PrislusenstviKomise") = TextMobilu
         End If
     End Sub
