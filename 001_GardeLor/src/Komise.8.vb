@@ -5,17 +5,17 @@ Partial Public Class Komise
 
     Public Sub PridatPolozkuNaSmlouvu()
         ZrusitOznaceni()
+        If NastaveniBindingSource.Current("OOstatniNastaveni") Is DBNull.Value Then
+            MessageBox.Show("Znova se přihlašte do programu.")
+            Exit Sub
+        End If
         NovyZaznam()
         ' Both counters are raised before they are written, so the new row gets the number after
         ' the last one used.
         IDKomise = IDKomise + 1
         Komise2BindingSource.Current("ID-Komise") = IDKomise
-        ' On DBNull, Uctuje keeps its previous value, and that value is still put on the row.
-        If NastaveniBindingSource.Current("OOstatniNastaveni") Is DBNull.Value Then
-            MessageBox.Show("Znova se přihlašte do programu.")
-        Else
-            Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
-        End If
+        ' DBNull was ruled out at the start, so Uctuje always takes the current setting.
+        Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
         Komise2BindingSource.Current("UctovalKomise") = Uctuje
         Komise2BindingSource.Current("VIPKomise") = "ne"
         Komise2BindingSource.Current("KodAdresareKomise") = IDAdresare
