@@ -68,14 +68,16 @@ Public Class MaloobchodDodavatel
 
 
                 MessageBox.Show("Data budou resetována nevhodný zápis pro uložení.")
-                Me.Close()
+                If Not Zavira Then Me.Close()
             End Try
         End If
     End Sub
+    Dim Zavira As Boolean
     Private Sub MaloobchodDodavatel_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         fillMal = "ano"
 
         ' Exceptions are swallowed so a failed save or reload never keeps the form open.
+        Zavira = True
         Try
 
             UlozitFakturu()
@@ -83,6 +85,7 @@ Public Class MaloobchodDodavatel
         Catch ex As Exception
 
         End Try
+        Zavira = False
 
     End Sub
     Private Sub MaloobchodDodavatel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -196,9 +199,9 @@ Public Class MaloobchodDodavatel
         n1 = Math.Round((n3 - n2), 2)
         n4 = Math.Round((KusuJe * n1), 2)
         n5 = Math.Round((KusuJe * n2), 2)
-        ' This total is rounded to whole units, while the other values keep 2 decimals. Math.Round
+        ' This total keeps 2 decimals, like the other values. Math.Round
         ' rounds halves to the even number.
-        n6 = Math.Round((n4 + n5))
+        n6 = Math.Round((n4 + n5), 2)
         MaloobchodFakturaBindingSource.Current("NakupMalBezDPH") = n1
         MaloobchodFakturaBindingSource.Current("NakupMalDPH") = n2
         MaloobchodFakturaBindingSource.Current("NakupMalBezDPHc") = n4
@@ -274,7 +277,8 @@ Public Class MaloobchodDodavatel
         End If
     End Sub
     Public Sub ProvedVypocet4()
-        ' Same reverse calculation as ProvedVypocet2, applied to the sale price.
+        ' Same reverse calculation as ProvedVypocet2, applied to the sale price, except that the
+        ' sale total with VAT is rounded to whole units, as the till and the stock receipt do.
         DPHJe = Math.Round((DPHJe / (DPHJe + 100)), 4)
         p2 = Math.Round((DPHJe * p3), 2)
         p1 = Math.Round((p3 - p2), 2)
