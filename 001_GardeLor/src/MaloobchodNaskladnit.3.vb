@@ -78,7 +78,7 @@ Partial Public Class MaloobchodNaskladnit
 
                     tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")
                     tP3.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH") 'programové obejítí těch čísel z PCL
-                    tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev")
+                    tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev").ToString()
                     If MaloobchodPredmet3BindingSource.Current("Poznamka2Mal") Is DBNull.Value Then
 
                     Else
