@@ -251,9 +251,8 @@ Partial Public Class MaloobchodNaskladnit
         If Double.TryParse(tKsC.Text, CelkemKs) Then Else CelkemKs = 0
         If Double.TryParse(tN2.Text, Nakup) Then Else Nakup = 0
         If Double.TryParse(tP3.Text, Prodej) Then Else Prodej = 0
-        ' The loaders default a non-numeric quantity to 1, but here it counts as 0, so the current
-        ' line adds nothing to the totals.
-        If Double.TryParse(tKs.Text, ks) Then Else ks = 0
+        ' As in the loaders, a non-numeric quantity counts as 1.
+        If Double.TryParse(tKs.Text, ks) Then Else ks = 1
         ' Each total is the value shown in tNakupC, tProdejC or tKsC plus the current line; with
         ' 1000 shown, 50 per piece and 3 pieces the purchase total shows 1150.
         CelkemPujceno.Text = FormatCurrency(CelkemNakup + Nakup * ks)
@@ -353,11 +352,12 @@ Partial Public Class MaloobchodNaskladnit
         Maloobchod2BindingSource.EndEdit()
     End Sub
     ''' <summary>
-    ''' Unlike VypocetMalProdeje, this does not call SoucetMal, so the totals are not refreshed.
+    ''' Like VypocetMalProdeje, this calls SoucetMal, so the totals are refreshed.
     ''' </summary>
     Sub VypocetMalProdeje2()
         NacteniVstupnichHodnotProdeje2()
         VypocetProdeje2()
         ZapisVypocetProdeje2()
+        SoucetMal()
     End Sub
 End Class
