@@ -191,9 +191,9 @@ Partial Public Class MaloobchodNaskladnit
 
     Public Sub SoucetPolozekMal()
 
-        ' The single-item variable holds the previous item. A zero there restarts the sum from
-        ' this item. The "2" variable is the running sum, for example 100 then 50 gives 150.
-        If CelkemSDPHProdej = 0 Then
+        ' The single-item variable holds the previous item. A zero previous quantity restarts the
+        ' sum from this item. The "2" variable is the running sum, for example 100 then 50 gives 150.
+        If CelkemKsMal = 0 Then
             CelkemSDPHProdej = Maloobchod2BindingSource.Current("ProdejMalSDPHc")
             CelkemSDPHProdej2 = CelkemSDPHProdej
         Else
@@ -201,7 +201,7 @@ Partial Public Class MaloobchodNaskladnit
             CelkemSDPHProdej2 = CelkemSDPHProdej + CelkemSDPHProdej2
         End If
 
-        If CelkemSDPHNakup = 0 Then
+        If CelkemKsMal = 0 Then
             CelkemSDPHNakup = Maloobchod2BindingSource.Current("NakupMalSDPHc")
             CelkemSDPHNakup2 = CelkemSDPHNakup
         Else
@@ -341,7 +341,7 @@ Partial Public Class MaloobchodNaskladnit
         tPoznamka.Text = ""
         tSkupina.Text = ""
         tPredmet.Text = ""
-        ZrusitAkciMal = "ano"
+        If ChRabat.Checked Then ZrusitAkciMal = "ano"
         ChRabat.CheckState = CheckState.Unchecked
     End Sub
 
