@@ -81,11 +81,11 @@ Partial Public Class MaloobchodNaskladnit
     End Sub
 
     Private Sub tlNSDPH_Click(sender As System.Object, e As System.EventArgs) Handles tlNSDPH.Click
-        ' Any exception from the recalculation is discarded, so the user gets no message.
+        ' Any exception from the recalculation is shown to the user in a message box.
         Try
             VypocetMalNakup3()
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
