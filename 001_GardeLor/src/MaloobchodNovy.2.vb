@@ -13,6 +13,7 @@ Partial Public Class MaloobchodNovy
                 Me.MaloobchodNovyBindingSource.EndEdit()
                 Me.MaloobchodNovyTableAdapter.Update(Me._MyDatabase_1DataSet.MaloobchodNovy)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
