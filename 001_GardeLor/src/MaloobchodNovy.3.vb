@@ -39,10 +39,10 @@ Partial Public Class MaloobchodNovy
         If tPredmet.Text.Length > 100 Then
             MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" + tPredmet.Text.Length.ToString, "Upozornění")
             Dim vypocet As Integer = tPredmet.Text.Length - 100
-            ' Only the last 100 characters are kept. For 105 characters Substring(5) drops the
-            ' first 5. The new text is exactly 100 long, so the re-raised TextChanged does not cut
+            ' Only the first 100 characters are kept. For 105 characters Substring(0, 100) drops
+            ' the last 5. The new text is exactly 100 long, so the re-raised TextChanged does not cut
             ' it again.
-            tPredmet.Text = tPredmet.Text.Substring(vypocet)
+            tPredmet.Text = tPredmet.Text.Substring(0, 100)
         Else
         End If
 
@@ -356,7 +356,7 @@ Partial Public Class MaloobchodNovy
         Else
 
             If MaloobchodPredmet2BindingSource.Count > 0 Then
-                If IsNumeric(MaloobchodPredmet2BindingSource.Current("ProdejMalSPDH")) Then
+                If IsNumeric(MaloobchodPredmet2BindingSource.Current("ProdejMalBezDPH")) Then
                     tP1.Text = MaloobchodPredmet2BindingSource.Current("ProdejMalBezDPH")
                 End If
             End If
