@@ -4,10 +4,10 @@ Partial Public Class MaloobchodSoupis
     Public Sub NahrejOpravneni()
         Try
             Me.OpravneniTableAdapter.Connection = New SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DATABASE_PASSWORD")
-            ' Any failure here is silently ignored and leaves Opravneni as it was, so code reading
-            ' it cannot tell whether the load succeeded.
+            ' Any failure here is shown in a message box and leaves Opravneni as it was.
             Me.OpravneniTableAdapter.Fill(Me._MyDatabase_1DataSet.Opravneni)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
