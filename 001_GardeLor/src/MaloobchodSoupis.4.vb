@@ -79,6 +79,7 @@ Partial Public Class MaloobchodSoupis
         e.Graphics.DrawString("Maloobchod - výpis", TitleFont02, Brushes.Black, x11, y, strFormatVaPMalHead)
         Dim strFormatVaPMalHead01 As New StringFormat
         strFormatVaPMalHead01.Alignment = StringAlignment.Near
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
         e.Graphics.DrawString("Vystavení :", TitleFont04, Brushes.Black, x1, y, strFormatVaPMalHead01)
         Dim myd As Date = DateAndTime.Today
@@ -107,6 +108,7 @@ Partial Public Class MaloobchodSoupis
         Dim l As Integer
         k = y
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         y = y + 100
         e.Graphics.DrawString("ID", TitleFont04, Brushes.Black, x1a + 10, y, textFormat)
@@ -142,9 +144,10 @@ Partial Public Class MaloobchodSoupis
 
 #Region "VODOROVNE"
             e.Graphics.DrawLine(Pens.Silver, PrintVaP1.DefaultPageSettings.Margins.Left + 20, y, PrintVaP1.DefaultPageSettings.PaperSize.Width - PrintVaP1.DefaultPageSettings.Margins.Right - 20, y)
-            ' A page breaks once y passes 86 % of (paper height - bottom margin). For example,
-            ' with a height of 1169 and a bottom margin of 100, the limit is 919.34.
-            If y > (PrintVaP1.DefaultPageSettings.PaperSize.Height - PrintVaP1.DefaultPageSettings.Margins.Bottom) * 0.86 Then
+            ' A page breaks once y passes 86 % of (page height - bottom margin); in landscape the
+            ' page height is the paper width. For example, with a height of 1169 and a bottom
+            ' margin of 100, the limit is 919.34.
+            If y > (If(PrintVaP1.DefaultPageSettings.Landscape, PrintVaP1.DefaultPageSettings.PaperSize.Width, PrintVaP1.DefaultPageSettings.PaperSize.Height) - PrintVaP1.DefaultPageSettings.Margins.Bottom) * 0.86 Then
                 e.HasMorePages = True
                 ' Leaves before MoveNext, so the row that would not fit is printed first on the
                 ' next page.
@@ -213,7 +216,7 @@ Partial Public Class MaloobchodSoupis
         e.Graphics.DrawLine(Pens.Silver, PrintVaP1.DefaultPageSettings.Margins.Left + 20, y, PrintVaP1.DefaultPageSettings.PaperSize.Width - PrintVaP1.DefaultPageSettings.Margins.Right - 20, y)
         ' The same page limit applies to the last row. If it breaks here, the next page skips the
         ' loop and prints only the last row and the totals.
-        If y > (PrintVaP1.DefaultPageSettings.PaperSize.Height - PrintVaP1.DefaultPageSettings.Margins.Bottom) * 0.86 Then
+        If y > (If(PrintVaP1.DefaultPageSettings.Landscape, PrintVaP1.DefaultPageSettings.PaperSize.Width, PrintVaP1.DefaultPageSettings.PaperSize.Height) - PrintVaP1.DefaultPageSettings.Margins.Bottom) * 0.86 Then
             e.HasMorePages = True
             Exit Sub
         End If
