@@ -330,7 +330,7 @@ Partial Public Class MaloobchodSoupis
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
