@@ -403,7 +403,7 @@ Module Module1
             End If
         ElseIf JedineCislo = 7 Then
             If slovy = "" Then
-                slovy = "Sdmdesát"
+                slovy = "Sedmdesát"
             Else
                 slovy = slovy & "sedmdesát"
             End If
@@ -646,11 +646,11 @@ Module Module1
         If cisloCastky < 11 Then
             txtBox.Select(0, 1)
             JedineCislo = Val(txtBox.SelectedText)
-            KcSlovyDoDeseti()
 
             If cisloCastky = 10 Then
                 desitky()
-
+            Else
+                KcSlovyDoDeseti()
             End If
         ElseIf cisloCastky < 21 Then
             txtBox.Select(0, 2)
@@ -825,7 +825,7 @@ Module Module1
                 JedineCislo = Val(txtBox.SelectedText)
 
                 If JedineCislo = 0 Then
-
+                    slovy = slovy & "tisíc"
                 Else
                     KcSlovyDoDeseti2()
                 End If
@@ -895,12 +895,14 @@ Module Module1
                     txtBox.Select(1, 1)
                     JedineCislo = Val(txtBox.SelectedText)
                     desitky()
+                    slovy = slovy & "tisíc"
                 Else
                     txtBox.Select(2, 1)
                     JedineCislo = Val(txtBox.SelectedText)
 
                     If JedineCislo = 0 Then
                         'nevypiseme
+                        slovy = slovy & "tisíc"
                     Else
                         KcSlovyDoDeseti2()
                     End If
@@ -927,10 +929,10 @@ Module Module1
                     JedineCislo = Val(txtBox.SelectedText)
                 End If
 
-                ' "tisíc" is appended here only when the units digit of the thousands group is not
-                ' zero.
+                ' "tisíc" is appended here; the units word is added only when the units digit of
+                ' the thousands group is not zero.
                 If JedineCislo = 0 Then
-
+                    slovy = slovy & "tisíc"
                 Else
                     KcSlovyDoDeseti()
                     slovy = slovy & "tisíc"
@@ -992,7 +994,8 @@ Module Module1
     ''' goes on to the decimal-separator handling with the key in pismeno.
     ''' </summary>
     Public Sub ciselnePole()
-        returnValue = Double.TryParse(s, result)
+        Dim cislo As Double
+        returnValue = Double.TryParse(s, cislo)
 
         If returnValue = False Then
             Call DesetinnaCarka()
