@@ -187,8 +187,9 @@ Partial Public Class Nastaveni
         DochOD = Dden & "." & Dmesic & "." & Drok
         Dmesic = 12
         Dden = 31
-        ' The whole-year end is 31.12 at midnight, without the 23 hours the monthly ranges add.
+        ' The whole-year end is the last second of 31.12, so the whole of that day is included.
         DochDo = Dden & "." & Dmesic & "." & Drok
+        DochDo = DochDo.AddDays(1).AddSeconds(-1)
         DatetOd.Value = DochOD
         DatetDo.Value = DochDo
         DochOd2 = DochOD
@@ -269,7 +270,7 @@ Partial Public Class Nastaveni
         VysledkyStavZastavy = "Převedené do VaP"
         NactiPrevedenoZastaveno()
         PromenneZastavyPrevedeno()
-        Dim ZostatniNastaveni As String = NastaveniBindingSource.Current("ZOstatniNastaveni")
+        Dim ZostatniNastaveni As String = Convert.ToString(NastaveniBindingSource.Current("ZOstatniNastaveni"))
         ' Only "NE" shows the interest line. With any other value this method leaves its
         ' visibility and prCastkaP unchanged.
         If ZostatniNastaveni = "NE" Then
@@ -301,7 +302,8 @@ Partial Public Class Nastaveni
 
     Public Sub NacteniPromenneGrafu()
         ' A null value is checked first, so the empty-string test and the conversion only see a
-        ' real value. Null, empty and non-numeric settings all fall back to a step of 4000.
+        ' real value. Null, empty, non-numeric and non-positive settings all fall back to a step
+        ' of 4000.
         If NastaveniBindingSource.Current("KOstatni2Nastaveni") Is DBNull.Value Then
             prNavyseniGrafu = 4000
             Exit Sub
@@ -311,7 +313,7 @@ Partial Public Class Nastaveni
             Exit Sub
         End If
         Dim prGraf As String = NastaveniBindingSource.Current("KOstatni2Nastaveni")
-        If IsNumeric(prGraf) Then
+        If IsNumeric(prGraf) AndAlso CDbl(prGraf) > 0 Then
             prNavyseniGrafu = prGraf
         Else
             prNavyseniGrafu = 4000
@@ -417,6 +419,7 @@ Partial Public Class Nastaveni
 
     Public Sub NahrejVaPNakup2()
         Try
+            VaPVysledky1TableAdapter.Connection.Dispose()
             VaPVysledky1TableAdapter.Connection = New SqlCeConnection( _
             "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             ' The argument order differs between adapters and must match each query. This one
