@@ -36,6 +36,8 @@ Partial Public Class Nastaveni
                 Smlouva = reader("smlouvaZ").ToString
             End While
             TextBox23.Text = Smlouva
+            reader.Close()
+            connection.Close()
         End If
     End Sub
 
@@ -251,7 +253,7 @@ Partial Public Class Nastaveni
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
