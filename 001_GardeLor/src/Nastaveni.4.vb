@@ -86,6 +86,7 @@ Partial Public Class Nastaveni
             sFormat1.Alignment = StringAlignment.Near
 
 
+            If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
             TitleFont04 = New Font("Arial", 10)
 
             e.Graphics.DrawString("Vystavení :", TitleFont04, Brushes.Black, x1, y, sFormat1)
@@ -119,6 +120,7 @@ Partial Public Class Nastaveni
             y10 = y
 
 
+            TitleFont04.Dispose()
             TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
             y += 100
             e.Graphics.DrawString("Zařazení", TitleFont04, Brushes.Black, x1a, y, sFormat01)
@@ -141,12 +143,14 @@ Partial Public Class Nastaveni
             y -= 3
             With PrintDocument4.DefaultPageSettings
                 e.Graphics.DrawLine(Pens.Silver, x1, y, x9 + 20, y)
-                ' When the divider passes 86 % of the paper height less the bottom margin, the
-                ' page ends and the handler is called again. Nothing records which row was
-                ' reached, so the next call draws the header and all rows from the beginning. For
+                ' When the divider passes 86 % of the paper height less the bottom margin,
+                ' printing ends on this page without the remaining rows. Nothing records which row
+                ' was reached, so a further page would draw the header and all rows from the
+                ' beginning and stop at the same place. For
                 ' example, paper 1100 high with a bottom margin of 100 gives a limit of 860.
                 If y > 0.86 * (.PaperSize.Height - .Margins.Bottom) Then
-                    e.HasMorePages = True
+                    UvolnitFormaty(sFormat3, sFormat1, sFormat01, sFormat02)
+                    e.HasMorePages = False
                     Return
                 End If
             End With
@@ -178,7 +182,8 @@ Partial Public Class Nastaveni
             With PrintDocument4.DefaultPageSettings
                 e.Graphics.DrawLine(Pens.Silver, x1, y, x9 + 20, y)
                 If y > 0.86 * (.PaperSize.Height - .Margins.Bottom) Then
-                    e.HasMorePages = True
+                    UvolnitFormaty(sFormat3, sFormat1, sFormat01, sFormat02)
+                    e.HasMorePages = False
                     Return
                 End If
             End With
@@ -210,7 +215,8 @@ Partial Public Class Nastaveni
             With PrintDocument4.DefaultPageSettings
                 e.Graphics.DrawLine(Pens.Silver, x1, y, x9 + 20, y)
                 If y > 0.86 * (.PaperSize.Height - .Margins.Bottom) Then
-                    e.HasMorePages = True
+                    UvolnitFormaty(sFormat3, sFormat1, sFormat01, sFormat02)
+                    e.HasMorePages = False
                     Return
                 End If
             End With
@@ -242,7 +248,8 @@ Partial Public Class Nastaveni
             With PrintDocument4.DefaultPageSettings
                 e.Graphics.DrawLine(Pens.Silver, x1, y, x9 + 20, y)
                 If y > 0.86 * (.PaperSize.Height - .Margins.Bottom) Then
-                    e.HasMorePages = True
+                    UvolnitFormaty(sFormat3, sFormat1, sFormat01, sFormat02)
+                    e.HasMorePages = False
                     Return
                 End If
             End With
@@ -273,7 +280,8 @@ Partial Public Class Nastaveni
             With PrintDocument4.DefaultPageSettings
                 e.Graphics.DrawLine(Pens.Silver, x1, y, x9 + 20, y)
                 If y > 0.86 * (.PaperSize.Height - .Margins.Bottom) Then
-                    e.HasMorePages = True
+                    UvolnitFormaty(sFormat3, sFormat1, sFormat01, sFormat02)
+                    e.HasMorePages = False
                     Return
                 End If
             End With
@@ -298,6 +306,7 @@ Partial Public Class Nastaveni
 
             Me.Invalidate()
 
+            UvolnitFormaty(sFormat3, sFormat1, sFormat01, sFormat02)
             e.HasMorePages = False
         Catch EX As Exception
             PrintPreviewDialog4.Close()
@@ -320,6 +329,12 @@ Partial Public Class Nastaveni
         G.DrawLine(Pens.Silver, x3a, Y1, x3a, Y2)
         G.DrawLine(Pens.Silver, x4a, Y1, x4a, Y2)
         G.DrawLine(Pens.Silver, x5a, Y1, x5a, Y2)
+    End Sub
+
+    Private Sub UvolnitFormaty(ParamArray formaty() As StringFormat)
+        For Each f As StringFormat In formaty
+            f.Dispose()
+        Next
     End Sub
 
     Private Sub ZasTisk_Click(sender As System.Object, e As System.EventArgs) Handles ZasTisk.Click
