@@ -69,13 +69,14 @@ Public Class PokladnaEET
     ''' </summary>
     Public Shared Sub NahrejPokladnuEET(ByVal datum1 As String, ByVal datum2 As String)
         SpojeniCon(conStr1)
+        If connection IsNot Nothing Then connection.Dispose()
         connection = New SqlCeConnection(conStr1)
         connection.Open()
         command = connection.CreateCommand()
 
-        ' BETWEEN includes both ends, and the bounds carry no time, so they mean midnight. With
-        ' the default upper bound of tomorrow's date, every payment stamped today falls inside;
-        ' newest payments come first.
+        ' BETWEEN includes both ends. A bound without a time means midnight; the filter's upper
+        ' bound carries 23:59:59. With the default upper bound of tomorrow's date, every payment
+        ' stamped today falls inside; newest payments come first.
         command = New SqlCeCommand("SELECT * FROM Pokladna WHERE (DatumZaplaceniPokladna BETWEEN @datum1 AND @datum2) ORDER BY DatumZaplaceniPokladna DESC", connection)
         command.Parameters.Add("@datum1", SqlDbType.DateTime).Value = datum1
         command.Parameters.Add("@datum2", SqlDbType.DateTime).Value = datum2
@@ -96,10 +97,10 @@ Public Class PokladnaEET
 
     Private Sub ZasFiltrovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZasFiltrovat.Click
 
-        ' The pickers' time of day is dropped, so the end date counts only up to the start of that
+        ' The pickers' time of day is dropped, so the end date is taken up to the end of that
         ' day.
         datum1 = Convert.ToDateTime(ZDatumOd.Value).ToString("yyyy-MM-dd")
-        datum2 = Convert.ToDateTime(ZDatumDo.Value).ToString("yyyy-MM-dd")
+        datum2 = Convert.ToDateTime(ZDatumDo.Value).ToString("yyyy-MM-dd") & " 23:59:59"
 
         NahrejPokladnuEET(datum1, datum2)
 
