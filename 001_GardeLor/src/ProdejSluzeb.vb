@@ -3,6 +3,7 @@ Public Class ProdejSluzeb
     Dim Datado As Date
     Dim NazevSluzby As String
     Dim PopisSluzby As String
+    Dim Nahrano As Boolean
 
     Public Sub NahrejSluzbu()
 
@@ -33,15 +34,23 @@ Public Class ProdejSluzeb
     End Sub
 
     ''' <summary>
-    ''' This runs each time the window regains focus, so the filters reset every time.
+    ''' This runs each time the window regains focus, but the lists load and the filters reset only the
+    ''' first time and again after a SluzbySklad window opened from here has closed.
     ''' </summary>
     Private Sub ProdejSluzeb_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+
+        If Nahrano Then Exit Sub
+        Nahrano = True
 
         SluzbySoupis1TableAdapter.Connection = New System.Data.SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
         SluzbySoupis2TableAdapter.Connection = New System.Data.SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
 
-        SluzbySoupis1TableAdapter.Fill(Me._MyDatabase_1DataSet.SluzbySoupis1)
-        SluzbySoupis2TableAdapter.Fill(Me._MyDatabase_1DataSet.SluzbySoupis2)
+        Try
+            SluzbySoupis1TableAdapter.Fill(Me._MyDatabase_1DataSet.SluzbySoupis1)
+            SluzbySoupis2TableAdapter.Fill(Me._MyDatabase_1DataSet.SluzbySoupis2)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
         ' Cleared after the fills, because filling the bound lists can select the first item.
         tPopis.Text = ""
@@ -101,6 +110,7 @@ Public Class ProdejSluzeb
         tSluzba.Text = ""
 
         ZDatumOd.Value = Now.AddYears(-1)
+        ZDatumDo.Value = Now()
         NahrejSluzbu()
 
     End Sub
@@ -108,6 +118,7 @@ Public Class ProdejSluzeb
     Private Sub MSeznamy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MSeznamy.Click
         ' Each click opens another window.
         Dim SluzbySklad As New SluzbySklad
+        AddHandler SluzbySklad.FormClosed, Sub() Nahrano = False
 
         SluzbySklad.Show()
         SluzbySklad.Enabled = True
