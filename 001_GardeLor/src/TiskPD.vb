@@ -72,7 +72,8 @@ Public Class TiskPD
             x12a = x11a + 100
             w0 = w0 + 100
             ' w1..w8 add up to x9 - x1 (540), so w9 = pageWidth - 540 is the rest of the printable
-            ' width. PrintPD_PrintPage later overwrites w1 with 350 and w2 with x9 + 20.
+            ' width. PrintPD_PrintPage later overwrites w1 with 350 and w2 with the width left for
+            ' the purpose text.
             w1 = x2 - x1
             w2 = x3 - x2
             w3 = x4 - x3
@@ -123,7 +124,7 @@ Public Class TiskPD
 
         '1. STRANA
 
-        y = PrintPD.DefaultPageSettings.Margins.Left + 40
+        y = PrintPD.DefaultPageSettings.Margins.Top + 40
 
         drFormatLeft.Alignment = StringAlignment.Near
         For i = 0 To 1
@@ -269,9 +270,9 @@ Public Class TiskPD
             d = UcelPlatby
             If UcelPlatby = "" Then
             Else
-                ' Purpose text wraps in a rectangle x9 + 20 wide (680 when x9 = 660) and 100 high.
+                ' Purpose text wraps in a rectangle that ends where the rules end and is 100 high.
                 ' Text that does not fit is cut off.
-                w2 = x9 + 20
+                w2 = PrintPD.DefaultPageSettings.PaperSize.Width - PrintPD.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
                 ' Create a RectangleF 
                 Dim rect As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -286,6 +287,7 @@ Public Class TiskPD
                 y = y + 135
             End If
 
+            fontPozn.Dispose()
             fontPozn = New Font("Arial", 10, FontStyle.Bold)
 
             '--------------------------------------------- Pokladni doklad FONT  ----------------------------------------
@@ -299,6 +301,16 @@ Public Class TiskPD
             ' Leaves room for the signature and moves down to where the second copy starts.
             y = y + 140
         Next
+        font.Dispose()
+        font9.Dispose()
+        fontTucny.Dispose()
+        fontPozn.Dispose()
+        drFormatLeft.Dispose()
+        drFormatFar.Dispose()
+        drFormatRight.Dispose()
+        drFormatRightLeft.Dispose()
+        drFormatRightFar.Dispose()
+        drFormatFarLeft.Dispose()
 
     End Sub
     Sub TiskPdSeSeznamem()
@@ -403,7 +415,7 @@ Public Class TiskPD
                     ' One 11-unit line is allowed per 65 characters, plus 5. For example, 130
                     ' characters give 27 and 131 give 38.
                     Dim velikostp As Integer = Math.Ceiling(PrislusenstviL.Length / 65) * 11 + 5
-                    Dim rect3 As New RectangleF(x1, y, x1 + 290, velikostp)
+                    Dim rect3 As New RectangleF(x1, y, 290, velikostp)
                     e.Graphics.DrawString(PrislusenstviL, fontRadekCenik, Brushes.Black, rect3)
                     y = y + velikostp
                 Else
@@ -553,6 +565,12 @@ Public Class TiskPD
             e.Graphics.DrawString("Podpis", fontText, Brushes.Black, pravaStrana, y)
 
         Next
+        fontPozn.Dispose()
+        fontRadekCenik.Dispose()
+        fontText.Dispose()
+        fontTucny.Dispose()
+        drFormatLeft.Dispose()
+        drFormatRight.Dispose()
     End Sub
 
 
