@@ -65,7 +65,8 @@ Public Class TiskZastavniSmlouvy
         NahrejSoucet()
         NahrejInfoFy()
         NahrejNastaveni()
-        NahrejNastaveni_02()
+        NahrejNastaveni_02().Close()
+        connection.Close()
         NahrejSoucet()
         spojeni.NahrejZakaznika(promenne.ZZakaznik)
 
@@ -156,7 +157,7 @@ Public Class TiskZastavniSmlouvy
             w4 = x5 - x4    ' Jméno
             w5 = x6 - x5    ' 1 jméno
             w6 = x7 - x6    ' Popis zastaveného zboží
-            w7 = w8 - x7    ' Zboží
+            w7 = x8 - x7    ' Zboží
             w8 = x9 - x8    ' Cena za zboží
             w9 = pageWidth - w1 - w2 - w3 - w4 - w5 - w6 - w7 - w8  ' Výpůjčka
 
@@ -405,6 +406,7 @@ Public Class TiskZastavniSmlouvy
 
             Dim imageObr As Image = Image.FromFile(OSN)
             e.Graphics.DrawImage(imageObr, x10 - 30, y - 17, 120, 120)
+            imageObr.Dispose()
 
             'Určuje pozici loga a obrázku jak budou postaveny 
             e.Graphics.DrawString("V Ě Ř I T E L (zapůjčitel): ", tableFont,
@@ -634,6 +636,8 @@ Public Class TiskZastavniSmlouvy
         While strant10.Read
             stranak10A = strant10.Item("smlouvaZ").ToString
         End While
+        strant10.Close()
+        connection.Close()
 
 
         y = y + 26
@@ -853,6 +857,15 @@ Public Class TiskZastavniSmlouvy
 
         ' The contract is always one page. Anything drawn below the bottom margin is lost, not
         ' carried over.
+        tableFont.Dispose()
+        TitleFont.Dispose()
+        TitleFont01.Dispose()
+        TitleFont02.Dispose()
+        TitleFont03.Dispose()
+        TitleFont04.Dispose()
+        TitleFont05.Dispose()
+        Font.Dispose()
+        Font2.Dispose()
         e.HasMorePages = False
 
     End Sub
@@ -1277,9 +1290,9 @@ Public Class TiskZastavniSmlouvy
                 ZRyzost2 = Zastavarna2BindingSource.Current("RyzostZastavarna").ToString
 
                 If Zastavarna2BindingSource.Current("PoznamkaZastavarna") Is System.DBNull.Value Then
-                    PrPozn = PrPozn & ", " & pPr2 & ". " & ", " & "Gramů: " & ZGramu2 & ", " & "Kč/g: " & ZKcG2 & ", " & "Ryzost: " & ZRyzost2
+                    PrPozn = PrPozn & ", " & pPr2 & ". " & "Gramů: " & ZGramu2 & ", " & "Kč/g: " & ZKcG2 & ", " & "Ryzost: " & ZRyzost2
                 ElseIf Zastavarna2BindingSource.Current("PoznamkaZastavarna") = "" Then
-                    PrPozn = PrPozn & ", " & pPr2 & ". " & ", " & "Gramů: " & ZGramu2 & ", " & "Kč/g: " & ZKcG2 & ", " & "Ryzost: " & ZRyzost2
+                    PrPozn = PrPozn & ", " & pPr2 & ". " & "Gramů: " & ZGramu2 & ", " & "Kč/g: " & ZKcG2 & ", " & "Ryzost: " & ZRyzost2
                 Else
                     PrPozn = PrPozn & ", " & "Gramů: " & ZGramu2 & ", " & "Kč/g: " & ZKcG2 & ", " & "Ryzost: " & ZRyzost2
                 End If
