@@ -146,6 +146,7 @@ Partial Public Class VaP
         Dim String2 As New StringFormat
         String2.Alignment = StringAlignment.Far
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         Dim Format2 As New StringFormat
@@ -155,6 +156,7 @@ Partial Public Class VaP
         Dim Format4 As New StringFormat
         Format4.Alignment = StringAlignment.Near
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         ' The purchase-contract text is printed only for receipts. Expense vouchers and a zero
@@ -295,6 +297,7 @@ Partial Public Class VaP
         y3 = y
 
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         ' nextline is set here but is not read again in this method.
@@ -362,15 +365,14 @@ Partial Public Class VaP
         e.Graphics.DrawString("Sídlo firmy: " & FyUlice, tableFont, Brushes.Black, x7, y)
         y = y + 17
 
-        ' The second copy adds 50 after the seat block, not 17, so in the no-branch layout it sits
-        ' lower than the first copy.
+        ' The second copy adds 17 after the seat block, as the first copy does.
         If FyPobocka = "" Or FyPobocka = "Nothing" Then ' jestli je pobocka jina nez sidlo firmy
             e.Graphics.DrawString(FyPsc & " " & FyMesto, tableFont, Brushes.Black, x7, y)
             y = y + 17
             e.Graphics.DrawString("IČO: " & FyIco & vypisdic, tableFont, Brushes.Black, x7, y)
             y = y + 17
             e.Graphics.DrawString("Spisová značka: " & FySpisovaZnacka, tableFont, Brushes.Black, x7, y)
-            y = y + 50
+            y = y + 17
         Else
             e.Graphics.DrawString(FyPsc & " " & FyMesto & ", IČO: " & FyIco & vypisdic, tableFont, Brushes.Black, x7, y)
             y = y + 17
@@ -467,6 +469,7 @@ Partial Public Class VaP
 
         y = y + 17
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         nextline = y + 50
         'cara - castka celkem
