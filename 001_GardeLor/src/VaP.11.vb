@@ -44,6 +44,8 @@ Partial Public Class VaP
                         Exit Sub
                     End If
                 Next p
+            Else
+                Exit Sub
             End If
             DokonciSmlouvuN()
             ' The sale is posted and the form closed only if the last check left vPoradku at
@@ -93,10 +95,10 @@ Partial Public Class VaP
         VaP2BindingSource.Current("UctovalVaP") = Uctuje
         VaP2BindingSource.Current("VIPVaP") = "ne"
         VaP2BindingSource.Current("DatumProdejeVaP") = Now
-        If VaP2BindingSource.Current("PredmetVaP") Is DBNull.Value Or VaP2BindingSource.Current("PredmetVaP") = "" Then
+        If VaP2BindingSource.Current("PredmetVaP") Is DBNull.Value OrElse VaP2BindingSource.Current("PredmetVaP") = "" Then
             MessageBox.Show("Nezadali jste potřební údaje.", "Upozornění")
             txPredmet.Focus()
-        ElseIf VaP2BindingSource.Current("NakupVaP") Is DBNull.Value Or VaP2BindingSource.Current("NakupVaP") < 0 Then
+        ElseIf VaP2BindingSource.Current("NakupVaP") Is DBNull.Value OrElse VaP2BindingSource.Current("NakupVaP") < 0 Then
             MessageBox.Show("Nákupní cenu musíte zadat, protože musí být zapsána do pokladny před prodejem.", "Upozornění")
             txVykup.Focus()
 
@@ -119,7 +121,7 @@ Partial Public Class VaP
             If PravdaAneSkupina = "ne" Then
                 MessageBox.Show("Vyberte skupinu.", "Upozornění")
                 txSkupina.Focus()
-            ElseIf VaP2BindingSource.Current("ProdejVaP") Is DBNull.Value Or VaP2BindingSource.Current("ProdejVaP") < 0 Then
+            ElseIf VaP2BindingSource.Current("ProdejVaP") Is DBNull.Value OrElse VaP2BindingSource.Current("ProdejVaP") < 0 Then
                 MessageBox.Show("Nezadali jste potřební údaje. Zkuste vystavit smlouvu opakovaně.", "Upozornění")
                 txVratit.Focus()
             Else
