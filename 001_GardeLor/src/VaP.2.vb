@@ -69,6 +69,7 @@ Partial Public Class VaP
         pr2 = Math.Round(Val(pr2))
         Dim RightA As New StringFormat
         RightA.Alignment = StringAlignment.Far
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New System.Drawing.Font("Arial", 10)
 
         Dim center2 As New StringFormat
@@ -79,9 +80,10 @@ Partial Public Class VaP
         Dim Hfrmt2 As New StringFormat
         Hfrmt2.Alignment = StringAlignment.Near
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New System.Drawing.Font("Arial", 10)
 
-        Dim sm As String = VaP2BindingSource.Current("SmlouvaVaP")
+        Dim sm As String = VaP2BindingSource.Current("SmlouvaVaP").ToString
         Dim castkaVap As Double
         ' A missing price prints as zero, both in words and in the total.
         If VaP2BindingSource.Current("ProdejVaP") Is DBNull.Value Then
@@ -334,6 +336,7 @@ Partial Public Class VaP
             End If
         End If
         y = y + 30
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New System.Drawing.Font("Arial", 10, FontStyle.Bold)
 
         Line = y + 70
