@@ -36,7 +36,6 @@ Partial Public Class VaP
         ' This is a withdrawal, so the refund is subtracted from the running cash balance.
         CastkaNaPokladne = CastkaNaPokladne - PohybNaPokladne
         CisloSmlouvyPokladna = SmlouvaCisloVaPDetail
-        PoznamkaPokladna = ""
 
         ' All fields below are written to whichever row is current after this call, so this call
         ' must come first.
