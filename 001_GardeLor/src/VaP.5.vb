@@ -474,7 +474,7 @@ Partial Public Class VaP
             If txSkupina.Text = "Zlato" Then
                 ' A negative price per gram is set to 0 before the adjustment, so for example -10
                 ' becomes 0 and then 20, not 10.
-                If CDbl(txKcZaGram.Text) < 0 Then
+                If txKcZaGram.Text <> "" AndAlso CDbl(txKcZaGram.Text) < 0 Then
                     txKcZaGram.Text = 0
                 End If
                 If e.NewValue = CheckState.Checked Then
@@ -819,7 +819,7 @@ Partial Public Class VaP
             End If
         Next i
         ' A null or empty note is replaced by the phone text. Otherwise the text is added after
-        ' the existing note with ", ", so each call adds it again.
+        ' the existing note with ", ", unless the note already ends with it.
         If VaP2BindingSource.Current("PoznamkaVaP") Is DBNull.Value Then
             VaP2BindingSource.EndEdit()
             VaP2BindingSource.Current("PoznamkaVaP") = TextMobilu
@@ -829,8 +829,10 @@ Partial Public Class VaP
                 VaP2BindingSource.Current("PoznamkaVaP") = TextMobilu
             Else
                 VaP2BindingSource.EndEdit()
-                TextMobilu = VaP2BindingSource.Current("PoznamkaVaP") & ", " & TextMobilu
-                VaP2BindingSource.Current("PoznamkaVaP") = TextMobilu
+                If Not CStr(VaP2BindingSource.Current("PoznamkaVaP")).EndsWith(TextMobilu, StringComparison.Ordinal) Then
+                    TextMobilu = VaP2BindingSource.Current("PoznamkaVaP") & ", " & TextMobilu
+                    VaP2BindingSource.Current("PoznamkaVaP") = TextMobilu
+                End If
             End If
         End If
 
