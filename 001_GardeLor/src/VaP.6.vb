@@ -34,7 +34,11 @@ Partial Public Class VaP
             Me.VaP2BindingSource.Current("PrislusenstviVaP") = TextMobilu
         Else
             Me.VaP2BindingSource.EndEdit()
-            TextMobilu = Me.VaP2BindingSource.Current("PrislusenstviVaP") & ", " & TextMobilu
+            If TextMobilu = "" Then
+                TextMobilu = Me.VaP2BindingSource.Current("PrislusenstviVaP")
+            Else
+                TextMobilu = Me.VaP2BindingSource.Current("PrislusenstviVaP") & ", " & TextMobilu
+            End If
             Me.VaP2BindingSource.Current("PrislusenstviVaP") = TextMobilu
         End If
 
