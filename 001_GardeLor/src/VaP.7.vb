@@ -1,6 +1,8 @@
 Partial Class VaP
     Inherits System.Windows.Forms.Form
 
+    Private PokladnaNastavena As Boolean
+
     ''' <summary>
     ''' Fills at most one missing default per call and then stops with vPoradku still "ne", so it
     ''' must be called again until it returns "ano". The required fields are only checked once all
@@ -178,15 +180,18 @@ Partial Class VaP
         ' Settings are read first because the balance and the last document number are needed to
         ' build the register row.
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
         NacteniPromenneSouctu()
         ZapsatPromenePokladna()
         ZapsatPromenneNastaveni()
     End Sub
 
     Sub NacisNastaveniPokladny()
+        PokladnaNastavena = False
         If (NastaveniBindingSource.Current("ONaPokladne") Is System.DBNull.Value) Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
         End If
@@ -194,14 +199,17 @@ Partial Class VaP
         If (NastaveniBindingSource.Current("OVydajovyNastaveni") Is System.DBNull.Value) Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             ' A zero or negative document number is refused, because the next expense document
             ' number is this value plus one.
             If NastaveniBindingSource.Current("OVydajovyNastaveni") <= 0 Then
                 MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
                 Me.Close()
+                Exit Sub
             Else
                 CisloPDPokladna = NastaveniBindingSource.Current("OVydajovyNastaveni")
+                PokladnaNastavena = True
             End If
         End If
     End Sub
