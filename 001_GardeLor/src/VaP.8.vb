@@ -90,6 +90,8 @@ Partial Public Class VaP
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         pageNo = pageNo + 1
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
+        If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
         TitleFont04 = New Font("Arial", 10)
         TitleFont05 = New Font("Arial", 16, FontStyle.Bold)
         Dim TitleFontTisk As New Font("Arial", 10, FontStyle.Bold)
@@ -270,9 +272,9 @@ Partial Public Class VaP
         e.Graphics.DrawString("Předmět", TitleFont01, Brushes.Black, x1, y)
         e.Graphics.DrawString(":", TitleFont01, Brushes.Black, x1 + 80, y)
 
+        w2 = x9 + 20
         If PrZastPre = "" Then
         Else
-            w2 = x9 + 20
 
             Dim rectF2 As New RectangleF(x2 - 5, y, w2, 100)
             e.Graphics.DrawString(d, TitleFont03, Brushes.Black, rectF2)   ' POPIS
@@ -307,8 +309,7 @@ Partial Public Class VaP
         e.Graphics.DrawString("Příslušenství", TitleFont01, Brushes.Black, x1, y)
         e.Graphics.DrawString(":", TitleFont01, Brushes.Black, x1 + 80, y)
 
-        ' The width is whatever w2 holds now: x9 + 20 when Předmět was non-empty, otherwise the
-        ' value it had before.
+        ' The width is w2, set to x9 + 20 before Předmět is drawn.
         Dim rectF3 As New RectangleF(x2 - 5, y, w2, 100)
         e.Graphics.DrawString(a, TitleFont01, Brushes.Black, rectF3)  ' POPIS
 
@@ -546,6 +547,14 @@ Partial Public Class VaP
 
         ' The contract is always one page; anything drawn past the bottom of the paper is lost.
         e.HasMorePages = False
+
+        TitleFontTisk.Dispose()
+        StrFormat1.Dispose()
+        StrFormat2.Dispose()
+        StrFormat3.Dispose()
+        StrFormat4.Dispose()
+        StrFormat5.Dispose()
+        StrFormat6.Dispose()
 
     End Sub
 
