@@ -1,6 +1,8 @@
 Partial Public Class Vraceni
     Inherits System.Windows.Forms.Form
 
+    Private PokladnaNastaveniChybi As Boolean
+
     Public Sub VzpocetDnuSplatnosti() '  prepocte kolikátý den spada v platnost jake procento
         NactgeniObycProcent1()
         DnuZastavyBindingSource.MoveFirst()
@@ -137,9 +139,12 @@ Partial Public Class Vraceni
 
     Public Sub ZadatZastaveno() '  zada castku zastaveno do kratke hodnoty a zada posledni pocet dnu
         PordlouzitZastaveno = CelkemZastaveno '  cislo poprdvidenem danu po zmacknuti tlacitka
-        ' Unlike VyplnitProdlozeni, there is no empty check here, so empty or non-numeric text
-        ' raises a conversion error.
-        PordlouzitDnu = cDnyProdlouzeni.Text
+        ' As in VyplnitProdlozeni, empty text counts as 0 days.
+        If cDnyProdlouzeni.Text = "" Then
+            PordlouzitDnu = 0
+        Else
+            PordlouzitDnu = cDnyProdlouzeni.Text
+        End If
         tDnuProdlouzeni.Text = PordlouzitDnu
     End Sub
 
@@ -223,6 +228,9 @@ Partial Public Class Vraceni
         KontrolaStavUkonci() 'Nastaví na uzaklené, případně prodloužené
         NacteniPromenneSouctu() ' naplni promenne pohybuna pokladne a poznamka pokladny
         PokladnaZauctovani() 'menime nastaveni, doplnuje za pochybuz, rovnou ukládá
+        If PokladnaNastaveniChybi Then
+            Exit Sub
+        End If
         If ChProdlouzeni.Checked = True Then 'uložení smlouva zastárny, rovnou ukládá a kopíruje smlouvu
             NacteniPromenneProdl()
             If chPoplatekZaplacen.Checked = True Then 'uložení smlouva zastárny, rovnou ukládá a kopíruje smlouvu
@@ -307,6 +315,9 @@ Partial Public Class Vraceni
         ' ZapsatPromenePokladna, written back to settings and saved together, so the next booking
         ' continues from the saved receipt number.
         NacisNastaveniPokladny() 'nacte promenne stav pokladny, pokladni doklady z noveho se nacita
+        If PokladnaNastaveniChybi Then
+            Exit Sub
+        End If
         ZapsatPromenePokladna() 'doplni promi do pokladny, ale je to musi ulozit, prida
         ZapsatPromenneNastaveni() ' zmmenni nasetveni stavu na a datumu prevzetiau
         UlozitVse()
@@ -321,19 +332,23 @@ Partial Public Class Vraceni
     End Sub
 
     Public Sub NacisNastaveniPokladny() 'nacte promenne stav pokladny, pokladni doklady z noveho se nacita
+        PokladnaNastaveniChybi = False
         If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
+            PokladnaNastaveniChybi = True
             Me.Close()
         Else
             CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
         End If
         If NastaveniBindingSource.Current("OPrijmovyNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
+            PokladnaNastaveniChybi = True
             Me.Close()
         Else
             ' A receipt number of zero or below is refused in the same way as a missing one.
             If NastaveniBindingSource.Current("OPrijmovyNastaveni") <= 0 Then
                 MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
+                PokladnaNastaveniChybi = True
                 Me.Close()
             Else
                 CisloPDPokladna = NastaveniBindingSource.Current("OPrijmovyNastaveni")
