@@ -75,6 +75,7 @@ Partial Public Class Vraceni
 
         Dim drawFormatCurrency04 As New StringFormat
         drawFormatCurrency04.Alignment = StringAlignment.Far
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
         Dim drawFormatLeft04 As New StringFormat
         drawFormatLeft04.Alignment = StringAlignment.Near
@@ -83,6 +84,7 @@ Partial Public Class Vraceni
         Dim drawFormatCenter04 As New StringFormat
         drawFormatCenter04.Alignment = StringAlignment.Near
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         ' The total keeps the sign rule from above. A payout never adds the lost-contract fee.
@@ -126,6 +128,7 @@ Partial Public Class Vraceni
         y = y + 50
         Dim yLine2 = y
         Dim yLine1 = y
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         Dim yLineChange = y + 50
 
@@ -253,6 +256,7 @@ Partial Public Class Vraceni
 
 
         y = y + 50
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         yLineChange = y + 50
         e.Graphics.DrawLine(Pens.Silver, PrintDocument2.DefaultPageSettings.Margins.Left + x7 + 30, y, PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20, y)
