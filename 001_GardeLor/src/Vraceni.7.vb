@@ -18,11 +18,15 @@ Partial Public Class Vraceni
         If PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
             'Každej to má upravený podle sebe, a tak ten e by nemusel nic měnit , pokud ne tak by si nastavil okraje.
+            If tableFont IsNot Nothing Then tableFont.Dispose()
             tableFont = New Font("Arial", 9)
 
             ' Let's make our own fonts to use.
+            If TitleFont IsNot Nothing Then TitleFont.Dispose()
             TitleFont = New Font("Arial", 9, FontStyle.Bold)
+            If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
             TitleFont02 = New Font("Arial", 10)
+            If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
 
 
