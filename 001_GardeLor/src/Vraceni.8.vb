@@ -12,12 +12,19 @@ Partial Public Class Vraceni
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         pageNo = pageNo + 1
+        If tableFont IsNot Nothing Then tableFont.Dispose()
         tableFont = New Font("Arial", 9)
+        If TitleFont IsNot Nothing Then TitleFont.Dispose()
         TitleFont = New Font("Arial", 9, FontStyle.Bold)
+        If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
         TitleFont01 = New Font("Arial", 8)
+        If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
         TitleFont02 = New Font("Arial", 10)
+        If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
         TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
+        If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
         TitleFont05 = New Font("Arial", 18, FontStyle.Bold)
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         Dim fontBold = New Font("Arial", 10, FontStyle.Bold)
@@ -179,14 +186,14 @@ Partial Public Class Vraceni
 
         e.Graphics.DrawString("Předmět", TitleFont01, Brushes.Black, x1, y)
 
+        ' w2 is also the width of the accessories, serial-number and notes boxes below.
+        w2 = Module1.x9 + 20
+
         ' An empty item prints only the label, without the ": " that empty notes still get.
         If PrZastPre = "" Then
 
 
         Else
-
-            ' w2 is also the width of the accessories, serial-number and notes boxes below.
-            w2 = Module1.x9 + 20
 
             ' Text that does not fit in the 100-unit-high box is clipped.
             Dim r As New RectangleF(Module1.x2 - 30, y, w2, 100)
@@ -347,6 +354,8 @@ Partial Public Class Vraceni
             PlneniPredmet = nastaveni.Item("smlouvaZ").ToString()
 
         End While
+        nastaveni.Close()
+        connection.Close()
         Module1.y = Module1.y + 26
 
         w2 = Module1.x10 + 50
@@ -570,6 +579,8 @@ Partial Public Class Vraceni
         Module1.y = Module1.y + 5
         e.Graphics.DrawString("Podpis K L I E N T A ", Module1.tableFont, Brushes.Black, Module1.x2, Module1.y)
         e.Graphics.DrawString("Podpis V Ě Ř I T E L E ", Module1.tableFont, Brushes.Black, Module1.x8, Module1.y)
+
+        fontBold.Dispose()
 
         ' Always a single page.
         e.HasMorePages = False
