@@ -4,7 +4,8 @@ Partial Public Class Vraceni2
     Inherits System.Windows.Forms.Form
 
     Sub NacteniPromenneVIPJeC()
-        AdresarVIPJeProcent = AdresarBindingSource.Current("VIPAdresar")
+        ' A client saved without a VIP mark (NULL) counts as not VIP.
+        AdresarVIPJeProcent = AdresarBindingSource.Current("VIPAdresar").ToString
         PocitatVIP2 = NastaveniBindingSource.Current("OVIP")
     End Sub
     Sub NactgeniObycProcentC()
@@ -55,7 +56,7 @@ Partial Public Class Vraceni2
     End Sub
 
     Sub ProvedNacteniProcentC()
-        ' Any exception is swallowed, so Module1.ProcentDnuZastavy keeps its earlier value.
+        ' Any exception shows the settings message and closes the form.
         Try
             NacteniPromenneVIPJeC()
             ' The VIP rate applies only when both the settings and the contact say "ANO".
@@ -70,6 +71,8 @@ Partial Public Class Vraceni2
             End If
 
         Catch ex As Exception
+            MessageBox.Show("Nemáte v nastavení zadané procenta za půjčku", "Upozornění")
+            Me.Close()
         End Try
     End Sub
 
@@ -100,9 +103,9 @@ Partial Public Class Vraceni2
         ProcentaPo = Procenta
         ' The first row's days and rate are repeated until RozdilVeDnech is covered. With Dnu 30,
         ' rate 5 and 70 days, this gives 90 days and 15 percent. A first row with Dnu of zero or
-        ' less never exits when RozdilVeDnech is above it.
+        ' less stops without adding anything.
         Do
-            If UctovanoDnuPo >= RozdilVeDnech Then
+            If UctovanoDnuPo >= RozdilVeDnech OrElse DnuNastaveni <= 0 Then
                 Exit Do
             End If
             UctovanoDnuPo = UctovanoDnuPo + DnuNastaveni
@@ -129,10 +132,10 @@ Partial Public Class Vraceni2
                 Dim KolikProcent As Integer = DnuZastavyBindingSource.Count
                 If UmisteniProcent = KolikProcent Then
                     ProvedNacteniProcentC()
-                    ' This loop ends only if PrvniDnu is positive, and NactgeniObycProcent1C sets
-                    ' it only when Dnu is above zero.
+                    ' This loop stops at once if PrvniDnu is not positive, and NactgeniObycProcent1C
+                    ' sets it only when Dnu is above zero.
                     Do
-                        If DnuNastaveni >= RozdilDnu Then
+                        If DnuNastaveni >= RozdilDnu OrElse PrvniDnu <= 0 Then
                             DnuZastavyBindingSource.Position = 0
                             Exit Do
                         End If
