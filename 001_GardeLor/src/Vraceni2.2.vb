@@ -97,13 +97,14 @@ Partial Public Class Vraceni2
         ' value is not DBNull, and comparing DBNull with 0 would throw.
         If NastaveniBindingSource.Current("ZPoplatekNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za zlato zlomky.", "Upozornění")
-            ' Close does not leave this method. The remaining checks still run, so one call can
-            ' show several messages and try to close the form more than once. Settings checked
-            ' after a failure are still copied into the shared variables.
+            ' Close does not leave this method, so Exit Sub follows it and the remaining checks
+            ' do not run.
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("ZPoplatekNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za zlato zlomky.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             ' The value is copied only when it is greater than zero. For 0 or a negative amount
             ' the variable keeps its earlier value.
@@ -112,54 +113,66 @@ Partial Public Class Vraceni2
         If NastaveniBindingSource.Current("ZZlatoZlokyNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za zlato zlomky.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("ZZlatoZlokyNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za zlato zlomky.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             NastaveniZlatoZlomky = NastaveniBindingSource.Current("ZZlatoZlokyNastaveni")
         End If
         If NastaveniBindingSource.Current("ZZlatoMaxNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou maximální částku za zlato.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("ZZlatoMaxNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou maximální částku za zlato.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             NastaveniMaxZaZlato = NastaveniBindingSource.Current("ZZlatoMaxNastaveni")
         End If
         If NastaveniBindingSource.Current("ZStribroNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za stříbro.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("ZStribroNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za stříbro.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             NastaveniZaStribro = NastaveniBindingSource.Current("ZStribroNastaveni")
         End If
         If NastaveniBindingSource.Current("ZZlatoNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za zlato.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("ZZlatoNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za zlato.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             NastaveniZaZlato = NastaveniBindingSource.Current("ZZlatoNastaveni")
         End If
         If NastaveniBindingSource.Current("VZlatoProdejNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za zlato ve VaP.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("VZlatoProdejNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za zlato ve VaP.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             NastaveniZlatoProdej = NastaveniBindingSource.Current("VZlatoProdejNastaveni")
         End If
         If NastaveniBindingSource.Current("VZlatoVykupNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za výkup zlata ve VaP.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("VZlatoVykupNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za výkup zlata ve VaP.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             NastaveniZlatoVaP = NastaveniBindingSource.Current("VZlatoVykupNastaveni")
         End If
@@ -167,9 +180,11 @@ Partial Public Class Vraceni2
         If NastaveniBindingSource.Current("VStribroProdejNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za výkup stříbra ve VaP.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("VStribroProdejNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za výkup stříbra ve VaP.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             NastaveniStribroVaP = NastaveniBindingSource.Current("VStribroProdejNastaveni")
         End If
@@ -177,9 +192,11 @@ Partial Public Class Vraceni2
         If NastaveniBindingSource.Current("OZtrataSmlNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za výkup stříbra ve VaP.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("OZtrataSmlNastaveni") <= 0 Then
             MessageBox.Show("Nemáte v nastavení zadanou částku za výkup stříbra ve VaP.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             ZtrataSmluvy = NastaveniBindingSource.Current("OZtrataSmlNastaveni")
         End If
@@ -189,9 +206,11 @@ Partial Public Class Vraceni2
         If NastaveniBindingSource.Current("ZUrokZUrokuNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nemáte v nastavení zadane placeni úroku z úroků.", "Upozornění")
             Me.Close()
+            Exit Sub
         ElseIf NastaveniBindingSource.Current("ZUrokZUrokuNastaveni") = "" Then
             MessageBox.Show("Nemáte v nastavení zadane placeni úroku z úroků.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             NastaveniUzU = NastaveniBindingSource.Current("ZUrokZUrokuNastaveni")
         End If
@@ -237,9 +256,9 @@ Partial Public Class Vraceni2
             Me.AdresarTableAdapter.Fill(Me._MyDatabase_1DataSet.Adresar, RC, Prijmeni)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
-        ' This runs even when the fill above failed and its exception was caught, so it may see an
-        ' empty or outdated Adresar table.
+        ' This runs only when the fill above succeeded.
         ZakaznikAdresar()
     End Sub
 End Class
