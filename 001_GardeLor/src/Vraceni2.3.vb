@@ -178,14 +178,18 @@ Partial Public Class Vraceni2
 
     End Sub
     ''' <summary>
-    ''' cDnyProdlouzeni must hold a number here. Unlike the Vyplnit methods, empty text is not
+    ''' cDnyProdlouzeni must hold a number here. As in the Vyplnit methods, empty text is
     ''' mapped to 0.
     ''' </summary>
     Sub ZadatZastaveno()
 
         PordlouzitZastaveno = CelkemZastaveno
 
-        PordlouzitDnu = cDnyProdlouzeni.Text
+        If cDnyProdlouzeni.Text = "" Then
+            PordlouzitDnu = 0
+        Else
+            PordlouzitDnu = cDnyProdlouzeni.Text
+        End If
         PordlouzitDnu = PordlouzitDnu + UctovanoDnu
 
         tVystaveniProdlouzeni.Text = Today
@@ -396,6 +400,7 @@ Partial Public Class Vraceni2
         KontrolaStavUkonci()
         NacteniPromenneSouctuProdlAuto()
         PokladnaZauctovani()
+        If NastaveniPokladnyChybi Then Exit Sub
 
         If ChProdlouzeni.Checked = True Then
             If chPoplatekZaplacen.Checked = True Then
@@ -490,6 +495,7 @@ Partial Public Class Vraceni2
         Else
 
             NacisNastaveniPokladny()
+            If NastaveniPokladnyChybi Then Exit Sub
             ZapsatPromenePokladna()
             ZapsatPromenneNastaveni()
             UlozitVse()
@@ -501,24 +507,35 @@ Partial Public Class Vraceni2
         End If
     End Sub
 
+    Private NastaveniPokladnyChybi As Boolean
+
     ''' <summary>
-    ''' A cash posting needs a stored cash balance and a receipt number greater than 0.
+    ''' A cash posting needs a stored cash balance and a receipt number greater than 0. When one
+    ''' is missing, the form is closed and NastaveniPokladnyChybi tells the callers to skip the
+    ''' posting.
     ''' </summary>
     Sub NacisNastaveniPokladny()
+        NastaveniPokladnyChybi = False
         If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
+            NastaveniPokladnyChybi = True
             Close()
+            Exit Sub
         Else
             CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
         End If
 
         If NastaveniBindingSource.Current("OPrijmovyNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
+            NastaveniPokladnyChybi = True
             Close()
+            Exit Sub
         Else
             If NastaveniBindingSource.Current("OPrijmovyNastaveni") <= 0 Then
                 MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
+                NastaveniPokladnyChybi = True
                 Close()
+                Exit Sub
             Else
                 CisloPDPokladna = NastaveniBindingSource.Current("OPrijmovyNastaveni")
             End If
