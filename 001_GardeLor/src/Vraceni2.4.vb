@@ -70,6 +70,8 @@ Partial Public Class Vraceni2
     ''' </summary>
     Public Sub PokladnaZauctovaniZtraty()
         NacisNastaveniPokladnyZtraty()
+        If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value OrElse NastaveniBindingSource.Current("OPrijmovyNastaveni") Is DBNull.Value Then Exit Sub
+        If NastaveniBindingSource.Current("OPrijmovyNastaveni") <= 0 Then Exit Sub
         NacteniPromenneZtraty()
         ZapsatPromenePokladnaZtraty()
         ZapsatPromenneNastaveniZtraty()
@@ -78,8 +80,8 @@ Partial Public Class Vraceni2
     Public Sub NacisNastaveniPokladnyZtraty()
         If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
-            ' Close does not leave this method; the checks below and the caller's later steps
-            ' still run.
+            ' Close does not leave this method; the checks below still run, and the caller
+            ' skips the posting when a setting is missing.
             Me.Close()
         Else
             CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
@@ -138,10 +140,11 @@ Partial Public Class Vraceni2
 
     End Sub
     ''' <summary>
-    ''' Only the balance is written back here; OPrijmovyNastaveni keeps its stored value.
+    ''' The balance and the last used document number are written back here.
     ''' </summary>
     Public Sub ZapsatPromenneNastaveniZtraty()
         NastaveniBindingSource.Current("ONaPokladne") = Math.Round(CastkaNaPokladne)
+        NastaveniBindingSource.Current("OPrijmovyNastaveni") = CisloPDPokladna
         NastaveniBindingSource.EndEdit()
     End Sub
 
