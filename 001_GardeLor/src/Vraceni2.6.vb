@@ -12,7 +12,7 @@ Partial Public Class Vraceni2
         pageNo = pageNo + 1
         HlavickaFirmny()
         y = 0
-        y = PrintDocument2.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument2.DefaultPageSettings.Margins.Top + 40
 
         Dim drawFormat As New StringFormat
         drawFormat.Alignment = StringAlignment.Near
@@ -80,6 +80,7 @@ Partial Public Class Vraceni2
         Dim drawFormatRight As New StringFormat
         drawFormatRight.Alignment = StringAlignment.Far
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         Dim drawFormatRegion As New StringFormat
@@ -90,6 +91,7 @@ Partial Public Class Vraceni2
         Dim drawFormatRegion2 As New StringFormat
         drawFormatRegion2.Alignment = StringAlignment.Near
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -141,6 +143,7 @@ Partial Public Class Vraceni2
         OdRadku = y
         CisloRadku = y
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         Dim RadekSplatka As Integer
         RadekSplatka = y + 50
@@ -281,6 +284,7 @@ Partial Public Class Vraceni2
 
         y = y + 50
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         RadekSplatka = y + 50
 
