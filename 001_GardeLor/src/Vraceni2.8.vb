@@ -97,6 +97,7 @@ Partial Public Class Vraceni2
             obrazek = System.Drawing.Image.FromFile(soubor)
             ' Obrázek vykreslíme :
             e.Graphics.DrawImage(obrazek, x5 - 5, y - 27, 120, 120)
+            obrazek.Dispose()
         Catch ex As System.Exception
 
         End Try
@@ -144,12 +145,12 @@ Partial Public Class Vraceni2
         d = txtBox.SelectedText
 Predmet:
         e.Graphics.DrawString("Předmět", TitleFont01, Brushes.Black, x1, y)
+        w2 = x9 + 20
         ' An empty item draws only the label, and the next row still comes 17 below.
         If PrZastPre = "" Then
             GoTo Pokracu
         End If
 
-        w2 = x9 + 20
         Dim Format As New RectangleF(x2 - 30, y, w2, 100)
         e.Graphics.DrawString(": " & d, TitleFont03, Brushes.Black, Format)
         ' About 120 characters fill one line of the rectangle, so each extra line adds space. For
@@ -400,6 +401,10 @@ Pokracu3:
         y = y + 5
         e.Graphics.DrawString("Podpis K L I E N T A ", tableFont, Brushes.Black, x2, y)
         e.Graphics.DrawString("Podpis V Ě Ř I T E L E ", tableFont, Brushes.Black, x8, y)
+        myFont.Dispose() : myFormat1.Dispose() : myFormat2.Dispose() : myFormat3.Dispose()
+        myFormat4.Dispose() : myFormat5.Dispose() : myFormat6.Dispose()
+        tableFont.Dispose() : TitleFont.Dispose() : TitleFont01.Dispose() : TitleFont02.Dispose()
+        TitleFont03.Dispose() : TitleFont04.Dispose() : TitleFont05.Dispose()
         ' The whole contract fits one page, so printing always stops after this call.
         e.HasMorePages = False
     End Sub
