@@ -106,9 +106,9 @@ Partial Public Class Vraceni2
                 ZKcG2 = Zastavarna2BindingSource.Current("KcZaGramZastavarna").ToString
                 ZRyzost2 = Zastavarna2BindingSource.Current("RyzostZastavarna").ToString
                 If Zastavarna2BindingSource.Current("PoznamkaZastavarna") Is DBNull.Value Then
-                    PrPozn = PrPozn & ", " & pPr2 & ". , Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
+                    PrPozn = PrPozn & ", " & pPr2 & ". Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
                 ElseIf Zastavarna2BindingSource.Current("PoznamkaZastavarna") = "" Then
-                    PrPozn = PrPozn & ", " & pPr2 & ". , Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
+                    PrPozn = PrPozn & ", " & pPr2 & ". Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
                 Else
                     PrPozn = PrPozn & ", Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
                 End If
