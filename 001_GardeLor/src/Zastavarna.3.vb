@@ -14,6 +14,13 @@ Partial Public Class Zastavarna
         pageNo += 1
 
         'nastaveni fontů je nutné provést uvnitř procedury
+        If tableFont IsNot Nothing Then tableFont.Dispose()
+        If TitleFont IsNot Nothing Then TitleFont.Dispose()
+        If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
+        If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
+        If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
+        If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         tableFont = New Font("Arial", 9)
 
         TitleFont = New Font("Arial", 9, FontStyle.Bold)
@@ -124,7 +131,7 @@ Partial Public Class Zastavarna
 
         ' Path of the logo image. An empty or missing path makes File.Exists false, which selects
         ' the text-only layout.
-        Dim a As String = NastaveniBindingSource.Current("KOstatniNastaveni")
+        Dim a As String = Convert.ToString(NastaveniBindingSource.Current("KOstatniNastaveni"))
         Dim DICK, ICPK As String
 
         DICK = ""
@@ -182,6 +189,7 @@ Partial Public Class Zastavarna
             Dim newImage As Image = Image.FromFile(a)
 
             e.Graphics.DrawImage(newImage, x10 - 30, y - 17, 120, 120)
+            newImage.Dispose()
 
             e.Graphics.DrawString("V Ě Ř I T E L (zapůjčitel): ", tableFont, Brushes.Black, x5 + 10, y - 22)
             e.Graphics.DrawString(FyNazev, TitleFont, Brushes.Black, x5 + 10, y)
@@ -248,6 +256,7 @@ Partial Public Class Zastavarna
         txtBox.Select(0, 1000)
         d = txtBox.SelectedText
         e.Graphics.DrawString("Předmět", TitleFont03, Brushes.Black, x1, y)
+        w2 = x9 + 20
 
         If PrZastPre = "" Then
         Else
@@ -513,6 +522,8 @@ Partial Public Class Zastavarna
         e.Graphics.DrawString("Podpis V Ě Ř I T E L E ", tableFont, Brushes.Black, x8, y)
 
 
+        TitleFont6.Dispose()
+        TitleFont7.Dispose()
         e.HasMorePages = False
 
     End Sub
