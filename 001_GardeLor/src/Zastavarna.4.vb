@@ -136,7 +136,6 @@ Partial Public Class Zastavarna
             Jm = AdresarBindingSource.Current("PrijmeniAdresar")
         End If
         If AdresarBindingSource.Current("JmenoAdresar") = "" Then
-            Jm = "Nothing"
         Else
             Jm = Jm & " " & AdresarBindingSource.Current("JmenoAdresar")
         End If
