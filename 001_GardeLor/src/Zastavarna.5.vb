@@ -105,10 +105,10 @@ Partial Public Class Zastavarna
                                     ZRyzost2 = Zastavarna2BindingSource.Current("RyzostZastavarna").ToString
 
                                     If Zastavarna2BindingSource.Current("PoznamkaZastavarna") Is DBNull.Value Then
-                                        PrPozn = PrPozn & ", " & pPr2 & ". , Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
+                                        PrPozn = PrPozn & ", " & pPr2 & ". Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
                                     Else
                                         If Zastavarna2BindingSource.Current("PoznamkaZastavarna") = "" Then
-                                            PrPozn = PrPozn & ", " & pPr2 & ". , Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
+                                            PrPozn = PrPozn & ", " & pPr2 & ". Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
                                         Else
                                             PrPozn = PrPozn & ", Gramů: " & ZGramu2 & ", Kč/g: " & ZKcG2 & ", Ryzost: " & ZRyzost2
                                         End If
@@ -272,9 +272,9 @@ Partial Public Class Zastavarna
                                 TrackBar1.Value = 5
                                 PoziceJeVIP2 = 6
                             Else
-                                ' A tick exactly equal to Hodnoceni6 lands here. It sets the bar
+                                ' Only a NaN tick lands in the Else. It sets the bar
                                 ' to 0 and leaves PoziceJeVIP2 unchanged.
-                                If tick > Hodnoceni6 Then
+                                If tick >= Hodnoceni6 Then
                                     TrackBar1.Value = 6
                                     PoziceJeVIP2 = 6
                                 Else
@@ -330,10 +330,11 @@ Partial Public Class Zastavarna
     '------nacteni hodnoty
     ''' <summary>
     ''' Adds the current sum to AktivniCelkem only when it is not null and above zero. Otherwise
-    ''' summarum keeps whatever the previous call left in it.
+    ''' summarum is 0.
     ''' </summary>
     Public Sub NactiCastku()
 
+        summarum = CDbl(0)
         If ZakaznikSouctyBindingSource.Current("ZastavenoZaZastavarnaSum") Is DBNull.Value Then
             'nic
         Else      ' nic
