@@ -1,6 +1,7 @@
 Imports System.Data.SqlServerCe
 
 Public Class ZastavarnaUkPr
+    Private ZtrataZapocitana As Boolean = False
     ''' <summary>
     ''' Loads the day tiers behind the extension combo and rate boxes. A failure only shows the
     ''' message, and loading the form goes on.
@@ -275,9 +276,13 @@ Public Class ZastavarnaUkPr
         End If
     End Sub
     Private Sub ZtrataSmlouvy()
-        If chZtrataSmlouvy.CheckState = CheckState.Checked Then
+        If chZtrataSmlouvy.CheckState = CheckState.Checked And Not (ZDokoncit = "ano" And ZtrataZapocitana) Then
             ' The lost-contract fee raises only the amount to pay, not ZCelkemPoplatk.
+            ' When posting, it is added once per contract, not once per item.
             ZCelkemVyplaceni += promenne.ZtrataSmlouvy
+            If ZDokoncit = "ano" Then
+                ZtrataZapocitana = True
+            End If
         End If
     End Sub
 
@@ -376,6 +381,7 @@ Public Class ZastavarnaUkPr
         ' From here MinimalniPoplatek compares against the fees read from the screen instead of
         ' each item's own fee.
         ZDokoncit = "ano"
+        ZtrataZapocitana = False
 
         ZVyberNaPokladne = 0
         ZVkladNaPokladne = 0
