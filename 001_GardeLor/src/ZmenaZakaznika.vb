@@ -35,7 +35,7 @@ Public Class ZmenaZakaznika
 
             NahratVaP(CisVaP)
 
-            ' An unknown contract number loads no rows, yet the save and close below still run.
+            ' An unknown contract number loads no rows, so nothing is saved and the form stays open.
             If VaP2BindingSource.Count > 0 Then
                 ' Count is read once before the loop, so every row of the contract gets the new
                 ' customer, moving the current position forward each pass.
@@ -46,10 +46,12 @@ Public Class ZmenaZakaznika
 
                     VaP2BindingSource.MoveNext()
                 Next
-            End If
 
-            UlozitSmlouvuVaP()
-            Me.Close()
+                UlozitSmlouvuVaP()
+                Me.Close()
+            Else
+                MessageBox.Show("Smlouva s tímto číslem nebyla nalezena nebo ji nelze načíst. Zákazník nebyl změněn.")
+            End If
         End If
     End Sub
 
@@ -60,6 +62,7 @@ Public Class ZmenaZakaznika
 
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
+            Me._MyDatabase_1DataSet.VaP2.Clear()
         End Try
     End Sub
 
