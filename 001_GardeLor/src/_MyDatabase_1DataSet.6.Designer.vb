@@ -183,6 +183,7 @@ Partial Public Class _MyDatabase_1DataSet
             Me.columnHeslo.MaxLength = 100
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.ReadOnly = true
             Me.columnID.Unique = true
