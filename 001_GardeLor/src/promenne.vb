@@ -397,9 +397,11 @@ Public Class promenne
         End If
 
         ' Days past the agreed term, e.g. ZDnu 30 and a difference of 35 gives 5. Within the term
-        ' this field is not assigned here.
+        ' this field is set to 0.
         If ZRozdilVeDnech > ZDnu Then
             ZPrichodPrekrocenODnu = ZRozdilVeDnech - ZDnu
+        Else
+            ZPrichodPrekrocenODnu = 0
         End If
 
     End Sub
@@ -435,7 +437,11 @@ Public Class promenne
         ' ZDatumDnesni is also at midnight, DateDiff counts whole calendar days: pawned on the 1st
         ' and read on the 31st gives 30. The round trip uses the current culture.
         ZDatumZastaveni = FormatDateTime(spojeni.Adapterzastavarny.Item("DatumZastavyZastavarna").ToString(), DateFormat.ShortDate)
-        ZDatumVyplaceni = FormatDateTime(spojeni.Adapterzastavarny.Item("DatumVyplaceniZastavarna").ToString(), DateFormat.ShortDate)
+        If spojeni.Adapterzastavarny.Item("DatumVyplaceniZastavarna").ToString() = "" Then
+            ZDatumVyplaceni = Nothing
+        Else
+            ZDatumVyplaceni = FormatDateTime(spojeni.Adapterzastavarny.Item("DatumVyplaceniZastavarna").ToString(), DateFormat.ShortDate)
+        End If
 
         ZDatumDnesni = FormatDateTime(Now, DateFormat.ShortDate)
 
@@ -489,7 +495,7 @@ Public Class promenne
                 Jm = spojeni.AdapterAdresar.Item("PrijmeniAdresar")
             End If
             If spojeni.AdapterAdresar.Item("JmenoAdresar") = "" Then
-                Jm = "Nothing"
+
             Else
                 Jm = Jm & " " & spojeni.AdapterAdresar.Item("JmenoAdresar")
             End If
@@ -518,6 +524,8 @@ Public Class promenne
             End If
             If spojeni.AdapterAdresar.Item("PSCAdresar") = "" Then
 
+            ElseIf spojeni.AdapterAdresar.Item("MestoAdresar") = "" Then
+                adr2 = spojeni.AdapterAdresar.Item("PSCAdresar")
             Else
                 adr2 = adr2 & ", " & spojeni.AdapterAdresar.Item("PSCAdresar")
             End If
