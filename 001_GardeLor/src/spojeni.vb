@@ -385,7 +385,7 @@ Public Class spojeni
         AdapterIdZastavarny = command.ExecuteReader
         ' An aggregate without GROUP BY returns exactly one row, so this loop body runs once.
         While AdapterIdZastavarny.Read
-            promenne.zIdZastavyNove = AdapterIdZastavarny.Item("ID")
+            promenne.zIdZastavyNove = If(IsDBNull(AdapterIdZastavarny.Item("ID")), 0, AdapterIdZastavarny.Item("ID"))
 
         End While
     End Sub
