@@ -19,11 +19,13 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
         Try
             Dim version As String = "http://updates.example/5/verze.txt"
-            Dim wclient As WebClient = New WebClient
-            Dim stream2 As StreamReader = New StreamReader(wclient.OpenRead(version))
-            Dim s_ As String = stream2.ReadToEnd
+            Dim s_ As String
+            Using wclient As WebClient = New WebClient, stream2 As StreamReader = New StreamReader(wclient.OpenRead(version))
+                s_ = stream2.ReadToEnd
+            End Using
             Dim s As String = ""
             s = GetFileVersionInfo("GardeLor.exe").ToString
             If s <> s_ Then
@@ -34,10 +36,21 @@ Public Class Form1
                 If System.IO.File.Exists(SouborMain) Then
                     My.Computer.FileSystem.RenameFile(SouborMain, SouborMain & ".rem")
                 End If
-                Dim WebClient2 As New System.Net.WebClient
-                If Not System.IO.File.Exists(SouborMain) Then
-                    WebClient2.DownloadFile("http://updates.example/5/GardeLor.exe", SouborMain)
-                End If
+                Try
+                    Using WebClient2 As New System.Net.WebClient
+                        If Not System.IO.File.Exists(SouborMain) Then
+                            WebClient2.DownloadFile("http://updates.example/5/GardeLor.exe", SouborMain)
+                        End If
+                    End Using
+                Catch
+                    If System.IO.File.Exists(SouborMain & ".rem") Then
+                        If System.IO.File.Exists(SouborMain) Then
+                            System.IO.File.Delete(SouborMain)
+                        End If
+                        My.Computer.FileSystem.RenameFile(SouborMain & ".rem", SouborMain)
+                    End If
+                    Throw
+                End Try
                 If System.IO.File.Exists(SouborMain & ".rem") Then
                     System.IO.File.Delete(SouborMain & ".rem")
                 End If
