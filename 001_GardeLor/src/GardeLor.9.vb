@@ -246,7 +246,7 @@ Partial Public Class HlavniOkno
             Case "Týden" : Return Today.AddDays(-7)
             Case "Měsíc" : Return New Date(Today.Year, Today.Month, 1)
             Case "Dva měsíce" : Return New Date(Today.AddMonths(-2).Year, Today.AddMonths(-2).Month, 1)
-            Case "Pololetí" : Return New Date(Today.Year, 7, 1)
+            Case "Pololetí" : Return New Date(Today.Year, If(Today.Month >= 7, 7, 1), 1)
             Case "Rok" : Return New Date(Today.Year, 1, 1)
         End Select
         Return Today
