@@ -145,4 +145,21 @@ Public Class MainFormTests
         okno.Close()
     End Sub
 
+    <Fact>
+    Public Sub CastkaSlovyPiseDesitkyATisice()
+        ' The amount in words printed on the receipts (Module1.castkaSlovy).
+        Dim modul = GetType(HlavniOkno).Assembly.GetType("GardeLor.Module1")
+        Dim slovy = Function(castka As String)
+                        Nastav("cisloCastky", castka)
+                        Nastav("slovy", "")
+                        modul.GetMethod("castkaSlovy").Invoke(Nothing, Nothing)
+                        Return CStr(modul.GetField("slovy").GetValue(Nothing))
+                    End Function
+        Assert.Equal("Deset", slovy("10"))
+        Assert.Equal("Sedmdesát", slovy("70"))
+        Assert.Equal("Padesáttisíc", slovy("50000"))
+        Assert.Equal("Jednostotisíc", slovy("100000"))
+        Assert.Equal("Jednostočtyřicettisícpětset", slovy("140500"))
+    End Sub
+
 End Class
