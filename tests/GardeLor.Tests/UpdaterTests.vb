@@ -8,11 +8,11 @@ Public Class UpdaterTests
     ' Started without arguments UpdateServer.exe exits at once: it stands in for an installed GardeLor.exe.
     Private ReadOnly Kratky As String = Path.Combine(Bin, "UpdateServer.exe")
 
-    Private Sub Aktualizuj(verze As String, mistni As String, naServeru As String)
+    Private Sub Aktualizuj(verze As String, mistni As String, naServeru As String, Optional chyb As Integer = 0)
         Dim server = Path.Combine(Slozka, "server")
         Directory.CreateDirectory(server)
         File.WriteAllText(Path.Combine(server, "verze.txt"), verze)
-        File.Copy(naServeru, Path.Combine(server, "GardeLor.exe"))
+        If naServeru IsNot Nothing Then File.Copy(naServeru, Path.Combine(server, "GardeLor.exe"))
         File.Copy(mistni, Path.Combine(Slozka, "GardeLor.exe"))
         Dim volny As New Sockets.TcpListener(IPAddress.Loopback, 0)
         volny.Start()
@@ -30,16 +30,17 @@ Public Class UpdaterTests
             f.Show()
             Klik(f, "Button1_Click")
             Dim konec = Date.Now.AddSeconds(30)
-            While Not f.IsDisposed AndAlso Date.Now < konec
+            While Not f.IsDisposed AndAlso Zpravy.Count = 0 AndAlso Date.Now < konec
                 Application.DoEvents()
                 Threading.Thread.Sleep(10)
             End While
+            If Not f.IsDisposed Then f.Close()
         Finally
             Environment.CurrentDirectory = adresar
             WebRequest.DefaultWebProxy = proxy
             sluzba.Stop()
         End Try
-        Assert.Empty(Zpravy)
+        Assert.Equal(chyb, Zpravy.Count)
     End Sub
 
     <Fact>
@@ -72,6 +73,12 @@ Public Class UpdaterTests
     Public Sub StejnaVerzeSeNestahuje()
         Aktualizuj(FileVersionInfo.GetVersionInfo(Kratky).FileVersion, Kratky, Path.Combine(Bin, "GardeLor.exe"))
         Assert.Equal({"/5/verze.txt"}, UpdateServer.Server.Pozadavky)
+        Assert.Equal(File.ReadAllBytes(Kratky), File.ReadAllBytes(Path.Combine(Slozka, "GardeLor.exe")))
+    End Sub
+    <Fact>
+    Public Sub NepovedeneStazeniNechaPuvodniGardeLor()
+        ' A new version number but no GardeLor.exe on the server: one error, and the old GardeLor.exe stays.
+        Aktualizuj("1.0.0.1", Kratky, Nothing, 1)
         Assert.Equal(File.ReadAllBytes(Kratky), File.ReadAllBytes(Path.Combine(Slozka, "GardeLor.exe")))
     End Sub
 End Class
