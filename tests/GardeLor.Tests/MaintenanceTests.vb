@@ -117,4 +117,23 @@ Public Class MaintenanceTests
         import.Close()
         Assert.True(okno.Enabled)
     End Sub
+    <Fact>
+    Public Sub ImportAdresareBezIDDaKazdemuRadkuJineID()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar) VALUES (1, 'Eva')")
+        Klik(Vychozi("HlavniOkno"), "MenuItem1_Click")
+        Dim import As Form = Vychozi("Import")
+        ' Two sheet rows with an empty ID cell.
+        Dim list As New DataTable
+        For i = 0 To 14
+            list.Columns.Add("F" & i)
+        Next
+        list.Rows.Add("x", Nothing, "2020-05-01", "Jan")
+        list.Rows.Add("x", Nothing, "2020-05-02", "Petr")
+        Prvek(import, "DataGridView1").DataSource = list
+        Klik(import, "Button2_Click")
+        Klik(import, "Button3_Click")
+        Assert.Equal("Eva,Jan,Petr", Sql("SELECT group_concat(JmenoAdresar) FROM (SELECT JmenoAdresar FROM Adresar ORDER BY [ID-Adresar])"))
+        import.Close()
+    End Sub
 End Class
