@@ -345,7 +345,7 @@ Sub provedZapisPredmetuEan()
 
             tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")
             tP3.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH") 'programové obejítí těch čísel z PCL
-            tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev")
+            tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev").ToString()
             tPredmet.Text = MaloobchodPredmet3BindingSource.Current("PredmetMal")
             MaloobchodPredmet3BindingSource.EndEdit()
             CSkupina.SelectedItem = MaloobchodPredmet3BindingSource.Current("Nazev")
