@@ -79,7 +79,7 @@ Partial Public Class MaloobchodNaskladnit
             For i2 As Integer = 1 To MaloobchodSkupinyBindingSource.Count
                 Me.Dod2 = Me.MaloobchodSkupinyBindingSource.Current("ID-Skupiny")
                 If Dod = Dod2 Then
-                    tSkupina.Text = Me.MaloobchodSkupinyBindingSource.Current("Nazev")
+                    tSkupina.Text = Me.MaloobchodSkupinyBindingSource.Current("Nazev").ToString()
                 End If
                 Me.MaloobchodSkupinyBindingSource.MoveNext()
             Next
