@@ -273,9 +273,9 @@ Partial Public Class MaloobchodNaskladnit
             If delka > 100 Then
                 MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" & delka, "Upozornění")
                 odeber = delka - 100
-                ' Keeps the last 100 characters. For example, 130 characters gives odeber = 30,
-                ' and the first 30 are dropped.
-                tPredmet.Text = tPredmet.Text.Substring(odeber)
+                ' Keeps the first 100 characters. For example, 130 characters gives odeber = 30,
+                ' and the last 30 are dropped.
+                tPredmet.Text = tPredmet.Text.Substring(0, delka - odeber)
 
             End If
 
