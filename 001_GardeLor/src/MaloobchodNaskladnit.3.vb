@@ -76,7 +76,7 @@ Partial Public Class MaloobchodNaskladnit
                 ' form is left unchanged.
                 If IsNumeric(MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH")) Then
 
-                    tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")
+                    tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH").ToString()
                     tP3.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH") 'programové obejítí těch čísel z PCL
                     tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev").ToString()
                     If MaloobchodPredmet3BindingSource.Current("Poznamka2Mal") Is DBNull.Value Then
@@ -343,7 +343,7 @@ Sub provedZapisPredmetuEan()
     If MaloobchodPredmet3BindingSource.Count > 0 Then
         If IsNumeric(MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH")) Then
 
-            tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")
+            tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH").ToString()
             tP3.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH") 'programové obejítí těch čísel z PCL
             tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev").ToString()
             tPredmet.Text = MaloobchodPredmet3BindingSource.Current("PredmetMal")
