@@ -125,9 +125,9 @@ Partial Public Class MaloobchodNaskladnit
         If ChRabat.Checked = True Then
         Else
             If MaloobchodPredmet3BindingSource.Count > 0 Then
-                ' With the markup off, a numeric ProdejMalSPDH on the current item replaces
-                ' whatever was typed in tP1 by that item's ProdejMalBezDPH.
-                If IsNumeric(MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH")) Then tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")
+                ' With the markup off, a numeric ProdejMalBezDPH on the current item replaces
+                ' whatever was typed in tP1.
+                If IsNumeric(MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")) Then tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")
             End If
         End If
         If IsNumeric(tP1.Text) Then VypocetProdej = tP1.Text Else VypocetProdej = 0
