@@ -474,7 +474,7 @@ Partial Public Class MaloobchodSoupis
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
