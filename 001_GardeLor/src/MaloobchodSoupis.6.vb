@@ -45,6 +45,7 @@ Partial Public Class MaloobchodSoupis
         e.Graphics.DrawString("Maloobchod - výpis", TitleFont02, Brushes.Black, x11, y, AlignFormat1)
         Dim AlignFormat2 As New StringFormat
         AlignFormat2.Alignment = StringAlignment.Near
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
         e.Graphics.DrawString("Vystavení :", TitleFont04, Brushes.Black, x1, y, AlignFormat2)
         Dim DatumVystaveni As Date
@@ -61,6 +62,7 @@ Partial Public Class MaloobchodSoupis
         Dim AlignFormatP As New StringFormat
         AlignFormatP.Alignment = StringAlignment.Far
         y2 = y
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         ' Leaves 100 units between the header block and the column titles.
         y += 100
