@@ -81,9 +81,10 @@ Partial Public Class MaloobchodSoupis
         ' the next one.
         For j = 1 To MaloobchodSkladBindingSource.Count
             e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + 20, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
-            ' Page break limit: 0.86 × (paper height − bottom margin). For example, with a height
-            ' of 1169 and a bottom margin of 100, rows stop once y passes 0.86 × 1069 ≈ 919.
-            If y > (0.86 * (PrintDocument1.DefaultPageSettings.PaperSize.Height - PrintDocument1.DefaultPageSettings.Margins.Bottom)) Then
+            ' Page break limit: 0.86 × (page height − bottom margin); in landscape the page height
+            ' is the paper width. For example, with a height of 1169 and a bottom margin of 100,
+            ' rows stop once y passes 0.86 × 1069 ≈ 919.
+            If y > (0.86 * (If(PrintDocument1.DefaultPageSettings.Landscape, PrintDocument1.DefaultPageSettings.PaperSize.Width, PrintDocument1.DefaultPageSettings.PaperSize.Height) - PrintDocument1.DefaultPageSettings.Margins.Bottom)) Then
                 ' The row at Current has not been drawn, so it opens the next page below a fresh
                 ' header.
                 e.HasMorePages = True
@@ -125,7 +126,7 @@ Partial Public Class MaloobchodSoupis
                     e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + 20, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
                     ' If the last row does not fit, it is carried over to the next page like any
                     ' other row.
-                    If y > (0.86 * (PrintDocument1.DefaultPageSettings.PaperSize.Height - PrintDocument1.DefaultPageSettings.Margins.Bottom)) Then
+                    If y > (0.86 * (If(PrintDocument1.DefaultPageSettings.Landscape, PrintDocument1.DefaultPageSettings.PaperSize.Width, PrintDocument1.DefaultPageSettings.PaperSize.Height) - PrintDocument1.DefaultPageSettings.Margins.Bottom)) Then
                         e.HasMorePages = True
                         Return
                     Else
