@@ -84,6 +84,49 @@ Public Class RetailTests
     End Sub
 
     <Fact>
+    Public Sub PrijemSectePolozkyIPoPolozceZaNulu()
+        Zacni()
+        Dim f = Prijem(OknoPrihlasene())
+        ZavirejDialogy(DialogResult.Yes)
+        Polozka(f, "Prsten", "1", "100", "242")
+        Klik(f, "tlNaskladnit_Click")
+        Polozka(f, "Krabička", "1", "0", "0")
+        Klik(f, "tlNaskladnit_Click")
+        Polozka(f, "Řetízek", "1", "50", "121")
+        Klik(f, "tlNaskladnit_Click")
+        Assert.Equal(363.0, CDbl(Prvek(f, "tProdejC").Text))
+        Assert.Equal(181.5, CDbl(Prvek(f, "tNakupC").Text))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
+    Public Sub PrijemPrirazkaUDalsiPolozky()
+        Zacni()
+        Dim f = Prijem(OknoPrihlasene())
+        Polozka(f, "Prsten", "1", "100", "242")
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(f, "tlNaskladnit_Click")
+        Polozka(f, "Řetízek", "1", "50", "121")
+        CType(Prvek(f, "ChRabat"), CheckBox).Checked = True
+        ' 60.50 with VAT plus 20 % markup rounded to whole units.
+        Assert.Equal(72.5D, CDec(CType(Prvek(f, "Maloobchod2BindingSource"), BindingSource).Current("ProdejMalSPDH")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
+    Public Sub FakturaDodavateleNakupSDphNaHalere()
+        Zacni()
+        Skladem(1, "Prsten", 3, 242)
+        Klik(OknoPrihlasene(), "tlNahledMal_Click")
+        Klik(Application.OpenForms.OfType(Of MaloobchodSoupis).Single(), "Button1_Click")
+        Dim d = Application.OpenForms.OfType(Of MaloobchodDodavatel).Single()
+        CType(Prvek(d, "MaloobchodFakturaBindingSource"), BindingSource).Current("NakupMalSDPH") = 100.5D
+        Volej(d, "VypocetNakupsDPH")
+        Assert.Equal(301.5D, CDec(Sql("SELECT NakupMalSDPHc FROM Maloobchod WHERE [ID-Mal] = 1")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
     Public Sub PrijemNajdeZboziPodleUlozenehoEan()
         Zacni()
         Skladem(1, "Prsten", 1, 242)
