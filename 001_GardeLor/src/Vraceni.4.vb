@@ -55,8 +55,9 @@ Partial Public Class Vraceni
         PokladnaBindingSource.EndEdit()
     End Sub
     Public Sub ZapsatPromenneNastaveniZtraty()
-        ' Store the new balance so the next cash record continues from it.
+        ' Store the new balance and receipt number so the next cash record continues from them.
         NastaveniBindingSource.Current("ONaPokladne") = Math.Round(CastkaNaPokladne)
+        NastaveniBindingSource.Current("OPrijmovyNastaveni") = CisloPDPokladna
         NastaveniBindingSource.EndEdit()
     End Sub
     Public Sub UlozitVseZtraty()
