@@ -73,10 +73,15 @@ Partial Public Class Vraceni
         PageSetupDialog2.AllowOrientation = False
         If PageSetupDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDocument2.DefaultPageSettings = PageSetupDialog2.PageSettings
+            If tableFont IsNot Nothing Then tableFont.Dispose()
             tableFont = New Font("Arial", 9)
+            If TitleFont IsNot Nothing Then TitleFont.Dispose()
             TitleFont = New Font("Arial", 9, FontStyle.Bold)
+            If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
             TitleFont01 = New Font("Arial", 8)
+            If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
             TitleFont02 = New Font("Arial", 10)
+            If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
             x1 = PrintDocument2.DefaultPageSettings.Margins.Right + 20
             x2 = x1 + 100
