@@ -116,6 +116,21 @@ Public Class PawnTests
     End Sub
 
     <Fact>
+    Public Sub ZtrataSmlouvySeDvemaPolozkamaZaplacenaJednou()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, PredmetZastavarna, KodSkupinyZastavarna, KodAdresareZastavarna, StavZastavarna, ProdlouzeniZastavarna, ZastavenoZaZastavarna, PoplatekZastavarna, VracenoZastavarna, DnuZastavarna, VIPZastavarna, UctovalZastavrna, GramuZastavarna, KcZaGramZastavarna, ProdejZastavarna, PocetKovuZastavarna) VALUES (2, '10000001', '" &
+            Today.AddDays(-10).ToString("yyyy-MM-dd") & "', '" & Today.AddDays(4).ToString("yyyy-MM-dd") & "', 'Kytara', 9, 1, 'Aktivní', 0, 1000, 100, 1100, 14, 'ne', 'admin', 0, 0, 0, 0)")
+        Dim f As ZastavarnaUkPr = Vychozi("ZastavarnaUkPr")
+        CType(Prvek(f, "chZtrataSmlouvy"), CheckBox).Checked = True
+        f.Show()
+        Assert.Equal("2 220,00 Kč", CType(Prvek(f, "tZaplatit"), TextBox).Text.Replace(ChrW(160), " "))
+        Klik(f, "tlVraceniZastay_Click")
+        ' Two items of 1000 Kč with 100 Kč fee each, plus the lost-contract fee of 20 Kč once.
+        Assert.Equal(2220D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))
+    End Sub
+
+    <Fact>
     Public Sub KopieSmlouvySVlastnimSouctem()
         NovaDatabaze()
         SmlouvaVHlavnimOkne()
