@@ -109,12 +109,13 @@ Partial Class VaP
         ' Clears the phone and gold detail checks so the previous item's ticks do not carry over
         ' to the new row.
         ZrusitOznaceni()
+        If NastaveniBindingSource.Current("OOstatniNastaveni") Is System.DBNull.Value Then MessageBox.Show("Znova se přihlašte do programu.") : Exit Sub
         NovyZaznam()
         ' The new ID is counted from IDVaP in memory rather than read from the table, so IDVaP
         ' must already hold the highest ID in use.
         IDVaP = IDVaP + 1
         VaP2BindingSource.Current("ID-VaP") = IDVaP
-        If NastaveniBindingSource.Current("OOstatniNastaveni") Is System.DBNull.Value Then MessageBox.Show("Znova se přihlašte do programu.") Else Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
+        Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
         VaP2BindingSource.Current("UctovalVaP") = Uctuje
         VaP2BindingSource.Current("VIPVaP") = "ne"
         VaP2BindingSource.Current("KodAdresareVaP") = IDAdresare
