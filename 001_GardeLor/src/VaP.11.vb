@@ -77,6 +77,7 @@ Partial Public Class VaP
     Public Sub PokladnaZauctovaniN()
 
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
 
         NacteniPromenneSouctu()
         ZapsatPromenePokladna()
