@@ -367,6 +367,7 @@ Partial Public Class VaP
     Sub PokladnaZauctovaniVD()
         My.Forms.Nahravani.pracuji.Value = 60
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then My.Forms.Nahravani.Close() : Exit Sub
         My.Forms.Nahravani.pracuji.Value = 70
         NacteniPromenneSouctuVD()
         My.Forms.Nahravani.pracuji.Value = 80
