@@ -128,10 +128,14 @@ Partial Public Class Komise
 #End Region
 
 #Region "Pokladna"
+    Private PokladnaNastavena As Boolean
+
     Sub NacisNastaveniPokladny()
+        PokladnaNastavena = False
         If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
         End If
@@ -140,6 +144,7 @@ Partial Public Class Komise
             Me.Close()
         Else
             CisloPDPokladna = NastaveniBindingSource.Current("OVydajovyNastaveni")
+            PokladnaNastavena = True
         End If
     End Sub
 
@@ -191,6 +196,7 @@ Partial Public Class Komise
 
     Public Sub PokladnaZauctovaniPD()
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
         If NastaveniBindingSource.Current("OPrijmovyNastaveni") Is DBNull.Value Then CisloPDPokladna = 0 Else CisloPDPokladna = NastaveniBindingSource.Current("OPrijmovyNastaveni")
         If KomiseSoucetBindingSource.Current("ProdejKomise3") Is DBNull.Value Then PohybNaPokladne = 0 Else PohybNaPokladne = KomiseSoucetBindingSource.Current("ProdejKomise3")
         CisloSmlouvyPokladna = Komise2BindingSource.Current("SmlouvaKomise").ToString
@@ -480,6 +486,7 @@ Partial Public Class Komise
             Exit Sub
         End If
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
         PohybNaPokladne = 0
         For Each r As DataRow In prodane
             PohybNaPokladne += r("NakupKomise")
