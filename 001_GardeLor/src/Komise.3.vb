@@ -490,6 +490,7 @@ Partial Public Class Komise
     Public Sub PokladnaZauctovaniVD()
         '   naber z tabulky Pokladna zauctovani
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
 
         NacteniPromenneSouctuVD()
 
