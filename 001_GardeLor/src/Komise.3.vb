@@ -111,7 +111,7 @@ Partial Public Class Komise
         TitleFont04 = New Font("Arial", 10)
 
         ' The contract number is read once and used in the item line of both copies.
-        CisloSmlouvy = Komise2BindingSource.Current("SmlouvaKomise")
+        CisloSmlouvy = Komise2BindingSource.Current("SmlouvaKomise").ToString
 
         ' An empty sale amount prints as 0, both in words and as the total.
         If Komise2BindingSource.Current("ProdejKomise") Is DBNull.Value Then
