@@ -832,8 +832,8 @@ Partial Public Class Komise
             End If
         Next
 
-        ' An empty or DBNull note is replaced. Otherwise the text is appended after ", ", so each
-        ' further call appends it again.
+        ' An empty or DBNull note is replaced. Otherwise the text is appended after ", ", unless
+        ' the note already ends with it.
         If Komise2BindingSource.Current("PoznamkaKomise") Is DBNull.Value Then
             Komise2BindingSource.EndEdit()
             Komise2BindingSource.Current("PoznamkaKomise") = TextMobilu
@@ -842,8 +842,10 @@ Partial Public Class Komise
             Komise2BindingSource.Current("PoznamkaKomise") = TextMobilu
         Else
             Komise2BindingSource.EndEdit()
-            TextMobilu = Komise2BindingSource.Current("PoznamkaKomise") & ", " & TextMobilu
-            Komise2BindingSource.Current("PoznamkaKomise") = TextMobilu
+            If Not CStr(Komise2BindingSource.Current("PoznamkaKomise")).EndsWith(TextMobilu, StringComparison.Ordinal) Then
+                TextMobilu = Komise2BindingSource.Current("PoznamkaKomise") & ", " & TextMobilu
+                Komise2BindingSource.Current("PoznamkaKomise") = TextMobilu
+            End If
         End If
 
     End Sub
