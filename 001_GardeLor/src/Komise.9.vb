@@ -11,8 +11,10 @@ Partial Public Class Komise
 
         pageNo += 1
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
+        If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
         TitleFont05 = New Font("Arial", 16, FontStyle.Bold)
 
         Dim StrCapInt As Font = New Font("Arial", 10, FontStyle.Bold)
@@ -377,6 +379,13 @@ Partial Public Class Komise
         ' The contract always prints on exactly one page.
         e.HasMorePages = False
 
+        StrCapInt.Dispose()
+        StrCenterR.Dispose()
+        StrLeftR.Dispose()
+        StrLeft.Dispose()
+        StrCenter.Dispose()
+        StrCap.Dispose()
+        StrCen.Dispose()
 
     End Sub
 #End Region
