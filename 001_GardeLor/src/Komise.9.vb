@@ -181,12 +181,11 @@ Partial Public Class Komise
         e.Graphics.DrawString("Předmět", TitleFont03, Brushes.Black, x1, y)
         e.Graphics.DrawString(":", TitleFont03, Brushes.Black, x1 + 80, y)
 
+        ' w2 is set here, before the item, and the accessory, serial number and note rectangles
+        ' reuse this width.
+        w2 = x9 + 20
         If PrZastPre = "" Then
         Else
-
-            ' w2 is set only here, and the accessory, serial number and note rectangles reuse this
-            ' width.
-            w2 = x9 + 20
 
             Dim rect As New RectangleF(x2 - 5, y, w2, 100)
 
