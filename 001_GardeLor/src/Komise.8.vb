@@ -91,6 +91,12 @@ Partial Public Class Komise
         ' Cancelling the page setup skips printing entirely.
         If PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
+            If tableFont IsNot Nothing Then tableFont.Dispose()
+            If TitleFont IsNot Nothing Then TitleFont.Dispose()
+            If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
+            If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
+            If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
+            If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
             tableFont = New Font("Arial", 9)
             TitleFont = New Font("Arial", 9, FontStyle.Bold)
             TitleFont01 = New Font("Arial", 8)
