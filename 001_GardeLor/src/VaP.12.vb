@@ -284,6 +284,11 @@ Partial Public Class VaP
         nastaveni.AllowOrientation = False
         If nastaveni.ShowDialog() = DialogResult.OK Then
             dokument.DefaultPageSettings = nastaveni.PageSettings
+            If tableFont IsNot Nothing Then tableFont.Dispose()
+            If TitleFont IsNot Nothing Then TitleFont.Dispose()
+            If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
+            If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
+            If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
             tableFont = New Font("Arial", 9)
             TitleFont = New Font("Arial", 9, FontStyle.Bold)
             TitleFont01 = New Font("Arial", 8)
