@@ -126,11 +126,13 @@ Public Class VaPKomiseTests
         ZavirejDialogy(DialogResult.Yes)
         Klik(f, "tlUlozit_Click")
         Polozka(f, "Vrtačka", "Nářadí", "800", "1200")
+        Pis(f, "txPrislusenstvi", "kufr")
         ZavirejDialogy(DialogResult.No)
         Klik(f, "tlUlozit_Click")
         Assert.False(f.Visible)
         Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM VaP WHERE SmlouvaVaP = '20000001' AND StavVaP = 'Skladem' AND KodAdresareVaP = 1")))
         Assert.Equal(8L, CLng(Sql("SELECT KodSkupinyVaP FROM VaP WHERE PredmetVaP = 'Vrtačka'")))
+        Assert.Equal("kufr", Sql("SELECT PrislusenstviVaP FROM VaP WHERE PredmetVaP = 'Vrtačka'"))
         Assert.Equal("Novák", Sql("SELECT PrijmeniAdresar FROM Adresar WHERE RCAdresar = '800101/1234'"))
         Assert.Equal(-1800D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND TypPlatbyPokladna = 'VaP' AND CisloDokladuPokladna = '50000001'")))
         Assert.Equal(8200D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
@@ -149,6 +151,38 @@ Public Class VaPKomiseTests
         Assert.Equal(1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloDokladuPokladna = '60000001'")))
         Assert.Equal(11500D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
         Assert.Equal("ne", Hodnota("ProdejVaP"))
+    End Sub
+
+    <Fact>
+    Public Sub NakupBezStavuPokladnyNezapiseDoPokladny()
+        BezEET()
+        Sql("UPDATE Nastaveni SET ONaPokladne = NULL")
+        Nastav("NovaVaP", "ano")
+        Dim f As New VaP
+        f.Show()
+        Zakaznik(f)
+        Polozka(f, "Vrtačka", "Nářadí", "800", "1200")
+        ZavirejDialogy(DialogResult.No)
+        Klik(f, "tlUlozit_Click")
+        Assert.Contains("Nejprve v nastavení musí admin zadat stav pokladny.", Zpravy)
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
+    End Sub
+
+    <Fact>
+    Public Sub DlouhyPredmetPonechaZacatek()
+        BezEET()
+        Nastav("NovaKomise", "ano")
+        Dim k As New Komise
+        k.Show()
+        Prvek(k, "txPredmet").Text = New String("a"c, 100) & "bbb"
+        k.Close()
+        Nastav("NovaVaP", "ano")
+        Dim v As New VaP
+        v.Show()
+        Prvek(v, "txPredmet").Text = New String("a"c, 100) & "bbb"
+        v.Close()
+        Assert.Equal(New String("a"c, 100), Prvek(k, "txPredmet").Text)
+        Assert.Equal(New String("a"c, 100), Prvek(v, "txPredmet").Text)
     End Sub
 
     <Fact>
@@ -176,6 +210,7 @@ Public Class VaPKomiseTests
         Klik(f, "tlReklamace_Click")
         Assert.Equal("V reklamační lhůtě", Sql("SELECT StavVaP FROM VaP"))
         Assert.Equal(-1500D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Výběr' AND CisloDokladuPokladna = '50000001'")))
+        Assert.Equal("Reklamace - vrácení částky reklamujícímu.", Sql("SELECT PoznamkaPokladna FROM Pokladna"))
         Assert.Equal(8500D, CDec(Sql("SELECT ONaPokladne FROM Nastaveni")))
         Assert.Equal(1, Seznam("V", "V reklamační lhůtě"))
     End Sub
