@@ -63,6 +63,12 @@ Public Class RecordsTests
         Next
         Dim f As New ZmenaZakaznika
         f.Show()
+        ' An unknown contract number changes nothing and says so; the form stays open.
+        Prvek(f, "tCisloSNZ").Text = "20000099"
+        Prvek(f, "tRcN").Text = "905512/0001"
+        Klik(f, "tlZmenit_Click")
+        Assert.Contains("Smlouva s tímto číslem nebyla nalezena nebo ji nelze načíst. Zákazník nebyl změněn.", Zpravy)
+        Assert.True(f.Visible)
         Prvek(f, "tCisloSNZ").Text = "20000007"
         Prvek(f, "tRcN").Text = "905512/0001"
         Klik(f, "tlZmenit_Click")
