@@ -560,6 +560,7 @@ Partial Public Class Nastaveni
 
     Public Sub NahrejZasZastaveno()
         Try
+            ZastvarnaVysledkyTableAdapter.Connection.Dispose()
             ZastvarnaVysledkyTableAdapter.Connection = New SqlCeConnection( _
             "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             Me.ZastvarnaVysledkyTableAdapter.Fill(Me._MyDatabase_1DataSet.ZastvarnaVysledky, DochOD, DochDo, VysledkyStavZastavy)
@@ -570,6 +571,7 @@ Partial Public Class Nastaveni
 
     Public Sub NahrejVracenoZastaveno()
         Try
+            ZastvarnaVysledky1TableAdapter.Connection.Dispose()
             ZastvarnaVysledky1TableAdapter.Connection = New SqlCeConnection( _
             "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             Me.ZastvarnaVysledky1TableAdapter.Fill(Me._MyDatabase_1DataSet.ZastvarnaVysledky1, VysledkyStavZastavy, DochOD, DochDo)
@@ -682,6 +684,7 @@ Partial Public Class Nastaveni
 
     Public Sub NahrejKomise()
         Try
+            KomiseVysledkyTableAdapter.Connection.Dispose()
             KomiseVysledkyTableAdapter.Connection = New SqlCeConnection( _
             "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             KomiseVysledky1TableAdapter.Connection = KomiseVysledkyTableAdapter.Connection
@@ -718,6 +721,7 @@ Partial Public Class Nastaveni
 
     Public Sub NahrejMaloobchod()
         Try
+            MaloobchodVysledkyTableAdapter.Connection.Dispose()
             MaloobchodVysledkyTableAdapter.Connection = New SqlCeConnection( _
             "Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             MaloobchodVysledky1TableAdapter.Connection = MaloobchodVysledkyTableAdapter.Connection
