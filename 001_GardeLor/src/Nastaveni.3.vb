@@ -183,6 +183,8 @@ Partial Public Class Nastaveni
         Dmesic = 12
         Dden = 31
         DochDo = Dden & "." & Dmesic & "." & Drok
+        ' The end is the last second of 31.12, so the whole of that day is included.
+        DochDo = DochDo.AddDays(1).AddSeconds(-1)
         DateTimePicker7.Value = DochOD
         DateTimePicker8.Value = DochDo
     End Sub
