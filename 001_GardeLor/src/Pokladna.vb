@@ -565,7 +565,7 @@ Public Class Pokladna
             pageNo = pageNo + 1
             PrintPageNumber(e.Graphics)
             HlavickaFirmny()
-            y = PrintDocument3.DefaultPageSettings.Margins.Left + 20
+            y = PrintDocument3.DefaultPageSettings.Margins.Top + 20
             Dim PDFormat As New StringFormat
             PDFormat.Alignment = StringAlignment.Near
             Dim centerFormat As New StringFormat
@@ -608,7 +608,7 @@ Public Class Pokladna
             End If
 
             y = y + 46
-            y = PrintDocument3.DefaultPageSettings.Margins.Right + 20
+            y = PrintDocument3.DefaultPageSettings.Margins.Top + 20
             e.Graphics.DrawString("Pokladna - výpis", TitleFont02, Brushes.Black, x11, y, centerFormat)
             PDFormat.Alignment = StringAlignment.Near
             TitleFont04 = New Font("Arial", 10, FontStyle.Regular)
@@ -1051,7 +1051,7 @@ Public Class Pokladna
         End If
 
         y = 30
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 40
         Dim gf As New StringFormat
         gf.Alignment = StringAlignment.Near
 
