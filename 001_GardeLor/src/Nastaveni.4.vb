@@ -41,7 +41,7 @@ Partial Public Class Nastaveni
             pageNo += 1
             PrintPageNumber(e.Graphics)
             HlavickaFirmny()
-            y = PrintDocument4.DefaultPageSettings.Margins.Left + 20
+            y = PrintDocument4.DefaultPageSettings.Margins.Top + 20
 
             y += 30
 
@@ -75,7 +75,7 @@ Partial Public Class Nastaveni
 
             y += 62
 
-            y = PrintDocument4.DefaultPageSettings.Margins.Right + 20
+            y = PrintDocument4.DefaultPageSettings.Margins.Top + 20
 
             Dim sFormat3 As New StringFormat()
             sFormat3.Alignment = StringAlignment.Far
