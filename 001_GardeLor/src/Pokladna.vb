@@ -1011,6 +1011,7 @@ Public Class Pokladna
         pageNo = pageNo + 1
         Dim dPDFormat As New StringFormat
         dPDFormat.Alignment = StringAlignment.Far
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Regular)
 
         Dim PDFormat As New StringFormat
@@ -1029,6 +1030,7 @@ Public Class Pokladna
 
         Dim PDFormat01 As New StringFormat
         PDFormat01.Alignment = StringAlignment.Near
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Regular)
 
         HlavickaFirmny()
@@ -1209,6 +1211,7 @@ Public Class Pokladna
         e.Graphics.DrawString(": " & Uctuje, fontH3, Brushes.Black, (x2 - 5), y, gf)
 
         y = y + 130
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         With PrintDocument1.DefaultPageSettings
@@ -1313,6 +1316,7 @@ Public Class Pokladna
         e.Graphics.DrawString(": " & Uctuje, fontH3, Brushes.Black, (x2 - 5), y, gf)
 
         y = y + 130
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         With PrintDocument1.DefaultPageSettings
@@ -1321,7 +1325,8 @@ Public Class Pokladna
         y = y + 5
         e.Graphics.DrawString("Částka celkem: " & cisloCastky & " Kč", fontH5, Brushes.Black, x11, y, centerFormat)
         e.Graphics.DrawString("Podpis ", fontH5, Brushes.Black, x2, y)
-
+        fontH2.Dispose() : fontH3.Dispose() : fontH4.Dispose() : fontH5.Dispose()
+        dPDFormat.Dispose() : PDFormat.Dispose() : centerFormat.Dispose() : PDFormat01.Dispose() : gf.Dispose() : center.Dispose()
     End Sub
 
 #End Region
