@@ -108,6 +108,8 @@ Public Class Pokladna
             eet_class.bkp = pokladna_adapter("bkp").ToString
             eet_class.pkp = pokladna_adapter("pkp").ToString
         End While
+        pokladna_adapter.Close()
+        connection.Close()
     End Sub
 
     Public Shared Sub NahrejNastaveni()
@@ -132,6 +134,8 @@ Public Class Pokladna
             eet_class.eet = eet
             eet_class.platciDph = platciDph
         End While
+        Nastaveni_adapter.Close()
+        connection.Close()
     End Sub
 
 
