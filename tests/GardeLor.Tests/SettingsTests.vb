@@ -134,6 +134,18 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub RokZahrnujePosledniDen()
+        NovaDatabaze()
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], StavZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, ZastavenoZaZastavarna, VracenoZastavarna) VALUES (1, 'Ukončené', '2023-12-31 09:00:00', '2023-12-31 10:00:00', 5000, 6000)")
+        Dim f = Otevri()
+        Prvek(f, "NumericUpDown1").Value = 2023
+        Assert.Equal(FormatCurrency(1000, 0), CStr(Prvek(f, "txHrubyZisk").Text))
+        Prvek(f, "NumericUpDown9").Value = 2023
+        Assert.Equal(FormatCurrency(1000, 0), CStr(Prvek(f, "txC").Text))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub TextSmlouvyUlozenAVytisten()
         NovaDatabaze()
         Dim f = Otevri()
