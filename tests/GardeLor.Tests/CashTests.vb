@@ -115,6 +115,18 @@ Public Class CashTests
         Assert.Equal({"", ""}, Dotaz("SELECT fik, pkp FROM Pokladna WHERE [ID-Pokladny]=1"))
     End Sub
 
+    <Fact>
+    Public Sub PokladnaEETFiltrZahrnujeCelyKoncovyDen()
+        NovaDatabaze()
+        Prikaz("INSERT INTO Pokladna ([ID-Pokladny], CisloDokladuPokladna, DatumZaplaceniPokladna, CastkaPokladna) VALUES (1, '7', @d, 100)", Today.AddDays(-2).AddHours(10))
+        Dim okno As New PokladnaEET
+        okno.Show()
+        Prvek(okno, "ZDatumDo").Value = Today.AddDays(-2)
+        Klik(okno, "ZasFiltrovat_Click")
+        Assert.Equal(1, PokladnaEET.myDataSet.Tables("MyTable").Rows.Count)
+        okno.Close()
+    End Sub
+
     ''' <summary>Fresh database with a test certificate, EET set to eet, the EET address on a free loopback port, and a VaP refund row 1 as VaP leaves it for MainEET.</summary>
     Private Function PripravEet(eet As String) As Integer
         Dim slozka = NovaDatabaze()
