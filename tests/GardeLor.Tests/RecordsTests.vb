@@ -195,6 +195,16 @@ Public Class RecordsTests
         Volej(soupis, "ProdejSluzeb_Activated", soupis, EventArgs.Empty)
         Assert.Equal(2, CType(Prvek(soupis, "SluzbyBindingSource"), BindingSource).Count)
         Assert.Equal(200D, CDec(CType(Prvek(soupis, "Sluzby2BindingSource"), BindingSource).Current("c3")))
+        ' Coming back to the window keeps the filter; closing the service list reloads the lists.
+        CType(Prvek(soupis, "tPopis"), ComboBox).Text = "Čištění"
+        Klik(soupis, "ZasFiltrovat_Click")
+        Volej(soupis, "ProdejSluzeb_Activated", soupis, EventArgs.Empty)
+        Assert.Equal(1, CType(Prvek(soupis, "SluzbyBindingSource"), BindingSource).Count)
+        Klik(soupis, "MSeznamy_Click")
+        Sql("INSERT INTO SluzbySoupis ([ID-SluzbyS], Nazev, Produkt, [Cena za ks]) VALUES (1, 'Leštění', 'Prsten', 80)")
+        Application.OpenForms.OfType(Of SluzbySklad)().Single().Close()
+        Volej(soupis, "ProdejSluzeb_Activated", soupis, EventArgs.Empty)
+        Assert.True(CType(Prvek(soupis, "tSluzba"), ComboBox).FindStringExact("Leštění") >= 0)
         soupis.Close()
         Assert.True(okno.Enabled)
         okno.Close()
