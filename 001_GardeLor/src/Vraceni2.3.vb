@@ -29,11 +29,11 @@ Partial Public Class Vraceni2
                 ' Past the last row, the term keeps growing by PrvniDnu days and PrvniProcenta
                 ' percent, starting from the last row's Dnu and its loaded percentage. Example:
                 ' last row 30 days, PrvniDnu 30, PrvniProcenta 5, RozdilDnu 75 gives 60, then 90
-                ' days, with 10 percent added in total. PrvniDnu must be positive or this loop
-                ' never ends.
+                ' days, with 10 percent added in total. A PrvniDnu that is not positive adds
+                ' nothing.
                 If radek = radky Then
                     ProvedNacteniProcentC()
-                    Do Until DnuNastaveni >= RozdilDnu
+                    Do Until DnuNastaveni >= RozdilDnu OrElse PrvniDnu <= 0
                         DnuNastaveni = DnuNastaveni + PrvniDnu
                         UctovanoDnuDo = DnuNastaveni
                         ProcentDnuZastavy = ProcentDnuZastavy + PrvniProcenta
