@@ -448,7 +448,7 @@ Partial Public Class Zastavarna
         pageNo = pageNo + 1
         HlavickaFirmny()
         ZakaznikAdresar()
-        y = PrintDocument2.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument2.DefaultPageSettings.Margins.Top + 40
         e.Graphics.DrawString("Výdajový pokladní doklad číslo :  " & CisloPDPokladna, TitleFont02, Brushes.Black, x2 - 30, y)
         y = y + 45
         e.Graphics.DrawString("K L I E N T: ", tableFont, Brushes.Black, x1, y - 22)
