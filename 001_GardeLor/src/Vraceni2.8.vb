@@ -35,9 +35,8 @@ Partial Public Class Vraceni2
         myFormat6.Alignment = StringAlignment.Near
         Dim myFormat5 As New StringFormat
         HlavickaFirmny()
-        ' Vertical positions are measured from the left margin value, so changing the left margin
-        ' moves the whole layout down as well as across.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        ' Vertical positions are measured from the top margin.
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
         e.Graphics.DrawString("Uznání dluhu (§ 558 obč.zák.) a Smlouva o půjčce (§ 657 obč.zák.) číslo :  ", _
                               TitleFont02, Brushes.Black, x1, y, myFormat6)
         e.Graphics.DrawString(SmlouvaCisloZasDetail.ToString, TitleFont05, Brushes.Black, x8 + 15, y - 7, myFormat6)
@@ -46,7 +45,7 @@ Partial Public Class Vraceni2
         With PrintDocument1.DefaultPageSettings
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - .Margins.Right - 20, y)
         End With
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 190
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 190
         y = y - 15
         Dim DatumZastaveZastavarna As String
         Dim UctovalZastavarna As String
@@ -70,8 +69,8 @@ Partial Public Class Vraceni2
         End With
 
         ' Jumps back above the date row already drawn. Four client rows 25 apart start at
-        ' Margins.Left + 72 and end at + 172, just above the date row at + 175.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        ' Margins.Top + 72 and end at + 172, just above the date row at + 175.
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
         ZakaznikAdresar()
         e.Graphics.DrawString("K L I E N T: ", tableFont, Brushes.Black, x1, y - 22)
         e.Graphics.DrawString("Jméno: ", tableFont, Brushes.Black, x1, y)
@@ -87,7 +86,7 @@ Partial Public Class Vraceni2
         e.Graphics.DrawString(OPV, tableFont, Brushes.Black, x1 + 65, y)
         y = y + 25
         ' Same top as the client block, so the lender column sits beside it on the right.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
         ' A missing, empty or unreadable logo path in the settings is skipped, and the page prints
         ' without the logo.
         Try
@@ -119,7 +118,7 @@ Partial Public Class Vraceni2
         With PrintDocument1.DefaultPageSettings
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - .Margins.Right - 20, y)
         End With
-        ' Ends at Margins.Left + 194. With the +9 below, the item section starts at + 203, just
+        ' Ends at Margins.Top + 194. With the +9 below, the item section starts at + 203, just
         ' under the separator drawn beneath the date row at + 197.
         y = y + 25
         NullPoradoveCisla()
