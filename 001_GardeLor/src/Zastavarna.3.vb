@@ -54,10 +54,10 @@ Partial Public Class Zastavarna
         Dim BottomAlign As New StringFormat
         HlavickaFirmny()
 
-        ' Every section resets y from the left margin value, so sections are placed at fixed
+        ' Every section resets y from the top margin, so sections are placed at fixed
         ' offsets and drawing order does not set vertical order. The date row at +195 is drawn
         ' before the client block at +72.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
 
         ' A DBNull setting prints as an empty prefix instead of failing in the string
         ' concatenation.
@@ -77,7 +77,7 @@ Partial Public Class Zastavarna
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - .Margins.Right - 20, y)
         End With
 
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 190
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 190
         y = y + 5
         ' ToString on the raw value keeps any time part that the date column holds.
         DatumSplatnosti = Zastavarna2BindingSource.Current("DatumZastavyZastavarna").ToString
@@ -98,7 +98,7 @@ Partial Public Class Zastavarna
         With PrintDocument1.DefaultPageSettings
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - .Margins.Right - 20, y)
         End With
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         ' Runs before Jm, adr2, adr, cOP and OPV are drawn below.
         ZakaznikAdresar()
@@ -127,7 +127,7 @@ Partial Public Class Zastavarna
 
         ' Reset to the same start as the client block, so the lender block prints beside it on the
         ' same rows.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         ' Path of the logo image. An empty or missing path makes File.Exists false, which selects
         ' the text-only layout.
@@ -161,7 +161,7 @@ Partial Public Class Zastavarna
 
             y = y + 19
             ' Both branches advance y by 114 in total (19×4+38 here, 19×6 below), so the rule
-            ' under the block lands at Margins.Left+186 either way.
+            ' under the block lands at Margins.Top+186 either way.
             If FyPobocka = "" Or FyPobocka = "Nothing" Then
                 e.Graphics.DrawString(FyPsc & " " & FyMesto, tableFont, Brushes.Black, x7, y)
                 y = y + 19
