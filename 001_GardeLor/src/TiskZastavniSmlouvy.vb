@@ -227,7 +227,7 @@ Public Class TiskZastavniSmlouvy
 
 
 
-        y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left
+        y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Top
         y = y + 20
 
         ' A missing dleZakona prints only the words " číslo :".
@@ -249,7 +249,7 @@ Public Class TiskZastavniSmlouvy
         e.Graphics.DrawLine(Pens.Silver, PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left + 20, y, _
                  PrintZastavniSmlouvy.DefaultPageSettings.PaperSize.Width - PrintZastavniSmlouvy.DefaultPageSettings.Margins.Right - 20, y)
 
-        y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left + 190
+        y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Top + 190
         y = y + 5
 
         Datum01 = Zastavarna2BindingSource.Current("DatumZastavyZastavarna").ToString()
@@ -279,11 +279,11 @@ Public Class TiskZastavniSmlouvy
         e.Graphics.DrawLine(Pens.Silver, PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left + 20, y, _
                           PrintZastavniSmlouvy.DefaultPageSettings.PaperSize.Width - PrintZastavniSmlouvy.DefaultPageSettings.Margins.Right - 20, y)
 
-        ' The client block and, further down, the lender block both start at Margins.Left + 72.
-        ' The date row above (Left + 195) falls between the lender block's double rule (Left +
-        ' 186/188) and the rule at Left + 212. This works only because the lender block always
+        ' The client block and, further down, the lender block both start at Margins.Top + 72.
+        ' The date row above (Top + 195) falls between the lender block's double rule (Top +
+        ' 186/188) and the rule at Top + 212. This works only because the lender block always
         ' ends 114 below its start.
-        y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left + 72
+        y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Top + 72
 
         Call promenne.ZakaznikAdresar()
 
@@ -327,7 +327,7 @@ Public Class TiskZastavniSmlouvy
         Brushes.Black, x1 + 65, y)
         y = y + 19
 
-        y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left + 72
+        y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Top + 72
 
 
         Dim OSN As String
