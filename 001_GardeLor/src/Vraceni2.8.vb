@@ -250,6 +250,8 @@ Pokracu3:
             smlouvba = myreader1.Item("smlouvaZ").ToString
 
         End While
+        myreader1.Close()
+        connection.Close()
         y = y + 26
         w2 = x10 + 50
         Dim Format3 As New RectangleF(x1, y, w2, 500)
