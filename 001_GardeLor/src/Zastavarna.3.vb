@@ -362,6 +362,8 @@ Partial Public Class Zastavarna
         Do While srp.Read()
             SmlouvaZ = srp.Item("smlouvaZ").ToString
         Loop
+        srp.Close()
+        connection.Close()
 
         y = y + 26
         w2 = x10 + 50
