@@ -332,7 +332,7 @@ Public Class TiskZastavniSmlouvy
 
         Dim OSN As String
         ' Možnost výpisu nastavení
-        OSN = NastaveniBindingSource.Current("KOstatniNastaveni")
+        OSN = Convert.ToString(NastaveniBindingSource.Current("KOstatniNastaveni"))
         Dim KontrolaSitKontaktZastavForm As String
         Dim KontrolaSitZastavForm As String
         KontrolaSitKontaktZastavForm = ""
