@@ -85,6 +85,42 @@ Public Class PawnTests
     End Sub
 
     <Fact>
+    Public Sub PrijmeniZustaneBezKrestnihoJmena()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar, OPAdresar, OPVydalAdresar, UliceAdresar, MestoAdresar, PSCAdresar, VIPAdresar) VALUES (1, '', 'Dvořák', '850505/4321', 'OP123456', 'MÚ Brno', 'Hlavní 1', 'Brno', '602 00', 'ne')")
+        Dim f = NovaZastavarna()
+        Napis(f, "A3", "850505/4321")
+        Enter(f, "A3")
+        ' The name printed on the contract and the voucher.
+        Volej(f, "ZakaznikAdresar")
+        Assert.Equal("Dvořák", GetType(Zastavarna).Assembly.GetType("GardeLor.Module1").GetField("Jm").GetValue(Nothing))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SmlouvaVytistenaBezCestyKLogu()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Sql("UPDATE Adresar SET OPAdresar = '123456', OPVydalAdresar = 'Praha', UliceAdresar = 'Dlouhá 1', MestoAdresar = 'Praha', PSCAdresar = '110 00'")
+        ' No logo path in the settings: the contract is printed in its text-only layout.
+        Sql("UPDATE Nastaveni SET KOstatniNastaveni = NULL")
+        Nastav("NovaZastava", "ne")
+        Nastav("NahledZastavy", "ano")
+        Nastav("SmlouvaZastavarnaForm", "10000001")
+        Dim f As New Zastavarna
+        f.Show()
+        Dim doc As Printing.PrintDocument = Prvek(f, "PrintDocument1")
+        Dim ps = doc.DefaultPageSettings
+        Volej(f, "NastavitSloupce", doc)
+        Using bmp As New Bitmap(ps.Bounds.Width, ps.Bounds.Height), g = Graphics.FromImage(bmp)
+            Volej(f, "PrintDocument1_PrintPage", doc, New Printing.PrintPageEventArgs(g, ps.Bounds, ps.Bounds, ps))
+        End Using
+        Dim vytisteno As TextBox = GetType(Zastavarna).Assembly.GetType("GardeLor.Module1").GetField("txtBox", Skryte).GetValue(Nothing)
+        Assert.StartsWith("Zástavce prohlašuje", vytisteno.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub SmlouvaUkoncenaSPoplatkem()
         NovaDatabaze()
         SmlouvaVHlavnimOkne()
