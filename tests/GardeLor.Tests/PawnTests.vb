@@ -121,6 +121,26 @@ Public Class PawnTests
     End Sub
 
     <Fact>
+    Public Sub ZastavniSmlouvaVytistenaBezCestyKLogu()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Sql("UPDATE Adresar SET OPAdresar = '123456', OPVydalAdresar = 'Praha', UliceAdresar = 'Dlouhá 1', MestoAdresar = 'Praha', PSCAdresar = '110 00'")
+        Sql("UPDATE Nastaveni SET KOstatniNastaveni = NULL")
+        promenne.nCisloZastavniSmlouvy = 10000001
+        promenne.ZZakaznik = 1
+        Dim tisk As New TiskZastavniSmlouvy
+        Dim doc As Printing.PrintDocument = Prvek(tisk, "PrintZastavniSmlouvy")
+        Dim ps = doc.DefaultPageSettings
+        tisk.j()
+        doc.DefaultPageSettings = ps
+        Using bmp As New Bitmap(ps.Bounds.Width, ps.Bounds.Height), g = Graphics.FromImage(bmp)
+            Volej(tisk, "PrintZastavniSmlouvy_PrintPage", doc, New Printing.PrintPageEventArgs(g, ps.Bounds, ps.Bounds, ps))
+        End Using
+        Dim vytisteno As TextBox = GetType(Zastavarna).Assembly.GetType("GardeLor.Module1").GetField("txtBox", Skryte).GetValue(Nothing)
+        Assert.StartsWith("Zástavce prohlašuje", vytisteno.Text)
+    End Sub
+
+    <Fact>
     Public Sub SmlouvaUkoncenaSPoplatkem()
         NovaDatabaze()
         SmlouvaVHlavnimOkne()
