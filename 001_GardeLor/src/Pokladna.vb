@@ -354,11 +354,11 @@ Public Class Pokladna
                     den = 1
                     DatumPokladny = den & "." & mesic & "." & rok
                 End If
-                ' "Pololetí" always starts on 1 July of the current year, even when today is still
-                ' in the first half.
+                ' "Pololetí" starts on 1 July of the current year, or on 1 January while today is
+                ' still in the first half.
                 If FiltrObdobi.Text = "Pololetí" Then
                     rok = Today.Year
-                    mesic = 7
+                    mesic = If(Today.Month >= 7, 7, 1)
                     den = 1
                     DatumPokladny = den & "." & mesic & "." & rok
                 End If
@@ -464,7 +464,7 @@ Public Class Pokladna
             w4 = x5 - x4
             w5 = x6 - x5
             w6 = x7 - x6
-            w7 = w8 - x7
+            w7 = x8 - x7
             w8 = x9 - x8
             ' w9 is the printable width left after the first eight column widths are subtracted.
             w9 = pageWidth - w1 - w2 - w3 - w4 - w5 - w6 - w7 - w8
@@ -1001,7 +1001,7 @@ Public Class Pokladna
             w4 = x5 - x4
             w5 = x6 - x5
             w6 = x7 - x6
-            w7 = w8 - x7
+            w7 = x8 - x7
             w8 = x9 - x8
             w9 = pageWidth - w1 - w2 - w3 - w4 - w5 - w6 - w7 - w8
 
