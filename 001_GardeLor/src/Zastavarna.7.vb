@@ -221,9 +221,9 @@ Partial Public Class Zastavarna
             MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" & PocetZnaku, "Upozornění")
             Dim OdPoctuZnaku As Integer
             OdPoctuZnaku = PocetZnaku - 100
-            ' Drops the first characters, so the last 100 are kept. For example, 130 characters
-            ' gives OdPoctuZnaku = 30 and keeps characters 30 to 129.
-            txPredmet.Text = (txPredmet.Text.Substring(OdPoctuZnaku))
+            ' Drops the last characters, so the first 100 are kept. For example, 130 characters
+            ' gives OdPoctuZnaku = 30 and keeps characters 0 to 99.
+            txPredmet.Text = (txPredmet.Text.Substring(0, PocetZnaku - OdPoctuZnaku))
         End If
     End Sub
 #End Region
