@@ -140,7 +140,6 @@ Partial Public Class Komise
         End If
 
         If AdresarBindingSource.Current("JmenoAdresar") = "" Then
-            Jm = "Nothing"
         Else
             ' The name is written surname first, with one space between. For example, "Novak" and
             ' "Jan" give "Novak Jan".

@@ -132,7 +132,6 @@ Partial Public Class VaP
             Jm = AdresarBindingSource.Current("PrijmeniAdresar")
         End If
         If AdresarBindingSource.Current("JmenoAdresar") = "" Then
-            Jm = "Nothing"
         Else
             ' The result is the surname, one space, then the first name, so surname "A" and first
             ' name "B" give "A B".

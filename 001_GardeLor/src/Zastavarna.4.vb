@@ -155,9 +155,10 @@ Partial Public Class Zastavarna
         Else
             adr2 = AdresarBindingSource.Current("MestoAdresar")
         End If
-        ' The postcode is appended to adr2 even when the city was empty, so it can follow a city
-        ' kept from an earlier customer.
+        ' With an empty city the postcode stands alone, so no city is kept from an earlier customer.
         If AdresarBindingSource.Current("PSCAdresar") = "" Then
+        ElseIf AdresarBindingSource.Current("MestoAdresar") = "" Then
+            adr2 = AdresarBindingSource.Current("PSCAdresar")
         Else
             adr2 = adr2 & ", " & AdresarBindingSource.Current("PSCAdresar")
         End If
