@@ -23,10 +23,10 @@ Partial Public Class Vraceni
                     ' Past the last table row, each pass adds PrvniDnu days and PrvniProcenta
                     ' percent until RozdilDnu is covered. For example, with a last row of 30 days,
                     ' PrvniDnu 7, PrvniProcenta 2 and RozdilDnu 40, the days go to 37 and then 44,
-                    ' so UctovanoDnuDo ends at 44 and the percentage rises by 4. PrvniDnu must be
-                    ' above zero or this loop never ends.
+                    ' so UctovanoDnuDo ends at 44 and the percentage rises by 4. The loop stops at
+                    ' once if PrvniDnu is not positive.
                     Do
-                        If DnuNastaveni >= RozdilDnu Then
+                        If DnuNastaveni >= RozdilDnu OrElse PrvniDnu <= 0 Then
                             DnuZastavyBindingSource.Position = 0
                             Exit Do
                         End If

@@ -93,11 +93,11 @@ Partial Public Class Vraceni
                 ZRyzost2 = Zastavarna2BindingSource.Current("RyzostZastavarna").ToString
 
                 If (Zastavarna2BindingSource.Current("PoznamkaZastavarna")) Is DBNull.Value Then
-                    ' A record with gold but no note reads ", 2. , Gramů: ..." here.
-                    PrPozn = PrPozn + ", " + pPr2 + ". , Gramů: " + ZGramu2 + ", Kč/g: " + ZKcG2 + ", Ryzost: " + ZRyzost2
+                    ' A record with gold but no note reads ", 2. Gramů: ..." here.
+                    PrPozn = PrPozn + ", " + pPr2 + ". Gramů: " + ZGramu2 + ", Kč/g: " + ZKcG2 + ", Ryzost: " + ZRyzost2
                 Else
                     If Zastavarna2BindingSource.Current("PoznamkaZastavarna") = "" Then
-                        PrPozn = PrPozn + ", " + pPr2 + ". , Gramů: " + ZGramu2 + ", Kč/g: " + ZKcG2 + ", Ryzost: " + ZRyzost2
+                        PrPozn = PrPozn + ", " + pPr2 + ". Gramů: " + ZGramu2 + ", Kč/g: " + ZKcG2 + ", Ryzost: " + ZRyzost2
                     Else
                         PrPozn = PrPozn + ", Gramů: " + ZGramu2 + ", Kč/g: " + ZKcG2 + ", Ryzost: " + ZRyzost2
                     End If
