@@ -216,7 +216,7 @@ Partial Public Class Vraceni
     End Sub
 
     Sub NacteniPromenneVIPJe()
-        AdresarVIPJeProcent = AdresarBindingSource.Current("VIPAdresar")
+        AdresarVIPJeProcent = AdresarBindingSource.Current("VIPAdresar").ToString
         PocitatVIP2 = NastaveniBindingSource.Current("OVIP")
     End Sub
 
@@ -253,6 +253,8 @@ Partial Public Class Vraceni
                 NactgeniProcent("Procent")
             End If
         Catch ex As Exception
+            MessageBox.Show("Nemáte v nastavení zadané procenta za půjčku", "Upozornění")
+            Me.Close()
         End Try
     End Sub
     Public Sub UlozitNastaveni()
