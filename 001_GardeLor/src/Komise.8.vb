@@ -103,7 +103,7 @@ Partial Public Class Komise
             TitleFont02 = New Font("Arial", 10)
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
             TitleFont05 = New Font("Arial", 18, FontStyle.Bold)
-            x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 ' This is the printable area in hundredths of an inch. A4 width 827 minus two
                 ' margins of 100 gives 627.
@@ -116,7 +116,7 @@ Partial Public Class Komise
             x03 = x03 + 100
             x04 = x04 + 100
             x1 = x1 + 20
-            ' Column edges chain from the right margin plus 20. With a margin of 100, x1 = 120, x2
+            ' Column edges chain from the left margin plus 20. With a margin of 100, x1 = 120, x2
             ' = 220 and x3 = 270.
             x2 = x1 + 100
             x3 = x2 + 50
@@ -128,7 +128,7 @@ Partial Public Class Komise
             x9 = x8 + 85
             x10 = x9 + 80
             x11 = x10 + 90
-            x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

@@ -453,13 +453,13 @@ Partial Public Class MaloobchodSoupis
                 TitleFont02 = New Font("Arial", 12)
                 TitleFont03 = New Font("Arial", 16, FontStyle.Bold)
                 '************ hlavicka okraje tabulky *******************
-                x1 = PrintVaP1.DefaultPageSettings.Margins.Right
+                x1 = PrintVaP1.DefaultPageSettings.Margins.Left
                 With PrintVaP1.DefaultPageSettings
                     pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
                 End With
                 '************ hlavicka okraje tabulky *******************
-                x1a = PrintVaP1.DefaultPageSettings.Margins.Right
+                x1a = PrintVaP1.DefaultPageSettings.Margins.Left
                 With PrintVaP1.DefaultPageSettings
                     pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

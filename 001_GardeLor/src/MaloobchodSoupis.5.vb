@@ -4,7 +4,7 @@ Partial Public Class MaloobchodSoupis
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The x?a positions come from Pozice2, so call this only after it has run. With a right margin
+    ''' The x?a positions come from Pozice2, so call this only after it has run. With a left margin
     ''' of 100, the lines fall at 120, 280, 430, 515, 840, 920, 1022 and 1134.
     ''' </summary>
     Public Sub DrawVerticalLinesZ(ByVal G As System.Drawing.Graphics, ByVal Y1 As Integer, ByVal Y2 As Integer)
@@ -299,16 +299,16 @@ Partial Public Class MaloobchodSoupis
                 TitleFont02 = New Font("Arial", 10)
                 TitleFont03 = New Font("Arial", 16, FontStyle.Bold)
 
-                ' x1 and x1a start at the right margin, and Pozice2 then adds its offsets to them.
+                ' x1 and x1a start at the left margin, and Pozice2 then adds its offsets to them.
                 ' pageWidth must be set before Pozice2, which uses it for w9.
-                x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+                x1 = PrintDocument1.DefaultPageSettings.Margins.Left
                 With PrintDocument1.DefaultPageSettings
                     pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
 
                 End With
 
-                x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+                x1a = PrintDocument1.DefaultPageSettings.Margins.Left
                 With PrintDocument1.DefaultPageSettings
                     pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -348,7 +348,7 @@ Partial Public Class MaloobchodSoupis
         x03 = x03 + 100
         x04 = x04 + 100
 
-        ' With a right margin of 100, this gives x1 = 119, x2 = 219, x3 = 269 and so on up to x11
+        ' With a left margin of 100, this gives x1 = 119, x2 = 219, x3 = 269 and so on up to x11
         ' = 829.
         x1 = x1 + 19
         x2 = x1 + 100
@@ -362,7 +362,7 @@ Partial Public Class MaloobchodSoupis
         x10 = x9 + 80
         x11 = x10 + 90
 
-        ' With a right margin of 100, this gives x1a = 120, x2a = 280, x3a = 370 and so on up to
+        ' With a left margin of 100, this gives x1a = 120, x2a = 280, x3a = 370 and so on up to
         ' x12a = 1134.
         x1a = x1a + 20
         x2a = x1a + 160

@@ -229,7 +229,7 @@ Partial Public Class Nastaveni
                 TitleFont03 = New Font("Arial", 16, FontStyle.Bold)
 
 
-                x1 = PrintDocument4.DefaultPageSettings.Margins.Right
+                x1 = PrintDocument4.DefaultPageSettings.Margins.Left
                 With PrintDocument4.DefaultPageSettings
                     ' PageSettings sizes are in hundredths of an inch, the same units as the fixed
                     ' column positions.
@@ -237,7 +237,7 @@ Partial Public Class Nastaveni
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
                 End With
 
-                x1a = PrintDocument4.DefaultPageSettings.Margins.Right
+                x1a = PrintDocument4.DefaultPageSettings.Margins.Left
                 With PrintDocument4.DefaultPageSettings
                     pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

@@ -410,9 +410,9 @@ Public Class Pokladna
             TitleFont02 = New Font("Arial", 12)
             TitleFont03 = New Font("Arial", 16, FontStyle.Bold)
 
-            ' Column positions are absolute offsets from the right margin. Example: with a margin
+            ' Column positions are absolute offsets from the left margin. Example: with a margin
             ' of 100, x1 = 119, x2 = 219, x3 = 269 and x4 = 309.
-            x1 = PrintDocument3.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument3.DefaultPageSettings.Margins.Left
             With PrintDocument3.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -435,7 +435,7 @@ Public Class Pokladna
             x10 = x9 + 80
             x11 = x10 + 90
 
-            x1a = PrintDocument3.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument3.DefaultPageSettings.Margins.Left
             With PrintDocument3.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -951,7 +951,7 @@ Public Class Pokladna
         If PageSetupDialog1.ShowDialog() = DialogResult.OK Then
             PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
 
-            x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -976,7 +976,7 @@ Public Class Pokladna
             x11 = x10 + 90
 
             'Pokladna
-            x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

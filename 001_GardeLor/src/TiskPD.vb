@@ -26,9 +26,9 @@ Public Class TiskPD
         PageSetupDialogPD.AllowOrientation = False
         If PageSetupDialogPD.ShowDialog = Windows.Forms.DialogResult.OK Then   'NASTAVENI STRANKY
             PrintPD.DefaultPageSettings = PageSetupDialogPD.PageSettings
-            ' The left column starts 20 past the right margin value. With a right margin of 100:
+            ' The left column starts 20 past the left margin value. With a left margin of 100:
             ' x1 = 120, x2 = 220, x3 = 270 and so on up to x11 = 830.
-            x1 = PrintPD.DefaultPageSettings.Margins.Right
+            x1 = PrintPD.DefaultPageSettings.Margins.Left
             With PrintPD.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -53,7 +53,7 @@ Public Class TiskPD
             x10 = x9 + 80
             x11 = x10 + 90
             'SIRKA SLOUPCU
-            x1a = PrintPD.DefaultPageSettings.Margins.Right
+            x1a = PrintPD.DefaultPageSettings.Margins.Left
             With PrintPD.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -328,7 +328,7 @@ Public Class TiskPD
             PrintPDSeSeznamem.DefaultPageSettings = PageSetupDialogPD.PageSettings
             ' Only x1 and pravaStrana are used by the list layout. The column grid is not
             ' recomputed here.
-            x1 = PrintPDSeSeznamem.DefaultPageSettings.Margins.Right
+            x1 = PrintPDSeSeznamem.DefaultPageSettings.Margins.Left
             With PrintPDSeSeznamem.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

@@ -28,9 +28,9 @@ Partial Public Class VaP
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
             TitleFont05 = New Font("Arial", 18, FontStyle.Bold)
 
-            ' x1 is taken from the right margin. The columns chain from it: with 100 margins x1 =
+            ' x1 is taken from the left margin. The columns chain from it: with 100 margins x1 =
             ' 120, x7 = 490, x8 = 575, x9 = 660, x11 = 830.
-            x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -54,7 +54,7 @@ Partial Public Class VaP
             x11 = x10 + 90
 
             ' DALŠÍ SLOUPECKY  ------------------------**
-            x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

@@ -31,7 +31,7 @@ Partial Public Class Vraceni
 
 
             'Sloupce pro Hlavni KNIHU DRUHY
-            x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 ' PaperSize and Margins are in hundredths of an inch; a Letter page 850 wide with
                 ' 100 margins gives 650.
@@ -48,7 +48,7 @@ Partial Public Class Vraceni
             x04 = x04 + 100
 
             x1 = x1 + 20
-            ' Each edge is the previous edge plus that column's width; a right margin of 100 gives
+            ' Each edge is the previous edge plus that column's width; a left margin of 100 gives
             ' x1 120, x2 220, x3 270.
             x2 = x1 + 100
             x3 = x2 + 50
@@ -66,7 +66,7 @@ Partial Public Class Vraceni
 
             '-----------
             ' Sloupce  SKLADNI KARTA DRUHY
-            x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

@@ -25,7 +25,7 @@ Partial Public Class Vraceni2
             TitleFont02 = New Font("Arial", 10)
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
 
-            x1 = Me.PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = Me.PrintDocument1.DefaultPageSettings.Margins.Left
             With Me.PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -50,7 +50,7 @@ Partial Public Class Vraceni2
             x10 = x9 + 80
             x11 = x10 + 90
 
-            x1a = Me.PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = Me.PrintDocument1.DefaultPageSettings.Margins.Left
             With Me.PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
