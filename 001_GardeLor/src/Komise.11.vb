@@ -22,9 +22,9 @@ Partial Public Class Komise
 
         y = 0
 
-        ' The top of the first copy is taken from the left margin plus 40. For example, a left
+        ' The top of the first copy is taken from the top margin plus 40. For example, a top
         ' margin of 100 gives y = 140.
-        y = PrintDocument2.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument2.DefaultPageSettings.Margins.Top + 40
 
         Dim Format1 As New Drawing.StringFormat
         Format1.Alignment = StringAlignment.Near

@@ -19,8 +19,8 @@ Partial Public Class Komise
         Dim FormatovaniDatumuDoHlavicky As New StringFormat
         y = 0
 
-        ' The first copy starts 40 below the left margin value.
-        y = PrintDocument3.DefaultPageSettings.Margins.Left + 40
+        ' The first copy starts 40 below the top margin value.
+        y = PrintDocument3.DefaultPageSettings.Margins.Top + 40
 
         FormatovaniStred = New StringFormat
         FormatovaniStred.Alignment = StringAlignment.Near

@@ -44,7 +44,7 @@ Partial Public Class Komise
         HlavickaFirmny()
         ''+++++++++++++ radek+++++++++++++++++++++++++++++++++++++
 
-        y = (PrintDocument1.DefaultPageSettings.Margins.Left) + 20
+        y = (PrintDocument1.DefaultPageSettings.Margins.Top) + 20
         e.Graphics.DrawString("Komisionářská smlouva číslo :  " & CStr(Komise2BindingSource.Current("SmlouvaKomise").ToString), TitleFont04, Brushes.Black, (x2 - 30), y, StrCap)
         y = y + 20
 
@@ -52,7 +52,7 @@ Partial Public Class Komise
         e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + 20, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
 
         ''' ------------------- smouva uzavírána ------------------------------
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 210
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 210
         y = y - 15
 
         e.Graphics.DrawString("Datum uzavření smlouvy: ", tableFont, Brushes.Black, CSng(x1), y, StrCen)
@@ -73,7 +73,7 @@ Partial Public Class Komise
 
         y = y + 20
         e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + 20, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
-        y = (PrintDocument1.DefaultPageSettings.Margins.Left + 72)
+        y = (PrintDocument1.DefaultPageSettings.Margins.Top + 72)
 
         ' ******************* ARESA KOMITENTA, FIRMY A ZASTUPENOST ******************************************************
         ''----------------- kontrola dic a ic Adresar Komitent Prodejy ----------------------------------
@@ -115,7 +115,7 @@ Partial Public Class Komise
         y = y + 25
         ' Restarts at the top of the komitent block so the komisionář block prints beside it in
         ' the x7 column. The 25 added just before is discarded.
-        y = (PrintDocument1.DefaultPageSettings.Margins.Left + 72)
+        y = (PrintDocument1.DefaultPageSettings.Margins.Top + 72)
         e.Graphics.DrawString("K O M I S I O N Á Ř: ", tableFont, Brushes.Black, x7, y - 22)
         e.Graphics.DrawString(FyNazev, TitleFont, Brushes.Black, x7, y)
 

@@ -40,7 +40,7 @@ Partial Public Class MaloobchodSoupis
         HlavickaFirmny()
         DatumFiltruVaP()
 
-        y = PrintVaP1.DefaultPageSettings.Margins.Left + 20
+        y = PrintVaP1.DefaultPageSettings.Margins.Top + 20
 
         y = y + 30
         e.Graphics.DrawString(FyNazev, TitleFont, Brushes.Black, x1, y)
@@ -73,7 +73,7 @@ Partial Public Class MaloobchodSoupis
 
 
         y = y + 66
-        y = PrintVaP1.DefaultPageSettings.Margins.Right + 20
+        y = PrintVaP1.DefaultPageSettings.Margins.Top + 20
         Dim strFormatVaPMalHead As New StringFormat
         strFormatVaPMalHead.Alignment = StringAlignment.Far
         e.Graphics.DrawString("Maloobchod - výpis", TitleFont02, Brushes.Black, x11, y, strFormatVaPMalHead)

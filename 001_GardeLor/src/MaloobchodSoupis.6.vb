@@ -21,7 +21,7 @@ Partial Public Class MaloobchodSoupis
         StavFiltruVaP = ZStav.Text
         HlavickaFirmny()
         DatumFiltruVaP()
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
         y += 30
         e.Graphics.DrawString(FyNazev, TitleFont, Brushes.Black, x1, y)
         e.Graphics.DrawString("Filtr : ", tableFont, Brushes.Black, x9 - 10, y)
@@ -39,7 +39,7 @@ Partial Public Class MaloobchodSoupis
         e.Graphics.DrawString("IČO : " & FyIco & "  DIČ : " & FyDic, tableFont, Brushes.Black, x1, y)
         y -= 4
         y += 66
-        y = PrintDocument1.DefaultPageSettings.Margins.Right + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
         Dim AlignFormat1 As New StringFormat
         AlignFormat1.Alignment = StringAlignment.Far
         e.Graphics.DrawString("Maloobchod - výpis", TitleFont02, Brushes.Black, x11, y, AlignFormat1)

@@ -12,7 +12,7 @@ Partial Public Class VaP
         Call HlavickaFirmny()
         y = 0
 
-        y = PrintDocument2.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument2.DefaultPageSettings.Margins.Top + 40
 
         Dim Format1 As New StringFormat
         Format1.Alignment = StringAlignment.Near

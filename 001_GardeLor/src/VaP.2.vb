@@ -14,7 +14,7 @@ Partial Public Class VaP
 
         Dim SF As New StringFormat
         y = 0
-        y = PrintDocument3.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument3.DefaultPageSettings.Margins.Top + 40
 
         Dim center As New StringFormat
         center.Alignment = StringAlignment.Near

@@ -117,7 +117,7 @@ Partial Public Class VaP
 
         '------------------------------------------------------------------------------------------------
         HlavickaFirmny()
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
 
         Dim NZevSmlo As String
         NZevSmlo = VaP2BindingSource.Current("SmlouvaVaP").ToString
@@ -130,9 +130,9 @@ Partial Public Class VaP
         With PrintDocument1.DefaultPageSettings
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - (.Margins.Right + 20), y)
         End With
-        ' Left margin + 205 - 15 puts the second rule 190 below that margin. With 100 margins the
+        ' Top margin + 205 - 15 puts the second rule 190 below that margin. With 100 margins the
         ' rules fall at 140, 290 and 319, and the party headings at 150.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 205
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 205
 
         y = y - 15
 
@@ -157,7 +157,7 @@ Partial Public Class VaP
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - (.Margins.Right + 20), y)
         End With
 
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         '-----------------------------------------------------------
 
@@ -203,7 +203,7 @@ Partial Public Class VaP
 
         ' Resets y to the top of the seller block so the buyer column at x7 sits beside it. From
         ' here on y follows the buyer column only; the seller rows do not move anything below.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         e.Graphics.DrawString("K U P U J Í C Í: ", tableFont, Brushes.Black, x7, y - 22)
 

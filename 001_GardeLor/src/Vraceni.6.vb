@@ -13,7 +13,7 @@ Partial Public Class Vraceni
         pageNo = pageNo + 1
         HlavickaFirmny()
         y = 0
-        y = PrintDocument2.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument2.DefaultPageSettings.Margins.Top + 40
         Dim drawFormat As New StringFormat
         drawFormat.Alignment = StringAlignment.Near
 

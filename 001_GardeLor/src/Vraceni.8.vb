@@ -49,7 +49,7 @@ Partial Public Class Vraceni
 
         HlavickaFirmny()
 
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
 
         e.Graphics.DrawString("Uznání dluhu (§ 558 obč.zák.) a Smlouva o půjčce (§ 657 obč.zák.) číslo : " & " ", _
         Module1.TitleFont02, Brushes.Black, Module1.x1, Module1.y, centerSF01)
@@ -65,7 +65,7 @@ Partial Public Class Vraceni
         End With
 
         ' With the default 100 margin this gives 290 - 13 = 277 for the dates and phone row.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 190
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 190
         y = y - 13
 
         Dim pocavajednasklada_PrijatoZprava As String = Zastavarna2BindingSource.Current("DatumZastavyZastavarna").ToString
@@ -92,7 +92,7 @@ Partial Public Class Vraceni
         ' The client column and the lender column both start at this y (see the reset before the
         ' lender block). This keeps them side by side at x1 and x7, with their headings drawn 22
         ' units above.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         ZakaznikAdresar()
 
@@ -116,7 +116,7 @@ Partial Public Class Vraceni
 
         ' Resets y to the client block's starting row, so the lender details print level with the
         ' client details.
-        Module1.y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        Module1.y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         e.Graphics.DrawString("V Ě Ř I T E L: ", Module1.tableFont, Brushes.Black, Module1.x7, Module1.y - 22)
         e.Graphics.DrawString(FyNazev, Module1.TitleFont, Brushes.Black, Module1.x7, Module1.y)
