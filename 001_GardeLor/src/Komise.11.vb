@@ -295,7 +295,7 @@ Partial Public Class Komise
         Else
 
 
-            w2 = x9 + 20
+            w2 = PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
 
             Dim Rad3 As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -340,7 +340,7 @@ Partial Public Class Komise
         If prPoznamkyKomise = "" Then
         Else
 
-            w2 = x9 + 20
+            w2 = PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
 
             Dim Rad3 As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -626,7 +626,7 @@ Partial Public Class Komise
         Else
 
 
-            w2 = x9 + 20
+            w2 = PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
 
             Dim Rad3 As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -669,7 +669,7 @@ Partial Public Class Komise
         If prPoznamkyKomise = "" Then
         Else
 
-            w2 = x9 + 20
+            w2 = PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
 
             Dim Rad3 As New RectangleF(x2 - 5, y, w2, 100)
 
