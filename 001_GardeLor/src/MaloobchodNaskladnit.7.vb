@@ -2,6 +2,8 @@ Imports System.Data.SqlServerCe
 Partial Public Class MaloobchodNaskladnit
     Inherits System.Windows.Forms.Form
 
+    Private PokladnaNastavena As Boolean
+
     Private Sub MaloobchodNaskladnit_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         NahrejNastaveni()
         NahrejSkupiny()
@@ -128,15 +130,18 @@ Partial Public Class MaloobchodNaskladnit
         IDDOdavateleFiltr = Maloobchod2BindingSource.Current("KodDodavateleMal")
         NahratMalSum()
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
         NacteniPromenneSouctu()
         ZapsatPromenePokladna()
         ZapsatPromenneNastaveni()
     End Sub
 
     Sub NacisNastaveniPokladny()
+        PokladnaNastavena = False
         If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
         End If
@@ -145,6 +150,7 @@ Partial Public Class MaloobchodNaskladnit
             Me.Close()
         Else
             CisloPDPokladna = NastaveniBindingSource.Current("OVydajovyNastaveni")
+            PokladnaNastavena = True
         End If
     End Sub
 
