@@ -22,9 +22,9 @@ Partial Public Class Komise
 
         y = 0
 
-        ' The top of the first copy is taken from the left margin plus 40. For example, a left
+        ' The top of the first copy is taken from the top margin plus 40. For example, a top
         ' margin of 100 gives y = 140.
-        y = PrintDocument2.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument2.DefaultPageSettings.Margins.Top + 40
 
         Dim Format1 As New Drawing.StringFormat
         Format1.Alignment = StringAlignment.Near
@@ -214,6 +214,7 @@ Partial Public Class Komise
 
         Format3.Alignment = StringAlignment.Far
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -227,6 +228,7 @@ Partial Public Class Komise
         Dim Format6 As New Drawing.StringFormat
         Format6.Alignment = StringAlignment.Near
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         '4.12.2017
@@ -293,7 +295,7 @@ Partial Public Class Komise
         Else
 
 
-            w2 = x9 + 20
+            w2 = PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
 
             Dim Rad3 As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -338,7 +340,7 @@ Partial Public Class Komise
         If prPoznamkyKomise = "" Then
         Else
 
-            w2 = x9 + 20
+            w2 = PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
 
             Dim Rad3 As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -379,6 +381,7 @@ Partial Public Class Komise
         y3 = y
 
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         y2 = y + 50
@@ -554,6 +557,7 @@ Partial Public Class Komise
 
         Format3.Alignment = StringAlignment.Far
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -565,6 +569,7 @@ Partial Public Class Komise
         Format6.Alignment = StringAlignment.Near
 
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -621,7 +626,7 @@ Partial Public Class Komise
         Else
 
 
-            w2 = x9 + 20
+            w2 = PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
 
             Dim Rad3 As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -664,7 +669,7 @@ Partial Public Class Komise
         If prPoznamkyKomise = "" Then
         Else
 
-            w2 = x9 + 20
+            w2 = PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20 - (x2 - 5)
 
             Dim Rad3 As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -704,6 +709,7 @@ Partial Public Class Komise
         y3 = y
 
 
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         y2 = y + 50
@@ -731,6 +737,13 @@ Partial Public Class Komise
 
         e.Graphics.DrawString("Podpis ", tableFont, Brushes.Black, x7, y)
 
+
+        Format1.Dispose()
+        Format2.Dispose()
+        Format3.Dispose()
+        Format4.Dispose()
+        Format5.Dispose()
+        Format6.Dispose()
 
         e.HasMorePages = False
 

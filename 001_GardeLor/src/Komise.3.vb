@@ -19,8 +19,8 @@ Partial Public Class Komise
         Dim FormatovaniDatumuDoHlavicky As New StringFormat
         y = 0
 
-        ' The first copy starts 40 below the left margin value.
-        y = PrintDocument3.DefaultPageSettings.Margins.Left + 40
+        ' The first copy starts 40 below the top margin value.
+        y = PrintDocument3.DefaultPageSettings.Margins.Top + 40
 
         FormatovaniStred = New StringFormat
         FormatovaniStred.Alignment = StringAlignment.Near
@@ -92,6 +92,7 @@ Partial Public Class Komise
         FormatowaniDolu.Alignment = StringAlignment.Far
 
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
 
@@ -106,10 +107,11 @@ Partial Public Class Komise
         FormatowaniDalsi = New StringFormat
         FormatowaniDalsi.Alignment = StringAlignment.Near
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         ' The contract number is read once and used in the item line of both copies.
-        CisloSmlouvy = Komise2BindingSource.Current("SmlouvaKomise")
+        CisloSmlouvy = Komise2BindingSource.Current("SmlouvaKomise").ToString
 
         ' An empty sale amount prints as 0, both in words and as the total.
         If Komise2BindingSource.Current("ProdejKomise") Is DBNull.Value Then
@@ -447,6 +449,7 @@ Partial Public Class Komise
 
         y = y + 30
         ''''''''' částka
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         Line = y + 70
         With PrintDocument3.DefaultPageSettings
@@ -487,6 +490,7 @@ Partial Public Class Komise
     Public Sub PokladnaZauctovaniVD()
         '   naber z tabulky Pokladna zauctovani
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
 
         NacteniPromenneSouctuVD()
 

@@ -5,17 +5,17 @@ Partial Public Class Komise
 
     Public Sub PridatPolozkuNaSmlouvu()
         ZrusitOznaceni()
+        If NastaveniBindingSource.Current("OOstatniNastaveni") Is DBNull.Value Then
+            MessageBox.Show("Znova se přihlašte do programu.")
+            Exit Sub
+        End If
         NovyZaznam()
         ' Both counters are raised before they are written, so the new row gets the number after
         ' the last one used.
         IDKomise = IDKomise + 1
         Komise2BindingSource.Current("ID-Komise") = IDKomise
-        ' On DBNull, Uctuje keeps its previous value, and that value is still put on the row.
-        If NastaveniBindingSource.Current("OOstatniNastaveni") Is DBNull.Value Then
-            MessageBox.Show("Znova se přihlašte do programu.")
-        Else
-            Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
-        End If
+        ' DBNull was ruled out at the start, so Uctuje always takes the current setting.
+        Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
         Komise2BindingSource.Current("UctovalKomise") = Uctuje
         Komise2BindingSource.Current("VIPKomise") = "ne"
         Komise2BindingSource.Current("KodAdresareKomise") = IDAdresare
@@ -91,13 +91,19 @@ Partial Public Class Komise
         ' Cancelling the page setup skips printing entirely.
         If PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
+            If tableFont IsNot Nothing Then tableFont.Dispose()
+            If TitleFont IsNot Nothing Then TitleFont.Dispose()
+            If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
+            If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
+            If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
+            If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
             tableFont = New Font("Arial", 9)
             TitleFont = New Font("Arial", 9, FontStyle.Bold)
             TitleFont01 = New Font("Arial", 8)
             TitleFont02 = New Font("Arial", 10)
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
             TitleFont05 = New Font("Arial", 18, FontStyle.Bold)
-            x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 ' This is the printable area in hundredths of an inch. A4 width 827 minus two
                 ' margins of 100 gives 627.
@@ -110,7 +116,7 @@ Partial Public Class Komise
             x03 = x03 + 100
             x04 = x04 + 100
             x1 = x1 + 20
-            ' Column edges chain from the right margin plus 20. With a margin of 100, x1 = 120, x2
+            ' Column edges chain from the left margin plus 20. With a margin of 100, x1 = 120, x2
             ' = 220 and x3 = 270.
             x2 = x1 + 100
             x3 = x2 + 50
@@ -122,7 +128,7 @@ Partial Public Class Komise
             x9 = x8 + 85
             x10 = x9 + 80
             x11 = x10 + 90
-            x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

@@ -11,8 +11,10 @@ Partial Public Class Komise
 
         pageNo += 1
 
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
+        If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
         TitleFont05 = New Font("Arial", 16, FontStyle.Bold)
 
         Dim StrCapInt As Font = New Font("Arial", 10, FontStyle.Bold)
@@ -42,7 +44,7 @@ Partial Public Class Komise
         HlavickaFirmny()
         ''+++++++++++++ radek+++++++++++++++++++++++++++++++++++++
 
-        y = (PrintDocument1.DefaultPageSettings.Margins.Left) + 20
+        y = (PrintDocument1.DefaultPageSettings.Margins.Top) + 20
         e.Graphics.DrawString("Komisionářská smlouva číslo :  " & CStr(Komise2BindingSource.Current("SmlouvaKomise").ToString), TitleFont04, Brushes.Black, (x2 - 30), y, StrCap)
         y = y + 20
 
@@ -50,7 +52,7 @@ Partial Public Class Komise
         e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + 20, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
 
         ''' ------------------- smouva uzavírána ------------------------------
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 210
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 210
         y = y - 15
 
         e.Graphics.DrawString("Datum uzavření smlouvy: ", tableFont, Brushes.Black, CSng(x1), y, StrCen)
@@ -71,7 +73,7 @@ Partial Public Class Komise
 
         y = y + 20
         e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + 20, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
-        y = (PrintDocument1.DefaultPageSettings.Margins.Left + 72)
+        y = (PrintDocument1.DefaultPageSettings.Margins.Top + 72)
 
         ' ******************* ARESA KOMITENTA, FIRMY A ZASTUPENOST ******************************************************
         ''----------------- kontrola dic a ic Adresar Komitent Prodejy ----------------------------------
@@ -113,7 +115,7 @@ Partial Public Class Komise
         y = y + 25
         ' Restarts at the top of the komitent block so the komisionář block prints beside it in
         ' the x7 column. The 25 added just before is discarded.
-        y = (PrintDocument1.DefaultPageSettings.Margins.Left + 72)
+        y = (PrintDocument1.DefaultPageSettings.Margins.Top + 72)
         e.Graphics.DrawString("K O M I S I O N Á Ř: ", tableFont, Brushes.Black, x7, y - 22)
         e.Graphics.DrawString(FyNazev, TitleFont, Brushes.Black, x7, y)
 
@@ -179,12 +181,11 @@ Partial Public Class Komise
         e.Graphics.DrawString("Předmět", TitleFont03, Brushes.Black, x1, y)
         e.Graphics.DrawString(":", TitleFont03, Brushes.Black, x1 + 80, y)
 
+        ' w2 is set here, before the item, and the accessory, serial number and note rectangles
+        ' reuse this width.
+        w2 = x9 + 20
         If PrZastPre = "" Then
         Else
-
-            ' w2 is set only here, and the accessory, serial number and note rectangles reuse this
-            ' width.
-            w2 = x9 + 20
 
             Dim rect As New RectangleF(x2 - 5, y, w2, 100)
 
@@ -377,6 +378,13 @@ Partial Public Class Komise
         ' The contract always prints on exactly one page.
         e.HasMorePages = False
 
+        StrCapInt.Dispose()
+        StrCenterR.Dispose()
+        StrLeftR.Dispose()
+        StrLeft.Dispose()
+        StrCenter.Dispose()
+        StrCap.Dispose()
+        StrCen.Dispose()
 
     End Sub
 #End Region

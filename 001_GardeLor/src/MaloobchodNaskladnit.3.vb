@@ -76,9 +76,9 @@ Partial Public Class MaloobchodNaskladnit
                 ' form is left unchanged.
                 If IsNumeric(MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH")) Then
 
-                    tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")
+                    tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH").ToString()
                     tP3.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH") 'programové obejítí těch čísel z PCL
-                    tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev")
+                    tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev").ToString()
                     If MaloobchodPredmet3BindingSource.Current("Poznamka2Mal") Is DBNull.Value Then
 
                     Else
@@ -273,9 +273,9 @@ Partial Public Class MaloobchodNaskladnit
             If delka > 100 Then
                 MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" & delka, "Upozornění")
                 odeber = delka - 100
-                ' Keeps the last 100 characters. For example, 130 characters gives odeber = 30,
-                ' and the first 30 are dropped.
-                tPredmet.Text = tPredmet.Text.Substring(odeber)
+                ' Keeps the first 100 characters. For example, 130 characters gives odeber = 30,
+                ' and the last 30 are dropped.
+                tPredmet.Text = tPredmet.Text.Substring(0, delka - odeber)
 
             End If
 
@@ -343,9 +343,9 @@ Sub provedZapisPredmetuEan()
     If MaloobchodPredmet3BindingSource.Count > 0 Then
         If IsNumeric(MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH")) Then
 
-            tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH")
+            tP1.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalBezDPH").ToString()
             tP3.Text = MaloobchodPredmet3BindingSource.Current("ProdejMalSPDH") 'programové obejítí těch čísel z PCL
-            tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev")
+            tSkupina.Text = MaloobchodPredmet3BindingSource.Current("Nazev").ToString()
             tPredmet.Text = MaloobchodPredmet3BindingSource.Current("PredmetMal")
             MaloobchodPredmet3BindingSource.EndEdit()
             CSkupina.SelectedItem = MaloobchodPredmet3BindingSource.Current("Nazev")

@@ -21,7 +21,7 @@ Partial Public Class MaloobchodSoupis
         StavFiltruVaP = ZStav.Text
         HlavickaFirmny()
         DatumFiltruVaP()
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
         y += 30
         e.Graphics.DrawString(FyNazev, TitleFont, Brushes.Black, x1, y)
         e.Graphics.DrawString("Filtr : ", tableFont, Brushes.Black, x9 - 10, y)
@@ -39,12 +39,13 @@ Partial Public Class MaloobchodSoupis
         e.Graphics.DrawString("IČO : " & FyIco & "  DIČ : " & FyDic, tableFont, Brushes.Black, x1, y)
         y -= 4
         y += 66
-        y = PrintDocument1.DefaultPageSettings.Margins.Right + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
         Dim AlignFormat1 As New StringFormat
         AlignFormat1.Alignment = StringAlignment.Far
         e.Graphics.DrawString("Maloobchod - výpis", TitleFont02, Brushes.Black, x11, y, AlignFormat1)
         Dim AlignFormat2 As New StringFormat
         AlignFormat2.Alignment = StringAlignment.Near
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
         e.Graphics.DrawString("Vystavení :", TitleFont04, Brushes.Black, x1, y, AlignFormat2)
         Dim DatumVystaveni As Date
@@ -61,6 +62,7 @@ Partial Public Class MaloobchodSoupis
         Dim AlignFormatP As New StringFormat
         AlignFormatP.Alignment = StringAlignment.Far
         y2 = y
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
         ' Leaves 100 units between the header block and the column titles.
         y += 100
@@ -79,9 +81,10 @@ Partial Public Class MaloobchodSoupis
         ' the next one.
         For j = 1 To MaloobchodSkladBindingSource.Count
             e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + 20, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
-            ' Page break limit: 0.86 × (paper height − bottom margin). For example, with a height
-            ' of 1169 and a bottom margin of 100, rows stop once y passes 0.86 × 1069 ≈ 919.
-            If y > (0.86 * (PrintDocument1.DefaultPageSettings.PaperSize.Height - PrintDocument1.DefaultPageSettings.Margins.Bottom)) Then
+            ' Page break limit: 0.86 × (page height − bottom margin); in landscape the page height
+            ' is the paper width. For example, with a height of 1169 and a bottom margin of 100,
+            ' rows stop once y passes 0.86 × 1069 ≈ 919.
+            If y > (0.86 * (If(PrintDocument1.DefaultPageSettings.Landscape, PrintDocument1.DefaultPageSettings.PaperSize.Width, PrintDocument1.DefaultPageSettings.PaperSize.Height) - PrintDocument1.DefaultPageSettings.Margins.Bottom)) Then
                 ' The row at Current has not been drawn, so it opens the next page below a fresh
                 ' header.
                 e.HasMorePages = True
@@ -123,7 +126,7 @@ Partial Public Class MaloobchodSoupis
                     e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + 20, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
                     ' If the last row does not fit, it is carried over to the next page like any
                     ' other row.
-                    If y > (0.86 * (PrintDocument1.DefaultPageSettings.PaperSize.Height - PrintDocument1.DefaultPageSettings.Margins.Bottom)) Then
+                    If y > (0.86 * (If(PrintDocument1.DefaultPageSettings.Landscape, PrintDocument1.DefaultPageSettings.PaperSize.Width, PrintDocument1.DefaultPageSettings.PaperSize.Height) - PrintDocument1.DefaultPageSettings.Margins.Bottom)) Then
                         e.HasMorePages = True
                         Return
                     Else

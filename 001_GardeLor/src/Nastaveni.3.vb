@@ -36,6 +36,8 @@ Partial Public Class Nastaveni
                 Smlouva = reader("smlouvaZ").ToString
             End While
             TextBox23.Text = Smlouva
+            reader.Close()
+            connection.Close()
         End If
     End Sub
 
@@ -181,6 +183,8 @@ Partial Public Class Nastaveni
         Dmesic = 12
         Dden = 31
         DochDo = Dden & "." & Dmesic & "." & Drok
+        ' The end is the last second of 31.12, so the whole of that day is included.
+        DochDo = DochDo.AddDays(1).AddSeconds(-1)
         DateTimePicker7.Value = DochOD
         DateTimePicker8.Value = DochDo
     End Sub
@@ -225,7 +229,7 @@ Partial Public Class Nastaveni
                 TitleFont03 = New Font("Arial", 16, FontStyle.Bold)
 
 
-                x1 = PrintDocument4.DefaultPageSettings.Margins.Right
+                x1 = PrintDocument4.DefaultPageSettings.Margins.Left
                 With PrintDocument4.DefaultPageSettings
                     ' PageSettings sizes are in hundredths of an inch, the same units as the fixed
                     ' column positions.
@@ -233,7 +237,7 @@ Partial Public Class Nastaveni
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
                 End With
 
-                x1a = PrintDocument4.DefaultPageSettings.Margins.Right
+                x1a = PrintDocument4.DefaultPageSettings.Margins.Left
                 With PrintDocument4.DefaultPageSettings
                     pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                     pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -251,7 +255,7 @@ Partial Public Class Nastaveni
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub

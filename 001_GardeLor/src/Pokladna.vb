@@ -108,6 +108,8 @@ Public Class Pokladna
             eet_class.bkp = pokladna_adapter("bkp").ToString
             eet_class.pkp = pokladna_adapter("pkp").ToString
         End While
+        pokladna_adapter.Close()
+        connection.Close()
     End Sub
 
     Public Shared Sub NahrejNastaveni()
@@ -132,6 +134,8 @@ Public Class Pokladna
             eet_class.eet = eet
             eet_class.platciDph = platciDph
         End While
+        Nastaveni_adapter.Close()
+        connection.Close()
     End Sub
 
 
@@ -350,11 +354,11 @@ Public Class Pokladna
                     den = 1
                     DatumPokladny = den & "." & mesic & "." & rok
                 End If
-                ' "Pololetí" always starts on 1 July of the current year, even when today is still
-                ' in the first half.
+                ' "Pololetí" starts on 1 July of the current year, or on 1 January while today is
+                ' still in the first half.
                 If FiltrObdobi.Text = "Pololetí" Then
                     rok = Today.Year
-                    mesic = 7
+                    mesic = If(Today.Month >= 7, 7, 1)
                     den = 1
                     DatumPokladny = den & "." & mesic & "." & rok
                 End If
@@ -406,9 +410,9 @@ Public Class Pokladna
             TitleFont02 = New Font("Arial", 12)
             TitleFont03 = New Font("Arial", 16, FontStyle.Bold)
 
-            ' Column positions are absolute offsets from the right margin. Example: with a margin
+            ' Column positions are absolute offsets from the left margin. Example: with a margin
             ' of 100, x1 = 119, x2 = 219, x3 = 269 and x4 = 309.
-            x1 = PrintDocument3.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument3.DefaultPageSettings.Margins.Left
             With PrintDocument3.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -431,7 +435,7 @@ Public Class Pokladna
             x10 = x9 + 80
             x11 = x10 + 90
 
-            x1a = PrintDocument3.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument3.DefaultPageSettings.Margins.Left
             With PrintDocument3.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -460,7 +464,7 @@ Public Class Pokladna
             w4 = x5 - x4
             w5 = x6 - x5
             w6 = x7 - x6
-            w7 = w8 - x7
+            w7 = x8 - x7
             w8 = x9 - x8
             ' w9 is the printable width left after the first eight column widths are subtracted.
             w9 = pageWidth - w1 - w2 - w3 - w4 - w5 - w6 - w7 - w8
@@ -565,7 +569,7 @@ Public Class Pokladna
             pageNo = pageNo + 1
             PrintPageNumber(e.Graphics)
             HlavickaFirmny()
-            y = PrintDocument3.DefaultPageSettings.Margins.Left + 20
+            y = PrintDocument3.DefaultPageSettings.Margins.Top + 20
             Dim PDFormat As New StringFormat
             PDFormat.Alignment = StringAlignment.Near
             Dim centerFormat As New StringFormat
@@ -608,7 +612,7 @@ Public Class Pokladna
             End If
 
             y = y + 46
-            y = PrintDocument3.DefaultPageSettings.Margins.Right + 20
+            y = PrintDocument3.DefaultPageSettings.Margins.Top + 20
             e.Graphics.DrawString("Pokladna - výpis", TitleFont02, Brushes.Black, x11, y, centerFormat)
             PDFormat.Alignment = StringAlignment.Near
             TitleFont04 = New Font("Arial", 10, FontStyle.Regular)
@@ -947,7 +951,7 @@ Public Class Pokladna
         If PageSetupDialog1.ShowDialog() = DialogResult.OK Then
             PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
 
-            x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -972,7 +976,7 @@ Public Class Pokladna
             x11 = x10 + 90
 
             'Pokladna
-            x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -997,7 +1001,7 @@ Public Class Pokladna
             w4 = x5 - x4
             w5 = x6 - x5
             w6 = x7 - x6
-            w7 = w8 - x7
+            w7 = x8 - x7
             w8 = x9 - x8
             w9 = pageWidth - w1 - w2 - w3 - w4 - w5 - w6 - w7 - w8
 
@@ -1011,6 +1015,7 @@ Public Class Pokladna
         pageNo = pageNo + 1
         Dim dPDFormat As New StringFormat
         dPDFormat.Alignment = StringAlignment.Far
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Regular)
 
         Dim PDFormat As New StringFormat
@@ -1029,6 +1034,7 @@ Public Class Pokladna
 
         Dim PDFormat01 As New StringFormat
         PDFormat01.Alignment = StringAlignment.Near
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Regular)
 
         HlavickaFirmny()
@@ -1051,7 +1057,7 @@ Public Class Pokladna
         End If
 
         y = 30
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 40
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 40
         Dim gf As New StringFormat
         gf.Alignment = StringAlignment.Near
 
@@ -1209,6 +1215,7 @@ Public Class Pokladna
         e.Graphics.DrawString(": " & Uctuje, fontH3, Brushes.Black, (x2 - 5), y, gf)
 
         y = y + 130
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         With PrintDocument1.DefaultPageSettings
@@ -1313,6 +1320,7 @@ Public Class Pokladna
         e.Graphics.DrawString(": " & Uctuje, fontH3, Brushes.Black, (x2 - 5), y, gf)
 
         y = y + 130
+        TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
         With PrintDocument1.DefaultPageSettings
@@ -1321,7 +1329,8 @@ Public Class Pokladna
         y = y + 5
         e.Graphics.DrawString("Částka celkem: " & cisloCastky & " Kč", fontH5, Brushes.Black, x11, y, centerFormat)
         e.Graphics.DrawString("Podpis ", fontH5, Brushes.Black, x2, y)
-
+        fontH2.Dispose() : fontH3.Dispose() : fontH4.Dispose() : fontH5.Dispose()
+        dPDFormat.Dispose() : PDFormat.Dispose() : centerFormat.Dispose() : PDFormat01.Dispose() : gf.Dispose() : center.Dispose()
     End Sub
 
 #End Region

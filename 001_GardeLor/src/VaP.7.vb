@@ -1,6 +1,8 @@
 Partial Class VaP
     Inherits System.Windows.Forms.Form
 
+    Private PokladnaNastavena As Boolean
+
     ''' <summary>
     ''' Fills at most one missing default per call and then stops with vPoradku still "ne", so it
     ''' must be called again until it returns "ano". The required fields are only checked once all
@@ -107,12 +109,13 @@ Partial Class VaP
         ' Clears the phone and gold detail checks so the previous item's ticks do not carry over
         ' to the new row.
         ZrusitOznaceni()
+        If NastaveniBindingSource.Current("OOstatniNastaveni") Is System.DBNull.Value Then MessageBox.Show("Znova se přihlašte do programu.") : Exit Sub
         NovyZaznam()
         ' The new ID is counted from IDVaP in memory rather than read from the table, so IDVaP
         ' must already hold the highest ID in use.
         IDVaP = IDVaP + 1
         VaP2BindingSource.Current("ID-VaP") = IDVaP
-        If NastaveniBindingSource.Current("OOstatniNastaveni") Is System.DBNull.Value Then MessageBox.Show("Znova se přihlašte do programu.") Else Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
+        Uctuje = NastaveniBindingSource.Current("OOstatniNastaveni")
         VaP2BindingSource.Current("UctovalVaP") = Uctuje
         VaP2BindingSource.Current("VIPVaP") = "ne"
         VaP2BindingSource.Current("KodAdresareVaP") = IDAdresare
@@ -178,15 +181,18 @@ Partial Class VaP
         ' Settings are read first because the balance and the last document number are needed to
         ' build the register row.
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
         NacteniPromenneSouctu()
         ZapsatPromenePokladna()
         ZapsatPromenneNastaveni()
     End Sub
 
     Sub NacisNastaveniPokladny()
+        PokladnaNastavena = False
         If (NastaveniBindingSource.Current("ONaPokladne") Is System.DBNull.Value) Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
         End If
@@ -194,14 +200,17 @@ Partial Class VaP
         If (NastaveniBindingSource.Current("OVydajovyNastaveni") Is System.DBNull.Value) Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             ' A zero or negative document number is refused, because the next expense document
             ' number is this value plus one.
             If NastaveniBindingSource.Current("OVydajovyNastaveni") <= 0 Then
                 MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
                 Me.Close()
+                Exit Sub
             Else
                 CisloPDPokladna = NastaveniBindingSource.Current("OVydajovyNastaveni")
+                PokladnaNastavena = True
             End If
         End If
     End Sub

@@ -15,6 +15,12 @@ Partial Public Class VaP
         If (PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
 
+            If tableFont IsNot Nothing Then tableFont.Dispose()
+            If TitleFont IsNot Nothing Then TitleFont.Dispose()
+            If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
+            If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
+            If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
+            If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
             tableFont = New Font("Arial", 9)
             TitleFont = New Font("Arial", 9, FontStyle.Bold)
             TitleFont01 = New Font("Arial", 8)
@@ -22,9 +28,9 @@ Partial Public Class VaP
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
             TitleFont05 = New Font("Arial", 18, FontStyle.Bold)
 
-            ' x1 is taken from the right margin. The columns chain from it: with 100 margins x1 =
+            ' x1 is taken from the left margin. The columns chain from it: with 100 margins x1 =
             ' 120, x7 = 490, x8 = 575, x9 = 660, x11 = 830.
-            x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -48,7 +54,7 @@ Partial Public Class VaP
             x11 = x10 + 90
 
             ' DALŠÍ SLOUPECKY  ------------------------**
-            x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -90,6 +96,8 @@ Partial Public Class VaP
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         pageNo = pageNo + 1
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
+        If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
         TitleFont04 = New Font("Arial", 10)
         TitleFont05 = New Font("Arial", 16, FontStyle.Bold)
         Dim TitleFontTisk As New Font("Arial", 10, FontStyle.Bold)
@@ -109,7 +117,7 @@ Partial Public Class VaP
 
         '------------------------------------------------------------------------------------------------
         HlavickaFirmny()
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
 
         Dim NZevSmlo As String
         NZevSmlo = VaP2BindingSource.Current("SmlouvaVaP").ToString
@@ -122,9 +130,9 @@ Partial Public Class VaP
         With PrintDocument1.DefaultPageSettings
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - (.Margins.Right + 20), y)
         End With
-        ' Left margin + 205 - 15 puts the second rule 190 below that margin. With 100 margins the
+        ' Top margin + 205 - 15 puts the second rule 190 below that margin. With 100 margins the
         ' rules fall at 140, 290 and 319, and the party headings at 150.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 205
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 205
 
         y = y - 15
 
@@ -149,7 +157,7 @@ Partial Public Class VaP
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - (.Margins.Right + 20), y)
         End With
 
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         '-----------------------------------------------------------
 
@@ -195,7 +203,7 @@ Partial Public Class VaP
 
         ' Resets y to the top of the seller block so the buyer column at x7 sits beside it. From
         ' here on y follows the buyer column only; the seller rows do not move anything below.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         e.Graphics.DrawString("K U P U J Í C Í: ", tableFont, Brushes.Black, x7, y - 22)
 
@@ -270,9 +278,9 @@ Partial Public Class VaP
         e.Graphics.DrawString("Předmět", TitleFont01, Brushes.Black, x1, y)
         e.Graphics.DrawString(":", TitleFont01, Brushes.Black, x1 + 80, y)
 
+        w2 = x9 + 20
         If PrZastPre = "" Then
         Else
-            w2 = x9 + 20
 
             Dim rectF2 As New RectangleF(x2 - 5, y, w2, 100)
             e.Graphics.DrawString(d, TitleFont03, Brushes.Black, rectF2)   ' POPIS
@@ -307,8 +315,7 @@ Partial Public Class VaP
         e.Graphics.DrawString("Příslušenství", TitleFont01, Brushes.Black, x1, y)
         e.Graphics.DrawString(":", TitleFont01, Brushes.Black, x1 + 80, y)
 
-        ' The width is whatever w2 holds now: x9 + 20 when Předmět was non-empty, otherwise the
-        ' value it had before.
+        ' The width is w2, set to x9 + 20 before Předmět is drawn.
         Dim rectF3 As New RectangleF(x2 - 5, y, w2, 100)
         e.Graphics.DrawString(a, TitleFont01, Brushes.Black, rectF3)  ' POPIS
 
@@ -546,6 +553,14 @@ Partial Public Class VaP
 
         ' The contract is always one page; anything drawn past the bottom of the paper is lost.
         e.HasMorePages = False
+
+        TitleFontTisk.Dispose()
+        StrFormat1.Dispose()
+        StrFormat2.Dispose()
+        StrFormat3.Dispose()
+        StrFormat4.Dispose()
+        StrFormat5.Dispose()
+        StrFormat6.Dispose()
 
     End Sub
 

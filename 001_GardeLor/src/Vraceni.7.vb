@@ -18,16 +18,20 @@ Partial Public Class Vraceni
         If PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
             'Každej to má upravený podle sebe, a tak ten e by nemusel nic měnit , pokud ne tak by si nastavil okraje.
+            If tableFont IsNot Nothing Then tableFont.Dispose()
             tableFont = New Font("Arial", 9)
 
             ' Let's make our own fonts to use.
+            If TitleFont IsNot Nothing Then TitleFont.Dispose()
             TitleFont = New Font("Arial", 9, FontStyle.Bold)
+            If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
             TitleFont02 = New Font("Arial", 10)
+            If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
 
 
             'Sloupce pro Hlavni KNIHU DRUHY
-            x1 = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1 = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 ' PaperSize and Margins are in hundredths of an inch; a Letter page 850 wide with
                 ' 100 margins gives 650.
@@ -44,7 +48,7 @@ Partial Public Class Vraceni
             x04 = x04 + 100
 
             x1 = x1 + 20
-            ' Each edge is the previous edge plus that column's width; a right margin of 100 gives
+            ' Each edge is the previous edge plus that column's width; a left margin of 100 gives
             ' x1 120, x2 220, x3 270.
             x2 = x1 + 100
             x3 = x2 + 50
@@ -62,7 +66,7 @@ Partial Public Class Vraceni
 
             '-----------
             ' Sloupce  SKLADNI KARTA DRUHY
-            x1a = PrintDocument1.DefaultPageSettings.Margins.Right
+            x1a = PrintDocument1.DefaultPageSettings.Margins.Left
             With PrintDocument1.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
                 pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom

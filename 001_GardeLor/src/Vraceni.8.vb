@@ -12,12 +12,19 @@ Partial Public Class Vraceni
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         pageNo = pageNo + 1
+        If tableFont IsNot Nothing Then tableFont.Dispose()
         tableFont = New Font("Arial", 9)
+        If TitleFont IsNot Nothing Then TitleFont.Dispose()
         TitleFont = New Font("Arial", 9, FontStyle.Bold)
+        If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
         TitleFont01 = New Font("Arial", 8)
+        If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
         TitleFont02 = New Font("Arial", 10)
+        If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
         TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
+        If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
         TitleFont05 = New Font("Arial", 18, FontStyle.Bold)
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
         Dim fontBold = New Font("Arial", 10, FontStyle.Bold)
@@ -42,7 +49,7 @@ Partial Public Class Vraceni
 
         HlavickaFirmny()
 
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
 
         e.Graphics.DrawString("Uznání dluhu (§ 558 obč.zák.) a Smlouva o půjčce (§ 657 obč.zák.) číslo : " & " ", _
         Module1.TitleFont02, Brushes.Black, Module1.x1, Module1.y, centerSF01)
@@ -58,7 +65,7 @@ Partial Public Class Vraceni
         End With
 
         ' With the default 100 margin this gives 290 - 13 = 277 for the dates and phone row.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 190
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 190
         y = y - 13
 
         Dim pocavajednasklada_PrijatoZprava As String = Zastavarna2BindingSource.Current("DatumZastavyZastavarna").ToString
@@ -85,7 +92,7 @@ Partial Public Class Vraceni
         ' The client column and the lender column both start at this y (see the reset before the
         ' lender block). This keeps them side by side at x1 and x7, with their headings drawn 22
         ' units above.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         ZakaznikAdresar()
 
@@ -109,7 +116,7 @@ Partial Public Class Vraceni
 
         ' Resets y to the client block's starting row, so the lender details print level with the
         ' client details.
-        Module1.y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        Module1.y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         e.Graphics.DrawString("V Ě Ř I T E L: ", Module1.tableFont, Brushes.Black, Module1.x7, Module1.y - 22)
         e.Graphics.DrawString(FyNazev, Module1.TitleFont, Brushes.Black, Module1.x7, Module1.y)
@@ -179,14 +186,14 @@ Partial Public Class Vraceni
 
         e.Graphics.DrawString("Předmět", TitleFont01, Brushes.Black, x1, y)
 
+        ' w2 is also the width of the accessories, serial-number and notes boxes below.
+        w2 = Module1.x9 + 20
+
         ' An empty item prints only the label, without the ": " that empty notes still get.
         If PrZastPre = "" Then
 
 
         Else
-
-            ' w2 is also the width of the accessories, serial-number and notes boxes below.
-            w2 = Module1.x9 + 20
 
             ' Text that does not fit in the 100-unit-high box is clipped.
             Dim r As New RectangleF(Module1.x2 - 30, y, w2, 100)
@@ -347,6 +354,8 @@ Partial Public Class Vraceni
             PlneniPredmet = nastaveni.Item("smlouvaZ").ToString()
 
         End While
+        nastaveni.Close()
+        connection.Close()
         Module1.y = Module1.y + 26
 
         w2 = Module1.x10 + 50
@@ -570,6 +579,8 @@ Partial Public Class Vraceni
         Module1.y = Module1.y + 5
         e.Graphics.DrawString("Podpis K L I E N T A ", Module1.tableFont, Brushes.Black, Module1.x2, Module1.y)
         e.Graphics.DrawString("Podpis V Ě Ř I T E L E ", Module1.tableFont, Brushes.Black, Module1.x8, Module1.y)
+
+        fontBold.Dispose()
 
         ' Always a single page.
         e.HasMorePages = False

@@ -14,6 +14,13 @@ Partial Public Class Zastavarna
         pageNo += 1
 
         'nastaveni fontů je nutné provést uvnitř procedury
+        If tableFont IsNot Nothing Then tableFont.Dispose()
+        If TitleFont IsNot Nothing Then TitleFont.Dispose()
+        If TitleFont01 IsNot Nothing Then TitleFont01.Dispose()
+        If TitleFont02 IsNot Nothing Then TitleFont02.Dispose()
+        If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
+        If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
+        If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         tableFont = New Font("Arial", 9)
 
         TitleFont = New Font("Arial", 9, FontStyle.Bold)
@@ -47,10 +54,10 @@ Partial Public Class Zastavarna
         Dim BottomAlign As New StringFormat
         HlavickaFirmny()
 
-        ' Every section resets y from the left margin value, so sections are placed at fixed
+        ' Every section resets y from the top margin, so sections are placed at fixed
         ' offsets and drawing order does not set vertical order. The date row at +195 is drawn
         ' before the client block at +72.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 20
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 20
 
         ' A DBNull setting prints as an empty prefix instead of failing in the string
         ' concatenation.
@@ -70,7 +77,7 @@ Partial Public Class Zastavarna
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - .Margins.Right - 20, y)
         End With
 
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 190
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 190
         y = y + 5
         ' ToString on the raw value keeps any time part that the date column holds.
         DatumSplatnosti = Zastavarna2BindingSource.Current("DatumZastavyZastavarna").ToString
@@ -91,7 +98,7 @@ Partial Public Class Zastavarna
         With PrintDocument1.DefaultPageSettings
             e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - .Margins.Right - 20, y)
         End With
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         ' Runs before Jm, adr2, adr, cOP and OPV are drawn below.
         ZakaznikAdresar()
@@ -120,11 +127,11 @@ Partial Public Class Zastavarna
 
         ' Reset to the same start as the client block, so the lender block prints beside it on the
         ' same rows.
-        y = PrintDocument1.DefaultPageSettings.Margins.Left + 72
+        y = PrintDocument1.DefaultPageSettings.Margins.Top + 72
 
         ' Path of the logo image. An empty or missing path makes File.Exists false, which selects
         ' the text-only layout.
-        Dim a As String = NastaveniBindingSource.Current("KOstatniNastaveni")
+        Dim a As String = Convert.ToString(NastaveniBindingSource.Current("KOstatniNastaveni"))
         Dim DICK, ICPK As String
 
         DICK = ""
@@ -154,7 +161,7 @@ Partial Public Class Zastavarna
 
             y = y + 19
             ' Both branches advance y by 114 in total (19×4+38 here, 19×6 below), so the rule
-            ' under the block lands at Margins.Left+186 either way.
+            ' under the block lands at Margins.Top+186 either way.
             If FyPobocka = "" Or FyPobocka = "Nothing" Then
                 e.Graphics.DrawString(FyPsc & " " & FyMesto, tableFont, Brushes.Black, x7, y)
                 y = y + 19
@@ -182,6 +189,7 @@ Partial Public Class Zastavarna
             Dim newImage As Image = Image.FromFile(a)
 
             e.Graphics.DrawImage(newImage, x10 - 30, y - 17, 120, 120)
+            newImage.Dispose()
 
             e.Graphics.DrawString("V Ě Ř I T E L (zapůjčitel): ", tableFont, Brushes.Black, x5 + 10, y - 22)
             e.Graphics.DrawString(FyNazev, TitleFont, Brushes.Black, x5 + 10, y)
@@ -248,6 +256,7 @@ Partial Public Class Zastavarna
         txtBox.Select(0, 1000)
         d = txtBox.SelectedText
         e.Graphics.DrawString("Předmět", TitleFont03, Brushes.Black, x1, y)
+        w2 = x9 + 20
 
         If PrZastPre = "" Then
         Else
@@ -353,6 +362,8 @@ Partial Public Class Zastavarna
         Do While srp.Read()
             SmlouvaZ = srp.Item("smlouvaZ").ToString
         Loop
+        srp.Close()
+        connection.Close()
 
         y = y + 26
         w2 = x10 + 50
@@ -513,6 +524,8 @@ Partial Public Class Zastavarna
         e.Graphics.DrawString("Podpis V Ě Ř I T E L E ", tableFont, Brushes.Black, x8, y)
 
 
+        TitleFont6.Dispose()
+        TitleFont7.Dispose()
         e.HasMorePages = False
 
     End Sub

@@ -85,6 +85,62 @@ Public Class PawnTests
     End Sub
 
     <Fact>
+    Public Sub PrijmeniZustaneBezKrestnihoJmena()
+        NovaDatabaze()
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar, OPAdresar, OPVydalAdresar, UliceAdresar, MestoAdresar, PSCAdresar, VIPAdresar) VALUES (1, '', 'Dvořák', '850505/4321', 'OP123456', 'MÚ Brno', 'Hlavní 1', 'Brno', '602 00', 'ne')")
+        Dim f = NovaZastavarna()
+        Napis(f, "A3", "850505/4321")
+        Enter(f, "A3")
+        ' The name printed on the contract and the voucher.
+        Volej(f, "ZakaznikAdresar")
+        Assert.Equal("Dvořák", GetType(Zastavarna).Assembly.GetType("GardeLor.Module1").GetField("Jm").GetValue(Nothing))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SmlouvaVytistenaBezCestyKLogu()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Sql("UPDATE Adresar SET OPAdresar = '123456', OPVydalAdresar = 'Praha', UliceAdresar = 'Dlouhá 1', MestoAdresar = 'Praha', PSCAdresar = '110 00'")
+        ' No logo path in the settings: the contract is printed in its text-only layout.
+        Sql("UPDATE Nastaveni SET KOstatniNastaveni = NULL")
+        Nastav("NovaZastava", "ne")
+        Nastav("NahledZastavy", "ano")
+        Nastav("SmlouvaZastavarnaForm", "10000001")
+        Dim f As New Zastavarna
+        f.Show()
+        Dim doc As Printing.PrintDocument = Prvek(f, "PrintDocument1")
+        Dim ps = doc.DefaultPageSettings
+        Volej(f, "NastavitSloupce", doc)
+        Using bmp As New Bitmap(ps.Bounds.Width, ps.Bounds.Height), g = Graphics.FromImage(bmp)
+            Volej(f, "PrintDocument1_PrintPage", doc, New Printing.PrintPageEventArgs(g, ps.Bounds, ps.Bounds, ps))
+        End Using
+        Dim vytisteno As TextBox = GetType(Zastavarna).Assembly.GetType("GardeLor.Module1").GetField("txtBox", Skryte).GetValue(Nothing)
+        Assert.StartsWith("Zástavce prohlašuje", vytisteno.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ZastavniSmlouvaVytistenaBezCestyKLogu()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Sql("UPDATE Adresar SET OPAdresar = '123456', OPVydalAdresar = 'Praha', UliceAdresar = 'Dlouhá 1', MestoAdresar = 'Praha', PSCAdresar = '110 00'")
+        Sql("UPDATE Nastaveni SET KOstatniNastaveni = NULL")
+        promenne.nCisloZastavniSmlouvy = 10000001
+        promenne.ZZakaznik = 1
+        Dim tisk As New TiskZastavniSmlouvy
+        Dim doc As Printing.PrintDocument = Prvek(tisk, "PrintZastavniSmlouvy")
+        Dim ps = doc.DefaultPageSettings
+        tisk.j()
+        doc.DefaultPageSettings = ps
+        Using bmp As New Bitmap(ps.Bounds.Width, ps.Bounds.Height), g = Graphics.FromImage(bmp)
+            Volej(tisk, "PrintZastavniSmlouvy_PrintPage", doc, New Printing.PrintPageEventArgs(g, ps.Bounds, ps.Bounds, ps))
+        End Using
+        Dim vytisteno As TextBox = GetType(Zastavarna).Assembly.GetType("GardeLor.Module1").GetField("txtBox", Skryte).GetValue(Nothing)
+        Assert.StartsWith("Zástavce prohlašuje", vytisteno.Text)
+    End Sub
+
+    <Fact>
     Public Sub SmlouvaUkoncenaSPoplatkem()
         NovaDatabaze()
         SmlouvaVHlavnimOkne()
@@ -113,6 +169,21 @@ Public Class PawnTests
         Assert.Equal("7", Sql("SELECT DnuZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1").ToString)
         Assert.Equal(Today.AddDays(7), CDate(Sql("SELECT DatumVyplaceniZastavarna FROM Zastavarna WHERE [ID-Zastavarna] = 1")))
         Assert.Equal(100D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub ZtrataSmlouvySeDvemaPolozkamaZaplacenaJednou()
+        NovaDatabaze()
+        SmlouvaVHlavnimOkne()
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna, PredmetZastavarna, KodSkupinyZastavarna, KodAdresareZastavarna, StavZastavarna, ProdlouzeniZastavarna, ZastavenoZaZastavarna, PoplatekZastavarna, VracenoZastavarna, DnuZastavarna, VIPZastavarna, UctovalZastavrna, GramuZastavarna, KcZaGramZastavarna, ProdejZastavarna, PocetKovuZastavarna) VALUES (2, '10000001', '" &
+            Today.AddDays(-10).ToString("yyyy-MM-dd") & "', '" & Today.AddDays(4).ToString("yyyy-MM-dd") & "', 'Kytara', 9, 1, 'Aktivní', 0, 1000, 100, 1100, 14, 'ne', 'admin', 0, 0, 0, 0)")
+        Dim f As ZastavarnaUkPr = Vychozi("ZastavarnaUkPr")
+        CType(Prvek(f, "chZtrataSmlouvy"), CheckBox).Checked = True
+        f.Show()
+        Assert.Equal("2 220,00 Kč", CType(Prvek(f, "tZaplatit"), TextBox).Text.Replace(ChrW(160), " "))
+        Klik(f, "tlVraceniZastay_Click")
+        ' Two items of 1000 Kč with 100 Kč fee each, plus the lost-contract fee of 20 Kč once.
+        Assert.Equal(2220D, CDec(Sql("SELECT CastkaPokladna FROM Pokladna WHERE StavPokladna = 'Vklad' AND CisloSmluvPokladna = '10000001'")))
     End Sub
 
     <Fact>
