@@ -141,54 +141,54 @@ Partial Public Class Import
 
                 ' A DBNull cell becomes an empty string through ToString. A Nothing value throws,
                 ' and the field is skipped.
-                Adresar1BindingSource.Current("JmenoAdresar") = CStr(DataGridView1.Item(3, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("JmenoAdresar") = DataGridView1.Item(3, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
             Try
 
-                Adresar1BindingSource.Current("PrijmeniAdresar") = CStr(DataGridView1.Item(4, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("PrijmeniAdresar") = DataGridView1.Item(4, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
             Try
 
-                Adresar1BindingSource.Current("RCAdresar") = CStr(DataGridView1.Item(5, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("RCAdresar") = DataGridView1.Item(5, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
             Try
 
-                Adresar1BindingSource.Current("OPAdresar") = CStr(DataGridView1.Item(6, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("OPAdresar") = DataGridView1.Item(6, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
             Try
 
-                Adresar1BindingSource.Current("UliceAdresar") = CStr(DataGridView1.Item(7, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("UliceAdresar") = DataGridView1.Item(7, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
             Try
 
-                Adresar1BindingSource.Current("MestoAdresar") = CStr(DataGridView1.Item(8, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("MestoAdresar") = DataGridView1.Item(8, cisloRadku).Value.ToString
             Catch ex As Exception
             End Try
             Try
 
-                Adresar1BindingSource.Current("PSCAdresar") = CStr(DataGridView1.Item(9, cisloRadku).Value.ToString)
-            Catch ex As Exception
-
-            End Try
-            Try
-
-                Adresar1BindingSource.Current("PoznamkaAdresar") = CStr(DataGridView1.Item(10, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("PSCAdresar") = DataGridView1.Item(9, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
             Try
 
-                Adresar1BindingSource.Current("Poznamka2Adresar") = CStr(DataGridView1.Item(11, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("PoznamkaAdresar") = DataGridView1.Item(10, cisloRadku).Value.ToString
+            Catch ex As Exception
+
+            End Try
+            Try
+
+                Adresar1BindingSource.Current("Poznamka2Adresar") = DataGridView1.Item(11, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
@@ -196,19 +196,19 @@ Partial Public Class Import
 
                 ' The count is passed as text. If the column type cannot accept it, the setter
                 ' throws and the field stays unset.
-                Adresar1BindingSource.Current("PocetSmluvAdresar") = CStr(DataGridView1.Item(12, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("PocetSmluvAdresar") = DataGridView1.Item(12, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
             Try
 
-                Adresar1BindingSource.Current("VIPAdresar") = CStr(DataGridView1.Item(13, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("VIPAdresar") = DataGridView1.Item(13, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
             Try
 
-                Adresar1BindingSource.Current("OPVydalAdresar") = CStr(DataGridView1.Item(14, cisloRadku).Value.ToString)
+                Adresar1BindingSource.Current("OPVydalAdresar") = DataGridView1.Item(14, cisloRadku).Value.ToString
             Catch ex As Exception
 
             End Try
