@@ -7,9 +7,7 @@ Public Class Form1
         Label3.Visible = False
     End Sub
     Private Function GetFileVersionInfo(ByVal filename As String) As Version
-        Dim Result As String
-        Result = FileVersionInfo.GetVersionInfo(filename).FileVersion
-        Return Version.Parse(Result)
+        Return Version.Parse(FileVersionInfo.GetVersionInfo(filename).FileVersion)
     End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -21,14 +19,13 @@ Public Class Form1
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Timer1.Stop()
         Try
-            Dim version As String = "http://updates.example/5/verze.txt"
-            Dim s_ As String
-            Using wclient As WebClient = New WebClient, stream2 As StreamReader = New StreamReader(wclient.OpenRead(version))
-                s_ = stream2.ReadToEnd
+            Dim adresaVerze As String = "http://updates.example/5/verze.txt"
+            Dim verzeNaServeru As String
+            Using wclient As WebClient = New WebClient, stream2 As StreamReader = New StreamReader(wclient.OpenRead(adresaVerze))
+                verzeNaServeru = stream2.ReadToEnd
             End Using
-            Dim s As String = ""
-            s = GetFileVersionInfo("GardeLor.exe").ToString
-            If s <> s_ Then
+            Dim mistniVerze As String = GetFileVersionInfo("GardeLor.exe").ToString
+            If mistniVerze <> verzeNaServeru Then
                 Dim SouborMain As String = "GardeLor.exe"
                 If System.IO.File.Exists(SouborMain & ".rem") Then
                     System.IO.File.Delete(SouborMain & ".rem")
