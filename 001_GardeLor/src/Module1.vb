@@ -204,7 +204,7 @@ Module Module1
     ''' Scratch box for castkaSlovy. Select and SelectedText on it cut single digits out of the
     ''' amount text.
     ''' </summary>
-    Public TextBox23 As New TextBox()
+    Public textboxCastkaSlovy As New TextBox()
     Public textboxNeutral As New TextBox() 'Norder
 
     'Reklamace
@@ -635,9 +635,9 @@ Module Module1
     ''' </summary>
     Public Sub castkaSlovy()
 
-        ' txtBox now points at the shared TextBox23; the box created at declaration is no longer
-        ' used after this.
-        txtBox = TextBox23
+        ' txtBox now points at the shared textboxCastkaSlovy; the box created at declaration is no
+        ' longer used after this.
+        txtBox = textboxCastkaSlovy
         txtBox.Text = cisloCastky
 
 
