@@ -198,7 +198,6 @@ Module Module1
     Public CisloUniversal As String
     Public pismeno As String
     Public returnValue As Boolean
-    Public result As DialogResult
 
     ''' <summary>
     ''' Scratch box for castkaSlovy. Select and SelectedText on it cut single digits out of the
