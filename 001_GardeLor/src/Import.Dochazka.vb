@@ -50,15 +50,15 @@ Partial Public Class Import
     Public Sub nactiexcel7()
 
 
-        Dim diz As New OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0; data source='" & PrmPathExcelFile & " '; Extended Properties=Excel 8.0;")
-        Dim Prikaz As New OleDbDataAdapter("select * from [List1$]", diz)
+        Dim pripojeni As New OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0; data source='" & PrmPathExcelFile & " '; Extended Properties=Excel 8.0;")
+        Dim Prikaz As New OleDbDataAdapter("select * from [List1$]", pripojeni)
         ' The filled table is named "Attendence", and the grid binds to it as Tables(0).
         Prikaz.TableMappings.Add("Table", "Attendence")
 
-        Dim Tbb As New DataSet
-        Prikaz.Fill(Tbb, "Table")                 ' vepsani do tabulky
-        DataGridView11.DataSource = Tbb.Tables(0)
-        diz.Close()
+        Dim sesit As New DataSet
+        Prikaz.Fill(sesit, "Table")                 ' vepsani do tabulky
+        DataGridView11.DataSource = sesit.Tables(0)
+        pripojeni.Close()
 
     End Sub
 End Class
