@@ -45,7 +45,7 @@ Partial Public Class Komise
         ''+++++++++++++ radek+++++++++++++++++++++++++++++++++++++
 
         y = (PrintDocument1.DefaultPageSettings.Margins.Top) + 20
-        e.Graphics.DrawString("Komisionářská smlouva číslo :  " & CStr(Komise2BindingSource.Current("SmlouvaKomise").ToString), TitleFont04, Brushes.Black, (x2 - 30), y, StrCap)
+        e.Graphics.DrawString("Komisionářská smlouva číslo :  " & Komise2BindingSource.Current("SmlouvaKomise").ToString, TitleFont04, Brushes.Black, (x2 - 30), y, StrCap)
         y = y + 20
 
         'čára Plná

@@ -799,15 +799,13 @@ Partial Public Class VaP
                 TextMobilu = "Kredit: " & txKreditMobil.Text
                 ' Entering a credit only moves the selection in DetailMobil to its first item. It
                 ' does not check it.
-                Dim o As Integer = 0
-                DetailMobil.SelectedIndex = o
+                DetailMobil.SelectedIndex = 0
             End If
         Else
             If txKreditMobil.Text = "" Then
             Else
                 TextMobilu = TextMobilu & ", " & "Kredit: " & txKreditMobil.Text
-                Dim o As Integer = 0
-                DetailMobil.SelectedIndex = o
+                DetailMobil.SelectedIndex = 0
             End If
         End If
 
