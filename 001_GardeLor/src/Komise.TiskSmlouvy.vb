@@ -17,8 +17,6 @@ Partial Public Class Komise
         If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
         TitleFont05 = New Font("Arial", 16, FontStyle.Bold)
 
-        Dim StrCapInt As Font = New Font("Arial", 10, FontStyle.Bold)
-
         ' formatovani pozice tisku  da-vyroku-skladatele
         Dim StrCenterR As New StringFormat()
         ' Far alignment makes the x passed to DrawString the right edge of the text, so x9 and x11
@@ -378,7 +376,6 @@ Partial Public Class Komise
         ' The contract always prints on exactly one page.
         e.HasMorePages = False
 
-        StrCapInt.Dispose()
         StrCenterR.Dispose()
         StrLeftR.Dispose()
         StrLeft.Dispose()

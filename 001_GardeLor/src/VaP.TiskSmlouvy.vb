@@ -100,7 +100,6 @@ Partial Public Class VaP
         If TitleFont05 IsNot Nothing Then TitleFont05.Dispose()
         TitleFont04 = New Font("Arial", 10)
         TitleFont05 = New Font("Arial", 16, FontStyle.Bold)
-        Dim TitleFontTisk As New Font("Arial", 10, FontStyle.Bold)
         Dim StrFormat1 As New StringFormat
         StrFormat1.Alignment = StringAlignment.Far
         Dim StrFormat2 As New StringFormat
@@ -554,7 +553,6 @@ Partial Public Class VaP
         ' The contract is always one page; anything drawn past the bottom of the paper is lost.
         e.HasMorePages = False
 
-        TitleFontTisk.Dispose()
         StrFormat1.Dispose()
         StrFormat2.Dispose()
         StrFormat3.Dispose()
