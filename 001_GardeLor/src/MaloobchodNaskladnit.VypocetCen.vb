@@ -81,7 +81,7 @@ Partial Public Class MaloobchodNaskladnit
     End Sub
     Private Sub tP3_TextChanged(sender As Object, e As System.EventArgs) Handles tP3.TextChanged
     End Sub
-    Private Sub TextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles tNakupDatum.KeyPress
+    Private Sub tNakupDatum_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles tNakupDatum.KeyPress
         ' A read-only field ignores every key, Enter included.
         If tNakupDatum.ReadOnly = True Then
         Else
@@ -105,7 +105,7 @@ Partial Public Class MaloobchodNaskladnit
             End If
         End If
     End Sub
-    Private Sub TextBox1_TextChanged(sender As Object, e As System.EventArgs) Handles tNakupDatum.TextChanged
+    Private Sub tNakupDatum_TextChanged(sender As Object, e As System.EventArgs) Handles tNakupDatum.TextChanged
 
     End Sub
     ''' <summary>
