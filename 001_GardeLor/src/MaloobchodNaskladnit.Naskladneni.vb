@@ -139,7 +139,7 @@ Partial Public Class MaloobchodNaskladnit
 
     Private Sub tlNaskladnit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlNaskladnit.Click
 
-        IDDaodavatele()
+        IDDodavatele()
 
         IDSkupiny()
 

@@ -213,7 +213,7 @@ Partial Public Class MaloobchodNaskladnit
 #End Region
 
 #Region "Dodavatel"
-    Sub IDDaodavatele()
+    Sub IDDodavatele()
         If MaloobchodDodavateleBindingSource.Count > 0 Then
             If MaloobchodDodavateleBindingSource.Current("ID-Dod") Is DBNull.Value Then
                 Maloobchod2BindingSource.Current("KodDodavateleMal") = 1
@@ -238,7 +238,7 @@ Partial Public Class MaloobchodNaskladnit
     Private Sub CDodavatel_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CDodavatel.SelectedIndexChanged
         If CDodavatel.Focused Then
             tDodavatel.Text = CDodavatel.SelectedValue
-            IDDaodavatele()
+            IDDodavatele()
         End If
     End Sub
     Private Sub tDodavatel_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles tDodavatel.KeyDown
@@ -285,7 +285,7 @@ Partial Public Class MaloobchodNaskladnit
         End If
         If tDodavatel.Text <> "" AndAlso tDodavatel.Text = CDodavatel.SelectedValue Then
             If zmena = "ne" Then zmena = "ano"
-            IDDaodavatele()
+            IDDodavatele()
         End If
         If tDodavatel.Text.Length > 100 Then
             MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" & tDodavatel.Text.Length, "Upozornění")

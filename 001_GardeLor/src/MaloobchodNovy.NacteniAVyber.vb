@@ -110,7 +110,7 @@ Partial Public Class MaloobchodNovy
     End Sub
     ''' <summary>
     ''' Walks MaloobchodDodavateleBindingSource by moving its Position, so the supplier list's
-    ''' current row changes as a side effect. IDDaodavatele reads that current row. If no ID
+    ''' current row changes as a side effect. IDDodavatele reads that current row. If no ID
     ''' matches, tDodavatel keeps its previous text.
     ''' </summary>
     Sub NacistDetailDodavatele()
@@ -253,10 +253,10 @@ Partial Public Class MaloobchodNovy
         ' changes SelectedIndex from code, and that must not overwrite what the user is typing.
         If Me.CDodavatel.Focused Then
             Me.tDodavatel.Text = Me.CDodavatel.SelectedValue
-            IDDaodavatele()
+            IDDodavatele()
         End If
     End Sub
-    Sub IDDaodavatele()
+    Sub IDDodavatele()
         If MaloobchodDodavateleBindingSource.Count > 0 Then
             If MaloobchodDodavateleBindingSource.Current("ID-Dod") Is DBNull.Value Then
                 ' A supplier row with a null ID stores code 1. With no suppliers nothing is
@@ -376,7 +376,7 @@ Partial Public Class MaloobchodNovy
                 Else
                     tDodavatel.Focus()
                 End If
-                IDDaodavatele()
+                IDDodavatele()
             End If
         End If
 
