@@ -108,7 +108,7 @@ Partial Public Class MaloobchodSoupis
                 If IsDBNull(MaloobchodSkladBindingSource.Current.Item("NakupMalSDPHc1")) Then NakupSDPH = "Nothing" Else NakupSDPH = MaloobchodSkladBindingSource.Current.Item("NakupMalSDPHc1")
                 e.Graphics.DrawString(FormatCurrency(NakupSDPH), tableFont, Brushes.Black, x7a, y, AlignFormatP)
                 ' A missing selling price prints the word "Nothing" in its column.
-                If IsDBNull(MaloobchodSkladBindingSource.Current.Item("ProdejMalSPDH1")) Then ProdejSDPH = "Nothing" Else ProdejSDPH = FormatCurrency(MaloobchodSkladBindingSource.Current.Item("ProdejMalSPDH1")).ToString
+                If IsDBNull(MaloobchodSkladBindingSource.Current.Item("ProdejMalSPDH1")) Then ProdejSDPH = "Nothing" Else ProdejSDPH = FormatCurrency(MaloobchodSkladBindingSource.Current.Item("ProdejMalSPDH1"))
                 e.Graphics.DrawString(ProdejSDPH, tableFont, Brushes.Black, x8a, y, AlignFormatP)
                 y3 = y
                 y3 = y3 + tableFont.Height + 3
@@ -143,7 +143,7 @@ Partial Public Class MaloobchodSoupis
                         e.Graphics.DrawString(FormatCurrency(NakupBezDPHc), tableFont, Brushes.Black, x6a, y, AlignFormatP)
                         If IsDBNull(MaloobchodSkladBindingSource.Current.Item("NakupMalSDPHc1")) Then NakupSDPH = "Nothing" Else NakupSDPH = MaloobchodSkladBindingSource.Current.Item("NakupMalSDPHc1")
                         e.Graphics.DrawString(FormatCurrency(NakupSDPH), tableFont, Brushes.Black, x7a, y, AlignFormatP)
-                        If IsDBNull(MaloobchodSkladBindingSource.Current.Item("ProdejMalSPDH1")) Then ProdejSDPH = "Nothing" Else ProdejSDPH = FormatCurrency(MaloobchodSkladBindingSource.Current.Item("ProdejMalSPDH1")).ToString
+                        If IsDBNull(MaloobchodSkladBindingSource.Current.Item("ProdejMalSPDH1")) Then ProdejSDPH = "Nothing" Else ProdejSDPH = FormatCurrency(MaloobchodSkladBindingSource.Current.Item("ProdejMalSPDH1"))
                         e.Graphics.DrawString(ProdejSDPH, tableFont, Brushes.Black, x8a, y, AlignFormatP)
                         y3 = y
                         y3 = y3 + tableFont.Height + 3
@@ -160,21 +160,21 @@ Partial Public Class MaloobchodSoupis
         y += 5
         ' The totals are read from the current record of the summary source, not added up from the
         ' printed rows. A null total counts as 0.
-        If IsDBNull(MaloobchodNahledSumBindingSource.Current.Item("NakupMalSDPHc3")) Then FiltrCelkemVaP = 0 Else FiltrCelkemVaP = FormatCurrency(MaloobchodNahledSumBindingSource.Current.Item("NakupMalSDPHc3")).ToString
-        If IsDBNull(MaloobchodNahledSumBindingSource.Current.Item("ProdejMalSDPHc7")) Then FiltrCelkemVaP2 = 0 Else FiltrCelkemVaP2 = FormatCurrency(MaloobchodNahledSumBindingSource.Current.Item("ProdejMalSDPHc7")).ToString
+        If IsDBNull(MaloobchodNahledSumBindingSource.Current.Item("NakupMalSDPHc3")) Then FiltrCelkemVaP = 0 Else FiltrCelkemVaP = FormatCurrency(MaloobchodNahledSumBindingSource.Current.Item("NakupMalSDPHc3"))
+        If IsDBNull(MaloobchodNahledSumBindingSource.Current.Item("ProdejMalSDPHc7")) Then FiltrCelkemVaP2 = 0 Else FiltrCelkemVaP2 = FormatCurrency(MaloobchodNahledSumBindingSource.Current.Item("ProdejMalSDPHc7"))
         ' Difference = sales total − purchase total. For example, 12 500 − 10 000 = 2 500.
         FiltrPoplatekVaP = FormatCurrency(FiltrCelkemVaP2 - FiltrCelkemVaP)
 
         e.Graphics.DrawString("Celkem v Kč: ", tableFont, Brushes.Black, x9 - 60, y, AlignFormatP)
-        e.Graphics.DrawString(FormatCurrency(FiltrCelkemVaP).ToString, tableFont, Brushes.Black, x10 - 25, y, AlignFormatP)
-        e.Graphics.DrawString(FormatCurrency(FiltrCelkemVaP2).ToString, tableFont, Brushes.Black, x11 - 5, y, AlignFormatP)
+        e.Graphics.DrawString(FormatCurrency(FiltrCelkemVaP), tableFont, Brushes.Black, x10 - 25, y, AlignFormatP)
+        e.Graphics.DrawString(FormatCurrency(FiltrCelkemVaP2), tableFont, Brushes.Black, x11 - 5, y, AlignFormatP)
 
         y += 20
         ' This rule and the lines below it underline only the totals columns, from x7 rightwards.
         e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + x7 + 30, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
         y += 5
         e.Graphics.DrawString("Rozdíl: ", tableFont, Brushes.Black, x9 - 60, y, AlignFormatP)
-        e.Graphics.DrawString(FormatCurrency(FiltrPoplatekVaP).ToString, tableFont, Brushes.Black, x11 - 5, y, AlignFormatP)
+        e.Graphics.DrawString(FormatCurrency(FiltrPoplatekVaP), tableFont, Brushes.Black, x11 - 5, y, AlignFormatP)
         y += 20
         e.Graphics.DrawLine(Pens.Silver, PrintDocument1.DefaultPageSettings.Margins.Left + x7 + 61, y, PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Right - 20, y)
 

@@ -187,8 +187,8 @@ Partial Public Class MaloobchodSoupis
 
 
             'CastkaZaklX.s
-            If MaloobchodNahledBindingSource.Current("NakupMalSDPHc") Is DBNull.Value Then CastkaVaP1 = "Nothing" Else CastkaVaP1 = FormatCurrency(MaloobchodNahledBindingSource.Current("NakupMalSDPHc")).ToString
-            If MaloobchodNahledBindingSource.Current("ProdejMalSDPHc") Is DBNull.Value Then CastkaVaP2 = "Nothing" Else CastkaVaP2 = FormatCurrency(MaloobchodNahledBindingSource.Current("ProdejMalSDPHc")).ToString
+            If MaloobchodNahledBindingSource.Current("NakupMalSDPHc") Is DBNull.Value Then CastkaVaP1 = "Nothing" Else CastkaVaP1 = FormatCurrency(MaloobchodNahledBindingSource.Current("NakupMalSDPHc"))
+            If MaloobchodNahledBindingSource.Current("ProdejMalSDPHc") Is DBNull.Value Then CastkaVaP2 = "Nothing" Else CastkaVaP2 = FormatCurrency(MaloobchodNahledBindingSource.Current("ProdejMalSDPHc"))
             e.Graphics.DrawString(CastkaVaP1, tableFont, Brushes.Black, x11a - 20, y, textFormat2)
             e.Graphics.DrawString(CastkaVaP2, tableFont, Brushes.Black, x12a - 5, y, textFormat2)
 
@@ -253,8 +253,8 @@ Partial Public Class MaloobchodSoupis
 
 
         'CastkaZaklX.s
-        If MaloobchodNahledBindingSource.Current("NakupMalSDPHc") Is DBNull.Value Then CastkaVaP1 = "Nothing" Else CastkaVaP1 = FormatCurrency(MaloobchodNahledBindingSource.Current("NakupMalSDPHc")).ToString
-        If MaloobchodNahledBindingSource.Current("ProdejMalSDPHc") Is DBNull.Value Then CastkaVaP2 = "Nothing" Else CastkaVaP2 = FormatCurrency(MaloobchodNahledBindingSource.Current("ProdejMalSDPHc")).ToString
+        If MaloobchodNahledBindingSource.Current("NakupMalSDPHc") Is DBNull.Value Then CastkaVaP1 = "Nothing" Else CastkaVaP1 = FormatCurrency(MaloobchodNahledBindingSource.Current("NakupMalSDPHc"))
+        If MaloobchodNahledBindingSource.Current("ProdejMalSDPHc") Is DBNull.Value Then CastkaVaP2 = "Nothing" Else CastkaVaP2 = FormatCurrency(MaloobchodNahledBindingSource.Current("ProdejMalSDPHc"))
         e.Graphics.DrawString(CastkaVaP1, tableFont, Brushes.Black, x11a - 20, y, textFormat2)
         e.Graphics.DrawString(CastkaVaP2, tableFont, Brushes.Black, x12a - 5, y, textFormat2)
 
@@ -281,21 +281,21 @@ Partial Public Class MaloobchodSoupis
         y = y + 5
         ' Formatting as currency and reading the text back rounds the total to the regional
         ' currency digits. For example, 1234.567 with two digits becomes 1234.57.
-        If MaloobchodNahledSumBindingSource.Current("NakupMalSDPHc3") Is DBNull.Value Then FiltrCelkemVaP = 0 Else FiltrCelkemVaP = CDbl(FormatCurrency(MaloobchodNahledSumBindingSource.Current("NakupMalSDPHc3")).ToString)
-        If MaloobchodNahledSumBindingSource.Current("ProdejMalSDPHc7") Is DBNull.Value Then FiltrCelkemVaP2 = 0 Else FiltrCelkemVaP2 = CDbl(FormatCurrency(MaloobchodNahledSumBindingSource.Current("ProdejMalSDPHc7")).ToString)
+        If MaloobchodNahledSumBindingSource.Current("NakupMalSDPHc3") Is DBNull.Value Then FiltrCelkemVaP = 0 Else FiltrCelkemVaP = CDbl(FormatCurrency(MaloobchodNahledSumBindingSource.Current("NakupMalSDPHc3")))
+        If MaloobchodNahledSumBindingSource.Current("ProdejMalSDPHc7") Is DBNull.Value Then FiltrCelkemVaP2 = 0 Else FiltrCelkemVaP2 = CDbl(FormatCurrency(MaloobchodNahledSumBindingSource.Current("ProdejMalSDPHc7")))
         ' The difference is sale minus purchase. For example, 1500 - 1200 gives 300.
         FiltrPoplatekVaP = FormatCurrency(FiltrCelkemVaP2 - FiltrCelkemVaP)
 
         e.Graphics.DrawString("Celkem v Kč: ", tableFont, Brushes.Black, x9 - 60, y, textFormat2)
-        e.Graphics.DrawString(FormatCurrency(FiltrCelkemVaP).ToString, tableFont, Brushes.Black, x10 - 25, y, textFormat2)
-        e.Graphics.DrawString(FormatCurrency(FiltrCelkemVaP2).ToString, tableFont, Brushes.Black, x11 - 5, y, textFormat2)
+        e.Graphics.DrawString(FormatCurrency(FiltrCelkemVaP), tableFont, Brushes.Black, x10 - 25, y, textFormat2)
+        e.Graphics.DrawString(FormatCurrency(FiltrCelkemVaP2), tableFont, Brushes.Black, x11 - 5, y, textFormat2)
 
         y = y + 20
         e.Graphics.DrawLine(Pens.Silver, PrintVaP1.DefaultPageSettings.Margins.Left + x7 + 30, y, PrintVaP1.DefaultPageSettings.PaperSize.Width - PrintVaP1.DefaultPageSettings.Margins.Right - 20, y)
 
         y = y + 5
         e.Graphics.DrawString("Rozdíl: ", tableFont, Brushes.Black, x9 - 60, y, textFormat2)
-        e.Graphics.DrawString(FormatCurrency(FiltrPoplatekVaP).ToString, tableFont, Brushes.Black, x11 - 5, y, textFormat2)
+        e.Graphics.DrawString(FormatCurrency(FiltrPoplatekVaP), tableFont, Brushes.Black, x11 - 5, y, textFormat2)
         y = y + 20
         e.Graphics.DrawLine(Pens.Silver, PrintVaP1.DefaultPageSettings.Margins.Left + x7 + 61, y, PrintVaP1.DefaultPageSettings.PaperSize.Width - PrintVaP1.DefaultPageSettings.Margins.Right - 20, y)
 
