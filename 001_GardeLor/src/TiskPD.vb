@@ -101,21 +101,13 @@ Public Class TiskPD
         Dim slovy_bas As String = ""
         Dim slovy_bas2 As String = ""
         Dim drFormatLeft As New StringFormat
-        Dim drFormatFar As New StringFormat
-        Dim drFormatRight As New StringFormat
-        Dim drFormatRightLeft As New StringFormat
-        Dim drFormatRightFar As New StringFormat
         Dim drFormatFarLeft As New StringFormat
         Dim font As New Font("Arial", 10)
         Dim font9 As New Font("Arial", 10)
         Dim fontTucny As New Font("Arial", 10, FontStyle.Bold)
-        Dim fontPozn As New Font("Arial", 10)
-        ' Far makes the string end at x. drFormatFarLeft is also Far, which is why the total ends
-        ' at x11.
-        drFormatRight.Alignment = StringAlignment.Far
-        drFormatRightLeft.Alignment = StringAlignment.Near
+        ' Far makes the string end at x. drFormatFarLeft is Far, which is why the total ends at
+        ' x11.
         drFormatFarLeft.Alignment = StringAlignment.Far
-        drFormatRightFar.Alignment = StringAlignment.Near
         '-------------------- FONT -----------------------
         UcelPlatby = promenne.PoznamkaPokladny
         '---------------------Informace o firme -----------------
@@ -287,9 +279,6 @@ Public Class TiskPD
                 y = y + 135
             End If
 
-            fontPozn.Dispose()
-            fontPozn = New Font("Arial", 10, FontStyle.Bold)
-
             '--------------------------------------------- Pokladni doklad FONT  ----------------------------------------
             With PrintPD.DefaultPageSettings
                 e.Graphics.DrawLine(Pens.Silver, .Margins.Left + 20, y, .PaperSize.Width - .Margins.Right - 20, y)
@@ -304,12 +293,7 @@ Public Class TiskPD
         font.Dispose()
         font9.Dispose()
         fontTucny.Dispose()
-        fontPozn.Dispose()
         drFormatLeft.Dispose()
-        drFormatFar.Dispose()
-        drFormatRight.Dispose()
-        drFormatRightLeft.Dispose()
-        drFormatRightFar.Dispose()
         drFormatFarLeft.Dispose()
 
     End Sub
