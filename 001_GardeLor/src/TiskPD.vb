@@ -98,8 +98,8 @@ Public Class TiskPD
     Private Sub PrintPD_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintPD.PrintPage
         pageNo = pageNo + 1
         '-------------------- FONT -----------------------
-        Dim slovy_bas As String = ""
-        Dim slovy_bas2 As String = ""
+        Dim dodatekDic As String = ""
+        Dim dodatekIcp As String = ""
         Dim drFormatLeft As New StringFormat
         Dim drFormatFarLeft As New StringFormat
         Dim font As New Font("Arial", 10)
@@ -146,9 +146,7 @@ Public Class TiskPD
                         Dim rect As New RectangleF(x1, y + 17, w1, 250)
                         e.Graphics.DrawString("PKP", font9, Brushes.Black, x1, y)
                         ' Draw the text with a Rectangle.
-                        Dim textPkp As String
-                        textPkp = pkp
-                        e.Graphics.DrawString(textPkp, font9, Brushes.Black, rect)
+                        e.Graphics.DrawString(pkp, font9, Brushes.Black, rect)
                     End If
 
                 Else
@@ -159,12 +157,12 @@ Public Class TiskPD
             '------------------- informace o firme---------------------------------------
             If promenne.FyDic = "Nothing" Or promenne.FyDic = "" Then
             Else
-                slovy_bas = ", DIČ: " & promenne.FyDic
+                dodatekDic = ", DIČ: " & promenne.FyDic
             End If
             ' The IČP suffix appears only in the branch (PROVOZOVNA) layout.
             If promenne.FyICP = "Nothing" Or promenne.FyICP = "" Then
             Else
-                slovy_bas2 = ", IČP: " & promenne.FyICP
+                dodatekIcp = ", IČP: " & promenne.FyICP
             End If
             ' Without a branch the block starts 26 lower and ends with a 45 gap. With a branch it
             ' starts at the current y and ends with 19.
@@ -178,7 +176,7 @@ Public Class TiskPD
                 y = y + 19
                 e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("IČO: " & promenne.FyIco & slovy_bas, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("IČO: " & promenne.FyIco & dodatekDic, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 e.Graphics.DrawString("Spisová značka:" & promenne.FySpisovaZnacka, font9, Brushes.Black, pravaStrana, y)
                 y = y + 45
@@ -187,7 +185,7 @@ Public Class TiskPD
                 y = y + 19
                 e.Graphics.DrawString(promenne.FyPobocka & ", " & promenne.FyUliceP, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(promenne.FyPSCP & " " & promenne.FyMestoP & slovy_bas2, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPSCP & " " & promenne.FyMestoP & dodatekIcp, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 e.Graphics.DrawString("FIRMA: ", fontTucny, Brushes.Black, pravaStrana, y)
                 y = y + 19
@@ -197,7 +195,7 @@ Public Class TiskPD
                 y = y + 19
                 e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("IČO: " & promenne.FyIco & slovy_bas, font9, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("IČO: " & promenne.FyIco & dodatekDic, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 e.Graphics.DrawString("Spisová značka:" & promenne.FySpisovaZnacka, font9, Brushes.Black, pravaStrana, y)
                 y = y + 19
@@ -331,8 +329,8 @@ Public Class TiskPD
     Private Sub PrintPDSeSeznamem_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintPDSeSeznamem.PrintPage
         pageNo = pageNo + 1
         '-------------------- FONT -----------------------
-        Dim slovy_bas As String = ""
-        Dim slovy_bas2 As String = ""
+        Dim dodatekDic As String = ""
+        Dim dodatekIcp As String = ""
         Dim fontPozn As Font
         Dim fontRadekCenik As Font
         Dim fontText As Font
@@ -460,11 +458,11 @@ Public Class TiskPD
 
             If promenne.FyDic = "Nothing" Or promenne.FyDic = "" Then
             Else
-                slovy_bas = ", DIČ: " & promenne.FyDic
+                dodatekDic = ", DIČ: " & promenne.FyDic
             End If
             If promenne.FyICP = "Nothing" Or promenne.FyICP = "" Then
             Else
-                slovy_bas2 = ", IČP: " & promenne.FyICP
+                dodatekIcp = ", IČP: " & promenne.FyICP
             End If
             If (promenne.FyPobocka = "" Or promenne.FyPobocka = "Nothing") Then
                 e.Graphics.DrawString("FIRMA: ", fontTucny, Brushes.Black, pravaStrana, y)
@@ -475,7 +473,7 @@ Public Class TiskPD
                 y = y + 19
                 e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString("IČO: " & promenne.FyIco & slovy_bas, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString("IČO: " & promenne.FyIco & dodatekDic, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 e.Graphics.DrawString("Spisová značka:" & promenne.FySpisovaZnacka, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
@@ -484,7 +482,7 @@ Public Class TiskPD
                 y = y + 19
                 e.Graphics.DrawString(promenne.FyPobocka & ", " & promenne.FyUliceP, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
-                e.Graphics.DrawString(promenne.FyPSCP & " " & promenne.FyMestoP & slovy_bas2, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPSCP & " " & promenne.FyMestoP & dodatekIcp, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 e.Graphics.DrawString("FIRMA: ", fontTucny, Brushes.Black, pravaStrana, y)
                 y = y + 19
@@ -494,7 +492,7 @@ Public Class TiskPD
                 y = y + 19
                 ' In the branch layout IČO shares the address line. In the other layout it has its
                 ' own line.
-                e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto & ", IČO: " & promenne.FyIco & slovy_bas, fontText, Brushes.Black, pravaStrana, y)
+                e.Graphics.DrawString(promenne.FyPsc & " " & promenne.FyMesto & ", IČO: " & promenne.FyIco & dodatekDic, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
                 e.Graphics.DrawString("Spisová značka:" & promenne.FySpisovaZnacka, fontText, Brushes.Black, pravaStrana, y)
                 y = y + 19
@@ -529,9 +527,7 @@ Public Class TiskPD
                         y = y + 19
                         ' Create a RectangleF 
                         Dim rect As New RectangleF(pravaStrana, y, w1, 250)
-                        Dim textPkp As String
-                        textPkp = pkp
-                        e.Graphics.DrawString(textPkp, fontPozn, Brushes.Black, rect)
+                        e.Graphics.DrawString(pkp, fontPozn, Brushes.Black, rect)
                     End If
 
                 Else
