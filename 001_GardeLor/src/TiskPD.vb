@@ -374,15 +374,15 @@ Public Class TiskPD
 
             e.Graphics.DrawString("SEZNAM ZBOŽÍ:", fontTucny, Brushes.Black, x1, y, drFormatLeft)
             y = y + 19
-            Dim test As Object
+            Dim udaje As Object
             Dim NazevL As String
             Dim PrislusenstviL As String
             ' Each entry is split on "!::!". Field 0 is the name, field 2 the price and field 6
             ' the accessories, so every entry needs at least seven fields.
-            For vvv = 0 To ArrayZboziACen.Count - 1
-                test = ArrayZboziACen(vvv).split("!::!")
-                NazevL = test(0).ToString
-                PrislusenstviL = test(6).ToString
+            For poradi = 0 To ArrayZboziACen.Count - 1
+                udaje = ArrayZboziACen(poradi).split("!::!")
+                NazevL = udaje(0).ToString
+                PrislusenstviL = udaje(6).ToString
                 ' Names longer than 35 characters are cut so they stay clear of the price column.
                 If NazevL.Count > 35 Then
                     NazevL = NazevL.Substring(0, 35)
@@ -390,9 +390,9 @@ Public Class TiskPD
                 e.Graphics.DrawString(NazevL, fontText, Brushes.Black, x1, y)
                 ' Prices are right-aligned to end at x1 + 340 and formatted as currency for the
                 ' current culture.
-                e.Graphics.DrawString(FormatCurrency(CDbl(test(2))), fontText, Brushes.Black, x1 + 340, y, drFormatRight)
+                e.Graphics.DrawString(FormatCurrency(CDbl(udaje(2))), fontText, Brushes.Black, x1 + 340, y, drFormatRight)
                 If PrislusenstviL <> "" Then
-                    PrislusenstviL = " - Příslušenství: " & test(6).ToString
+                    PrislusenstviL = " - Příslušenství: " & udaje(6).ToString
                     y = y + 17
                     ' One 11-unit line is allowed per 65 characters, plus 5. For example, 130
                     ' characters give 27 and 131 give 38.
