@@ -94,10 +94,9 @@ Public Class Pokladna
     Public Shared Sub NahrejPokladnu(id_pokladny As Integer)
         ' SpojeniCon ignores its argument but sets the shared conStr1, and the next line needs
         ' that value. Calling it is what makes the connection string non-empty.
-        Dim s As String = SpojeniCon(conStr1)
+        SpojeniCon(conStr1)
         connection = New SQLServerCE.SQLCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SQLServerCE.SQLCeCommand("SELECT * FROM Pokladna Where [ID-Pokladny]=@id", connection)
         command.Parameters.AddWithValue("@id", id_pokladny)
         pokladna_adapter = command.ExecuteReader
@@ -113,10 +112,9 @@ Public Class Pokladna
     End Sub
 
     Public Shared Sub NahrejNastaveni()
-        Dim s As String = SpojeniCon(conStr1)
+        SpojeniCon(conStr1)
         connection = New SQLServerCE.SQLCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SQLServerCE.SQLCeCommand("SELECT * FROM Nastaveni", connection)
         Nastaveni_adapter = command.ExecuteReader
         ' Nastaveni is read as a single row; if there are more, the last row's values win. eet and
@@ -473,8 +471,8 @@ Public Class Pokladna
             pageNo = 0
             Me.TopMost = False
             ' These dates are kept as text only for the "Od" and "Do" lines in the report header.
-            DatumPokladny2 = FormatDateTime(DatetOdPokladna.Value, DateFormat.ShortDate).ToString
-            DatumPokladny3 = FormatDateTime(DatetDoPokladna.Value, DateFormat.ShortDate).ToString
+            DatumPokladny2 = FormatDateTime(DatetOdPokladna.Value, DateFormat.ShortDate)
+            DatumPokladny3 = FormatDateTime(DatetDoPokladna.Value, DateFormat.ShortDate)
             ' Rewinds so the report starts at the first filtered row, whichever row the grid had
             ' selected.
             PokladnaBindingSource.MoveFirst()
@@ -639,7 +637,7 @@ Public Class Pokladna
             Dim centerFormat01 As New StringFormat
             centerFormat01.Alignment = StringAlignment.Far
 
-7:          TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
+            TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
 
             y = y + 100
             e.Graphics.DrawString("PD", TitleFont04, Brushes.Black, x1a + 20, y, PDFormat01)
