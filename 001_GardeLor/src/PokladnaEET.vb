@@ -72,7 +72,6 @@ Public Class PokladnaEET
         If connection IsNot Nothing Then connection.Dispose()
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand()
 
         ' BETWEEN includes both ends. A bound without a time means midnight; the filter's upper
         ' bound carries 23:59:59. With the default upper bound of tomorrow's date, every payment
