@@ -23,7 +23,6 @@ Partial Public Class Nastaveni
             connection = New SqlCeConnection(conStr1)
 
             connection.Open()
-            command = connection.CreateCommand
 
             command = New SqlCeCommand("SELECT smlouvaZ FROM Nastaveni", connection)
             Dim reader As SqlCeDataReader
