@@ -92,10 +92,7 @@ Partial Public Class Nastaveni
             e.Graphics.DrawString("Vystavení :", TitleFont04, Brushes.Black, x1, y, sFormat1)
             ' Today has no time part, so CStr prints only the date, in the current culture's short
             ' format.
-            Dim d1 As Date = Today.ToString
-            Dim d11 As Date = CDate(d1)
-
-            e.Graphics.DrawString(CStr(d11), TitleFont04, Brushes.Black, x2a + 11, y, sFormat1)
+            e.Graphics.DrawString(CStr(Today), TitleFont04, Brushes.Black, x2a + 11, y, sFormat1)
 
             y += 20
 
@@ -112,9 +109,6 @@ Partial Public Class Nastaveni
             ' Far alignment makes x3a, x4a and x5a the right edges of their columns, so amounts
             ' line up on their last digit.
             sFormat02.Alignment = StringAlignment.Far
-
-            Dim n As Integer
-            n = 7
 
             Dim y10 As Integer ' horni radek zacatek
             y10 = y
@@ -156,9 +150,7 @@ Partial Public Class Nastaveni
             End With
 
             y10 = y
-            Dim yTop As Integer
             Dim yz As Integer
-            yTop = y
             yz = y
             yz = yz + tableFont.Height + 3
 
@@ -190,7 +182,6 @@ Partial Public Class Nastaveni
 
             y10 = y
             Dim yza2 As Integer
-            yTop = y
             yza2 = y
 
             yza2 = yza2 + tableFont.Height + 3
@@ -223,7 +214,6 @@ Partial Public Class Nastaveni
 
             y10 = y
             Dim yzM As Integer
-            yTop = y
             yzM = y
 
             yzM = yzM + tableFont.Height + 3
@@ -256,7 +246,6 @@ Partial Public Class Nastaveni
 
             y10 = y
             Dim yzM2 As Integer
-            yTop = y
             yzM2 = y
 
             yzM2 = yzM2 + tableFont.Height + 3
@@ -289,7 +278,6 @@ Partial Public Class Nastaveni
 
             y10 = y
             Dim yzM3 As Integer
-            yTop = y
             yzM3 = y
 
             yzM3 = yzM3 + tableFont.Height + 3
