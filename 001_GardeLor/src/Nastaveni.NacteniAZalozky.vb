@@ -192,7 +192,7 @@ Partial Public Class Nastaveni
         ' The combo box is cleared before the new year's range and totals are loaded.
         ComboBox7.Text = ""
         dnuNaZacatekRokuC()
-        NctiCel()
+        NactiCelkem()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

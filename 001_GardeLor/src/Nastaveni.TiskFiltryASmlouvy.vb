@@ -340,7 +340,7 @@ Partial Public Class Nastaveni
             ComboBox7.Text = ""
             DochOD = DateTimePicker7.Value
             DochDo = DateTimePicker8.Value
-            NctiCel()
+            NactiCelkem()
         End If
     End Sub
 
@@ -369,7 +369,7 @@ Partial Public Class Nastaveni
             DochOD = DateTimePicker7.Value
             DochDo = DateTimePicker8.Value
 
-            NctiCel()
+            NactiCelkem()
         End If
     End Sub
 
@@ -592,7 +592,7 @@ Partial Public Class Nastaveni
                 DateTimePicker7.Value = DochOD
                 DateTimePicker8.Value = DochDo
             End If
-            NctiCel()
+            NactiCelkem()
         End If
     End Sub
 

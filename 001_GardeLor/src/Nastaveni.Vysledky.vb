@@ -803,7 +803,7 @@ Partial Public Class Nastaveni
     ''' <summary>
     ''' Celkem tab: the four results over DochOD..DochDo, for VAT payers and non-payers.
     ''' </summary>
-    Public Sub NctiCel()
+    Public Sub NactiCelkem()
         celkemZastavarna()
         CelkemVaP()
         celkemKomise()
