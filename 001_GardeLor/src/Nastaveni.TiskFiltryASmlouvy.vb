@@ -420,7 +420,6 @@ Partial Public Class Nastaveni
     Public Sub dnuNaZacatekRokuMes()
         ' ProgressBar2.Maximum must be at least 1, or setting Value throws.
         ProgressBar2.Value = 1
-        dnuTed1 = 0
         Dmesic = mesicfiltru
         Dden = 1
 
@@ -501,7 +500,6 @@ Partial Public Class Nastaveni
     ''' </summary>
     Public Sub dnuNaZacatekRokuMesVaP()
         ProgressBar3.Value = 1
-        dnuTed1 = 0
         Dmesic = mesicfiltru
         Dden = 1
 

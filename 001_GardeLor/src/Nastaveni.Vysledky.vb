@@ -4,7 +4,6 @@ Partial Public Class Nastaveni
     Inherits System.Windows.Forms.Form
 
     Public Sub dnuNaZacatekRokuZ1()
-        dnuTed1 = 0
         Dmesic += 1
         Dden = 1
         ' The string is converted to a Date with the current culture, so day.month.year must be
@@ -26,7 +25,6 @@ Partial Public Class Nastaveni
     End Sub
 
     Public Sub dnuNaZacatekRokuZ2()
-        dnuTed1 = 0
         Dmesic += 1
         Dden = 1
         DochOD = Dden & "." & Dmesic & "." & Drok
@@ -369,7 +367,6 @@ Partial Public Class Nastaveni
     End Sub
 
     Public Sub dnuNaZacatekRokuVaP1()
-        dnuTed1 = 0
         Dmesic += 1
         Dden = 1
         DochOD = Dden & "." & Dmesic & "." & Drok

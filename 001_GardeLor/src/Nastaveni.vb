@@ -292,7 +292,6 @@ Partial Public Class Nastaveni
     ''' </summary>
     Dim DochHodin As Double
     Dim DochHodinCelkem As Double
-    Dim dnuTed1 As Double
     Dim Drok As Double
     Dim Dmesic As Double
     Dim Dmesic2 As Double
