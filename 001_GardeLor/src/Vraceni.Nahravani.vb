@@ -12,7 +12,6 @@ Partial Public Class Vraceni
     End Function
     Function NahrejNastaveni_02() As Object
         Dim myreader As SqlCeDataReader
-        Dim stravatel As String = ""
         ' The return value is ignored. This call matters only because it sets conStr1, which the
         ' next line reads.
         SpojeniCon(conStr1)

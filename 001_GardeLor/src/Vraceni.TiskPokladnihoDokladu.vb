@@ -73,16 +73,10 @@ Partial Public Class Vraceni
         e.Graphics.DrawString(Now, TitleFont, Brushes.Black, x8 + 3, y, center)
         y = y + 20
 
-        Dim drawFormatCurrency04 As New StringFormat
-        drawFormatCurrency04.Alignment = StringAlignment.Far
         If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
-        Dim drawFormatLeft04 As New StringFormat
-        drawFormatLeft04.Alignment = StringAlignment.Near
         Dim drawFormatRight04 As New StringFormat
         drawFormatRight04.Alignment = StringAlignment.Far
-        Dim drawFormatCenter04 As New StringFormat
-        drawFormatCenter04.Alignment = StringAlignment.Near
 
         If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
@@ -126,11 +120,8 @@ Partial Public Class Vraceni
         e.Graphics.DrawString("Smlouva o výpůjčce číslo  " & CisloSmlouvyPokladna, TitleFont01, Brushes.Black, x1 + 100, y, drawFormat)
 
         y = y + 50
-        Dim yLine2 = y
-        Dim yLine1 = y
         If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
-        Dim yLineChange = y + 50
 
         e.Graphics.DrawLine(Pens.Silver, PrintDocument2.DefaultPageSettings.Margins.Left + x7 + 30, y, PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20, y)
         y = y + 35
@@ -258,7 +249,6 @@ Partial Public Class Vraceni
         y = y + 50
         If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10, FontStyle.Bold)
-        yLineChange = y + 50
         e.Graphics.DrawLine(Pens.Silver, PrintDocument2.DefaultPageSettings.Margins.Left + x7 + 30, y, PrintDocument2.DefaultPageSettings.PaperSize.Width - PrintDocument2.DefaultPageSettings.Margins.Right - 20, y)
         y = y + 35
 

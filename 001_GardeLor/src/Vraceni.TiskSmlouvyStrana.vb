@@ -27,19 +27,8 @@ Partial Public Class Vraceni
         If TitleFont04 IsNot Nothing Then TitleFont04.Dispose()
         TitleFont04 = New Font("Arial", 10)
 
-        Dim fontBold = New Font("Arial", 10, FontStyle.Bold)
-
         Dim rightSF As New StringFormat()
         rightSF.Alignment = StringAlignment.Far
-
-        Dim leftSF As New StringFormat()
-        leftSF.Alignment = StringAlignment.Near
-
-        Dim centerSF As New StringFormat()
-        centerSF.Alignment = StringAlignment.Far
-
-        Dim centerSF03 As New StringFormat()
-        centerSF03.Alignment = StringAlignment.Near
 
         Dim centerSF01 As New StringFormat()
         centerSF01.Alignment = StringAlignment.Near
@@ -369,8 +358,6 @@ Partial Public Class Vraceni
 
         e.Graphics.DrawString(PredmetText1, Module1.TitleFont01, Brushes.Black, rstr)
 
-        Dim y_presun01 As Integer = Module1.y
-
         Module1.y = Module1.y + 60
 
         Module1.Line = Module1.y + 17
@@ -579,8 +566,6 @@ Partial Public Class Vraceni
         Module1.y = Module1.y + 5
         e.Graphics.DrawString("Podpis K L I E N T A ", Module1.tableFont, Brushes.Black, Module1.x2, Module1.y)
         e.Graphics.DrawString("Podpis V Ě Ř I T E L E ", Module1.tableFont, Brushes.Black, Module1.x8, Module1.y)
-
-        fontBold.Dispose()
 
         ' Always a single page.
         e.HasMorePages = False
