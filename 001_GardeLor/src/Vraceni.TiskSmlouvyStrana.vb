@@ -57,18 +57,18 @@ Partial Public Class Vraceni
         y = PrintDocument1.DefaultPageSettings.Margins.Top + 190
         y = y - 13
 
-        Dim pocavajednasklada_PrijatoZprava As String = Zastavarna2BindingSource.Current("DatumZastavyZastavarna").ToString
+        Dim datumZastavy As String = Zastavarna2BindingSource.Current("DatumZastavyZastavarna").ToString
         e.Graphics.DrawString("Datum zástavy: ", Module1.tableFont, Brushes.Black, Module1.x7 + 100, Module1.y, centerSF02)
-        e.Graphics.DrawString(" " & pocavajednasklada_PrijatoZprava, Module1.TitleFont, Brushes.Black, Module1.x8 + 107, Module1.y, centerSF02)
+        e.Graphics.DrawString(" " & datumZastavy, Module1.TitleFont, Brushes.Black, Module1.x8 + 107, Module1.y, centerSF02)
 
         e.Graphics.DrawString("Telefon : ", Module1.tableFont, Brushes.Black, Module1.x4, Module1.y, centerSF02)
         e.Graphics.DrawString(" " & FyTelefon, Module1.TitleFont, Brushes.Black, Module1.x4 + 52, Module1.y, centerSF02)
 
         e.Graphics.DrawString("Splatnost : ", Module1.tableFont, Brushes.Black, Module1.x1, Module1.y, centerSF02)
-        Dim datumSmloyyZave = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna")
+        Dim datumSplatnosti = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna")
         ' DatumVratit is reused for the large due-date line further down, so both places show the
         ' same short-date text.
-        Dim DatumVratit As String = FormatDateTime(datumSmloyyZave, DateFormat.ShortDate).ToString
+        Dim DatumVratit As String = FormatDateTime(datumSplatnosti, DateFormat.ShortDate).ToString
         e.Graphics.DrawString(FormatDateTime(DatumVratit, DateFormat.ShortDate).ToString, Module1.TitleFont, Brushes.Black, Module1.x2 - 25, Module1.y, centerSF02)
 
         Module1.y = Module1.y + 22
