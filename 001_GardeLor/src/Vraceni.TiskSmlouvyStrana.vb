@@ -68,8 +68,8 @@ Partial Public Class Vraceni
         Dim datumSplatnosti = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna")
         ' DatumVratit is reused for the large due-date line further down, so both places show the
         ' same short-date text.
-        Dim DatumVratit As String = FormatDateTime(datumSplatnosti, DateFormat.ShortDate).ToString
-        e.Graphics.DrawString(FormatDateTime(DatumVratit, DateFormat.ShortDate).ToString, Module1.TitleFont, Brushes.Black, Module1.x2 - 25, Module1.y, centerSF02)
+        Dim DatumVratit As String = FormatDateTime(datumSplatnosti, DateFormat.ShortDate)
+        e.Graphics.DrawString(FormatDateTime(DatumVratit, DateFormat.ShortDate), Module1.TitleFont, Brushes.Black, Module1.x2 - 25, Module1.y, centerSF02)
 
         Module1.y = Module1.y + 22
 
