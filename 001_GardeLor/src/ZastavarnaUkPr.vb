@@ -97,7 +97,7 @@ Public Class ZastavarnaUkPr
         ' The minimum fee check must run before the lost-contract fee. It resets ZCelkemVyplaceni
         ' to principal plus fee, which would drop any amount added earlier.
         MinimalniPoplatek()
-        ZtrataSmlouvy()
+        PripocistZtratuSmlouvy()
 
         tRozdil.Text = ZDnuUctovanoCelkem
         ' Days past due; negative when the customer comes before the due date.
@@ -275,7 +275,7 @@ Public Class ZastavarnaUkPr
             If chPoplatekZaplacen.CheckState = CheckState.Checked Then tZaplatit.Text = tPoplatekProdl.Text Else tZaplatit.Text = FormatCurrency(0)
         End If
     End Sub
-    Private Sub ZtrataSmlouvy()
+    Private Sub PripocistZtratuSmlouvy()
         If chZtrataSmlouvy.CheckState = CheckState.Checked And Not (ZDokoncit = "ano" And ZtrataZapocitana) Then
             ' The lost-contract fee raises only the amount to pay, not ZCelkemPoplatk.
             ' When posting, it is added once per contract, not once per item.
