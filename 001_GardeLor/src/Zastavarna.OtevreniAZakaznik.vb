@@ -390,7 +390,7 @@ Partial Public Class Zastavarna
     End Sub
 
     ''' <summary>
-    ''' Page setup, column positions and fonts, then the contract twice (Vraceni.7 pattern).
+    ''' Page setup, column positions and fonts, then the contract twice, as in Vraceni's SubTiskSklad02.
     ''' </summary>
     Sub SubTiskSklad02()
         PrintDocument1.DefaultPageSettings = New Printing.PageSettings
@@ -442,7 +442,7 @@ Partial Public Class Zastavarna
     End Sub
 
     ''' <summary>
-    ''' Expense voucher for the loan paid out (one copy; Vraceni.6 layout).
+    ''' Expense voucher for the loan paid out (one copy; the layout of Vraceni's voucher).
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         pageNo = pageNo + 1
