@@ -131,7 +131,7 @@ Partial Public Class Zastavarna
 
         ' Path of the logo image. An empty or missing path makes File.Exists false, which selects
         ' the text-only layout.
-        Dim a As String = Convert.ToString(NastaveniBindingSource.Current("KOstatniNastaveni"))
+        Dim cestaLoga As String = Convert.ToString(NastaveniBindingSource.Current("KOstatniNastaveni"))
         Dim DICK, ICPK As String
 
         DICK = ""
@@ -152,7 +152,7 @@ Partial Public Class Zastavarna
 
 
         'grafika ****************************************
-        If IO.File.Exists(a) = False Then
+        If IO.File.Exists(cestaLoga) = False Then
 
             e.Graphics.DrawString("V Ě Ř I T E L (zapůjčitel): ", tableFont, Brushes.Black, x7, y - 22)
             e.Graphics.DrawString(FyNazev, TitleFont, Brushes.Black, x7, y)
@@ -186,7 +186,7 @@ Partial Public Class Zastavarna
         Else
             ' With a logo, the image takes the 120×120 area at x10-30 and the lender text moves to
             ' x5+10 to make room. The image is stretched to that square whatever its aspect ratio.
-            Dim newImage As Image = Image.FromFile(a)
+            Dim newImage As Image = Image.FromFile(cestaLoga)
 
             e.Graphics.DrawImage(newImage, x10 - 30, y - 17, 120, 120)
             newImage.Dispose()
@@ -351,18 +351,18 @@ Partial Public Class Zastavarna
 
         End If
 
-        Dim srp As Object
+        Dim ctecka As Object
 
         Dim Encode As System.Text.Encoding = System.Text.Encoding.Default
         Dim SmlouvaZ As String = ""
 
-        srp = NahrejNastaveni_02()
+        ctecka = NahrejNastaveni_02()
         ' If several rows come back, the last one wins. With no rows SmlouvaZ stays empty and
         ' nothing is printed.
-        Do While srp.Read()
-            SmlouvaZ = srp.Item("smlouvaZ").ToString
+        Do While ctecka.Read()
+            SmlouvaZ = ctecka.Item("smlouvaZ").ToString
         Loop
-        srp.Close()
+        ctecka.Close()
         connection.Close()
 
         y = y + 26
