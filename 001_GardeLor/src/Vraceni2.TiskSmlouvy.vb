@@ -241,25 +241,25 @@ Poznamka:
             End If
         End If
 Pokracu3:
-        Dim smlouvba As String = ""
-        Dim myreader1 As Object
-        myreader1 = NahrejNastaveni_02()
+        Dim textSmlouvy As String = ""
+        Dim ctecka As Object
+        ctecka = NahrejNastaveni_02()
 
         ' Every row is read and only the last smlouvaZ is kept. With no rows the terms stay empty.
-        While myreader1.Read
-            smlouvba = myreader1.Item("smlouvaZ").ToString
+        While ctecka.Read
+            textSmlouvy = ctecka.Item("smlouvaZ").ToString
 
         End While
-        myreader1.Close()
+        ctecka.Close()
         connection.Close()
         y = y + 26
         w2 = x10 + 50
         Dim Format3 As New RectangleF(x1, y, w2, 500)
-        txtBox.Text = smlouvba
+        txtBox.Text = textSmlouvy
         ' At most 6000 characters are kept, drawn in a rectangle 500 high.
         txtBox.Select(0, 6000)
-        smlouvba = txtBox.SelectedText
-        e.Graphics.DrawString(smlouvba, TitleFont01, Brushes.Black, Format3)
+        textSmlouvy = txtBox.SelectedText
+        e.Graphics.DrawString(textSmlouvy, TitleFont01, Brushes.Black, Format3)
         Dim ii As Integer
         ii = y
         y = y + 60
