@@ -191,7 +191,7 @@ Public Class TiskZastavniSmlouvy
         Dim Font2 As New System.Drawing.Font("Arial", 14, FontStyle.Bold)
 
 
-        Dim stranak10A As String
+        Dim textSmlouvy As String
         Dim Datum01 As String
         Dim Datum02 As String
 
@@ -628,15 +628,15 @@ Public Class TiskZastavniSmlouvy
         Dim enc As System.Text.Encoding
         enc = System.Text.Encoding.Default
 
-        Dim strant10 As Object
-        stranak10A = ""
+        Dim ctecka As Object
+        textSmlouvy = ""
         ' Reads every Nastaveni row and keeps smlouvaZ from the last one the reader returns. The
         ' fields above come from the binding source's current row instead.
-        strant10 = NahrejNastaveni_02()
-        While strant10.Read
-            stranak10A = strant10.Item("smlouvaZ").ToString
+        ctecka = NahrejNastaveni_02()
+        While ctecka.Read
+            textSmlouvy = ctecka.Item("smlouvaZ").ToString
         End While
-        strant10.Close()
+        ctecka.Close()
         connection.Close()
 
 
@@ -645,13 +645,13 @@ Public Class TiskZastavniSmlouvy
         w2 = x10 + 50
         Dim r4 As New RectangleF(x1, y, w2, 500)
 
-        txtBox.Text = stranak10A
+        txtBox.Text = textSmlouvy
         ' The contract text is capped at 6000 characters and drawn into a rectangle x10 + 50 wide
         ' and 500 high.
         txtBox.Select(0, 6000)
-        stranak10A = txtBox.SelectedText
+        textSmlouvy = txtBox.SelectedText
 
-        e.Graphics.DrawString(stranak10A, TitleFont01,
+        e.Graphics.DrawString(textSmlouvy, TitleFont01,
                        Brushes.Black, r4)
 
 
@@ -1344,10 +1344,8 @@ Public Class TiskZastavniSmlouvy
     ''' </summary>
     Public Function NahrejNastaveni_02()
 
-        Dim stranak10A As String
         Dim read As SqlCeDataReader
 
-        stranak10A = ""
         Call SpojeniCon(conStr1)
 
 
