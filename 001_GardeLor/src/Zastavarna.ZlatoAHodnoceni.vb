@@ -183,12 +183,12 @@ Partial Public Class Zastavarna
     ''' AktivniCelkem is not reset here.
     ''' </summary>
     Public Sub SumNull()
-        a1 = CDbl(0)
-        u = CDbl(0)
-        p = CDbl(0)
-        ub = CDbl(0)
-        up = CDbl(0)
-        vap = CDbl(0)
+        a1 = 0
+        u = 0
+        p = 0
+        ub = 0
+        up = 0
+        vap = 0
     End Sub
 
     ''' <summary>
@@ -334,7 +334,7 @@ Partial Public Class Zastavarna
     ''' </summary>
     Public Sub NactiCastku()
 
-        summarum = CDbl(0)
+        summarum = 0
         If ZakaznikSouctyBindingSource.Current("ZastavenoZaZastavarnaSum") Is DBNull.Value Then
             'nic
         Else      ' nic
@@ -375,7 +375,7 @@ Partial Public Class Zastavarna
             RodneCisloVyhodnoceni = AdresarBindingSource.Current("RCAdresar") & "%"
 
             '-----vypocte pro stav
-            AktivniCelkem = CDbl(0)
+            AktivniCelkem = 0
             ' stav must be set before each NahrajZastavaruSoucet call, because each call reloads
             ' ZakaznikSouctyBindingSource for one state.
             stav = "Aktivní"
@@ -385,14 +385,13 @@ Partial Public Class Zastavarna
 
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count
 
-            ' Same test as ZKCountA > 0. A state with no rows leaves its variable at the zero set
-            ' by SumNull.
-            If CDbl(ZKCountA.ToString) > 0 Then
+            ' A state with no rows leaves its variable at the zero set by SumNull.
+            If ZKCountA > 0 Then
                 Call NactiCastku()
                 a1 = summarum
             Else
                 'nic
-                summarum = CDbl(0)
+                summarum = 0
             End If
 
             '----  podruhy
@@ -400,12 +399,12 @@ Partial Public Class Zastavarna
             Call NahrajZastavaruSoucet()
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count
 
-            If CDbl(ZKCountA.ToString) > 0 Then
+            If ZKCountA > 0 Then
                 Call NactiCastku()
                 aP = summarum
             Else
                 'nic
-                summarum = CDbl(0)
+                summarum = 0
             End If
 
             '----  potretyrky
@@ -413,12 +412,12 @@ Partial Public Class Zastavarna
             Call NahrajZastavaruSoucet()
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count
 
-            If CDbl(ZKCountA.ToString) > 0 Then
+            If ZKCountA > 0 Then
                 Call NactiCastku()
                 aBP = summarum
             Else
                 'nic
-                summarum = CDbl(0)
+                summarum = 0
             End If
 
             ' The Double is turned into text with the current culture's number format.
@@ -426,70 +425,70 @@ Partial Public Class Zastavarna
 
             '--- stav ukoncene
             '-----vypocte pro stav
-            AktivniCelkem = CDbl(0)
+            AktivniCelkem = 0
             stav = "Ukončené"
             Call NahrajZastavaruSoucet()
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count
 
-            If CDbl(ZKCountA.ToString) > 0 Then
+            If ZKCountA > 0 Then
                 Call NactiCastku()
                 u = summarum
             Else
                 'nic
-                summarum = CDbl(0)
+                summarum = 0
             End If
 
             '---- podruhy
             stav = "Ukončené bez poplatku"
             Call NahrajZastavaruSoucet()
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count
-            If CDbl(ZKCountA.ToString) > 0 Then
+            If ZKCountA > 0 Then
                 Call NactiCastku()
                 ub = summarum
             Else
                 'nic
-                summarum = CDbl(0)
+                summarum = 0
             End If
 
             '----- potretyrky
             stav = "Ukončené prodloužené"
             Call NahrajZastavaruSoucet()
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count
-            If CDbl(ZKCountA.ToString) > 0 Then
+            If ZKCountA > 0 Then
                 Call NactiCastku()
                 up = summarum
             Else
                 'nic
-                summarum = CDbl(0)
+                summarum = 0
             End If
 
             tUkoncene1.Text = AktivniCelkem
 
             '--- stav propadle
-            AktivniCelkem = CDbl(0)
+            AktivniCelkem = 0
             stav = "Aktivní propadlé"
             Call NahrajZastavaruSoucet()
 
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count
 
-            If CDbl(ZKCountA.ToString) > 0 Then
+            If ZKCountA > 0 Then
                 Call NactiCastku()
                 p = summarum
             Else
                 'nic
-                summarum = CDbl(0)
+                summarum = 0
             End If
 
             '----- podruhy
             stav = "Převedené do VaP"
             Call NahrajZastavaruSoucet()
             ZKCountA = Me.ZakaznikSouctyBindingSource.Count
-            If CDbl(ZKCountA.ToString) > 0 Then
+            If ZKCountA > 0 Then
                 Call NactiCastku()
                 vap = summarum
             Else
                 'nic
-                summarum = CDbl(0)
+                summarum = 0
             End If
 
             tPropadle1.Text = AktivniCelkem
