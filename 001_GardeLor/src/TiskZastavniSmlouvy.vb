@@ -330,9 +330,9 @@ Public Class TiskZastavniSmlouvy
         y = PrintZastavniSmlouvy.DefaultPageSettings.Margins.Top + 72
 
 
-        Dim OSN As String
+        Dim cestaLoga As String
         ' Možnost výpisu nastavení
-        OSN = Convert.ToString(NastaveniBindingSource.Current("KOstatniNastaveni"))
+        cestaLoga = Convert.ToString(NastaveniBindingSource.Current("KOstatniNastaveni"))
         Dim KontrolaSitKontaktZastavForm As String
         Dim KontrolaSitZastavForm As String
         KontrolaSitKontaktZastavForm = ""
@@ -347,10 +347,10 @@ Public Class TiskZastavniSmlouvy
             KontrolaSitZastavForm = ", " & "IČP" & ": " & FyICP
         End If
 
-        ' OSN is a file path taken from settings. When the file exists it is drawn as a 120 × 120
-        ' logo at x10 - 30, and the lender block moves left to x5 + 10 to make room. Otherwise the
-        ' block starts at x7.
-        If Not System.IO.File.Exists(OSN) Then
+        ' cestaLoga is a file path taken from settings. When the file exists it is drawn as a 120 ×
+        ' 120 logo at x10 - 30, and the lender block moves left to x5 + 10 to make room. Otherwise
+        ' the block starts at x7.
+        If Not System.IO.File.Exists(cestaLoga) Then
 
             'Určuje pozici loga a obrázku jak budou postaveny 
             e.Graphics.DrawString("V Ě Ř I T E L (zapůjčitel): ", tableFont,
@@ -404,7 +404,7 @@ Public Class TiskZastavniSmlouvy
         Else
 
 
-            Dim imageObr As Image = Image.FromFile(OSN)
+            Dim imageObr As Image = Image.FromFile(cestaLoga)
             e.Graphics.DrawImage(imageObr, x10 - 30, y - 17, 120, 120)
             imageObr.Dispose()
 
