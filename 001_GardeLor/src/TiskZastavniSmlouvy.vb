@@ -53,7 +53,7 @@ Public Class TiskZastavniSmlouvy
 
     End Sub
 
-    Public Sub j()
+    Public Sub VytisknoutSmlouvu()
         TiskPokladnyZastavniSmlouvy()
     End Sub
 

@@ -483,7 +483,7 @@ Public Class ZastavarnaUkPr
             StavPokladny = "Výběr"
             PPD += 1
             ZaznamNaPokladnu()
-            TiskZastavniSmlouvy.j()
+            TiskZastavniSmlouvy.VytisknoutSmlouvu()
         End If
         Close()
     End Sub

@@ -131,7 +131,7 @@ Public Class PawnTests
         Dim tisk As New TiskZastavniSmlouvy
         Dim doc As Printing.PrintDocument = Prvek(tisk, "PrintZastavniSmlouvy")
         Dim ps = doc.DefaultPageSettings
-        tisk.j()
+        tisk.VytisknoutSmlouvu()
         doc.DefaultPageSettings = ps
         Using bmp As New Bitmap(ps.Bounds.Width, ps.Bounds.Height), g = Graphics.FromImage(bmp)
             Volej(tisk, "PrintZastavniSmlouvy_PrintPage", doc, New Printing.PrintPageEventArgs(g, ps.Bounds, ps.Bounds, ps))

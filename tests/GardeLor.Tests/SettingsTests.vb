@@ -161,12 +161,12 @@ Public Class SettingsTests
             "VALUES (1, '10000001', 'Aktivní', '2023-01-10 10:00:00', '2023-02-10 10:00:00', 1, 1, 'Prsten', 1000, 'admin')")
         promenne.nCisloZastavniSmlouvy = 10000001
         promenne.ZZakaznik = 1
-        ' j() loads the contract; its page setup is left without PageSettings under Mono, so the
+        ' VytisknoutSmlouvu() loads the contract; its page setup is left without PageSettings under Mono, so the
         ' page is drawn here with the settings the dialog would hand back.
         Dim tisk As New TiskZastavniSmlouvy
         Dim doc As PrintDocument = Prvek(tisk, "PrintZastavniSmlouvy")
         Dim ps = doc.DefaultPageSettings
-        tisk.j()
+        tisk.VytisknoutSmlouvu()
         doc.DefaultPageSettings = ps
         Using bmp As New Bitmap(ps.Bounds.Width, ps.Bounds.Height), g = Graphics.FromImage(bmp)
             Volej(tisk, "PrintZastavniSmlouvy_PrintPage", doc, New PrintPageEventArgs(g, ps.Bounds, ps.Bounds, ps))
