@@ -54,23 +54,23 @@ Partial Public Class Import
         Catch ex As Exception
 
         End Try
-        KonecAdr = "ne"
+        KonecImportu = "ne"
         ' For example, with 5 records already bound, cisloRadkuID becomes 6.
         cisloRadkuID = Adresar1BindingSource.Count + 1
         ' It starts at -1 so the first increment in the loop points at grid row 0.
         cisloRadku = -1
         Dim tt As Integer
         ' The loop bound covers RowCount + 1 passes. The loop stops early when ZapisRadekAdr sets
-        ' KonecAdr to "ano" after failing to read column 1 of the current row.
+        ' KonecImportu to "ano" after failing to read column 1 of the current row.
         For tt = 0 To DataGridView1.RowCount
 
             cisloRadku = cisloRadku + 1
             Adresar1BindingSource.AddNew()
             Adresar1BindingSource.MoveLast()
             ZapisRadekAdr()
-            If KonecAdr = "ano" Then
+            If KonecImportu = "ano" Then
                 ' The flag is reset so the next click starts a fresh run.
-                KonecAdr = "ne"
+                KonecImportu = "ne"
                 Return
             End If
 
@@ -108,7 +108,7 @@ Partial Public Class Import
             Try
 
                 ' An empty ID cell takes the next value of cisloRadkuID. A failure here or in
-                ' the final EndEdit sets KonecAdr.
+                ' the final EndEdit sets KonecImportu.
                 If DataGridView1.Item(1, cisloRadku).Value Is DBNull.Value Then
                     Adresar1BindingSource.Current("ID-Adresar") = cisloRadkuID
                     cisloRadkuID = cisloRadkuID + 1
@@ -117,7 +117,7 @@ Partial Public Class Import
                 End If
             Catch ex As Exception
                 Adresar1BindingSource.CancelEdit()
-                KonecAdr = "ano"
+                KonecImportu = "ano"
                 Return
             End Try
 
@@ -220,7 +220,7 @@ Partial Public Class Import
 
         Catch ex As Exception
             Adresar1BindingSource.CancelEdit()
-            KonecAdr = "ano"
+            KonecImportu = "ano"
             MessageBox.Show(ex.Message)
         End Try
 

@@ -28,12 +28,12 @@ Partial Public Class Import
         ' The outer Try swallows any error, including one from the final EndEdit.
         Try
             Try
-                ' Only a failure in this step stops the import. KonecAdr set to "ano" is the
+                ' Only a failure in this step stops the import. KonecImportu set to "ano" is the
                 ' signal the caller's loop checks.
                 cisloRadkuID = cisloRadkuID + 1
                 KomiseImportBindingSource.Current("ID-Komise") = cisloRadkuID
             Catch ex As Exception
-                KonecAdr = "ano"
+                KonecImportu = "ano"
                 Exit Sub
             End Try
             ' Each field has its own Try, so a cell that does not fit leaves that field unchanged
@@ -195,9 +195,9 @@ Partial Public Class Import
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Dim iii As Integer
-        ' KonecAdr is reset at the start so a stop signal left over from an earlier run does not
+        ' KonecImportu is reset at the start so a stop signal left over from an earlier run does not
         ' end this import at once.
-        KonecAdr = "ne"
+        KonecImportu = "ne"
         ' The ID counter continues after the rows already bound. With 3 rows it starts at 4.
         cisloRadkuID = MaloobchodImportBindingSource.Count + 1
         ' The counter starts at -1 so the first increment inside the loop gives grid row 0.
@@ -208,9 +208,9 @@ Partial Public Class Import
             MaloobchodImportBindingSource.AddNew()
             MaloobchodImportBindingSource.MoveLast()
             ZapisRadekMaloobchod()
-            If KonecAdr = "ano" Then
-                ' KonecAdr is set back to "ne" before leaving, so the next import starts clean.
-                KonecAdr = "ne"
+            If KonecImportu = "ano" Then
+                ' KonecImportu is set back to "ne" before leaving, so the next import starts clean.
+                KonecImportu = "ne"
                 Exit Sub
             End If
         Next

@@ -19,7 +19,7 @@ Partial Public Class Import
                 cisloRadkuID = cisloRadkuID + 1
                 MaloobchodImportBindingSource.Current("ID-Mal") = cisloRadkuID
             Catch ex As Exception
-                KonecAdr = "ano"
+                KonecImportu = "ano"
                 Exit Sub
             End Try
 
@@ -192,7 +192,7 @@ Partial Public Class Import
     End Sub
 
     Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click
-        KonecAdr = "ne"
+        KonecImportu = "ne"
         ' With 3 rows already bound, cisloRadkuID starts at 4, and the writer increments it first,
         ' so the first imported row gets ID 5.
         cisloRadkuID = (PokladnaImportBindingSource.Count) + 1
@@ -205,9 +205,9 @@ Partial Public Class Import
             PokladnaImportBindingSource.AddNew()
             PokladnaImportBindingSource.MoveLast()
             ZapisRadekPokladna()
-            If KonecAdr = "ano" Then
+            If KonecImportu = "ano" Then
                 ' The flag is reset before leaving so the next import starts with it cleared.
-                KonecAdr = "ne"
+                KonecImportu = "ne"
                 Exit Sub
             End If
         Next
@@ -253,7 +253,7 @@ Partial Public Class Import
                 cisloRadkuID = cisloRadkuID + 1
                 PokladnaImportBindingSource.Current("ID-Pokladny") = cisloRadkuID
             Catch ex As Exception
-                KonecAdr = "ano"
+                KonecImportu = "ano"
                 Exit Sub
             End Try
 
@@ -365,7 +365,7 @@ Partial Public Class Import
     End Sub
 
     Private Sub Button19_Click(sender As System.Object, e As System.EventArgs) Handles Button19.Click
-        KonecAdr = "ne"
+        KonecImportu = "ne"
         ' IDs continue from the number of rows bound at the click, in the same way as the
         ' cash-desk import.
         cisloRadkuID = DochazkaImportBindingSource.Count + 1
@@ -377,8 +377,8 @@ Partial Public Class Import
             DochazkaImportBindingSource.MoveLast()
 
             ZapisRadekDochazku()
-            If KonecAdr = "ano" Then
-                KonecAdr = "ne"
+            If KonecImportu = "ano" Then
+                KonecImportu = "ne"
                 Exit Sub
             End If
         Next

@@ -25,13 +25,13 @@ Partial Public Class Import
             VaPImportBindingSource.AddNew()
             VaPImportBindingSource.MoveLast()
             Try
-                ' The counter goes up before the assignment. If the assignment throws, KonecAdr
+                ' The counter goes up before the assignment. If the assignment throws, KonecImportu
                 ' becomes "ano" and the method returns at once, which is the caller's signal to
                 ' stop.
                 cisloRadkuID = cisloRadkuID + 1
                 VaPImportBindingSource.Current("ID-VaP") = cisloRadkuID
             Catch ex As Exception
-                KonecAdr = "ano"
+                KonecImportu = "ano"
                 Exit Sub
             End Try
 

@@ -15,11 +15,11 @@ Partial Public Class Import
         Try
 
             ' The running ID is raised before the write. If the current record cannot take it,
-            ' KonecAdr "ano" tells the import loop to stop.
+            ' KonecImportu "ano" tells the import loop to stop.
             cisloRadkuID = cisloRadkuID + 1
             VaPImportBindingSource.Current("ID-VaP") = cisloRadkuID
         Catch ex As System.Exception
-            KonecAdr = "ano"
+            KonecImportu = "ano"
             Exit Sub
         End Try
 
@@ -487,7 +487,7 @@ Partial Public Class Import
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
 
-        KonecAdr = "ne"
+        KonecImportu = "ne"
         PrmPathExcelFile = TextBox3.Text
 
 
@@ -501,7 +501,7 @@ Partial Public Class Import
 
 
         ' Runs once per sheet row and stops at the grid's new-row line. It exits early when
-        ' KonecAdr comes back as "ano", after resetting the flag for the next run.
+        ' KonecImportu comes back as "ano", after resetting the flag for the next run.
         For i As Integer = 0 To DataGridView5.RowCount - 1
             If DataGridView5.Rows(i).IsNewRow Then Exit For
 
@@ -511,8 +511,8 @@ Partial Public Class Import
             KomiseImportBindingSource.MoveLast()
 
             ZapisRadekKomise()
-            If KonecAdr = "ano" Then
-                KonecAdr = "ne"
+            If KonecImportu = "ano" Then
+                KonecImportu = "ne"
 
                 Exit Sub
 

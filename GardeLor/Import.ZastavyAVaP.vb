@@ -82,7 +82,7 @@ Partial Public Class Import
     End Sub
 
     Private Sub tlVraceniZastay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlVraceniZastay.Click
-        KonecAdr = "ne"
+        KonecImportu = "ne"
         ' The path is read from the text box at click time, so a path typed by hand works too.
         PrmPathExcelFile = txPredmet.Text
         nactiexcel()
@@ -101,8 +101,8 @@ Partial Public Class Import
             ZapisRadekZas()
             ' ZapisRadekZas sets this when the ID cannot be written. The import then stops and the
             ' flag is reset for the next run.
-            If (KonecAdr = "ano") Then
-                KonecAdr = "ne"
+            If (KonecImportu = "ano") Then
+                KonecImportu = "ne"
                 Return
 
             End If
@@ -120,10 +120,10 @@ Partial Public Class Import
 
             Try
 
-                ' This is the only write whose failure stops the whole import, through KonecAdr.
+                ' This is the only write whose failure stops the whole import, through KonecImportu.
                 ZastavarnaImportBindingSource.Current("ID-Zastavarna") = cisloRadkuID
             Catch ex As Exception
-                KonecAdr = "ano"
+                KonecImportu = "ano"
                 Exit Sub
             End Try
 
@@ -425,18 +425,18 @@ Partial Public Class Import
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        KonecAdr = "ne"
+        KonecImportu = "ne"
 
         ' Same ID and row numbering as the pledge import, but driven by DataGridView3.
         cisloRadkuID = VaPImportBindingSource.Count + 1
         cisloRadku = -1
-        ' Runs RowCount + 1 times; ZapisRadekVaP1 can end the loop early by setting KonecAdr to
+        ' Runs RowCount + 1 times; ZapisRadekVaP1 can end the loop early by setting KonecImportu to
         ' "ano".
         For index = 0 To DataGridView3.RowCount
             cisloRadku = cisloRadku + 1
             ZapisRadekVaP1()
-            If (KonecAdr = "ano") Then
-                KonecAdr = "ne"
+            If (KonecImportu = "ano") Then
+                KonecImportu = "ne"
                 Return
 
             End If

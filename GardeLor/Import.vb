@@ -61,7 +61,7 @@ Partial Public Class Import
     ''' These four strings start as Nothing until assigned. Calling Trim, Length or any other String
     ''' member on one before then throws NullReferenceException.
     ''' </summary>
-    Dim KonecAdr As String
+    Dim KonecImportu As String
     Dim CisloSJe As String
     Dim PredmetJe As String
     Dim StavJe As String
