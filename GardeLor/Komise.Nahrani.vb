@@ -25,7 +25,6 @@ Partial Public Class Komise
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand()
         command = New SqlCeCommand("SELECT * FROM Nastaveni", connection)
         dr = command.ExecuteReader()
         Return dr

@@ -1351,7 +1351,6 @@ Public Class TiskZastavniSmlouvy
 
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
 
         ''Vykon dotazu
         command = New SqlCeCommand("SELECT * FROM Nastaveni", connection)

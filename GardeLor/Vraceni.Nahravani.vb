@@ -17,7 +17,6 @@ Partial Public Class Vraceni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM Nastaveni", connection)
         myreader = command.ExecuteReader()
         ' The reader is returned while its connection is still open. Only the caller can close

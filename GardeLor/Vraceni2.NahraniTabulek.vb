@@ -24,7 +24,6 @@ Partial Public Class Vraceni2
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand()
         command = New SqlCeCommand("SELECT * FROM Nastaveni", connection)
         red = command.ExecuteReader()
 

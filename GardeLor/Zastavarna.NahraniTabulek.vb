@@ -33,7 +33,6 @@ Partial Public Class Zastavarna
         ' whatever string the field held before.
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand()
         command = New SqlCeCommand("SELECT * FROM Nastaveni", connection)
         ' Without CommandBehavior.CloseConnection, closing the reader leaves the connection open.
         Dim readerId As SqlCeDataReader = command.ExecuteReader

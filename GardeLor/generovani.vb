@@ -21,7 +21,6 @@ Public Class generovani
         connection = New SqlCeConnection(conStr1)
 
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM Nastaveni", connection)
         Dim read5 As SqlCeDataReader = command.ExecuteReader
         Return read5

@@ -39,7 +39,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM Adresar", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -47,7 +46,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM Dochazka", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -55,7 +53,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM Komise", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -63,7 +60,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM Maloobchod", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -71,7 +67,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM MaloobchodDodavatele", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -79,7 +74,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM Opravneni", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -87,7 +81,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM Pokladna", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -95,7 +88,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM Sluzby", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -103,7 +95,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM SluzbySoupis", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -111,7 +102,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM VaP", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -119,7 +109,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("DELETE FROM Zastavarna", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -128,7 +117,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         ' Only the row with ID-Fy '2' is rewritten. If that row does not exist, nothing changes.
         command = New SqlCeCommand("Update InfoFy Set Nazev='bralelix.example',Ulice='ulice',Mesto='město',PSC='111 11',ICO='12345678',DIC='CZ0000000000',Email='registrace@bralelix.example',Telefon='700 000 000',Banka='',Ucet='',KodBanky='',Web='',SpisovaZnacka='',Pobocka='',UliceP='',MestoP='',PSCP='',ICP='',Sidlo='' Where [ID-Fy]='2'", connection)
         command.ExecuteNonQuery()
@@ -137,7 +125,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         ' Resets the contract and receipt counters and the other settings in row 1 to fixed
         ' starting values.
         command = New SqlCeCommand("Update Nastaveni Set ZSmlouvaNastaveni='10000000',ZUrokZUrokuNastaveni='NE',ZOstatniNastaveni='NE',ZOstatni2Nastaveni='ANO',VSmlouvaNastaveni='20000000',KSmlouvaNastaveni='30000000',MSmlouvaNastaveni='40000000',OVydajovyNastaveni='50000000',OPrijmovyNastaveni='60000000',ONaPokladne='10000',OZtrataSmlNastaveni='20',ODPHVetsiNastaveni='21',OCestaZalozyNastaveni='G:\GardeLor zalohy',OCestaZalohy2Nastaveni='d:\GardeLor zalohy',cestaCrt='C:\Program Files (x86)\bralelix\TELSALIA-Money\EET_CA1_Playground-CZ00000019.p12',oznaceniPr='11',hesloCrt='eet',rezimUcto='běžný',stavLicence='1',eet='1',platciDph='2',KOstatni2Nastaveni='35',OInternet1='https://search.seznam.cz/?q=',OInternet2='' Where [ID-Nastaveni]=1", connection)
@@ -162,7 +149,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM Adresar WHERE [ID-Adresar]=" & IdZakaznika, connection)
         AdapterAdresar = command.ExecuteReader
         promenne.ZakaznikAdresar()
@@ -175,7 +161,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM Nastaveni", connection)
         ' The reader stays on an open connection; closing it is left to whoever consumes
         ' Nastaveni_adapter.
@@ -190,7 +175,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM DnuZastavy", connection)
         Dim i As Integer = command.ExecuteNonQuery
         Dny_adapter = command.ExecuteReader
@@ -224,7 +208,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("Update Nastaveni Set " & jake & "='" & cislo & "' WHERE [ID-Nastaveni]=1", connection)
         command.ExecuteNonQuery()
         connection.Close()
@@ -237,7 +220,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM Pokladna Where [ID-Pokladny]=" & id_pokladny, connection)
         pokladna_adapter = command.ExecuteReader
     End Sub
@@ -288,7 +270,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         ' The search terms are wrapped in % on both sides, so an empty nazev or SmlouvaVaP matches
         ' every row. StavVaP only has to start with "Skladem".
         command = New SqlCeCommand("SELECT [ID-VaP], PredmetVaP, ProdejVaP, PoznamkaVaP, PrislusenstviVaP, SerioveCisloVaP FROM VaP WHERE (PredmetVaP LIKE @nazev) AND  (SmlouvaVaP LIKE @SmlouvaVaP) AND (StavVaP LIKE @stav) ORDER BY PredmetVaP ASC", connection)
@@ -310,7 +291,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         ' DatumProdejeVaP is always set to the database's current time, whatever stav is.
         command = New SqlCeCommand("Update VaP Set StavVaP=@StavVaP, ProdejVaP=@ProdejVaP, RabatVaP=@RabatVaP, PoznamkaVaP=@PoznamkaVaP, PrislusenstviVaP=@PrislusenstviVaP, DatumProdejeVaP=GETDATE() Where [ID-VaP]=" & id, connection)
         ' A Nothing stav is stored as an empty string, not NULL.
@@ -328,7 +308,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM VaP WHERE [ID-VaP]=" & id, connection)
         AdapterVaP = command.ExecuteReader
     End Sub
@@ -336,7 +315,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM VaP WHERE [SmlouvaVaP]=" & SmlouvaVaP, connection)
         AdapterVaP = command.ExecuteReader
     End Sub
@@ -344,7 +322,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         ' Finds buy-back rows transferred from the pawn contract in promenne.ZCisloSmlouvy.
         command = New SqlCeCommand("SELECT * FROM VaP WHERE [SmlouvaPrevodVaP]=@SmlouvaPrevodVaP", connection)
         command.Parameters.AddWithValue("@SmlouvaPrevodVaP", promenne.ZCisloSmlouvy)
@@ -358,7 +335,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("Update VaP Set StavVaP=@StavVaP, DatumPrevoduVaP=GETDATE() Where [ID-VaP]=" & promenne.vIdVaP, connection)
         command.Parameters.Add("@StavVaP", SqlDbType.NVarChar).Value = If(promenne.vStav, "")
         command.ExecuteNonQuery()
@@ -371,7 +347,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("SELECT * FROM Zastavarna WHERE [SmlouvaZastavarna]=" & SmlouvaZastavarny, connection)
         Adapterzastavarny = command.ExecuteReader
     End Sub
@@ -379,7 +354,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         ' On an empty table MAX returns NULL, so the item read below is DBNull.
         command = New SqlCeCommand("SELECT MAX([ID-Zastavarna]) as ID FROM Zastavarna ", connection)
         AdapterIdZastavarny = command.ExecuteReader
@@ -401,7 +375,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("Update Zastavarna Set DatumVyplaceniZastavarna=GETDATE(),StavZastavarna=@StavZastavarna,PoplatekZastavarna='" & Math.Round(promenne.ZCelkemPoplatk, 0).ToString(dc) & "',VracenoZastavarna='" & Math.Round(promenne.ZCelkemVyplaceni, 0).ToString(dc) & "' Where [ID-Zastavarna]=" & promenne.zIdZastavy, connection)
         command.Parameters.Add("@StavZastavarna", SqlDbType.NVarChar).Value = If(promenne.ZStav, "")
 
@@ -417,7 +390,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("Update Zastavarna Set DatumVyplaceniZastavarna=@DatumVyplaceniZastavarna,DatumProdlouzeni=@ZDatumProdlouzeni,ProdlouzeniZastavarna='" & promenne.ZPocetProdlouzeni & "',VIPZastavarna=@VIPZastavarna,DnuZastavarna='" & promenne.ZDnuProdlouzeni & "',StavZastavarna=@StavZastavarna,PoplatekZastavarna='" & Math.Round(promenne.ZCelkemPoplatk, 0).ToString(dc) & "',VracenoZastavarna='" & Math.Round(promenne.ZCelkemVyplaceni, 0).ToString(dc) & "' Where [ID-Zastavarna]=" & promenne.zIdZastavy, connection)
         With command
             .Parameters.Add("@VIPZastavarna", SqlDbType.NVarChar).Value = If(promenne.ZVip, "")
@@ -437,7 +409,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("Update Zastavarna Set DatumVyplaceniZastavarna=@DatumVyplaceniZastavarna,DatumProdlouzeni=@ZDatumProdlouzeni,ProdlouzeniZastavarna='" & promenne.ZPocetProdlouzeni & "',VIPZastavarna=@VIPZastavarna,DnuZastavarna='" & promenne.ZDnuUctovano & "',StavZastavarna=@StavZastavarna,ZastavenoZaZastavarna='" & Math.Round(promenne.ZCastkaZastaveni, 0).ToString(dc) & "',PoplatekZastavarna='" & Math.Round(promenne.ZCelkemPoplatk, 0).ToString(dc) & "',VracenoZastavarna='" & Math.Round(promenne.ZCelkemVyplaceni, 0).ToString(dc) & "' Where [ID-Zastavarna]=" & promenne.zIdZastavy, connection)
         With command
             .Parameters.Add("@VIPZastavarna", SqlDbType.NVarChar).Value = If(promenne.ZVip, "")
@@ -459,7 +430,6 @@ Public Class spojeni
         SpojeniCon(conStr1)
         connection = New SqlCeConnection(conStr1)
         connection.Open()
-        command = connection.CreateCommand
         command = New SqlCeCommand("INSERT INTO [Zastavarna] ([ID-Zastavarna],[DatumZastavyZastavarna],[DatumVyplaceniZastavarna],[PredmetZastavarna],[KodSkupinyZastavarna],[SerioveCisloZastavarna],[PrislusenstviZastavarna],[PoznamkaZastavarna],[Poznamka2Zastavarna],[KodAdresareZastavarna],[StavZastavarna],[ProdlouzeniZastavarna],[GramuZastavarna],[KcZaGramZastavarna],[RyzostZastavarna],[ZastavenoZaZastavarna],[PoplatekZastavarna],[VracenoZastavarna],[ProdejZastavarna],[DnuZastavarna],[VIPZastavarna],[SmlouvaZastavarna],[UctovalZastavrna],[PocetKovuZastavarna],[DatumProdlouzeni]) VALUES(@ID,@DatumZastavyZastavarna,@DatumVyplaceniZastavarna,@PredmetZastavarna,@KodSkupinyZastavarna,@SerioveCisloZastavarna,@PrislusenstviZastavarna,@PoznamkaZastavarna,@Poznamka2Zastavarna,@KodAdresareZastavarna,@StavZastavarna,@ProdlouzeniZastavarna,@GramuZastavarna,@KcZaGramZastavarna,@RyzostZastavarna,@ZastavenoZaZastavarna,@PoplatekZastavarna,@VracenoZastavarna,@ProdejZastavarna,@DnuZastavarna,@VIPZastavarna,@SmlouvaZastavarna,@UctovalZastavrna,@PocetKovuZastavarna,@DatumProdlouzeni)", connection)
         With command.Parameters
             .Add("@ID", SqlDbType.Int).Value = promenne.zIdZastavyNove
