@@ -117,6 +117,7 @@ Public Class MaintenanceTests
         import.Close()
         Assert.True(okno.Enabled)
     End Sub
+
     <Fact>
     Public Sub ImportAdresareBezIDDaKazdemuRadkuJineID()
         NovaDatabaze()

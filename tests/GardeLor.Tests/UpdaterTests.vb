@@ -75,6 +75,7 @@ Public Class UpdaterTests
         Assert.Equal({"/5/verze.txt"}, UpdateServer.Server.Pozadavky)
         Assert.Equal(File.ReadAllBytes(Kratky), File.ReadAllBytes(Path.Combine(Slozka, "GardeLor.exe")))
     End Sub
+
     <Fact>
     Public Sub NepovedeneStazeniNechaPuvodniGardeLor()
         ' A new version number but no GardeLor.exe on the server: one error, and the old GardeLor.exe stays.
