@@ -234,7 +234,7 @@ Partial Public Class Komise
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
             With dokument.DefaultPageSettings
                 pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
-                x1 = .Margins.Right + 20
+                x1 = .Margins.Left + 20
             End With
             x2 = x1 + 100 : x3 = x2 + 50 : x4 = x3 + 40 : x5 = x4 + 60 : x6 = x5 + 60
             x7 = x6 + 60 : x8 = x7 + 85 : x9 = x8 + 85 : x10 = x9 + 80 : x11 = x10 + 90

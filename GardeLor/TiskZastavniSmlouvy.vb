@@ -95,7 +95,7 @@ Public Class TiskZastavniSmlouvy
             TitleFont02 = New System.Drawing.Font("Arial", 10)  ' Font používaný pro tisk Tabulky
             TitleFont03 = New System.Drawing.Font("Arial", 8, FontStyle.Bold)
             'první tabulka zastavní
-            x1 = Me.PrintZastavniSmlouvy.DefaultPageSettings.Margins.Right     'vždy nastavit před každým intiDraw !!!
+            x1 = Me.PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left     'vždy nastavit před každým intiDraw !!!
             pageWidth = PrintZastavniSmlouvy.DefaultPageSettings.PaperSize.Width _
              - PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left _
               - PrintZastavniSmlouvy.DefaultPageSettings.Margins.Right
@@ -110,7 +110,7 @@ Public Class TiskZastavniSmlouvy
             x04 = x04 + 100
 
 
-            ' x1 starts from the right margin plus 20. With default 100 margins (hundredths of an
+            ' x1 starts from the left margin plus 20. With default 100 margins (hundredths of an
             ' inch) the columns fall at x1 = 120, x2 = 220, x3 = 270, x4 = 310, x5 = 370, x6 =
             ' 430, x7 = 490, x8 = 575, x9 = 660, x10 = 740, x11 = 830. PrintPage positions almost
             ' everything from these, so changing one step moves every column after it.
@@ -128,7 +128,7 @@ Public Class TiskZastavniSmlouvy
 
 
             'druhá tabulka zastavní
-            x1a = Me.PrintZastavniSmlouvy.DefaultPageSettings.Margins.Right     'vždy nastavit před každým intiDraw !!!
+            x1a = Me.PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left     'vždy nastavit před každým intiDraw !!!
             pageWidth = PrintZastavniSmlouvy.DefaultPageSettings.PaperSize.Width _
              - PrintZastavniSmlouvy.DefaultPageSettings.Margins.Left _
               - PrintZastavniSmlouvy.DefaultPageSettings.Margins.Right

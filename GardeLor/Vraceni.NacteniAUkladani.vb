@@ -83,7 +83,7 @@ Partial Public Class Vraceni
             TitleFont02 = New Font("Arial", 10)
             If TitleFont03 IsNot Nothing Then TitleFont03.Dispose()
             TitleFont03 = New Font("Arial", 8, FontStyle.Bold)
-            x1 = PrintDocument2.DefaultPageSettings.Margins.Right + 20
+            x1 = PrintDocument2.DefaultPageSettings.Margins.Left + 20
             x2 = x1 + 100
             x3 = x2 + 50
             x4 = x3 + 40

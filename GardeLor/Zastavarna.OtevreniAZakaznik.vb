@@ -427,7 +427,7 @@ Partial Public Class Zastavarna
         With doc.DefaultPageSettings
             pageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
             pageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
-            x1 = .Margins.Right + 20
+            x1 = .Margins.Left + 20
         End With
         x2 = x1 + 100
         x3 = x2 + 50
