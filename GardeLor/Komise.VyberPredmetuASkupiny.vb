@@ -413,11 +413,9 @@ Partial Public Class Komise
       delka = txPredmet.Text.Length
       If delka > 100 Then
          MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" & delka, "Upozornění")
-         Dim povolenadelka As Integer
-         povolenadelka = delka - 100
          ' This keeps the first 100 characters. For example, 130 characters drop the last 30.
          ' Setting Text raises TextChanged again, but at length 100 this branch does not repeat.
-         txPredmet.Text = txPredmet.Text.Substring(0, delka - povolenadelka)
+         txPredmet.Text = txPredmet.Text.Substring(0, 100)
       End If
 
    End Sub

@@ -227,7 +227,6 @@ Partial Public Class MaloobchodNaskladnit
             Dim delka As Integer
             Dim roz As String
             Dim pos As Integer
-            Dim odeber As Integer
             If CPredmet.Enabled = True Then
 
 
@@ -272,10 +271,9 @@ Partial Public Class MaloobchodNaskladnit
             delka = tPredmet.Text.Length
             If delka > 100 Then
                 MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" & delka, "Upozornění")
-                odeber = delka - 100
-                ' Keeps the first 100 characters. For example, 130 characters gives odeber = 30,
-                ' and the last 30 are dropped.
-                tPredmet.Text = tPredmet.Text.Substring(0, delka - odeber)
+                ' Keeps the first 100 characters. For example, of 130 characters the last 30 are
+                ' dropped.
+                tPredmet.Text = tPredmet.Text.Substring(0, 100)
 
             End If
 

@@ -219,11 +219,9 @@ Partial Public Class Zastavarna
         If PocetZnaku > 100 Then
             ' The character count is appended directly after the message text.
             MessageBox.Show("Maximální délka poznámky je 100 znaků váš text má" & PocetZnaku, "Upozornění")
-            Dim OdPoctuZnaku As Integer
-            OdPoctuZnaku = PocetZnaku - 100
-            ' Drops the last characters, so the first 100 are kept. For example, 130 characters
-            ' gives OdPoctuZnaku = 30 and keeps characters 0 to 99.
-            txPredmet.Text = (txPredmet.Text.Substring(0, PocetZnaku - OdPoctuZnaku))
+            ' Drops the last characters, so the first 100 are kept. For example, of 130 characters
+            ' it keeps characters 0 to 99.
+            txPredmet.Text = txPredmet.Text.Substring(0, 100)
         End If
     End Sub
 #End Region
