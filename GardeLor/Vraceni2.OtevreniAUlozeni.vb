@@ -202,7 +202,7 @@ Partial Public Class Vraceni2
 
     Public Sub PokladnaZauctovani2()
         NacisNastaveniPokladny()
-        If NastaveniPokladnyChybi Then Exit Sub
+        If PokladnaNastaveniChybi Then Exit Sub
         ZapsatPromenePokladna()
         ZapsatPromenneNastaveni()
     End Sub

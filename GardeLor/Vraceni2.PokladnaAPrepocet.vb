@@ -70,16 +70,17 @@ Partial Public Class Vraceni2
     ''' </summary>
     Public Sub PokladnaZauctovaniZtraty()
         NacisNastaveniPokladnyZtraty()
-        If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value OrElse NastaveniBindingSource.Current("OPrijmovyNastaveni") Is DBNull.Value Then Exit Sub
-        If NastaveniBindingSource.Current("OPrijmovyNastaveni") <= 0 Then Exit Sub
+        If PokladnaNastaveniChybi Then Exit Sub
         NacteniPromenneZtraty()
         ZapsatPromenePokladnaZtraty()
         ZapsatPromenneNastaveniZtraty()
         UlozitVseZtraty()
     End Sub
     Public Sub NacisNastaveniPokladnyZtraty()
+        PokladnaNastaveniChybi = False
         If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
+            PokladnaNastaveniChybi = True
             ' Close does not leave this method; the checks below still run, and the caller
             ' skips the posting when a setting is missing.
             Me.Close()
@@ -89,11 +90,13 @@ Partial Public Class Vraceni2
 
         If NastaveniBindingSource.Current("OPrijmovyNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
+            PokladnaNastaveniChybi = True
             Me.Close()
         Else
             ' A document number of zero or less counts as not set.
             If NastaveniBindingSource.Current("OPrijmovyNastaveni") <= 0 Then
                 MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
+                PokladnaNastaveniChybi = True
                 Me.Close()
             Else
                 CisloPDPokladna = NastaveniBindingSource.Current("OPrijmovyNastaveni")

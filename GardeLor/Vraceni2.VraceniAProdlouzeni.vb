@@ -400,7 +400,7 @@ Partial Public Class Vraceni2
         KontrolaStavUkonci()
         NacteniPromenneSouctuProdlAuto()
         PokladnaZauctovani()
-        If NastaveniPokladnyChybi Then Exit Sub
+        If PokladnaNastaveniChybi Then Exit Sub
 
         If ChProdlouzeni.Checked = True Then
             If chPoplatekZaplacen.Checked = True Then
@@ -495,7 +495,7 @@ Partial Public Class Vraceni2
         Else
 
             NacisNastaveniPokladny()
-            If NastaveniPokladnyChybi Then Exit Sub
+            If PokladnaNastaveniChybi Then Exit Sub
             ZapsatPromenePokladna()
             ZapsatPromenneNastaveni()
             UlozitVse()
@@ -507,18 +507,18 @@ Partial Public Class Vraceni2
         End If
     End Sub
 
-    Private NastaveniPokladnyChybi As Boolean
+    Private PokladnaNastaveniChybi As Boolean
 
     ''' <summary>
     ''' A cash posting needs a stored cash balance and a receipt number greater than 0. When one
-    ''' is missing, the form is closed and NastaveniPokladnyChybi tells the callers to skip the
+    ''' is missing, the form is closed and PokladnaNastaveniChybi tells the callers to skip the
     ''' posting.
     ''' </summary>
     Sub NacisNastaveniPokladny()
-        NastaveniPokladnyChybi = False
+        PokladnaNastaveniChybi = False
         If NastaveniBindingSource.Current("ONaPokladne") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
-            NastaveniPokladnyChybi = True
+            PokladnaNastaveniChybi = True
             Close()
             Exit Sub
         Else
@@ -527,13 +527,13 @@ Partial Public Class Vraceni2
 
         If NastaveniBindingSource.Current("OPrijmovyNastaveni") Is DBNull.Value Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
-            NastaveniPokladnyChybi = True
+            PokladnaNastaveniChybi = True
             Close()
             Exit Sub
         Else
             If NastaveniBindingSource.Current("OPrijmovyNastaveni") <= 0 Then
                 MessageBox.Show("Nejprve v nastavení musí admin zadat číslo pokladního dokladu.", "Upozornění")
-                NastaveniPokladnyChybi = True
+                PokladnaNastaveniChybi = True
                 Close()
                 Exit Sub
             Else
