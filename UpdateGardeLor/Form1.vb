@@ -19,7 +19,7 @@ Public Class Form1
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Timer1.Stop()
         Try
-            Dim adresaVerze As String = "http://updates.example/5/verze.txt"
+            Dim adresaVerze As String = "https://updates.example/5/verze.txt"
             Dim verzeNaServeru As String
             Using wclient As WebClient = New WebClient, stream2 As StreamReader = New StreamReader(wclient.OpenRead(adresaVerze))
                 verzeNaServeru = stream2.ReadToEnd
@@ -36,7 +36,7 @@ Public Class Form1
                 Try
                     Using WebClient2 As New System.Net.WebClient
                         If Not System.IO.File.Exists(SouborMain) Then
-                            WebClient2.DownloadFile("http://updates.example/5/GardeLor.exe", SouborMain)
+                            WebClient2.DownloadFile("https://updates.example/5/GardeLor.exe", SouborMain)
                         End If
                     End Using
                 Catch

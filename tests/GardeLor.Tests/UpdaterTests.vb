@@ -1,6 +1,8 @@
 ' The updater (UpdateGardeLor Form1: Aktualizovat, Timer1) against the update server stand-in.
 Imports System.IO
 Imports System.Net
+Imports System.Net.Security
+Imports System.Security.Cryptography.X509Certificates
 
 Public Class UpdaterTests
     Private ReadOnly Bin As String = AppDomain.CurrentDomain.BaseDirectory
@@ -14,14 +16,22 @@ Public Class UpdaterTests
         File.WriteAllText(Path.Combine(server, "verze.txt"), verze)
         If naServeru IsNot Nothing Then File.Copy(naServeru, Path.Combine(server, "GardeLor.exe"))
         File.Copy(mistni, Path.Combine(Slozka, "GardeLor.exe"))
+        ' The stand-in's certificate for updates.example, made as the README shows.
+        Spust("req -x509 -newkey rsa:2048 -nodes -keyout k.pem -out c.pem -days 2 -subj /CN=updates.example -addext subjectAltName=DNS:updates.example", server)
+        Spust("pkcs12 -export -in c.pem -inkey k.pem -out server.pfx -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1", server)
+        Dim cert As New X509Certificate2(Path.Combine(server, "c.pem"))
         Dim volny As New Sockets.TcpListener(IPAddress.Loopback, 0)
         volny.Start()
         Dim port = CType(volny.LocalEndpoint, IPEndPoint).Port
         volny.Stop()
         UpdateServer.Server.Pozadavky.Clear()
-        Dim sluzba = UpdateServer.Server.Spustit(server, port)
+        Dim sluzba = UpdateServer.Server.Spustit(server, port, Path.Combine(server, "server.pfx"))
         Dim proxy = WebRequest.DefaultWebProxy, adresar = Environment.CurrentDirectory
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
+        ' As if the system trusted the stand-in's certificate: that one only, with no fault but its unknown issuer.
+        ServicePointManager.ServerCertificateValidationCallback =
+            Function(o, c, retez, chyby) chyby = SslPolicyErrors.RemoteCertificateChainErrors AndAlso c.GetCertHashString() = cert.GetCertHashString() AndAlso
+                retez.ChainStatus.All(Function(s) s.Status = X509ChainStatusFlags.UntrustedRoot)
         Environment.CurrentDirectory = Slozka
         Zpravy.Clear()
         ZavirejDialogy()
@@ -38,9 +48,16 @@ Public Class UpdaterTests
         Finally
             Environment.CurrentDirectory = adresar
             WebRequest.DefaultWebProxy = proxy
+            ServicePointManager.ServerCertificateValidationCallback = Nothing
             sluzba.Stop()
         End Try
         Assert.Equal(chyb, Zpravy.Count)
+    End Sub
+
+    Private Sub Spust(argumenty As String, slozka As String)
+        Dim p = Process.Start(New ProcessStartInfo("openssl", argumenty) With {.WorkingDirectory = slozka, .UseShellExecute = False, .RedirectStandardError = True})
+        p.StandardError.ReadToEnd()
+        p.WaitForExit()
     End Sub
 
     <Fact>
@@ -72,7 +89,7 @@ Public Class UpdaterTests
     <Fact>
     Public Sub StejnaVerzeSeNestahuje()
         Aktualizuj(FileVersionInfo.GetVersionInfo(Kratky).FileVersion, Kratky, Path.Combine(Bin, "GardeLor.exe"))
-        Assert.Equal({"/5/verze.txt"}, UpdateServer.Server.Pozadavky)
+        Assert.Equal({"https://updates.example/5/verze.txt"}, UpdateServer.Server.Pozadavky)
         Assert.Equal(File.ReadAllBytes(Kratky), File.ReadAllBytes(Path.Combine(Slozka, "GardeLor.exe")))
     End Sub
 
