@@ -141,6 +141,7 @@ Public Class Opravy
     End Sub
 
     Private Sub tlUlozit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlUlozit.Click
+        If Zastavarna2BindingSource.Count = 0 Then Exit Sub
         ' Order matters. OvereniUctuje resets textZmeny, so it must run before OveritZmeny. The
         ' note must be written into the row before the update sends it.
         OvereniUctuje()
@@ -248,6 +249,7 @@ Public Class Opravy
     End Sub
 
     Private Sub tlUlozVaP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlUlozVaP.Click
+        If VaP2BindingSource.Count = 0 Then Exit Sub
         OvereniUctuje()
         OveritZmenyVaP()
         ZapsatPoznamkuVaP()
@@ -341,6 +343,7 @@ Public Class Opravy
         End If
     End Sub
     Private Sub tlUlozKomise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlUlozKomise.Click
+        If Komise2BindingSource.Count = 0 Then Exit Sub
         OvereniUctuje()
         OveritZmenyKom()
         ZapsatPoznamkuKom()

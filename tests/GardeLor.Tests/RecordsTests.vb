@@ -99,6 +99,19 @@ Public Class RecordsTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub UlozeniOpravyBezRadku()
+        NovaDatabaze()
+        Dim f As New Opravy
+        f.Show()
+        ' Saving before any search, with no row, does nothing.
+        For Each ulozit In {"tlUlozit_Click", "tlUlozVaP_Click", "tlUlozKomise_Click"}
+            Klik(f, ulozit)
+        Next
+        Assert.True(f.Visible)
+        f.Close()
+    End Sub
+
     Private Shared Sub TestovaciTiskarna()
         Dim skryte = BindingFlags.Static Or BindingFlags.NonPublic
         Dim sluzba = GetType(PrintDocument).Assembly.GetType("System.Drawing.Printing.PrintingServicesUnix")
