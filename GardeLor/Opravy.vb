@@ -91,22 +91,22 @@ Public Class Opravy
         ' away, so the Aktualni values are the stored ones. Each field that differs gets the typed
         ' value back, and the stored value goes into the note.
         Dim PuvodniStav, PuvodniPoplatek, PuvodniVraceno, PuvodniDatumVyplaceni, PuvodniDatumZastaveni As String
-        PuvodniStav = Zastavarna2BindingSource.Current("StavZastavarna")
-        PuvodniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna")
-        PuvodniVraceno = Zastavarna2BindingSource.Current("VracenoZastavarna")
-        PuvodniDatumVyplaceni = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna")
-        PuvodniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna")
+        PuvodniStav = Zastavarna2BindingSource.Current("StavZastavarna") & ""
+        PuvodniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna") & ""
+        PuvodniVraceno = Zastavarna2BindingSource.Current("VracenoZastavarna") & ""
+        PuvodniDatumVyplaceni = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") & ""
+        PuvodniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna") & ""
         ' After the reload, Current must point to the same record, or the typed values land on
         ' another row.
         Dim pozice As Integer = Zastavarna2BindingSource.Position
         NahratZastavu()
         Zastavarna2BindingSource.Position = pozice
         Dim AktualniStav, AktualniPoplatek, AktualniVraceno, AktualniDatumVyplaceni, AktualniDatumZastaveni As String
-        AktualniStav = Zastavarna2BindingSource.Current("StavZastavarna")
-        AktualniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna")
-        AktualniVraceno = Zastavarna2BindingSource.Current("VracenoZastavarna")
-        AktualniDatumVyplaceni = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna")
-        AktualniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna")
+        AktualniStav = Zastavarna2BindingSource.Current("StavZastavarna") & ""
+        AktualniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna") & ""
+        AktualniVraceno = Zastavarna2BindingSource.Current("VracenoZastavarna") & ""
+        AktualniDatumVyplaceni = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") & ""
+        AktualniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna") & ""
 
         If AktualniStav = PuvodniStav Then
         Else
@@ -203,20 +203,20 @@ Public Class Opravy
     Public Sub OveritZmenyVaP()
         ' Same steps as OveritZmeny, for the V a P tab.
         Dim PuvodniStav, PuvodniRabat, PuvodniProdej, PuvodniNakup As String
-        PuvodniStav = VaP2BindingSource.Current("StavVaP")
-        PuvodniRabat = VaP2BindingSource.Current("RabatVaP")
-        PuvodniProdej = VaP2BindingSource.Current("ProdejVaP")
-        PuvodniNakup = VaP2BindingSource.Current("NakupVaP")
+        PuvodniStav = VaP2BindingSource.Current("StavVaP") & ""
+        PuvodniRabat = VaP2BindingSource.Current("RabatVaP") & ""
+        PuvodniProdej = VaP2BindingSource.Current("ProdejVaP") & ""
+        PuvodniNakup = VaP2BindingSource.Current("NakupVaP") & ""
 
         Dim pozice As Integer = VaP2BindingSource.Position
         NahratVaP()
         VaP2BindingSource.Position = pozice
 
         Dim AktualniStav, AktualniRabat, AktualniProdej, AktualniNakup As String
-        AktualniStav = VaP2BindingSource.Current("StavVaP")
-        AktualniRabat = VaP2BindingSource.Current("RabatVaP")
-        AktualniProdej = VaP2BindingSource.Current("ProdejVaP")
-        AktualniNakup = VaP2BindingSource.Current("NakupVaP")
+        AktualniStav = VaP2BindingSource.Current("StavVaP") & ""
+        AktualniRabat = VaP2BindingSource.Current("RabatVaP") & ""
+        AktualniProdej = VaP2BindingSource.Current("ProdejVaP") & ""
+        AktualniNakup = VaP2BindingSource.Current("NakupVaP") & ""
         If AktualniStav = PuvodniStav Then
         Else
             VaP2BindingSource.Current("StavVaP") = PuvodniStav
@@ -313,17 +313,17 @@ Public Class Opravy
     Public Sub OveritZmenyKom()
         ' Only state, discount and sale price are carried over the reload and noted.
         Dim PuvodniStav, PuvodniRabat, PuvodniProdej As String
-        PuvodniStav = Komise2BindingSource.Current("StavKomise")
-        PuvodniRabat = Komise2BindingSource.Current("RabatKomise")
-        PuvodniProdej = Komise2BindingSource.Current("ProdejKomise")
+        PuvodniStav = Komise2BindingSource.Current("StavKomise") & ""
+        PuvodniRabat = Komise2BindingSource.Current("RabatKomise") & ""
+        PuvodniProdej = Komise2BindingSource.Current("ProdejKomise") & ""
 
         Dim pozice As Integer = Komise2BindingSource.Position
         NahratKomise()
         Komise2BindingSource.Position = pozice
         Dim AktualniStav, AktualniRabat, AktualniProdej As String
-        AktualniStav = Komise2BindingSource.Current("StavKomise")
-        AktualniRabat = Komise2BindingSource.Current("RabatKomise")
-        AktualniProdej = Komise2BindingSource.Current("ProdejKomise")
+        AktualniStav = Komise2BindingSource.Current("StavKomise") & ""
+        AktualniRabat = Komise2BindingSource.Current("RabatKomise") & ""
+        AktualniProdej = Komise2BindingSource.Current("ProdejKomise") & ""
         If AktualniStav = PuvodniStav Then
         Else
             Komise2BindingSource.Current("StavKomise") = PuvodniStav

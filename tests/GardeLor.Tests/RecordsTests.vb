@@ -112,6 +112,25 @@ Public Class RecordsTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub OpravaSPrazdnymiHodnotami()
+        NovaDatabaze()
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, StavZastavarna, PoplatekZastavarna, VracenoZastavarna, DatumZastavyZastavarna) VALUES (1, '10000001', 'Aktivní', 100, 1100, '2024-01-01')")
+        Sql("INSERT INTO VaP ([ID-VaP], SmlouvaVaP, DokladVaP, StavVaP, NakupVaP, ProdejVaP) VALUES (1, '20000001', '1', 'Skladem', 1200, 1800)")
+        Sql("INSERT INTO Komise ([ID-Komise], SmlouvaKomise, DokladKomise, StavKomise, ProdejKomise) VALUES (1, '30000001', '1', 'Skladem', 1800)")
+        Dim f As New Opravy
+        f.Show()
+        ' A pledge not yet paid out and items without a discount: the empty values pass the save.
+        For Each karta In {({"tlOk_Click", "Zastavarna", "VracenoZastavarna", "tlUlozit_Click"}), ({"tlOkVaP_Click", "VaP", "ProdejVaP", "tlUlozVaP_Click"}), ({"tlOkKomise_Click", "Komise", "ProdejKomise", "tlUlozKomise_Click"})}
+            Klik(f, karta(0))
+            Dim radky As BindingSource = Prvek(f, karta(1) & "2BindingSource")
+            radky.Current(karta(2)) = 2000
+            Klik(f, karta(3))
+            Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM " & karta(1) & " WHERE " & karta(2) & " = 2000")))
+        Next
+        f.Close()
+    End Sub
+
     Private Shared Sub TestovaciTiskarna()
         Dim skryte = BindingFlags.Static Or BindingFlags.NonPublic
         Dim sluzba = GetType(PrintDocument).Assembly.GetType("System.Drawing.Printing.PrintingServicesUnix")
