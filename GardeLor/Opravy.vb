@@ -115,22 +115,22 @@ Public Class Opravy
         End If
         If AktualniPoplatek = PuvodniPoplatek Then
         Else
-            Zastavarna2BindingSource.Current("PoplatekZastavarna") = PuvodniPoplatek
+            Zastavarna2BindingSource.Current("PoplatekZastavarna") = IIf(PuvodniPoplatek = "", DBNull.Value, PuvodniPoplatek)
             textZmeny = textZmeny + ", Oprava poplatku: " & AktualniPoplatek
         End If
         If AktualniVraceno = PuvodniVraceno Then
         Else
-            Zastavarna2BindingSource.Current("VracenoZastavarna") = PuvodniVraceno
+            Zastavarna2BindingSource.Current("VracenoZastavarna") = IIf(PuvodniVraceno = "", DBNull.Value, PuvodniVraceno)
             textZmeny = textZmeny + ", Oprava vraceno: " & AktualniVraceno
         End If
         If AktualniDatumVyplaceni = PuvodniDatumVyplaceni Then
         Else
-            Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") = PuvodniDatumVyplaceni
+            Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") = IIf(PuvodniDatumVyplaceni = "", DBNull.Value, PuvodniDatumVyplaceni)
             textZmeny = textZmeny + ", Oprava vyplaceni: " & AktualniDatumVyplaceni
         End If
         If AktualniDatumZastaveni = PuvodniDatumZastaveni Then
         Else
-            Zastavarna2BindingSource.Current("DatumZastavyZastavarna") = PuvodniDatumZastaveni
+            Zastavarna2BindingSource.Current("DatumZastavyZastavarna") = IIf(PuvodniDatumZastaveni = "", DBNull.Value, PuvodniDatumZastaveni)
             textZmeny = textZmeny + ", Oprava zastaveno: " & AktualniDatumZastaveni
         End If
     End Sub
@@ -224,18 +224,18 @@ Public Class Opravy
         End If
         If AktualniRabat = PuvodniRabat Then
         Else
-            VaP2BindingSource.Current("RabatVaP") = PuvodniRabat
+            VaP2BindingSource.Current("RabatVaP") = IIf(PuvodniRabat = "", DBNull.Value, PuvodniRabat)
             textZmeny = textZmeny + ", Oprava rabatu: " & AktualniRabat
         End If
         If AktualniProdej = PuvodniProdej Then
         Else
-            VaP2BindingSource.Current("ProdejVaP") = PuvodniProdej
+            VaP2BindingSource.Current("ProdejVaP") = IIf(PuvodniProdej = "", DBNull.Value, PuvodniProdej)
             textZmeny = textZmeny + ", Oprava prodeje: " & AktualniProdej
         End If
         ' A changed purchase price is kept but not added to the note.
         If AktualniNakup = PuvodniNakup Then
         Else
-            VaP2BindingSource.Current("NakupVaP") = PuvodniNakup
+            VaP2BindingSource.Current("NakupVaP") = IIf(PuvodniNakup = "", DBNull.Value, PuvodniNakup)
 
         End If
     End Sub
@@ -332,13 +332,13 @@ Public Class Opravy
 
         If AktualniRabat = PuvodniRabat Then
         Else
-            Komise2BindingSource.Current("RabatKomise") = PuvodniRabat
+            Komise2BindingSource.Current("RabatKomise") = IIf(PuvodniRabat = "", DBNull.Value, PuvodniRabat)
             textZmeny = textZmeny + ", Oprava rabatu: " & AktualniRabat
         End If
 
         If AktualniProdej = PuvodniProdej Then
         Else
-            Komise2BindingSource.Current("ProdejKomise") = PuvodniProdej
+            Komise2BindingSource.Current("ProdejKomise") = IIf(PuvodniProdej = "", DBNull.Value, PuvodniProdej)
             textZmeny = textZmeny + ", Oprava prodeje: " & AktualniProdej
         End If
     End Sub

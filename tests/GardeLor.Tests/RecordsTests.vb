@@ -127,6 +127,10 @@ Public Class RecordsTests
             radky.Current(karta(2)) = 2000
             Klik(f, karta(3))
             Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM " & karta(1) & " WHERE " & karta(2) & " = 2000")))
+            ' A value emptied in the grid is stored empty.
+            radky.Current(karta(2)) = DBNull.Value
+            Klik(f, karta(3))
+            Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM " & karta(1) & " WHERE " & karta(2) & " IS NULL")))
         Next
         f.Close()
     End Sub
