@@ -98,9 +98,9 @@ Public Class Opravy
         PuvodniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna") & ""
         ' After the reload, Current must point to the same record, or the typed values land on
         ' another row.
-        Dim pozice As Integer = Zastavarna2BindingSource.Position
+        Dim zaznam = Zastavarna2BindingSource.Current("ID-Zastavarna")
         NahratZastavu()
-        Zastavarna2BindingSource.Position = pozice
+        Zastavarna2BindingSource.Position = Zastavarna2BindingSource.Find("ID-Zastavarna", zaznam)
         Dim AktualniStav, AktualniPoplatek, AktualniVraceno, AktualniDatumVyplaceni, AktualniDatumZastaveni As String
         AktualniStav = Zastavarna2BindingSource.Current("StavZastavarna") & ""
         AktualniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna") & ""
@@ -208,9 +208,9 @@ Public Class Opravy
         PuvodniProdej = VaP2BindingSource.Current("ProdejVaP") & ""
         PuvodniNakup = VaP2BindingSource.Current("NakupVaP") & ""
 
-        Dim pozice As Integer = VaP2BindingSource.Position
+        Dim zaznam = VaP2BindingSource.Current("ID-VaP")
         NahratVaP()
-        VaP2BindingSource.Position = pozice
+        VaP2BindingSource.Position = VaP2BindingSource.Find("ID-VaP", zaznam)
 
         Dim AktualniStav, AktualniRabat, AktualniProdej, AktualniNakup As String
         AktualniStav = VaP2BindingSource.Current("StavVaP") & ""
@@ -317,9 +317,9 @@ Public Class Opravy
         PuvodniRabat = Komise2BindingSource.Current("RabatKomise") & ""
         PuvodniProdej = Komise2BindingSource.Current("ProdejKomise") & ""
 
-        Dim pozice As Integer = Komise2BindingSource.Position
+        Dim zaznam = Komise2BindingSource.Current("ID-Komise")
         NahratKomise()
-        Komise2BindingSource.Position = pozice
+        Komise2BindingSource.Position = Komise2BindingSource.Find("ID-Komise", zaznam)
         Dim AktualniStav, AktualniRabat, AktualniProdej As String
         AktualniStav = Komise2BindingSource.Current("StavKomise") & ""
         AktualniRabat = Komise2BindingSource.Current("RabatKomise") & ""

@@ -95,6 +95,35 @@ Public Class RecordsTests
             radky.Current(karta(2)) = 2000
             Klik(f, karta(3))
             Assert.Equal(upraveny.ToString, Sql("SELECT group_concat([ID-" & karta(1) & "]) FROM " & karta(1) & " WHERE " & karta(2) & " = 2000").ToString)
+            Assert.Equal(upraveny.ToString, Sql("SELECT group_concat([ID-" & karta(1) & "]) FROM " & karta(1) & " WHERE Poznamka2" & karta(1) & " LIKE 'Zmenu provedl:%'").ToString)
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OpravaRadkuVSerazeneMrizce()
+        NovaDatabaze()
+        For Each id In {"1", "2", "3"}
+            Sql("INSERT INTO Zastavarna ([ID-Zastavarna], SmlouvaZastavarna, StavZastavarna, PoplatekZastavarna, VracenoZastavarna, DatumZastavyZastavarna, DatumVyplaceniZastavarna) VALUES (" & id & ", '10000001', 'Aktivní', 100, 1" & id & "00, '2024-01-01', '2024-01-15')")
+            Sql("INSERT INTO VaP ([ID-VaP], SmlouvaVaP, DokladVaP, StavVaP, NakupVaP, RabatVaP, ProdejVaP) VALUES (" & id & ", '20000001', '" & id & "', 'Skladem', 1200, 600, 1" & id & "00)")
+            Sql("INSERT INTO Komise ([ID-Komise], SmlouvaKomise, DokladKomise, StavKomise, RabatKomise, ProdejKomise) VALUES (" & id & ", '30000001', '" & id & "', 'Skladem', 600, 1" & id & "00)")
+        Next
+        Dim f As New Opravy
+        f.Show()
+        ' Each tab: sort the grid by a column, correct the lowest value so the row moves to the end,
+        ' go on to another row and back to the corrected one, save; the correction stays on that record.
+        For Each karta In {({"tlOk_Click", "Zastavarna", "VracenoZastavarna", "tlUlozit_Click"}), ({"tlOkVaP_Click", "VaP", "ProdejVaP", "tlUlozVaP_Click"}), ({"tlOkKomise_Click", "Komise", "ProdejKomise", "tlUlozKomise_Click"})}
+            Klik(f, karta(0))
+            Dim mrizka As DataGridView = Prvek(f, karta(1) & "2DataGridView")
+            mrizka.Sort(mrizka.Columns(karta(2)), ComponentModel.ListSortDirection.Ascending)
+            Dim radky As BindingSource = Prvek(f, karta(1) & "2BindingSource")
+            radky.Position = 0
+            Dim upraveny = radky.Current("ID-" & karta(1))
+            radky.Current(karta(2)) = 2000
+            radky.Position = 1
+            radky.Position = radky.Find("ID-" & karta(1), upraveny)
+            Klik(f, karta(3))
+            Assert.Equal(upraveny.ToString, Sql("SELECT group_concat([ID-" & karta(1) & "]) FROM " & karta(1) & " WHERE " & karta(2) & " = 2000").ToString)
         Next
         f.Close()
     End Sub
