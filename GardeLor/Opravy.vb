@@ -91,22 +91,22 @@ Public Class Opravy
         ' away, so the Aktualni values are the stored ones. Each field that differs gets the typed
         ' value back, and the stored value goes into the note.
         Dim PuvodniStav, PuvodniPoplatek, PuvodniVraceno, PuvodniDatumVyplaceni, PuvodniDatumZastaveni As String
-        PuvodniStav = Zastavarna2BindingSource.Current("StavZastavarna")
-        PuvodniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna")
-        PuvodniVraceno = Zastavarna2BindingSource.Current("VracenoZastavarna")
-        PuvodniDatumVyplaceni = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna")
-        PuvodniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna")
+        PuvodniStav = Zastavarna2BindingSource.Current("StavZastavarna") & ""
+        PuvodniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna") & ""
+        PuvodniVraceno = Zastavarna2BindingSource.Current("VracenoZastavarna") & ""
+        PuvodniDatumVyplaceni = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") & ""
+        PuvodniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna") & ""
         ' After the reload, Current must point to the same record, or the typed values land on
         ' another row.
-        Dim pozice As Integer = Zastavarna2BindingSource.Position
+        Dim zaznam = Zastavarna2BindingSource.Current("ID-Zastavarna")
         NahratZastavu()
-        Zastavarna2BindingSource.Position = pozice
+        Zastavarna2BindingSource.Position = Zastavarna2BindingSource.Find("ID-Zastavarna", zaznam)
         Dim AktualniStav, AktualniPoplatek, AktualniVraceno, AktualniDatumVyplaceni, AktualniDatumZastaveni As String
-        AktualniStav = Zastavarna2BindingSource.Current("StavZastavarna")
-        AktualniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna")
-        AktualniVraceno = Zastavarna2BindingSource.Current("VracenoZastavarna")
-        AktualniDatumVyplaceni = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna")
-        AktualniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna")
+        AktualniStav = Zastavarna2BindingSource.Current("StavZastavarna") & ""
+        AktualniPoplatek = Zastavarna2BindingSource.Current("PoplatekZastavarna") & ""
+        AktualniVraceno = Zastavarna2BindingSource.Current("VracenoZastavarna") & ""
+        AktualniDatumVyplaceni = Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") & ""
+        AktualniDatumZastaveni = Zastavarna2BindingSource.Current("DatumZastavyZastavarna") & ""
 
         If AktualniStav = PuvodniStav Then
         Else
@@ -115,22 +115,22 @@ Public Class Opravy
         End If
         If AktualniPoplatek = PuvodniPoplatek Then
         Else
-            Zastavarna2BindingSource.Current("PoplatekZastavarna") = PuvodniPoplatek
+            Zastavarna2BindingSource.Current("PoplatekZastavarna") = IIf(PuvodniPoplatek = "", DBNull.Value, PuvodniPoplatek)
             textZmeny = textZmeny + ", Oprava poplatku: " & AktualniPoplatek
         End If
         If AktualniVraceno = PuvodniVraceno Then
         Else
-            Zastavarna2BindingSource.Current("VracenoZastavarna") = PuvodniVraceno
+            Zastavarna2BindingSource.Current("VracenoZastavarna") = IIf(PuvodniVraceno = "", DBNull.Value, PuvodniVraceno)
             textZmeny = textZmeny + ", Oprava vraceno: " & AktualniVraceno
         End If
         If AktualniDatumVyplaceni = PuvodniDatumVyplaceni Then
         Else
-            Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") = PuvodniDatumVyplaceni
+            Zastavarna2BindingSource.Current("DatumVyplaceniZastavarna") = IIf(PuvodniDatumVyplaceni = "", DBNull.Value, PuvodniDatumVyplaceni)
             textZmeny = textZmeny + ", Oprava vyplaceni: " & AktualniDatumVyplaceni
         End If
         If AktualniDatumZastaveni = PuvodniDatumZastaveni Then
         Else
-            Zastavarna2BindingSource.Current("DatumZastavyZastavarna") = PuvodniDatumZastaveni
+            Zastavarna2BindingSource.Current("DatumZastavyZastavarna") = IIf(PuvodniDatumZastaveni = "", DBNull.Value, PuvodniDatumZastaveni)
             textZmeny = textZmeny + ", Oprava zastaveno: " & AktualniDatumZastaveni
         End If
     End Sub
@@ -141,6 +141,7 @@ Public Class Opravy
     End Sub
 
     Private Sub tlUlozit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlUlozit.Click
+        If Zastavarna2BindingSource.Count = 0 Then Exit Sub
         ' Order matters. OvereniUctuje resets textZmeny, so it must run before OveritZmeny. The
         ' note must be written into the row before the update sends it.
         OvereniUctuje()
@@ -202,20 +203,20 @@ Public Class Opravy
     Public Sub OveritZmenyVaP()
         ' Same steps as OveritZmeny, for the V a P tab.
         Dim PuvodniStav, PuvodniRabat, PuvodniProdej, PuvodniNakup As String
-        PuvodniStav = VaP2BindingSource.Current("StavVaP")
-        PuvodniRabat = VaP2BindingSource.Current("RabatVaP")
-        PuvodniProdej = VaP2BindingSource.Current("ProdejVaP")
-        PuvodniNakup = VaP2BindingSource.Current("NakupVaP")
+        PuvodniStav = VaP2BindingSource.Current("StavVaP") & ""
+        PuvodniRabat = VaP2BindingSource.Current("RabatVaP") & ""
+        PuvodniProdej = VaP2BindingSource.Current("ProdejVaP") & ""
+        PuvodniNakup = VaP2BindingSource.Current("NakupVaP") & ""
 
-        Dim pozice As Integer = VaP2BindingSource.Position
+        Dim zaznam = VaP2BindingSource.Current("ID-VaP")
         NahratVaP()
-        VaP2BindingSource.Position = pozice
+        VaP2BindingSource.Position = VaP2BindingSource.Find("ID-VaP", zaznam)
 
         Dim AktualniStav, AktualniRabat, AktualniProdej, AktualniNakup As String
-        AktualniStav = VaP2BindingSource.Current("StavVaP")
-        AktualniRabat = VaP2BindingSource.Current("RabatVaP")
-        AktualniProdej = VaP2BindingSource.Current("ProdejVaP")
-        AktualniNakup = VaP2BindingSource.Current("NakupVaP")
+        AktualniStav = VaP2BindingSource.Current("StavVaP") & ""
+        AktualniRabat = VaP2BindingSource.Current("RabatVaP") & ""
+        AktualniProdej = VaP2BindingSource.Current("ProdejVaP") & ""
+        AktualniNakup = VaP2BindingSource.Current("NakupVaP") & ""
         If AktualniStav = PuvodniStav Then
         Else
             VaP2BindingSource.Current("StavVaP") = PuvodniStav
@@ -223,18 +224,18 @@ Public Class Opravy
         End If
         If AktualniRabat = PuvodniRabat Then
         Else
-            VaP2BindingSource.Current("RabatVaP") = PuvodniRabat
+            VaP2BindingSource.Current("RabatVaP") = IIf(PuvodniRabat = "", DBNull.Value, PuvodniRabat)
             textZmeny = textZmeny + ", Oprava rabatu: " & AktualniRabat
         End If
         If AktualniProdej = PuvodniProdej Then
         Else
-            VaP2BindingSource.Current("ProdejVaP") = PuvodniProdej
+            VaP2BindingSource.Current("ProdejVaP") = IIf(PuvodniProdej = "", DBNull.Value, PuvodniProdej)
             textZmeny = textZmeny + ", Oprava prodeje: " & AktualniProdej
         End If
         ' A changed purchase price is kept but not added to the note.
         If AktualniNakup = PuvodniNakup Then
         Else
-            VaP2BindingSource.Current("NakupVaP") = PuvodniNakup
+            VaP2BindingSource.Current("NakupVaP") = IIf(PuvodniNakup = "", DBNull.Value, PuvodniNakup)
 
         End If
     End Sub
@@ -248,6 +249,7 @@ Public Class Opravy
     End Sub
 
     Private Sub tlUlozVaP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlUlozVaP.Click
+        If VaP2BindingSource.Count = 0 Then Exit Sub
         OvereniUctuje()
         OveritZmenyVaP()
         ZapsatPoznamkuVaP()
@@ -311,17 +313,17 @@ Public Class Opravy
     Public Sub OveritZmenyKom()
         ' Only state, discount and sale price are carried over the reload and noted.
         Dim PuvodniStav, PuvodniRabat, PuvodniProdej As String
-        PuvodniStav = Komise2BindingSource.Current("StavKomise")
-        PuvodniRabat = Komise2BindingSource.Current("RabatKomise")
-        PuvodniProdej = Komise2BindingSource.Current("ProdejKomise")
+        PuvodniStav = Komise2BindingSource.Current("StavKomise") & ""
+        PuvodniRabat = Komise2BindingSource.Current("RabatKomise") & ""
+        PuvodniProdej = Komise2BindingSource.Current("ProdejKomise") & ""
 
-        Dim pozice As Integer = Komise2BindingSource.Position
+        Dim zaznam = Komise2BindingSource.Current("ID-Komise")
         NahratKomise()
-        Komise2BindingSource.Position = pozice
+        Komise2BindingSource.Position = Komise2BindingSource.Find("ID-Komise", zaznam)
         Dim AktualniStav, AktualniRabat, AktualniProdej As String
-        AktualniStav = Komise2BindingSource.Current("StavKomise")
-        AktualniRabat = Komise2BindingSource.Current("RabatKomise")
-        AktualniProdej = Komise2BindingSource.Current("ProdejKomise")
+        AktualniStav = Komise2BindingSource.Current("StavKomise") & ""
+        AktualniRabat = Komise2BindingSource.Current("RabatKomise") & ""
+        AktualniProdej = Komise2BindingSource.Current("ProdejKomise") & ""
         If AktualniStav = PuvodniStav Then
         Else
             Komise2BindingSource.Current("StavKomise") = PuvodniStav
@@ -330,17 +332,18 @@ Public Class Opravy
 
         If AktualniRabat = PuvodniRabat Then
         Else
-            Komise2BindingSource.Current("RabatKomise") = PuvodniRabat
+            Komise2BindingSource.Current("RabatKomise") = IIf(PuvodniRabat = "", DBNull.Value, PuvodniRabat)
             textZmeny = textZmeny + ", Oprava rabatu: " & AktualniRabat
         End If
 
         If AktualniProdej = PuvodniProdej Then
         Else
-            Komise2BindingSource.Current("ProdejKomise") = PuvodniProdej
+            Komise2BindingSource.Current("ProdejKomise") = IIf(PuvodniProdej = "", DBNull.Value, PuvodniProdej)
             textZmeny = textZmeny + ", Oprava prodeje: " & AktualniProdej
         End If
     End Sub
     Private Sub tlUlozKomise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlUlozKomise.Click
+        If Komise2BindingSource.Count = 0 Then Exit Sub
         OvereniUctuje()
         OveritZmenyKom()
         ZapsatPoznamkuKom()
