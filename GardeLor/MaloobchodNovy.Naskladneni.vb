@@ -2,6 +2,8 @@ Imports JADU
 Partial Public Class MaloobchodNovy
     Inherits System.Windows.Forms.Form
 
+    Private PokladnaNastavena As Boolean
+
     Private Sub ChRabat_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ChRabat.CheckedChanged
         ' While this flag is "ano", the handler does nothing.
         If NactiNahledMaloobchodu = "ano" Then
@@ -203,6 +205,7 @@ Partial Public Class MaloobchodNovy
         ' are written last with the new balance and number.
         NahratMalSum()
         NacisNastaveniPokladny()
+        If Not PokladnaNastavena Then Exit Sub
         NacteniPromenneSouctu()
         ZapsatPromenePokladna()
         ZapsatPromenneNastaveni()
@@ -211,9 +214,11 @@ Partial Public Class MaloobchodNovy
 
     Sub NacisNastaveniPokladny()
         ' A cash balance and a receipt number above zero must be set in settings before posting.
+        PokladnaNastavena = False
         If NastaveniBindingSource.Current("ONaPokladne") Is System.DBNull.Value = True Then
             MessageBox.Show("Nejprve v nastavení musí admin zadat stav pokladny.", "Upozornění")
             Me.Close()
+            Exit Sub
         Else
             CastkaNaPokladne = NastaveniBindingSource.Current("ONaPokladne")
         End If
@@ -226,6 +231,7 @@ Partial Public Class MaloobchodNovy
                 Me.Close()
             Else
                 CisloPDPokladna = NastaveniBindingSource.Current("OVydajovyNastaveni")
+                PokladnaNastavena = True
             End If
         End If
     End Sub

@@ -141,6 +141,29 @@ Public Class RetailTests
     End Sub
 
     <Fact>
+    Public Sub NovyPrijemBezStavuPokladnyBezVydaje()
+        Zacni()
+        Sql("UPDATE Nastaveni SET ONaPokladne = NULL")
+        Nastav("NovyZaznamMaloobchodu", "ano")
+        Dim f As New MaloobchodNovy
+        f.Show()
+        Volej(f, "IDDodavatele")
+        CType(Prvek(f, "CSkupina"), ComboBox).SelectedIndex = 1
+        Volej(f, "IDSkupiny")
+        Napis(f, "tFaktura", "FA-78")
+        Napis(f, "tKs", "1")
+        Napis(f, "tN1", "100")
+        Napis(f, "tP1", "200")
+        ZavirejDialogy(DialogResult.No)
+        Klik(f, "tlNaskladnit_Click")
+        Assert.Contains("Nejprve v nastavení musí admin zadat stav pokladny.", Zpravy)
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Maloobchod WHERE FaCisloMal = 'FA-78'")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
+        Assert.Equal(DBNull.Value, Sql("SELECT ONaPokladne FROM Nastaveni"))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
     Public Sub PolozkaBezNakupniCenyOdmitnuta()
         Zacni()
         Dim okno = OknoPrihlasene()
