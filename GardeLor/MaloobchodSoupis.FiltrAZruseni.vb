@@ -3,6 +3,8 @@ Imports System.Data.SqlServerCe
 Partial Public Class MaloobchodSoupis
     Inherits System.Windows.Forms.Form
 
+    Private ZboziNacteno As Boolean
+
     ''' <summary>
     ''' An empty box counts as 0. CDbl throws on text that does not parse as a number. The result is
     ''' shown in the current culture's currency format.
@@ -295,6 +297,7 @@ Partial Public Class MaloobchodSoupis
         If ProvestZruseni = "ano" Then
             ProvestZruseni = "ne"
             NahrejZrusitMal()
+            If Not ZboziNacteno Then Exit Sub
             ZapsatTextZruseni()
             UlozitZboziMalobchodu()
             PotrditFiltrZastavarny()
@@ -339,11 +342,13 @@ Partial Public Class MaloobchodSoupis
     End Sub
 
     Public Sub NahrejZrusitMal()
+        ZboziNacteno = False
         Try
             ' Only the row with ID IDMalZrusit is loaded into MaloobchodZrusit, so the edits and
             ' the Update below touch that single row.
             MaloobchodZrusitTableAdapter.Connection = New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf;Password=YOUR_DB_PASSWORD")
             MaloobchodZrusitTableAdapter.Fill(Me._MyDatabase_1DataSet.MaloobchodZrusit, IDMalZrusit)
+            ZboziNacteno = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -134,6 +134,7 @@ Partial Public Class MaloobchodSoupis
             IDMalZrusit = MaloobchodNahledBindingSource.Current.Item("ID-Mal")
 
             NahrejZrusitMal()
+            If Not ZboziNacteno Then Exit Sub
             Dim OtazkaPredmetu As String = "Chcete přidat poznámku ke zboží?"
             Dim OknoNad As String = "Upozornění"
             Dim OknoTlacitka As DialogResult = MessageBox.Show(OtazkaPredmetu, OknoNad, MessageBoxButtons.YesNo, MessageBoxIcon.Question)

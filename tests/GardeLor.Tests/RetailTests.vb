@@ -243,4 +243,26 @@ Public Class RetailTests
         ZavritOkna()
     End Sub
 
+    <Fact>
+    Public Sub ZruseniAPoznamkaKdyzZboziNelzeNacist()
+        Dim slozka = NovaDatabaze()
+        Skladem(1, "Prsten", 1, 242)
+        Klik(OknoPrihlasene(), "tlNahledMal_Click")
+        Dim soupis = Application.OpenForms.OfType(Of MaloobchodSoupis).Single()
+        Klik(soupis, "MZrusit_Click")
+        Dim z = Application.OpenForms.OfType(Of Zruseni).Single()
+        Prvek(z, "LbDuvod").Text = "Poškozeno"
+        Klik(z, "Button1_Click")
+        ' The database can't be opened while the row is loaded (e.g. its folder is unreachable).
+        Dim data = IO.Path.Combine(slozka, "Data.sdf")
+        IO.File.Move(data, data & ".pryc")
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(soupis, "MPoznamka_Click")
+        Klik(soupis, "MaloobchodSoupis_Activated")
+        IO.File.Move(data & ".pryc", data)
+        Assert.DoesNotContain("Chcete přidat poznámku ke zboží?", Zpravy)
+        Assert.Equal("Skladem", CStr(Sql("SELECT StavMal FROM Maloobchod WHERE [ID-Mal] = 1 AND Poznamka2Mal IS NULL")))
+        ZavritOkna()
+    End Sub
+
 End Class
