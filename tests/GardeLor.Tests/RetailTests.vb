@@ -164,6 +164,35 @@ Public Class RetailTests
     End Sub
 
     <Fact>
+    Public Sub PrijemCteCelyEanITenKteryZacinaJinym()
+        Zacni()
+        Skladem(1, "Prsten", 1, 242)
+        Skladem(2, "Řetízek", 1, 121)
+        Sql("UPDATE Maloobchod SET EanMal = '859' WHERE [ID-Mal] = 2")
+        Dim f = Prijem(OknoPrihlasene())
+        Dim ean As TextBox = Prvek(f, "tEan")
+        Dim poznamka As TextBox = Prvek(f, "tPoznamka")
+        ' Typed or scanned key by key: each key goes to the box that has the focus.
+        ean.Focus()
+        For Each znak In "8591"
+            Dim box = If(poznamka.Focused, poznamka, ean)
+            box.Text &= znak
+        Next
+        Assert.Equal("Prsten", Prvek(f, "tPredmet").Text)
+        Assert.Equal("", poznamka.Text)
+        ' The shorter code, scanned over the filled item, is taken on the scanner's Enter.
+        ean.Focus()
+        ean.Text = ""
+        For Each znak In "859"
+            ean.Text &= znak
+        Next
+        Volej(f, "tEan_KeyPress", ean, New KeyPressEventArgs(ChrW(13)))
+        Assert.Equal("Řetízek", Prvek(f, "tPredmet").Text)
+        Assert.True(poznamka.Focused)
+        ZavritOkna()
+    End Sub
+
+    <Fact>
     Public Sub PolozkaBezNakupniCenyOdmitnuta()
         Zacni()
         Dim okno = OknoPrihlasene()
