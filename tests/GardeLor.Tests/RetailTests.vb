@@ -141,6 +141,58 @@ Public Class RetailTests
     End Sub
 
     <Fact>
+    Public Sub NovyPrijemBezStavuPokladnyBezVydaje()
+        Zacni()
+        Sql("UPDATE Nastaveni SET ONaPokladne = NULL")
+        Nastav("NovyZaznamMaloobchodu", "ano")
+        Dim f As New MaloobchodNovy
+        f.Show()
+        Volej(f, "IDDodavatele")
+        CType(Prvek(f, "CSkupina"), ComboBox).SelectedIndex = 1
+        Volej(f, "IDSkupiny")
+        Napis(f, "tFaktura", "FA-78")
+        Napis(f, "tKs", "1")
+        Napis(f, "tN1", "100")
+        Napis(f, "tP1", "200")
+        ZavirejDialogy(DialogResult.No)
+        Klik(f, "tlNaskladnit_Click")
+        Assert.Contains("Nejprve v nastavení musí admin zadat stav pokladny.", Zpravy)
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM Maloobchod WHERE FaCisloMal = 'FA-78'")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Pokladna")))
+        Assert.Equal(DBNull.Value, Sql("SELECT ONaPokladne FROM Nastaveni"))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
+    Public Sub PrijemCteCelyEanITenKteryZacinaJinym()
+        Zacni()
+        Skladem(1, "Prsten", 1, 242)
+        Skladem(2, "Řetízek", 1, 121)
+        Sql("UPDATE Maloobchod SET EanMal = '859' WHERE [ID-Mal] = 2")
+        Dim f = Prijem(OknoPrihlasene())
+        Dim ean As TextBox = Prvek(f, "tEan")
+        Dim poznamka As TextBox = Prvek(f, "tPoznamka")
+        ' Typed or scanned key by key: each key goes to the box that has the focus.
+        ean.Focus()
+        For Each znak In "8591"
+            Dim box = If(poznamka.Focused, poznamka, ean)
+            box.Text &= znak
+        Next
+        Assert.Equal("Prsten", Prvek(f, "tPredmet").Text)
+        Assert.Equal("", poznamka.Text)
+        ' The shorter code, scanned over the filled item, is taken on the scanner's Enter.
+        ean.Focus()
+        ean.Text = ""
+        For Each znak In "859"
+            ean.Text &= znak
+        Next
+        Volej(f, "tEan_KeyPress", ean, New KeyPressEventArgs(ChrW(13)))
+        Assert.Equal("Řetízek", Prvek(f, "tPredmet").Text)
+        Assert.True(poznamka.Focused)
+        ZavritOkna()
+    End Sub
+
+    <Fact>
     Public Sub PolozkaBezNakupniCenyOdmitnuta()
         Zacni()
         Dim okno = OknoPrihlasene()
@@ -217,6 +269,28 @@ Public Class RetailTests
         Klik(soupis, "MaloobchodSoupis_Activated")
         Klik(soupis, "MaloobchodSoupis_Activated")
         Assert.Equal("Důvod zrušení: Poškozeno,", CStr(Sql("SELECT Poznamka2Mal FROM Maloobchod WHERE StavMal = 'Zrušeno' AND DatumZruseniMal IS NOT NULL")))
+        ZavritOkna()
+    End Sub
+
+    <Fact>
+    Public Sub ZruseniAPoznamkaKdyzZboziNelzeNacist()
+        Dim slozka = NovaDatabaze()
+        Skladem(1, "Prsten", 1, 242)
+        Klik(OknoPrihlasene(), "tlNahledMal_Click")
+        Dim soupis = Application.OpenForms.OfType(Of MaloobchodSoupis).Single()
+        Klik(soupis, "MZrusit_Click")
+        Dim z = Application.OpenForms.OfType(Of Zruseni).Single()
+        Prvek(z, "LbDuvod").Text = "Poškozeno"
+        Klik(z, "Button1_Click")
+        ' The database can't be opened while the row is loaded (e.g. its folder is unreachable).
+        Dim data = IO.Path.Combine(slozka, "Data.sdf")
+        IO.File.Move(data, data & ".pryc")
+        ZavirejDialogy(DialogResult.Yes)
+        Klik(soupis, "MPoznamka_Click")
+        Klik(soupis, "MaloobchodSoupis_Activated")
+        IO.File.Move(data & ".pryc", data)
+        Assert.DoesNotContain("Chcete přidat poznámku ke zboží?", Zpravy)
+        Assert.Equal("Skladem", CStr(Sql("SELECT StavMal FROM Maloobchod WHERE [ID-Mal] = 1 AND Poznamka2Mal IS NULL")))
         ZavritOkna()
     End Sub
 
