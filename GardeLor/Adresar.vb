@@ -384,7 +384,7 @@ Public Class Adresar
             TrackBar1.Value = 4
         ElseIf tick < Hodnoceni6 Then
             TrackBar1.Value = 5
-        ElseIf tick > Hodnoceni6 Then
+        ElseIf tick >= Hodnoceni6 Then
             TrackBar1.Value = 6
         Else
             TrackBar1.Value = 0

@@ -54,6 +54,19 @@ Public Class RecordsTests
     End Sub
 
     <Fact>
+    Public Sub HodnoceniNaHorniHranici()
+        NovaDatabaze()
+        ' Only forfeited pledges give a share of exactly 100, equal to the sixth threshold: the top rating.
+        Sql("UPDATE Hodnoceni SET ProcentHodnoceni = 100 WHERE [ID-Hodnoceni] = 6")
+        Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
+        Sql("INSERT INTO Zastavarna ([ID-Zastavarna], KodAdresareZastavarna, StavZastavarna, ZastavenoZaZastavarna) VALUES (1, 1, 'Aktivní propadlé', 1000)")
+        Dim f As New Adresar
+        f.Show()
+        Assert.Equal(6, CType(Prvek(f, "TrackBar1"), TrackBar).Value)
+        Zavri(f)
+    End Sub
+
+    <Fact>
     Public Sub VaPSmlouvaPrevedenaNaJinehoZakaznika()
         NovaDatabaze()
         Sql("INSERT INTO Adresar ([ID-Adresar], JmenoAdresar, PrijmeniAdresar, RCAdresar) VALUES (1, 'Jan', 'Novák', '800101/1234')")
