@@ -1039,7 +1039,7 @@ Public Class Pokladna
 
 
         If PokladnaBindingSource.Current("CastkaPokladna") Is DBNull.Value Then
-            CastakSPokladny = "Nothing"
+            CastakSPokladny = 0
         Else
             CastakSPokladny = PokladnaBindingSource.Current("CastkaPokladna")
         End If

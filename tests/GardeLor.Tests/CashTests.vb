@@ -31,6 +31,16 @@ Public Class CashTests
         Assert.Equal(1, stran)
         Assert.Equal("60000001", pokl.PDCislo)
         Assert.Equal(500.0, pokl.CastakSPokladny)
+
+        ' A cash row without an amount prints its voucher with 0.
+        Sql("UPDATE Pokladna SET CastkaPokladna = NULL")
+        Nastav("VytisknoutDokladPokladna", "ano")
+        Dim bezCastky As New Pokladna
+        AddHandler CType(Prvek(bezCastky, "PrintDocument1"), PrintDocument).PrintPage, Sub() stran += 1
+        bezCastky.Show()
+        Assert.Equal(2, stran)
+        Assert.Equal(0.0, bezCastky.CastakSPokladny)
+        bezCastky.Close()
     End Sub
 
     <Fact>
