@@ -282,7 +282,7 @@ Partial Public Class MaloobchodNaskladnit
     ''' <summary>
     ''' Same scan as ProjdiDetail, keyed by Poznamka2Mal against tEan.Text. It runs on every change
     ''' in tEan, so a partly typed barcode that equals another item's full barcode is matched first;
-    ''' tEan_TextChanged then keeps the focus in tEan, and the full barcode's match replaces it.
+    ''' the focus then stays in tEan, and the full barcode's match replaces it.
     ''' </summary>
     Sub ProjdiDetailEan()
         Dim CisloRadkuPozice, konecSmycky As Integer
@@ -301,7 +301,8 @@ Partial Public Class MaloobchodNaskladnit
                 End If
                 If EanDetail = tEan.Text Then
                     provedZapisPredmetuEan()
-                    tPoznamka.Focus()
+                    ' While a longer stored barcode starts with the text, its next keys stay in tEan.
+                    If Not _MyDatabase_1DataSet.MaloobchodPredmet3.Any(Function(r) r("Poznamka2Mal").ToString.Length > tEan.Text.Length AndAlso r("Poznamka2Mal").ToString.StartsWith(tEan.Text, StringComparison.Ordinal)) Then tPoznamka.Focus()
                     Exit Sub
                 End If
                 MaloobchodPredmet3BindingSource.MoveNext()
@@ -389,8 +390,6 @@ End Sub
             If tEan.Text = "" Then
             Else
                 ProjdiDetailEan()
-                ' While a longer stored barcode starts with the text, its next keys stay in this box.
-                If _MyDatabase_1DataSet.MaloobchodPredmet3.Any(Function(r) r("Poznamka2Mal").ToString.Length > tEan.Text.Length AndAlso r("Poznamka2Mal").ToString.StartsWith(tEan.Text, StringComparison.Ordinal)) Then tEan.Focus()
             End If
             delka = tEan.Text.Length
             If delka > 100 Then
