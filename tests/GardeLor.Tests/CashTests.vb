@@ -164,12 +164,6 @@ Public Class CashTests
         Return port
     End Function
 
-    Private Sub Spust(program As String, argumenty As String, slozka As String)
-        Dim p = Process.Start(New ProcessStartInfo(program, argumenty) With {.WorkingDirectory = slozka, .UseShellExecute = False, .RedirectStandardError = True})
-        p.StandardError.ReadToEnd()
-        p.WaitForExit()
-    End Sub
-
     Private Function Pripojeni() As SqlCeConnection
         Dim con As New SqlCeConnection("Data Source=|DataDirectory|\Data.sdf")
         con.Open()

@@ -95,4 +95,11 @@ Public Module Databaze
             b.WriteValue()
         Next
     End Sub
+
+    ''' <summary>Runs a program in a folder and waits for it (openssl makes the test certificates).</summary>
+    Public Sub Spust(program As String, argumenty As String, slozka As String)
+        Dim p = Process.Start(New ProcessStartInfo(program, argumenty) With {.WorkingDirectory = slozka, .UseShellExecute = False, .RedirectStandardError = True})
+        p.StandardError.ReadToEnd()
+        p.WaitForExit()
+    End Sub
 End Module

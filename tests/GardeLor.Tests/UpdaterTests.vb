@@ -17,8 +17,8 @@ Public Class UpdaterTests
         If naServeru IsNot Nothing Then File.Copy(naServeru, Path.Combine(server, "GardeLor.exe"))
         File.Copy(mistni, Path.Combine(Slozka, "GardeLor.exe"))
         ' The stand-in's certificate for updates.example, made as the README shows.
-        Spust("req -x509 -newkey rsa:2048 -nodes -keyout k.pem -out c.pem -days 2 -subj /CN=updates.example -addext subjectAltName=DNS:updates.example", server)
-        Spust("pkcs12 -export -in c.pem -inkey k.pem -out server.pfx -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1", server)
+        Spust("openssl", "req -x509 -newkey rsa:2048 -nodes -keyout k.pem -out c.pem -days 2 -subj /CN=updates.example -addext subjectAltName=DNS:updates.example", server)
+        Spust("openssl", "pkcs12 -export -in c.pem -inkey k.pem -out server.pfx -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1", server)
         Dim cert As New X509Certificate2(Path.Combine(server, "c.pem"))
         Dim volny As New Sockets.TcpListener(IPAddress.Loopback, 0)
         volny.Start()
@@ -52,12 +52,6 @@ Public Class UpdaterTests
             sluzba.Stop()
         End Try
         Assert.Equal(chyb, Zpravy.Count)
-    End Sub
-
-    Private Sub Spust(argumenty As String, slozka As String)
-        Dim p = Process.Start(New ProcessStartInfo("openssl", argumenty) With {.WorkingDirectory = slozka, .UseShellExecute = False, .RedirectStandardError = True})
-        p.StandardError.ReadToEnd()
-        p.WaitForExit()
     End Sub
 
     <Fact>
